@@ -1,0 +1,5 @@
+Partial Public Class frmMain
+    Inherits System.Windows.Forms.Form
+    Implements IMainCFGForm
+
+End Class
