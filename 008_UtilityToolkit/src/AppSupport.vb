@@ -13,7 +13,7 @@ Imports Microsoft.Win32
 ''' This component is the owner of a lot of misc. utility stuff <br />
 ''' The name is sort of like "Miscellaneous" - but it may have a better purpose in the future
 ''' </summary>
-Public NotInheritable Class AppSupport
+Public NotInheritable Class Sys
 
     Private Shared CIMObjectLocator As Object
     ''' <summary>
@@ -280,6 +280,8 @@ Public NotInheritable Class AppSupport
         BaseIsNewer = 1
         ''' <summary> Base is LOWER version than CHECK version - DEFINITELY UPDATE</summary>
         BaseIsOlder = 2
+        ''' <summary> The versions were not compared</summary>
+        NoCheck = 3
     End Enum
 
 
@@ -2213,7 +2215,7 @@ Public NotInheritable Class AppSupport
         End Function
 
         ''' <summary>
-        ''' Signatures used by SMTPServerCFG to read and store the refresh token; AppSupport's
+        ''' Signatures used by SMTPServerCFG to read and store the refresh token; Sys's
         ''' GetRefreshToken and StoreRefreshToken match them.
         ''' </summary>
         Public Delegate Function GetRefreshTokenDelegate(ByVal resourceName As String, ByVal xtsSecret As String, ByRef bearerToken As String, ByRef refreshToken As String, ByRef expiry As String) As Boolean

@@ -251,7 +251,7 @@ Public Class DataAccessLayerBase
         Dim count As Integer = CommandStats.Count
         Dim tot As TimeSpan = New TimeSpan(0)
         Dim n As Integer
-        For Each kvp As KeyValuePair(Of Integer, AppSupport.AnyCommandStats) In CommandStats
+        For Each kvp As KeyValuePair(Of Integer, Sys.AnyCommandStats) In CommandStats
             n += kvp.Value.UseCount
             tot = tot.Add(kvp.Value.TotalTime)
         Next
@@ -260,19 +260,19 @@ Public Class DataAccessLayerBase
         If n = 0 Then n = 1
         ' Thresholds are the per-command averages: 200 executions of 40 commands totalling
         ' 3000 ms give a use threshold of 5 and a time threshold of 15 ms.
-        If count > 0 Then AppSupport.AnyCommandStatsInternal.SetThresholds(Math.Ceiling(n / count), Math.Ceiling(tot.TotalMilliseconds / n))
+        If count > 0 Then Sys.AnyCommandStatsInternal.SetThresholds(Math.Ceiling(n / count), Math.Ceiling(tot.TotalMilliseconds / n))
         Return String.Format("{0} executions of {1} commands, average {2:F1} ms", n, count, tot.TotalMilliseconds / n)
     End Function
     Public Shared Sub GetSQLCommandStatisticSummary(into As Dictionary(Of String, Object))
         Dim count As Integer = CommandStats.Count
         Dim tot As TimeSpan = New TimeSpan(0)
         Dim n As Integer
-        For Each kvp As KeyValuePair(Of Integer, AppSupport.AnyCommandStats) In CommandStats
+        For Each kvp As KeyValuePair(Of Integer, Sys.AnyCommandStats) In CommandStats
             n += kvp.Value.UseCount
             tot = tot.Add(kvp.Value.TotalTime)
         Next
         If n = 0 Then n = 1
-        If count > 0 Then AppSupport.AnyCommandStatsInternal.SetThresholds(Math.Ceiling(n / count), Math.Ceiling(tot.TotalMilliseconds / n))
+        If count > 0 Then Sys.AnyCommandStatsInternal.SetThresholds(Math.Ceiling(n / count), Math.Ceiling(tot.TotalMilliseconds / n))
         ' The first recorded command whose text contains GETUTCDATE(); serves as a round-trip
         ' baseline. SQLAvgXmit is its average in seconds, and stays 1 with basis 0 until such
         ' a command has run.
@@ -291,11 +291,11 @@ Public Class DataAccessLayerBase
         into.Add("SQLAvgXmit", showAverage)
         into.Add("SQLAvgXmitBasis", showAverageCount)
     End Sub
-    Public Shared Function GetInterestingSQLCommands() As List(Of AppSupport.AnyCommandStats)
-        Return AppSupport.GetInterestingCommandStats(CommandStats)
+    Public Shared Function GetInterestingSQLCommands() As List(Of Sys.AnyCommandStats)
+        Return Sys.GetInterestingCommandStats(CommandStats)
     End Function
     Public Shared Function GetSQLCommandDataMatching(commandLike As String) As String
-        Dim list As New List(Of AppSupport.AnyCommandStatsInternal)
+        Dim list As New List(Of Sys.AnyCommandStatsInternal)
         ' Matching uses VB Like, case-insensitive because both sides are upper-cased. The
         ' pattern is always wrapped in *, so " select " becomes "*SELECT*". Fewer than 3
         ' characters after trimming returns "". ?, # and [ keep their Like meanings.
@@ -304,13 +304,13 @@ Public Class DataAccessLayerBase
         If commandLike.EndsWith("*") = False Then commandLike += "*"
         If commandLike.StartsWith("*") = False Then commandLike = "*" + commandLike
         For Each kvp In CommandStats
-            If kvp.Value.Command.ToUpper Like commandLike Then list.Add(CType(kvp.Value, AppSupport.AnyCommandStatsInternal))
+            If kvp.Value.Command.ToUpper Like commandLike Then list.Add(CType(kvp.Value, Sys.AnyCommandStatsInternal))
         Next
 
         Return js.Serialize(list.ToArray)
     End Function
-    Public Shared Function GetSQLCommandStats(commandLike As String) As AppSupport.AnyCommandStats
-        Dim list As New List(Of AppSupport.AnyCommandStatsInternal)
+    Public Shared Function GetSQLCommandStats(commandLike As String) As Sys.AnyCommandStats
+        Dim list As New List(Of Sys.AnyCommandStatsInternal)
         commandLike = commandLike.Trim.Trim("*"c).Trim.ToUpper
         ' Returns the first match in dictionary order; fewer than 3 characters returns
         ' Nothing.
@@ -335,9 +335,9 @@ Public Class DataAccessLayerBase
         If CommandStats.Count > 0 Then
             result.AppendFormat("<h2>Execution Summary - {0} commands </h2> ", CommandStats.Count)
             Dim interestingCount As Integer = 0
-            Dim interestingCmds As New SortedList(Of Double, AppSupport.AnyCommandStats)
+            Dim interestingCmds As New SortedList(Of Double, Sys.AnyCommandStats)
             For Each kvp In CommandStats
-                Dim item = TryCast(kvp.Value, AppSupport.AnyCommandStatsInternal)
+                Dim item = TryCast(kvp.Value, Sys.AnyCommandStatsInternal)
                 If item IsNot Nothing AndAlso item.IsInteresting Then
                     ' The key ranks by use count, then total seconds, so 3 uses over 12.5 s
                     ' gives 30012.5. The list is ascending, so the most used commands come
@@ -381,11 +381,11 @@ Public Class DataAccessLayerBase
         Dim idx As Integer = thisCmd.CommandText.GetHashCode
         SyncLock CommandStats
             _LastSQLExecutionPulseAt = DateTime.Now
-            Dim item As AppSupport.AnyCommandStatsInternal
+            Dim item As Sys.AnyCommandStatsInternal
             If CommandStats.ContainsKey(idx) Then
-                item = CType(CommandStats.Item(idx), AppSupport.AnyCommandStatsInternal)
+                item = CType(CommandStats.Item(idx), Sys.AnyCommandStatsInternal)
             Else
-                item = New AppSupport.AnyCommandStatsInternal(thisCmd.CommandText)
+                item = New Sys.AnyCommandStatsInternal(thisCmd.CommandText)
                 CommandStats.Add(idx, item)
             End If
             item.AddInstance(thisTS)
@@ -395,7 +395,7 @@ Public Class DataAccessLayerBase
     Protected Shared SharedCodeTableDataSetType As Type = GetType(DataSet)
     Protected Shared CommandTimeoutHits As New Dictionary(Of String, Integer)
     Private Shared _LastSQLExecutionPulseAt As DateTime
-    Private Shared CommandStats As New Dictionary(Of Integer, AppSupport.AnyCommandStats)
+    Private Shared CommandStats As New Dictionary(Of Integer, Sys.AnyCommandStats)
     Protected Shared CommandTotalTimespan As TimeSpan = New TimeSpan(0)
 #End Region
 #Region "Get Data"
@@ -472,7 +472,7 @@ Public Class DataAccessLayerBase
                 End SyncLock
             End If
         End SyncLock
-        Trace.WriteLine(Now.ToString(AppSupport.TraceTimeFormat) & ": Code Tables loaded from SQL ")
+        Trace.WriteLine(Now.ToString(Sys.TraceTimeFormat) & ": Code Tables loaded from SQL ")
         lMatched = True
         Return lMatched
     End Function
@@ -544,7 +544,7 @@ Public Class DataAccessLayerBase
             ' Assigning through the property also sets the asynchronous flag from the
             ' connection string.
             connectionString = conParam
-            configItem = AppSupport.GetConfigurationItem("ShowSQL", "false")
+            configItem = Sys.GetConfigurationItem("ShowSQL", "false")
             If configItem <> "" Then
                 Try
                     ShowSqlInException = CType(configItem, Boolean)
@@ -552,7 +552,7 @@ Public Class DataAccessLayerBase
                     Throw New ApplicationException("Invalid value in configuration for 'ShowSQL'")
                 End Try
             End If
-            configItem = AppSupport.GetConfigurationItem("AuditUpdates", "true")
+            configItem = Sys.GetConfigurationItem("AuditUpdates", "true")
             If configItem <> "" Then
                 Try
                     ' True leaves auditing Unknown so the first audited save detects the mode;
@@ -562,9 +562,9 @@ Public Class DataAccessLayerBase
                     Throw New ApplicationException("Invalid value in configuration for 'AuditUpdates'")
                 End Try
             End If
-            b_MaxCodeAgeInMinutes = AppSupport.GetConfigurationItem("MaxCodeAgeInMinutes", b_MaxCodeAgeInMinutes)
-            b_AuditWriteCmdBuilderCapacity = AppSupport.GetConfigurationItem("SQLAuditBatchSize", b_AuditWriteCmdBuilderCapacity)
-            configItem = AppSupport.GetConfigurationItem("DALTraceLevel", DALTraceLevel.ToString)
+            b_MaxCodeAgeInMinutes = Sys.GetConfigurationItem("MaxCodeAgeInMinutes", b_MaxCodeAgeInMinutes)
+            b_AuditWriteCmdBuilderCapacity = Sys.GetConfigurationItem("SQLAuditBatchSize", b_AuditWriteCmdBuilderCapacity)
+            configItem = Sys.GetConfigurationItem("DALTraceLevel", DALTraceLevel.ToString)
             If configItem <> "" Then
                 Try
                     ' Enum.Parse is case-sensitive here, so the setting must read None,
@@ -574,8 +574,8 @@ Public Class DataAccessLayerBase
                     Throw New ApplicationException("Invalid value in DAL configuration for 'DALTraceLevel': " & configItem)
                 End Try
             End If
-            DefaultSQLTimeout = AppSupport.GetConfigurationItem("DefaultSQLTimeout", DefaultSQLTimeout)
-            configItem = AppSupport.GetConfigurationItem("SQLAutoPrepare", "true")
+            DefaultSQLTimeout = Sys.GetConfigurationItem("DefaultSQLTimeout", DefaultSQLTimeout)
+            configItem = Sys.GetConfigurationItem("SQLAutoPrepare", "true")
             If configItem <> "" Then
                 Try
                     ' CInt(True) is -1 in VB, so the field holds -1 or 0 and is later tested
@@ -589,10 +589,10 @@ Public Class DataAccessLayerBase
                 Throw New ApplicationException("Connection String not set")
             End If
             lConfigurationLoaded = True
-            Trace.WriteLine(Now.ToString(AppSupport.TraceTimeFormat) & ": " & DSNBaseName & " PrepareConnection; Trace=" & DALTraceLevel.ToString)
+            Trace.WriteLine(Now.ToString(Sys.TraceTimeFormat) & ": " & DSNBaseName & " PrepareConnection; Trace=" & DALTraceLevel.ToString)
             If DALTraceLevel = TraceLevel.None Then
             Else
-                Trace.WriteLine(Now.ToString(AppSupport.TraceTimeFormat) & ":    SQLTimeout: " & DefaultSQLTimeout.ToString)
+                Trace.WriteLine(Now.ToString(Sys.TraceTimeFormat) & ":    SQLTimeout: " & DefaultSQLTimeout.ToString)
             End If
         End If
         ' Every call returns a new, unopened SqlConnection.
@@ -667,10 +667,10 @@ Public Class DataAccessLayerBase
             UpdateSQLCommandStatistics(sqlDa.SelectCommand, ts)
             ' Fills slower than 9.9 s are traced even when tracing is off.
             If (DALTraceLevel <> TraceLevel.None OrElse ts.TotalSeconds > 9.9) Then
-                Trace.WriteLine(String.Format("{0}: {1} RunDataAdapter[ms={3}], cmd={2} ", Now.ToString(AppSupport.TraceTimeFormat), DSNBaseName, sqlDa.SelectCommand.CommandText, ts.TotalMilliseconds))
+                Trace.WriteLine(String.Format("{0}: {1} RunDataAdapter[ms={3}], cmd={2} ", Now.ToString(Sys.TraceTimeFormat), DSNBaseName, sqlDa.SelectCommand.CommandText, ts.TotalMilliseconds))
             End If
         Catch exSQL As SqlException
-            Trace.WriteLine(Now.ToString(AppSupport.TraceTimeFormat) & ": <!> " & exSQL.Message & " Processing " & sqlDa.SelectCommand.CommandText)
+            Trace.WriteLine(Now.ToString(Sys.TraceTimeFormat) & ": <!> " & exSQL.Message & " Processing " & sqlDa.SelectCommand.CommandText)
             ' the framework catches timeout but gives us no adjustment. Parts of our system grow
             '   over time, as user accounts grow. Thus we need a system to gradually ease up on the timeout test
             '   when they occur.
@@ -678,7 +678,7 @@ Public Class DataAccessLayerBase
                 SyncLock CommandTimeoutHits
                     If CommandTimeoutHits.ContainsKey(cmdKey) Then
                         CommandTimeoutHits(cmdKey) += 1
-                        Trace.WriteLine(String.Format("{0}: This is timeout #{1} for this command; used limit={2}", Now.ToString(AppSupport.TraceTimeFormat), CommandTimeoutHits(cmdKey), sqlDa.SelectCommand.CommandTimeout))
+                        Trace.WriteLine(String.Format("{0}: This is timeout #{1} for this command; used limit={2}", Now.ToString(Sys.TraceTimeFormat), CommandTimeoutHits(cmdKey), sqlDa.SelectCommand.CommandTimeout))
                     Else
                         CommandTimeoutHits.Add(cmdKey, 1)
                     End If
@@ -1099,7 +1099,7 @@ Public Class DataAccessLayerBase
                     End If
                 End If
             Catch exParse As Exception
-                Trace.WriteLine(Now.ToString(AppSupport.TraceTimeFormat) & ": ReverseBind(GUID) - " & exParse.ToString)
+                Trace.WriteLine(Now.ToString(Sys.TraceTimeFormat) & ": ReverseBind(GUID) - " & exParse.ToString)
                 lDifferent = True
             End Try
         ElseIf Not (TypeOf uValue Is Boolean) AndAlso lNewValueIsNull AndAlso (uBaseValue <> Nothing OrElse uBaseValue IsNot Nothing) Then
@@ -1420,10 +1420,10 @@ Public Class DataAccessLayerBase
                 lShowOk = True
             End If
             If lShowOk Then
-                Trace.WriteLine(Now.ToString(AppSupport.TraceTimeFormat) & ": " & Me.DSNBaseName & " ExecuteSQLCommand, cmd=" & oCmd.CommandText)
+                Trace.WriteLine(Now.ToString(Sys.TraceTimeFormat) & ": " & Me.DSNBaseName & " ExecuteSQLCommand, cmd=" & oCmd.CommandText)
             End If
             If lShowSQL Then
-                Trace.WriteLine("-- < " & Now.ToString(AppSupport.TraceTimeFormat) & ": " & Me.DSNBaseName & " ExecuteSQLCommand --- vv ")
+                Trace.WriteLine("-- < " & Now.ToString(Sys.TraceTimeFormat) & ": " & Me.DSNBaseName & " ExecuteSQLCommand --- vv ")
                 Dim sDeclare, sCmd, sLine As String
                 With oCmd
                     sCmd = .CommandText
@@ -1489,7 +1489,7 @@ Public Class DataAccessLayerBase
             If oCmd.Transaction IsNot Nothing Then oCmd.Transaction.Rollback()
         Finally
             If (LastSqlResult <> "") Then
-                Trace.WriteLine(Now.ToString(AppSupport.TraceTimeFormat) & ": <!> " & LastSqlResult &
+                Trace.WriteLine(Now.ToString(Sys.TraceTimeFormat) & ": <!> " & LastSqlResult &
                     CStr(IIf(Not ShowSqlInException, " Processing: " & oCmd.CommandText, String.Empty)))
             End If
             If lCloseOnFinish Then oCmd.Connection.Close()
@@ -1498,7 +1498,7 @@ Public Class DataAccessLayerBase
                 Trace.WriteLine("-- ^^ ")
             Else
                 If (DALTraceLevel <> TraceLevel.Normal) AndAlso (xFlags And ExecuteCommandFlags.None) <> 0 AndAlso xFlags <> ExecuteCommandFlags.None Then
-                    Trace.WriteLine(String.Format("{0}: {1} ExecuteSQLCommand[ms={3}], cmd={2} ", Now.ToString(AppSupport.TraceTimeFormat), Me.DSNBaseName, Left(oCmd.CommandText, 30), Now.Subtract(mark).TotalMilliseconds))
+                    Trace.WriteLine(String.Format("{0}: {1} ExecuteSQLCommand[ms={3}], cmd={2} ", Now.ToString(Sys.TraceTimeFormat), Me.DSNBaseName, Left(oCmd.CommandText, 30), Now.Subtract(mark).TotalMilliseconds))
                 End If
             End If
         End Try
@@ -1841,14 +1841,14 @@ Public Class DataAccessLayerBase
         Dim i As Integer = 0
         Dim oRow As DataRow
         ' Positions count deleted rows, as Rows.IndexOf does; a disagreement between the two
-        ' goes to AppSupport.NotifyList rather than being thrown.
+        ' goes to Sys.NotifyList rather than being thrown.
         Dim newIndex As Integer = Rows.IndexOf(theRow)
         ' old code is kept so we can validate the new code works for a time
         If theRow Is Nothing Then Return -1
         For Each oRow In Rows
             If oRow.RowState <> DataRowState.Deleted AndAlso oRow Is theRow Then
                 If i <> newIndex Then
-                    AppSupport.NotifyList("ASSERT", "New Rows.IndexOf gave unexpected result", String.Format("We calculated {0} but the new .IndexOf method said {1} ", i, newIndex))
+                    Sys.NotifyList("ASSERT", "New Rows.IndexOf gave unexpected result", String.Format("We calculated {0} but the new .IndexOf method said {1} ", i, newIndex))
                 End If
                 Return i
             End If
@@ -2387,7 +2387,7 @@ Public Class DataAccessLayerBase
                 tooMuchStuff = 3800 - ValueSize(uNew) * 2
                 If tooMuchStuff > 380 Then tooMuchStuff = 380 ' so we leave a 'long binary' output in audit instead of mot
                 uPrior = SafeValueSize(uPrior, tooMuchStuff)
-                Trace.WriteLine(Now.ToString(AppSupport.TraceTimeFormat) & ": Audit Data Length; P=" & valueSizeP.ToString & "; N=" & valueSizeN.ToString &
+                Trace.WriteLine(Now.ToString(Sys.TraceTimeFormat) & ": Audit Data Length; P=" & valueSizeP.ToString & "; N=" & valueSizeN.ToString &
                                 " reduced to " & ValueSize(uPrior).ToString & " and " & ValueSize(uNew).ToString)
             End If
             ' Non-string values reach the VarChar parameters as text: dates with their offset,
@@ -2434,7 +2434,7 @@ Public Class DataAccessLayerBase
             Dim milliseconds As Double = Now.Subtract(mark).TotalMilliseconds
             Dim eachMS As Double = 0
             If rowCount > 0 Then eachMS = milliseconds / rowCount
-            Trace.WriteLine(String.Format("{0}: {1} WriteAuditData[ms={3},R={4},ms/r={5:F1}]={6}, {2} ", Now.ToString(AppSupport.TraceTimeFormat), Me.DSNBaseName, String.Empty, milliseconds, rowCount, eachMS, lSuccess))
+            Trace.WriteLine(String.Format("{0}: {1} WriteAuditData[ms={3},R={4},ms/r={5:F1}]={6}, {2} ", Now.ToString(Sys.TraceTimeFormat), Me.DSNBaseName, String.Empty, milliseconds, rowCount, eachMS, lSuccess))
         End If
         Return lSuccess
     End Function
@@ -2616,7 +2616,7 @@ Public Class DataAccessLayerBase
         b_LastSQLResult = ""
         Dim sTableName As String = forTable.TableName
         If DALTraceLevel <> TraceLevel.None Then
-            Trace.WriteLine(Now.ToString(AppSupport.TraceTimeFormat) & ": " & Me.DSNBaseName & " SaveChangedRows, for=" & sTableName)
+            Trace.WriteLine(Now.ToString(Sys.TraceTimeFormat) & ": " & Me.DSNBaseName & " SaveChangedRows, for=" & sTableName)
         End If
         Dim builder As New StringBuilder(2500) ' buffer our assignment values until we go to the database with them
         Dim mark As DateTime = Now
@@ -2852,7 +2852,7 @@ Public Class DataAccessLayerBase
                             ' estimated from the rows being inserted; VarBinary is set to 255.
                             If p.SqlDbType = SqlDbType.VarBinary Then
                                 p.Size = 255
-                                Trace.WriteLine(String.Format("{0}: {1} SaveChangedRows has estimated size for {2}.{3} at 255 ", Now.ToString(AppSupport.TraceTimeFormat), Me.DSNBaseName, sTableName, oCol.ColumnName))
+                                Trace.WriteLine(String.Format("{0}: {1} SaveChangedRows has estimated size for {2}.{3} at 255 ", Now.ToString(Sys.TraceTimeFormat), Me.DSNBaseName, sTableName, oCol.ColumnName))
                             ElseIf p.SqlDbType = SqlDbType.VarChar Then
                                 ' VarChar gets the longest value plus one, and never less than
                                 ' 65; a longest value of 120 characters gives Size 121.
@@ -3007,7 +3007,7 @@ Public Class DataAccessLayerBase
                 Dim eachMS As Double = 0
                 Dim totRows As Integer = c + d + u
                 If totRows > 0 Then eachMS = milliseconds / totRows
-                Trace.WriteLine(String.Format("{0}: {1} SaveChangedRows[ms={3},I={7},U={8},D={9},T={4},ms/r={5:F1}]={6}, tbl={2} ", Now.ToString(AppSupport.TraceTimeFormat), Me.DSNBaseName, sTableName, milliseconds, totRows, eachMS, lSuccess, c, u, d))
+                Trace.WriteLine(String.Format("{0}: {1} SaveChangedRows[ms={3},I={7},U={8},D={9},T={4},ms/r={5:F1}]={6}, tbl={2} ", Now.ToString(Sys.TraceTimeFormat), Me.DSNBaseName, sTableName, milliseconds, totRows, eachMS, lSuccess, c, u, d))
             End If
         End Try
         Return lSuccess
@@ -3075,7 +3075,7 @@ Public Class DataAccessLayerBase
             Throw New ArgumentException("SQL Command parameter is required.")
         End If
         If DALTraceLevel <> TraceLevel.None Then
-            Trace.WriteLine(Now.ToString(AppSupport.TraceTimeFormat) & ": " & Me.DSNBaseName & " ApplyCmdToRows, for=" & ForTable.TableName)
+            Trace.WriteLine(Now.ToString(Sys.TraceTimeFormat) & ": " & Me.DSNBaseName & " ApplyCmdToRows, for=" & ForTable.TableName)
         End If
         b_LastSQLResult = ""
         iRowCount = ForTable.Rows.Count
@@ -3089,7 +3089,7 @@ Public Class DataAccessLayerBase
                 If (p.Size <= 0 AndAlso p.SqlDbType = SqlDbType.VarChar) _
                                 OrElse (p.Precision = Nothing AndAlso p.SqlDbType = SqlDbType.Decimal) Then
                     If DALTraceLevel <> TraceLevel.None Then
-                        Trace.WriteLine(String.Format("{0}: {1} ApplyCmdToRows[]= cannot use prepare because size of {2} is not set ", Now.ToString(AppSupport.TraceTimeFormat), Me.DSNBaseName, p.ParameterName))
+                        Trace.WriteLine(String.Format("{0}: {1} ApplyCmdToRows[]= cannot use prepare because size of {2} is not set ", Now.ToString(Sys.TraceTimeFormat), Me.DSNBaseName, p.ParameterName))
                     End If
                     lPrepareCommand = False
                     Exit For
@@ -3165,7 +3165,7 @@ Public Class DataAccessLayerBase
                 Dim mSeconds = Now.Subtract(sMark).TotalMilliseconds
                 Dim di As Double = 0
                 If iRowCount > 0 Then di = mSeconds / iRowCount
-                Trace.WriteLine(String.Format("{0}: {1} ApplyCmdToRows[ms={3},r={4},ms/r={5:F1}]={6}, cmd={2} ", Now.ToString(AppSupport.TraceTimeFormat), Me.DSNBaseName, Left(oCmd.CommandText, 30), mSeconds, iRowCount, di, lSuccess))
+                Trace.WriteLine(String.Format("{0}: {1} ApplyCmdToRows[ms={3},r={4},ms/r={5:F1}]={6}, cmd={2} ", Now.ToString(Sys.TraceTimeFormat), Me.DSNBaseName, Left(oCmd.CommandText, 30), mSeconds, iRowCount, di, lSuccess))
             End If
         End Try
         Return lSuccess

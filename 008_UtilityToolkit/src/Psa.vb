@@ -1,7 +1,7 @@
 Imports System.Net
 Imports Microsoft.VisualBasic.ApplicationServices
 Imports nsoftware.IPWorks
-Imports AppSupport
+Imports UtilityToolkit.Sys
 
 ''' <remarks/>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "2.0.50727.42"), _

@@ -67,7 +67,7 @@ Public NotInheritable Class Strings
         Try
             newPath = Path.ChangeExtension(cFileName, cExtension)
         Catch ex As Exception
-            Trace.WriteLine(String.Format("{0}: ChangeExt([{2}],{3}) failed, using legacy algorithm - {1}", DateAndTime.Now.ToString(AppSupport.TraceTimeFormat), ex.ToString, cFileName, cExtension))
+            Trace.WriteLine(String.Format("{0}: ChangeExt([{2}],{3}) failed, using legacy algorithm - {1}", DateAndTime.Now.ToString(Sys.TraceTimeFormat), ex.ToString, cFileName, cExtension))
             newPath = LegacyChangeExt(cFileName, cExtension)
         End Try
 
@@ -103,7 +103,7 @@ Public NotInheritable Class Strings
             oFileStream = File.OpenText(cFileName)
             retVal = oFileStream.ReadToEnd()
         Catch ex As Exception
-            Trace.WriteLine(String.Format("{0}: FileToStr() failed - {1}", DateAndTime.Now.ToString(AppSupport.TraceTimeFormat), ex.ToString))
+            Trace.WriteLine(String.Format("{0}: FileToStr() failed - {1}", DateAndTime.Now.ToString(Sys.TraceTimeFormat), ex.ToString))
             Throw
         Finally
             If Not (oFileStream Is Nothing) Then
@@ -325,7 +325,7 @@ Public NotInheritable Class Strings
                 File.Delete(cFileName)
             Catch ex As Exception
                 If File.Exists(cFileName) Then
-                    Trace.WriteLine(String.Format("{0}: StrToFile() replace/delete failed - {1}", DateAndTime.Now.ToString(AppSupport.TraceTimeFormat), ex.ToString))
+                    Trace.WriteLine(String.Format("{0}: StrToFile() replace/delete failed - {1}", DateAndTime.Now.ToString(Sys.TraceTimeFormat), ex.ToString))
                     Throw
                 End If
             End Try
@@ -340,7 +340,7 @@ Public NotInheritable Class Strings
             oStreamWriter.Write(cExpression)
             oStreamWriter.Flush()
         Catch ex As Exception
-            Trace.WriteLine(String.Format("{0}: StrToFile() write failed - {1}", DateAndTime.Now.ToString(AppSupport.TraceTimeFormat), ex.ToString))
+            Trace.WriteLine(String.Format("{0}: StrToFile() write failed - {1}", DateAndTime.Now.ToString(Sys.TraceTimeFormat), ex.ToString))
             Throw
         Finally
             If Not (oStreamWriter Is Nothing) Then
