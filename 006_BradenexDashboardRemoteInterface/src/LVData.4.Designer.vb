@@ -552,7 +552,7 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub AddDocTypeListRow(ByVal row As DocTypeListRow)
+        Public Overloads Sub AddDocTypeListRow(ByVal row As DocTypeListRow)
             Me.Rows.Add(row)
         End Sub
         
