@@ -91,7 +91,7 @@ Public Class frmMain
         End If
     End Function
 
-    Protected Sub OcrProgress(ByVal Progress As Integer, ByRef Cancel As Boolean)
+    Protected Sub OcrProgress(ByVal Progress As Integer, ByRef Cancel As Boolean) Handles ODIDoc.OnOCRProgress
         If LastProgressValue <> Progress Then pbFileWork.Value = Progress
         If Progress >= 99 Then OcrDone = True
         LastProgressValue = Progress
@@ -135,7 +135,7 @@ Public Class frmMain
 
             ' A Replace before every "." gives each terminal server session its own log. For
             ' example, session 2 writes to sfBatchLoad2.log.
-            LocalLoggingFN = LocalLoggingFN.Replace(".", UtilityToolkit.Sys.TerminalServerSessionID.ToString & ".")
+            If Environment.OSVersion.Platform = PlatformID.Win32NT Then LocalLoggingFN = LocalLoggingFN.Replace(".", UtilityToolkit.Sys.TerminalServerSessionID.ToString & ".")
             AddHandler AppDomain.CurrentDomain.AssemblyResolve, AddressOf AssemblyResolver
 
             Me.grdStatus.Visible = False
@@ -252,8 +252,8 @@ Public Class frmMain
             End Try
         End If
 
-        ' Config(0) must exist here when the dashboard gives no URL.
-        If (DAL_URL.Length = 0) OrElse (Me.RemoteDashboard Is Nothing) Then
+        ' Without a URL from the dashboard, the saved config's URL is used, when there is a config.
+        If ((DAL_URL.Length = 0) OrElse (Me.RemoteDashboard Is Nothing)) AndAlso (Me.dsConfig.Config.Count > 0) Then
             DAL_URL = Me.dsConfig.Config(0).ServiceUrl
         End If
         ' initialize the direct web services file loader
@@ -747,7 +747,7 @@ Public Class frmMain
     ''' needed.
     ''' </summary>
     Private Function WorkFilePath(Optional ByVal addFolderName As String = "sfBatchloadWork") As String
-        Dim tmp As String = Environment.GetEnvironmentVariable("temp")
+        Dim tmp As String = If(Environment.GetEnvironmentVariable("temp"), IO.Path.GetTempPath())
         If Not System.IO.Directory.Exists(tmp) Then
             MsgBox("NOTE: Your system's temporary/work path is improperly configured: " & tmp)
             tmp = ""
@@ -777,7 +777,7 @@ Public Class frmMain
         ' → Doc007.tif and 1234 → Doc1234.tif.
         Dim TIFFn As String = String.Format("{0}\Doc{1:D3}.tif", workfn, ImgFileCount)
         theDoc.SaveAs(TIFFn, MODI.MiFILE_FORMAT.miFILE_FORMAT_TIFF, MODI.MiCOMP_LEVEL.miCOMP_LEVEL_HIGH)
-        If Bradenex.DashboardRemoteInterface.RemoteChannelLink.VerifyDirectWebService(Me.oDAL) <> Bradenex.DashboardRemoteInterface.RemoteChannelLink.RemoteState.Connected Then
+        If Bradenex.DashboardRemoteInterface.RemoteChannelLink.VerifyDirectWebService(Me.oDAL) <> Bradenex.DashboardRemoteInterface.RemoteChannelLink.RemoteState.OK Then
             StatusMsg("Reauthenticating to web service")
             If Not frmConfig.ReAuthenticateWS(Me.oDAL) Then
                 MsgBox("Unable to reconnect with your site -- upload will be canceled")
@@ -1221,7 +1221,7 @@ Public Class frmMain
 
                 For AttemptCounter As Integer = 1 To 2
 
-                    If Bradenex.DashboardRemoteInterface.RemoteChannelLink.VerifyDirectWebService(Me.oDAL) <> Bradenex.DashboardRemoteInterface.RemoteChannelLink.RemoteState.Connected Then
+                    If Bradenex.DashboardRemoteInterface.RemoteChannelLink.VerifyDirectWebService(Me.oDAL) <> Bradenex.DashboardRemoteInterface.RemoteChannelLink.RemoteState.OK Then
                         StatusMsg("Reauthenticating to web service")
                         If Not frmConfig.ReAuthenticateWS(Me.oDAL) Then
                             MsgBox("Unable to reconnect with your site -- upload will be canceled")
