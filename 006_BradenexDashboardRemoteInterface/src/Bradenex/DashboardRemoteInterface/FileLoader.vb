@@ -273,8 +273,8 @@ Public NotInheritable Class FileLoader
 			' A path is stripped only when a separator appears after the first character; a name
 			' starting with a separator is left as is.
 			If sourceFileName.IndexOf("/") > 0 OrElse sourceFileName.IndexOf("\") > 0 Then
-				If sourceFileName.IndexOf("\") > 0 Then sourceFileName.Replace("\", "/")
-				If sourceFileName.IndexOf(":") > 0 Then sourceFileName.Replace(":", "-")
+				If sourceFileName.IndexOf("\") > 0 Then sourceFileName = sourceFileName.Replace("\", "/")
+				If sourceFileName.IndexOf(":") > 0 Then sourceFileName = sourceFileName.Replace(":", "-")
 				sourceFileName = Path.GetFileName(sourceFileName)
 			End If
 		Catch ex As Exception

@@ -35,7 +35,12 @@ Public Class RemoteChannelLink
       ' again after the first read.
       If _RemoteChan = 0 Then
         Dim mySessionId As Integer = 0
-        ProcessIdToSessionId(Process.GetCurrentProcess.Id, mySessionId)
+        Try
+          ProcessIdToSessionId(Process.GetCurrentProcess.Id, mySessionId)
+        Catch ex As Exception When TypeOf ex Is DllNotFoundException OrElse TypeOf ex Is EntryPointNotFoundException
+          ' No kernel32 (not Windows): one session, session 0
+          mySessionId = 0
+        End Try
         ' The port is offset by the Windows session id so each logged-on session reaches its own
         ' dashboard. For example, session 2 gives 8165.
         _RemoteChan = BaseDashBoardPort + mySessionId

@@ -1,0 +1,1 @@
+<%@ WebHandler Language="VB" Class="sfPMS.sfImg" %>
