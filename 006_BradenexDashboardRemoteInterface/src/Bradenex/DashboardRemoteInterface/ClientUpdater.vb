@@ -202,7 +202,7 @@ Public Class ClientUpdater
         Return
       End If
       UpdatingToInfo = GetManifestInfo(ds, ManifestID)
-      If ds Is Nothing Then
+      If UpdatingToInfo Is Nothing Then
         RaiseEvent SetStatus(Me, StatusEventType.Alert, _
             "Unable to find manifest info in the server response:  Please try again later.")
         Return
@@ -613,7 +613,7 @@ Public Class ClientUpdater
                ByVal manifest As String, ByVal localPath As String) As Boolean
     Dim myClient As ClientUpdater = New ClientUpdater(siteID, uID)
     myClient.CreateServiceProxy(hostPath)
-    localPath = localPath.Substring(0, localPath.LastIndexOf("\"))
+    localPath = localPath.Substring(0, localPath.LastIndexOfAny(New Char() {"\"c, "/"c}))
     myClient.TargetPath = localPath
     myClient.ManifestID = manifest
     Return myClient.CheckIfUpdateNeeded(lastVerifiedVersion)
