@@ -18,7 +18,7 @@ Public Class SWSClient
     Private _uid As String
     Private _ManifestID As String 'This is the manifestID for the update files and determines what what version being pushed.  Note that we don't send a manifest list - if a client has a different update list, it is by definition a different ManifestID.
     Private _targetPath As String
-    Private Shared _proxy As String
+    Private Shared _proxy As String = String.Empty
     'Private proxy fields
     Private oSWS As New SWS.SiteUpdateService
     Private _HashOnly As Boolean = False  'If true, checks file hash for any and all files (slow!).  Default false does quicker date/size
@@ -213,6 +213,7 @@ Public Class SWSClient
         secureURL = theClient.Url.Replace(":3280", "").Replace("http:", "https:")  'Our secure port is the standard 443 for TLS
         If forcedURL.Length > 0 Then
             theClient.Url = forcedURL
+            secureURL = forcedURL  'a configured URL is also the login URL
             response = "Configured URL (" & forcedURL & ")"
         Else
             response = "Attempted port 3280"
@@ -468,13 +469,12 @@ Public Class SWSClient
                 Dim fi As New IO.FileInfo(TargetPath & dr.fn)
                 If fi.Exists Then
                     'Create destiantion directory
-                    savedPath = rbDir.ToString & "\" & dr.fn
-                    savedPath = savedPath.Substring(0, savedPath.LastIndexOf("\"))
-                    CheckAndCreateFolderTree(savedPath)
+                    savedPath = IO.Path.Combine(rbDir.FullName, dr.fn)
+                    CheckAndCreateFolderTree(IO.Path.GetDirectoryName(savedPath))
 
                     'Copy the file
-                    fi.CopyTo(rbDir.ToString & "\" & dr.fn, True)
-                    IO.File.SetAttributes(rbDir.ToString & "\" & dr.fn, IO.FileAttributes.Normal)
+                    fi.CopyTo(savedPath, True)
+                    IO.File.SetAttributes(savedPath, IO.FileAttributes.Normal)
                     RaiseEvent SetStatus(Me, StatusEventType.Status, "Saving Rollback files... " & dr.fn)
                 End If
             End If
@@ -616,7 +616,7 @@ Public Class SWSClient
                     If FileMatchesHash(TargetPath & dr.fn, sourceHash) Then
                         Dim fi As New IO.FileInfo(TargetPath & dr.fn)
                         Dim targetFn As String = TargetPath & fn
-                        CheckAndCreateFolderTree(targetFn.Substring(0, targetFn.LastIndexOf("\")))
+                        CheckAndCreateFolderTree(IO.Path.GetDirectoryName(targetFn))
                         If IO.File.Exists(targetFn) AndAlso BitsSet(IO.File.GetAttributes(targetFn), IO.FileAttributes.ReadOnly) Then IO.File.SetAttributes(targetFn, IO.FileAttributes.Normal)
                         If fi.Exists Then
                             fi.CopyTo(TargetPath & fn, True)
@@ -761,7 +761,7 @@ Public Class SWSClient
 
             'Create the file directory/ies in case it is the first time for this file
             Dim tempfn As String = targetfn
-            tempfn = tempfn.Substring(0, tempfn.LastIndexOf("\"))
+            tempfn = IO.Path.GetDirectoryName(tempfn)
             CheckAndCreateFolderTree(tempfn)
 
             'Check file exists, already set to read only (still worthwhile to delete for repair cases) and remove RO if so 
