@@ -139,7 +139,7 @@ Public Class ClientUpdater
     If NewVersion.Length = 0 Then Return False
     If lastVerifiedVersion.Length > 0 Then
       If lastVerifiedVersion = NewVersion Then Return False
-      If Sys.CompareFileVersionStrings(lastVerifiedVersion, NewVersion) <> Sys.CompareFileVersionResult.First_IsNewer Then Return False
+      If Sys.CompareFileVersionStrings(lastVerifiedVersion, NewVersion) <> Sys.CompareFileVersionResult.BaseIsOlder Then Return False
     End If
     RaiseEvent SetStatus(Me, StatusEventType.Status, "Connecting...")
     If Not Authenticate(SiteID, UID) Then Throw New ApplicationException("Unable to authenticate!")
