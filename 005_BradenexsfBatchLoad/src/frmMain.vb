@@ -1595,7 +1595,11 @@ Public Class frmMain
             If nVal <> -1 Then .Value = nVal
             .Value += nInc
         End With
-        Me.BindingContext(Me.DsStatusDisplay, "StatusLine").CancelCurrentEdit()
+        Try
+            Me.BindingContext(Me.DsStatusDisplay, "StatusLine").CancelCurrentEdit()
+        Catch ex As IndexOutOfRangeException
+            ' Mono's DataGrid fails here while it has not yet laid out the rows; the grid is read-only, so there is no edit to drop.
+        End Try
         Dim DisplayRow As dsStatus.StatusLineRow = DsStatusDisplay.StatusLine.FindBySeqID(SeqKey)
         ' Rows in the display set are added only when first used, so the grid lists only
         ' categories that occurred.

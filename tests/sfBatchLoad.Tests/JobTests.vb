@@ -1,0 +1,84 @@
+''' <summary>
+''' One test per job of the batch loader, each through the main window's own menus and code.
+''' </summary>
+<Collection("frmMain")>
+Public Class JobTests
+
+    <Fact>
+    Public Sub Start_LoadsTheSavedConfigurationAndConnects()
+        SaveConfig(NewFolder(), 1, True)
+        Using main As frmMain = StartMain()
+            Assert.Equal("Batch Upload Tool - " & ServiceUrl, main.Text)
+            Assert.Equal(DAL(main).Version(), main.dsConfig.Config(0).ServiceVersion)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Configure_AsksThePasswordSyncsFoldersReadsDocTypesAndSaves()
+        Dim dir As String = NewFolder("inv", "timecards")
+        SaveConfig(dir, 0, False)
+        Using main As frmMain = StartMain()
+            Dim dialogs As List(Of String) = WithDialogs(Sub() main.mnuConfig.PerformClick(),
+                Function(f)
+                    If TypeOf f Is frmPW Then
+                        CType(f, frmPW).txtPW.Text = Password
+                        CType(f, frmPW).cmdOK.PerformClick()
+                    ElseIf TypeOf f Is frmConfig Then
+                        Dim cfg As frmConfig = CType(f, frmConfig)
+                        cfg.TabControl1.SelectedTab = cfg.tpFolder
+                        ' The grid starts a new row when its tab shows; the user leaves it (Esc).
+                        cfg.BindingContext(cfg.dsConfig, "Folder").CancelCurrentEdit()
+                        cfg.cmdOK.PerformClick()
+                    End If
+                    Return TypeOf f Is frmPW OrElse TypeOf f Is frmConfig
+                End Function)
+            Assert.Equal({"Password", "Configuration"}, dialogs)
+            Assert.Equal({"inv", "timecards"}, main.dsConfig.Folder.Select(Function(r) r.Name).OrderBy(Function(n) n))
+            Dim saved As String = IO.File.ReadAllText(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), frmConfig.sConfigFn))
+            Assert.Contains("9c0e5d7a-3b21-4d8f-a6e4-7f1b2c3d4e55", saved) ' a doc type the service offers
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Process_OcrsSplitsUploadsAndRemovesTheScans()
+        Dim dir As String = NewFolder("inv")
+        MakeTiff(IO.Path.Combine(dir, "batch.tif"), Separator, Page(1), Page(2), Page(3))
+        MakePdf(IO.Path.Combine(dir, "inv", "scan.PDF"), Page(4), Page(5))
+        SaveConfig(dir, 0, True, ("inv", 1))
+        Using main As frmMain = StartMain()
+            Dim dialogs As List(Of String) = WithDialogs(Sub() main.mnuProcess.PerformClick())
+            Assert.Empty(dialogs)
+            Assert.Equal(2, StatusCount(main, "D"))
+            Assert.Equal(0, StatusCount(main, "R") + StatusCount(main, "W") + StatusCount(main, "Z") + StatusCount(main, "E"))
+            Assert.Empty(IO.Directory.GetFiles(dir, "*", IO.SearchOption.AllDirectories))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CheckForUpdate_AsksTheUpdateService()
+        SaveConfig(NewFolder(), 1, True)
+        Using main As frmMain = StartMain()
+            main.dsConfig.Config(0).ServiceVersion = "0.0.0.1"
+            Dim needed As Boolean
+            Assert.Empty(WithDialogs(Sub() needed = CBool(CallPrivate(main, "UpdateNeeded"))))
+            Assert.True(needed)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AboutAndClose_ShowTheVersionAndEndTheSession()
+        SaveConfig(NewFolder(), 1, True)
+        Dim main As frmMain = StartMain()
+        Dim about As String = Nothing
+        WithDialogs(Sub() main.mnuAbout.PerformClick(), Function(f)
+                                                             about = CType(f, frmAbout).lblVersion.Text
+                                                             Return False
+                                                         End Function)
+        Assert.StartsWith(frmAbout.VersionNow, about)
+        Assert.Equal("OK", frmConfig.AuthenticateWS(DAL(main), main.dsConfig))
+        Assert.NotEqual("Hello World!", DAL(main).Hello())
+        main.Close()
+        Assert.Equal("Hello World!", DAL(main).Hello())
+    End Sub
+
+End Class
