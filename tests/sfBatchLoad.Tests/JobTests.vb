@@ -55,6 +55,20 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub Process_ReportsAWrongPasswordAndKeepsTheScans()
+        Dim dir As String = NewFolder()
+        MakeTiff(IO.Path.Combine(dir, "batch.tif"), Separator, Page(1))
+        Dim cfg As dsBatchLoadConfig = SaveConfig(dir, 0, True)
+        cfg.Config(0).UserPw = UtilityToolkit.IO.HashForString("wrong", UserName & "@")
+        frmConfig.SaveConfig(cfg)
+        Using main As frmMain = StartMain()
+            Assert.Empty(WithDialogs(Sub() main.mnuProcess.PerformClick()))
+            Assert.Equal("Bad credentials ...", main.StatusBar1.Text)
+            Assert.True(IO.File.Exists(IO.Path.Combine(dir, "batch.tif")))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CheckForUpdate_AsksTheUpdateService()
         SaveConfig(NewFolder(), 1, True)
         Using main As frmMain = StartMain()
