@@ -14,6 +14,35 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub Start_FirstRunAsksForTheConfigurationAndSavesIt()
+        Dim dir As String = NewFolder()
+        frmConfig.SaveConfig(New dsBatchLoadConfig)
+        Dim main As New frmMain()
+        Dim dialogs As List(Of String) = WithDialogs(Sub() main.Show(),
+            Function(f)
+                If TypeOf f Is frmConfig Then
+                    Dim cfg As frmConfig = CType(f, frmConfig)
+                    ' As the user fills each tab in and leaves each box.
+                    For Each entry In {(cfg.TabPage1, cfg.txtPath, dir), (cfg.TabPage2, cfg.txtDataUrl, ServiceUrl), (cfg.TabPage3, cfg.txtUID, UserName)}
+                        cfg.TabControl1.SelectedTab = entry.Item1
+                        entry.Item2.Text = entry.Item3
+                        entry.Item2.DataBindings(0).WriteValue()
+                    Next
+                    cfg.cmdOK.PerformClick()
+                ElseIf TypeOf f Is frmPW Then
+                    CType(f, frmPW).txtPW.Text = Password
+                    CType(f, frmPW).cmdOK.PerformClick()
+                End If
+                Return TypeOf f Is frmPW OrElse TypeOf f Is frmConfig
+            End Function)
+        Using main
+            Assert.Equal("Configuration", dialogs(0)) ' then Password, unless an earlier sign-in is cached
+            Assert.Equal(dir, main.dsConfig.Config(0).Path)
+            Assert.Equal("Batch Upload Tool - " & ServiceUrl, main.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Configure_AsksThePasswordSyncsFoldersReadsDocTypesAndSaves()
         Dim dir As String = NewFolder("inv", "timecards")
         SaveConfig(dir, 0, False)

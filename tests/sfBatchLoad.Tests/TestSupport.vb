@@ -102,27 +102,26 @@ Friend Module TestSupport
     ''' it and returns True, otherwise the dialog is cancelled. Gives the captions seen.
     ''' </summary>
     Friend Function WithDialogs(ByVal action As Action, Optional ByVal answer As Func(Of Form, Boolean) = Nothing) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim busy As Boolean = False
+        Dim seen As New List(Of String), answered As New HashSet(Of Form)
         Using t As New Timer()
             t.Interval = 200
             AddHandler t.Tick, Sub()
                                    Dim top As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
-                                   If busy OrElse top Is Nothing Then Return
-                                   busy = True
+                                   If top Is Nothing Then Return
                                    Dim msg As Reflection.FieldInfo = top.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                                    seen.Add(top.Text & If(msg Is Nothing, "", ": " & CStr(msg.GetValue(top))))
-                                   Dim answered As Boolean = False
-                                   Try
-                                       answered = answer IsNot Nothing AndAlso answer(top)
-                                   Catch ex As Exception
-                                       seen.Add(ex.ToString)
-                                   End Try
-                                   If Not answered AndAlso top.Visible Then
-                                       top.DialogResult = DialogResult.Cancel
-                                       top.Close()
-                                   End If
-                                   busy = False
+                                   ' The answer runs after this tick, so a dialog it opens is answered too; a
+                                   ' dialog still open after its answer is cancelled.
+                                   Dim first As Boolean = answered.Add(top)
+                                   top.BeginInvoke(New Action(Sub()
+                                                                  Try
+                                                                      If first AndAlso answer IsNot Nothing AndAlso answer(top) Then Return
+                                                                  Catch ex As Exception
+                                                                      seen.Add(ex.ToString)
+                                                                  End Try
+                                                                  top.DialogResult = DialogResult.Cancel
+                                                                  top.Close()
+                                                              End Sub))
                                End Sub
             t.Start()
             action()
