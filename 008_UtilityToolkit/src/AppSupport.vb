@@ -545,7 +545,12 @@ Public NotInheritable Class Sys
             ' -1 marks "not read yet". If the API call fails and leaves it below 0, it is
             ' tried again on the next read.
             If b_TerminalServerSessionID < 0 Then
-                ProcessIdToSessionId(Process.GetCurrentProcess.Id, b_TerminalServerSessionID)
+                Try
+                    ProcessIdToSessionId(Process.GetCurrentProcess.Id, b_TerminalServerSessionID)
+                Catch ex As Exception When TypeOf ex Is EntryPointNotFoundException OrElse TypeOf ex Is DllNotFoundException
+                    ' No kernel32 on this host (Mono): there are no terminal server sessions.
+                    b_TerminalServerSessionID = 0
+                End Try
             End If
             Return b_TerminalServerSessionID
 
@@ -1033,8 +1038,8 @@ Public NotInheritable Class Sys
 
         Try
             ' Without a From address, the last-used configuration sends the message and
-            ' supplies the address. Otherwise the From address must equal the UID of a
-            ' registered configuration.
+            ' supplies the address. Otherwise the From address must equal the UID or the From
+            ' address of a registered configuration.
             If MessageObject.From Is Nothing Then
                 smtpCfg = SMTPServerCFG.GetLastSMTP()
                 MessageObject.From = smtpCfg.GetFromAddress()
@@ -2134,6 +2139,11 @@ Public NotInheritable Class Sys
             ' Dictionary.Add throws ArgumentException for a UID already registered.
             ' SetSMTPConfiguration checks for an existing UID first.
             ServerCollection.Add(UID, Me)
+            ' Notify looks the configuration up by the message's From address, so it is
+            ' registered under that address too (unless another account holds it).
+            If Not ServerCollection.ContainsKey(b_MailFrom) Then
+                ServerCollection.Add(b_MailFrom, Me)
+            End If
         End Sub
 
         Public Sub SMTPExceptionEncountered(ByVal failMsg As String)

@@ -39,7 +39,8 @@ Public Class BradenexErrorReportService
     '''<remarks/>
     Public Sub New()
         MyBase.New()
-        Me.Url = "https://reports.example/sws/main.asmx"
+        ' The appSettings item AssertionReportURL can point the report at another server.
+        Me.Url = GetConfigurationItem("AssertionReportURL", "https://reports.example/sws/main.asmx")
         ' ProxyMode is shared, so only the first instance built while the mode is 0 does the
         ' lookup. Later instances reuse the shared ProxyAddress.
         If ProxyMode = 0 Then

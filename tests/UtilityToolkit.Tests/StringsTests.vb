@@ -1,0 +1,40 @@
+Imports System.Data.SqlClient
+
+''' <summary>U11 string helpers, U12 data access predicates.</summary>
+Public Class StringsTests
+    <Fact>
+    Public Sub EncryptRoundTripsAndDependsOnTheKey()
+        Dim cipher As String = Strings.Encrypt("pa55 word", "short")
+        Assert.NotEqual("pa55 word", cipher)
+        Assert.Equal("pa55 word", Strings.Decrypt(cipher, "short"))
+        Assert.ThrowsAny(Of Exception)(Function() Strings.Decrypt(cipher, "another key"))
+    End Sub
+
+    <Fact>
+    Public Sub PathAndTokenHelpers()
+        Assert.Equal("C:\data\", Strings.AddBS("C:\data"))
+        Assert.Equal("C:\data", Strings.JustPath("C:\data\report.txt"))
+        Dim source As String = "a; b;c"
+        Assert.Equal("a", Strings.GetToken(source, ";"))
+        Assert.Equal(" b;c", source)
+        Assert.Equal("two", Strings.GetValueItem("x=1; y=two;", "y"))
+        Assert.Equal(5, Strings.GetValueItem("x=1; y=two;", "z", 5))
+        Assert.Equal("3", Strings.GetValueItem(Strings.SetValueItem("x=1; y=two;", "x", "3"), "x"))
+        Assert.Equal("Hi there", Strings.StripHTML("<b>Hi</b> there", 0))
+        Assert.True(Strings.ContainsHTML("a <br> b"))
+    End Sub
+
+    <Fact>
+    Public Sub DateRangePredicates()
+        Dim cmd As New SqlCommand("SELECT * FROM Jobs")
+        Dim isFirst As Boolean = True
+        Dim day As New DateTime(2024, 3, 5)
+        Assert.False(DataAccessLayerBase.AddPredicateToCommandText(cmd, isFirst, "j", "RunDate", New DateRange()))
+        Assert.True(DataAccessLayerBase.AddPredicateToCommandText(cmd, isFirst, "j", "RunDate", New DateRange(day, day.AddDays(2))))
+        Assert.Contains("WHERE", cmd.CommandText)
+        Assert.Contains("BETWEEN", cmd.CommandText)
+        Assert.Equal(New DateTime(2024, 3, 7, 23, 59, 59, 997), cmd.Parameters("@dt_RunDate").Value)
+        Assert.True(DataAccessLayerBase.AddPredicateToCommandText(cmd, isFirst, "j", "DoneDate", New DateRange(day, day)))
+        Assert.Contains("AND  DATEDIFF(d,", cmd.CommandText)
+    End Sub
+End Class
