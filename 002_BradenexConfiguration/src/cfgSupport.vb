@@ -54,6 +54,9 @@ Public Class cfgSupport
         MissingFilesOnly = 1
         AbortOnFirstError = 2
         DoNotCreateTargetFolders = 4
+        ' Walks an installed tree against its source: BeforeCopyFile is raised only for files
+        ' missing from the source, and no folders are created.
+        CheckForObsolete = MissingFilesOnly Or DoNotCreateTargetFolders
     End Enum
 
     Public Sub ProcessControls(ByRef ControlCollection As  _
@@ -478,9 +481,7 @@ Public Class cfgSupport
             ' Aborting is checked before each file. Each deeper call also stops at its first file
             ' once any failure is counted.
             If AbortCopyIfFailed AndAlso FailedCopyCount > 0 Then Exit Sub
-            ' targetPath must end with a separator because the file name is appended directly.
-            ' Recursive calls add one with AddBS.
-            sTarget = targetPath & S.JustFName(sRow)
+            sTarget = Path.Combine(targetPath, S.JustFName(sRow))
             fExists = File.Exists(sTarget)
             Dim cfp As New ProcessDirectoryEventArgs(sRow)
             RaiseEvent FoundFile(Nothing, cfp)
@@ -512,7 +513,7 @@ Public Class cfgSupport
         Next
         ' Second process each directory beneath this one recursively
         For Each sRow In TreeList
-            sTarget = targetPath & S.JustFName(sRow)
+            sTarget = Path.Combine(targetPath, S.JustFName(sRow))
             ' Unlike ProcessTree, this event receives the target folder path.
             Dim e As New ProcessDirectoryEventArgs(sTarget)
             RaiseEvent BeforeDirProcess(Nothing, e)
@@ -522,7 +523,7 @@ Public Class cfgSupport
                 If Not Directory.Exists(sTarget) AndAlso Not DoNotCreateTargetFolders Then
                     Directory.CreateDirectory(sTarget)
                 End If
-                ProcessCopyTree(sRow, S.AddBS(sTarget))
+                ProcessCopyTree(sRow, sTarget)
             End If
         Next
     End Sub
@@ -583,11 +584,11 @@ Public Class cfgSupport
         Select Case Path.GetExtension(toFn).ToLower
             Case ".dll", ".exe"
                 Dim myVersionStatus As Sys.CompareFileVersionResult = Sys.CompareFileVersion(toFn, fromFn)
-                ' Only a Less result returns True. Every other version result falls through to the
+                ' Only a BaseIsOlder result returns True. Every other version result falls through to the
                 ' hash test.
                 If myVersionStatus <> Sys.CompareFileVersionResult.NoCheck Then
                     Select Case myVersionStatus
-                        Case Sys.CompareFileVersionResult.Less
+                        Case Sys.CompareFileVersionResult.BaseIsOlder
                             Return True
                         Case Sys.CompareFileVersionResult.Same
                             'look at hashes
