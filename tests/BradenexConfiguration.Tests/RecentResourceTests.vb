@@ -1,0 +1,26 @@
+''' <summary>C4: recently used resources list.</summary>
+Public Class RecentResourceTests
+
+    <Fact>
+    Public Sub ReuseRefreshesAndTheOldestFallsOffPastTheCap()
+        Dim saved As Integer = cfgSupport.RecentListSizeCap
+        cfgSupport.RecentListSizeCap = 2
+        Try
+            Dim cfg As New cfgSupport
+            Dim recent As ConfigStore.RecentResourceDataTable = cfg.dsConfig.RecentResource
+            cfg.SetRecentResourceUsed("Site", "a")
+            recent.FindByResourceIDkeyvalue("Site", "a").OpenedWhen = Now.AddMinutes(-10)
+            cfg.SetRecentResourceUsed("Site", "b")
+            recent.FindByResourceIDkeyvalue("Site", "b").OpenedWhen = Now.AddMinutes(-5)
+            cfg.SetRecentResourceUsed("Site", "b")
+            Assert.Equal(2, recent.Count)
+            Assert.True(recent.FindByResourceIDkeyvalue("Site", "b").OpenedWhen > Now.AddMinutes(-1))
+
+            cfg.SetRecentResourceUsed("Site", "c")
+            Assert.Equal(2, recent.Count)
+            Assert.Null(recent.FindByResourceIDkeyvalue("Site", "a"))
+        Finally
+            cfgSupport.RecentListSizeCap = saved
+        End Try
+    End Sub
+End Class
