@@ -9,7 +9,7 @@ set -e
 cd "$(dirname "$0")/.."
 ROOT=$(pwd)
 ADDRESS=127.0.0.1
-PORT=8080
+PORT=${STUBS_PORT:-8080}
 LOG="${TMPDIR:-/tmp}/backend-stubs.log"
 PIDFILE="${TMPDIR:-/tmp}/backend-stubs.pid"
 
@@ -18,6 +18,7 @@ if answers; then echo "stubs: already running on $ADDRESS:$PORT"; exit 0; fi
 
 dotnet build -v q -nologo stubs/src/WebHost/WebHost.vbproj >/dev/null
 dotnet build -v q -nologo stubs/src/SWS/SWSStub.vbproj >/dev/null
+dotnet build -v q -nologo stubs/src/sfPMS/sfPMS.vbproj >/dev/null
 APPS="/SWS:$ROOT/stubs/web/SWS"
 [ -d stubs/web/sfPMS ] && APPS="$APPS,/sfPMS:$ROOT/stubs/web/sfPMS"
 for app in $(echo "$APPS" | tr ',' ' '); do

@@ -180,7 +180,7 @@ Public Module Catalog
         r("DataHash") = hash
         Portal.SetIf(r, "LastRevID", rev)
         Portal.SetIf(r, "binSize", raw.Length)
-        Portal.SetIf(r, "FromUser", user("UserKey"))
+        Portal.SetIf(r, "FromUser", Portal.UserKey(user))
         r("Cataloged") = Now
         r("StoredAs") = String.Format("{0}.{1}", key, rev)
         r("OcrText") = DBNull.Value

@@ -27,8 +27,8 @@ Public Module Documents
         For Each t As DataRow In Portal.Site.Tables("DocType").Select(String.Format("DocTypeKey = '{0}'", typeKey))
             Portal.SetIf(d, "Title", t("DocType"))
         Next
-        Portal.SetIf(d, "EditUser", user("UserKey"))
-        Portal.SetIf(d, "ResponsibleParty", user("UserKey"))
+        Portal.SetIf(d, "EditUser", Portal.UserKey(user))
+        Portal.SetIf(d, "ResponsibleParty", Portal.UserKey(user))
         If Not String.IsNullOrEmpty(project) Then Portal.SetIf(d, "Project", project)
         docs.Rows.Add(d)
         Return ds

@@ -59,6 +59,10 @@ Public Module Portal
         End SyncLock
     End Function
 
+    Public Function UserKey(ByVal user As DataRow) As Guid
+        Return New Guid(CStr(user("UserKey")))
+    End Function
+
     Public Sub EndSession(ByVal sessionId As String)
         SyncLock Lock
             Sessions.Remove(sessionId)

@@ -152,7 +152,7 @@ Public Class sfData
      System.Web.Services.Protocols.SoapHeaderAttribute("SessionHeaderValue"),  _
      System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://BeltaTor.com/sfPMS/sfData/StartUpload", RequestNamespace:="http://BeltaTor.com/sfPMS/sfData", ResponseNamespace:="http://BeltaTor.com/sfPMS/sfData", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function StartUpload(dataType As String, destinationType As String, ByRef finalCompressed As Integer) As UploadSessionControl
-        Return Catalog.StartUpload(CType(User()("UserKey"), Guid), dataType, destinationType, finalCompressed)
+        Return Catalog.StartUpload(Portal.UserKey(User()), dataType, destinationType, finalCompressed)
     End Function
 
     <System.Web.Services.WebMethodAttribute(),  _
@@ -235,7 +235,7 @@ Public Class sfData
      System.Web.Services.Protocols.SoapHeaderAttribute("SessionHeaderValue"),  _
      System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://BradenexManagement.com/sfPMS/sfData/FileAccessControl", RequestNamespace:="http://BradenexManagement.com/sfPMS/sfData", ResponseNamespace:="http://BradenexManagement.com/sfPMS/sfData", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function FileAccessControl(ByVal fileKey As System.Guid, ByVal newStatus As String, ByVal expires As Date) As Boolean
-        Return Catalog.AccessControl(CType(User()("UserKey"), Guid), fileKey, newStatus)
+        Return Catalog.AccessControl(Portal.UserKey(User()), fileKey, newStatus)
     End Function
 
     <System.Web.Services.WebMethodAttribute(),  _
