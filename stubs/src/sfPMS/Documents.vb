@@ -24,7 +24,7 @@ Public Module Documents
             Portal.SetIf(d, "DocNo", nextNo.ToString("D6"))
         End SyncLock
         d("DocTypeKey") = typeKey
-        For Each t As DataRow In Portal.Site.Tables("DocType").Select(String.Format("DocTypeKey = '{0}'", typeKey))
+        For Each t As DataRow In Portal.Site.Tables("DocTypes").Select(String.Format("DocTypeKey = '{0}'", typeKey))
             Portal.SetIf(d, "Title", t("DocType"))
         Next
         Portal.SetIf(d, "EditUser", Portal.UserKey(user))

@@ -123,12 +123,17 @@ Public Module Portal
             If Array.IndexOf(skip, col.ColumnName) >= 0 OrElse Not toRow.Table.Columns.Contains(col.ColumnName) Then Continue For
             Dim target As DataColumn = toRow.Table.Columns(col.ColumnName)
             If target.Expression.Length > 0 OrElse fromRow.IsNull(col) Then Continue For
-            toRow(target) = If(target.DataType Is col.DataType, fromRow(col), Convert(fromRow(col), target.DataType))
+            Try
+                toRow(target) = If(target.DataType Is col.DataType, fromRow(col), Convert(fromRow(col), target.DataType))
+            Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is FormatException OrElse TypeOf ex Is ArgumentException
+                ' a column of the same name but of another kind is left as it is
+            End Try
         Next
     End Sub
 
     Private Function Convert(ByVal value As Object, ByVal toType As Type) As Object
         If toType Is GetType(Guid) Then Return New Guid(value.ToString)
+        If toType Is GetType(String) Then Return value.ToString
         Return System.Convert.ChangeType(value, toType, Globalization.CultureInfo.InvariantCulture)
     End Function
 
@@ -147,7 +152,7 @@ Public Module Portal
     Public Function CodeTables() As DataSet
         Dim lv As New LVData
         lv.EnforceConstraints = False
-        For Each dt As DataRow In Site.Tables("DocType").Rows
+        For Each dt As DataRow In Site.Tables("DocTypes").Rows
             Dim r As DataRow = NewRow(lv.Tables("DocTypeList"))
             CopyColumns(dt, r)
             lv.Tables("DocTypeList").Rows.Add(r)
@@ -161,7 +166,7 @@ Public Module Portal
         If String.Compare(sType, "catinfo", True) <> 0 Then Return New DataSet("Empty")
         Dim pm As New PMData
         pm.EnforceConstraints = False
-        For Each dt As DataRow In Site.Tables("DocType").Rows
+        For Each dt As DataRow In Site.Tables("DocTypes").Rows
             Dim r As DataRow = NewRow(pm.Tables("DocTypeList"))
             CopyColumns(dt, r)
             pm.Tables("DocTypeList").Rows.Add(r)

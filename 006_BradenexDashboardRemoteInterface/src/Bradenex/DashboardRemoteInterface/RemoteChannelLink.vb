@@ -73,7 +73,12 @@ Public Class RemoteChannelLink
     If RemoteChannel Is Nothing Then
       RemoteChannel = New System.Runtime.Remoting.Channels.Ipc.IpcChannel
 
-      ChannelServices.RegisterChannel(RemoteChannel, True)
+      Try
+        ChannelServices.RegisterChannel(RemoteChannel, True)
+      Catch ex As System.Runtime.Remoting.RemotingException
+        ' Mono's IpcChannel is not securable: no dashboard link is made on this platform.
+        Trace.WriteLine(Now.ToLongTimeString & ": (!) Registering Remote Channel threw " & ex.Message)
+      End Try
     End If
     For attempt As Integer = 1 To 2
       Try

@@ -153,7 +153,7 @@ Namespace Global.Bradenex.DashboardRemoteInterface
             Return String.Format(result, _
                                  DocTypeName, DocNo, Title.TrimEnd(".".ToCharArray).TrimEnd({}), CustomerName, ProjectPathPart, ProjectTitle, Location, _
                                  SourceContactID, SourceContactCompany, ItemNum, ItemTitle, ItemSpec, ItemPara, ItemType, _
-                                 SitePath, SitePath.Substring(0, SitePath.IndexOf("/")), _
+                                 SitePath, SitePath.Split("/"c)(0), _
                                  SourceNum, FileName _
                                  )
         End Function

@@ -1,0 +1,156 @@
+Imports System.IO
+Imports Bradenex.DashboardRemoteInterface
+Imports Bradenex.DashboardRemoteInterface.WebDataPortal
+Imports Xunit
+
+''' <summary>One test per job, D1-D10, against the replacement site.</summary>
+Public Class JobTests
+
+    Private Const InvoiceType As String = "9c0e5d7a-3b21-4d8f-a6e4-7f1b2c3d4e55"
+
+    <Fact>
+    Public Sub D1_ConnectsAndVerifiesTheWebService()
+        Dim ws As sfData = Site.Connect()
+        Assert.Equal("http://" & Site.BasePath & "/sfData.asmx", ws.Url)
+        Assert.Equal(RemoteChannelLink.RemoteState.OK, RemoteChannelLink.VerifyDirectWebService(ws))
+        Dim clone As sfData = RemoteChannelLink.CloneDashboardWebServiceConnection(ws)
+        Assert.True(clone.VerifyWSS())
+    End Sub
+
+    <Fact>
+    Public Sub D2_NoDashboardIsReportedAsNotAvailable()
+        RemoteChannelLink.Quiet = True
+        Dim dashboard As IDashboardRemoteInterface = Nothing
+        Dim channel As System.Runtime.Remoting.Channels.Ipc.IpcChannel = Nothing
+        Dim ws As sfData = Nothing
+        Assert.Equal(RemoteChannelLink.RemoteState.DashboardNotAvailable, RemoteChannelLink.VerifyRemoteServices(dashboard, channel, ws))
+        Assert.Equal("ipc://localhost:8163/IDashboardRemoteInterface", RemoteChannelLink.RemoteURI)
+    End Sub
+
+    <Fact>
+    Public Sub D3_CachedLookupsAndRules()
+        Dim ws As sfData = Site.Connect()
+        Assert.Equal("99-999", RemoteChannelLink.DescribeValue(ws, "FlexKeyMask", "PROJECT", Nothing))
+        Dim pm As New PMData
+        Dim doc As PMData.DocMasterDetailRow = pm.DocMasterDetail.NewDocMasterDetailRow
+        doc.DocTypeKey = New Guid(InvoiceType)
+        doc.Subtype = "INV"
+        Assert.Equal("/Documents/Invoices", RemoteChannelLink.DefaultFolder(ws, doc))
+        Assert.Equal("/Documents/Invoices", RemoteChannelLink.HardCopyFolder(ws, doc))
+        Dim lv As LVData = Nothing
+        Assert.True(RemoteChannelLink.GetLatestLVData(ws, lv))
+        Assert.NotNull(lv.DocTypeList.FindByDocTypeKey(New Guid(InvoiceType)))
+    End Sub
+
+    <Fact>
+    Public Sub D4_StoresSmallCompressibleAndChunkedFilesAndChecksIn()
+        Dim ws As sfData = Site.Connect()
+        Dim prose() As Byte = Text.Encoding.ASCII.GetBytes(String.Concat(Enumerable.Repeat("line of text ", 20000)))
+        For Each data() As Byte In {Site.RandomBytes(3000), prose, Site.RandomBytes(250000)}
+            Dim key As Guid = Site.Store(ws, "C:\scans\f.txt", data)
+            Dim back As PMData.FileImageRow = RemoteFiles.GetFileData(ws, key)
+            Assert.Equal(data, back.binData)
+            Assert.Equal("f.txt", back.FileName)
+        Next
+        Dim fileKey As Guid = Site.Store(ws, "v.txt", Site.RandomBytes(500))
+        Dim ds As New PMData
+        Dim fi As PMData.FileImageRow = ds.FileImage.NewFileImageRow
+        UtilityToolkit.DataAccessLayerBase.DefaultColumnValues(fi, ds.FileImage)
+        fi.DocKey = fileKey
+        fi.FileName = "v.txt"
+        fi.FileType = "txt"
+        fi.binData = Site.RandomBytes(600)
+        fi.SetBinDataKeyNull()
+        fi.SetDataHashNull()
+        ds.FileImage.AddFileImageRow(fi)
+        Assert.True(RemoteFiles.CheckInFile(ws, ds))
+        Dim current As PMData.FileImageRow = RemoteFiles.GetFileData(ws, fileKey)
+        Assert.Equal(2, current.RevID)
+        Assert.Equal(Site.RandomBytes(600), current.binData)
+        Assert.Equal(Site.RandomBytes(500), RemoteFiles.GetFileData(ws, fileKey, 1).binData)
+    End Sub
+
+    <Fact>
+    Public Sub D5_DirectSqlFallsBackToTheWebService()
+        Assert.False(DirectFileLoader.TestConnect("Server=127.0.0.1,1;Database=sfPMS;Application Name=test"))
+        Assert.NotEqual(String.Empty, DirectFileLoader.LastError)
+        Dim ws As sfData = Site.Connect()
+        Dim data() As Byte = Site.RandomBytes(1100 * 1024)
+        Dim key As Guid = Site.Store(ws, "big.bin", data, "Server=127.0.0.1,1;Database=sfPMS;Application Name=test")
+        Assert.Equal(data, RemoteFiles.GetFileData(ws, key).binData)
+    End Sub
+
+    <Fact>
+    Public Sub D6_AttachesUpdatesAndDownloadsTemplates()
+        Dim ws As sfData = Site.Connect()
+        Dim ds As New PMData
+        Assert.True(ws.NewDocMasterForProject(ds, InvoiceType, "10-100"))
+        Dim docKey As Guid = ds.DocMasterDetail(0).DocMasterKey
+        Assert.True(ws.SaveDocMaster(ds))
+        Assert.True(ws.GetDoc(ds, docKey.ToString))
+        Dim fn As String = Path.Combine(Path.GetTempPath, "attach-" & docKey.ToString & ".txt")
+        File.WriteAllText(fn, "first")
+        Dim user As New Guid("6a1d3e0c-2f4b-4c1e-9a57-0d2b8e6f4a11")
+        Assert.Equal(RemoteFiles.AddOrUpdateResults.Attached, RemoteFiles.AddOrUpdateAttachment(ws, ds, user, fn, "kw", "note", "/Documents/Test", "Y"c))
+        Assert.True(ws.GetDoc(ds, docKey.ToString))
+        Assert.Equal(1, ds.DocAttachedFile.Count)
+        Assert.Equal(RemoteFiles.AddOrUpdateResults.Identical, RemoteFiles.AddOrUpdateAttachment(ws, ds, user, fn, "kw", "note", "/Documents/Test", "Y"c))
+        File.WriteAllText(fn, "second")
+        Assert.Equal(RemoteFiles.AddOrUpdateResults.CheckedIn, RemoteFiles.AddOrUpdateAttachment(ws, ds, user, fn, "kw", "note", "/Documents/Test", "Y"c))
+        Assert.Equal("second", Text.Encoding.ASCII.GetString(RemoteFiles.GetFileData(ws, ds.DocAttachedFile(0).DocKey).binData))
+        Dim result As Integer
+        Dim template As String = RemoteFiles.DownloadTemplateToFile(result, ws, New Guid("5d1f2a3b-4c5d-4e6f-8a9b-0c1d2e3f4a5b"), "html", "html", Date.MinValue, "test", Sub(m) Console.WriteLine(m))
+        Assert.Contains("Transmittal", File.ReadAllText(template))
+    End Sub
+
+    <Fact>
+    Public Sub D7_TraceLogIsWrittenPausedAndBackedUp()
+        Dim log As String = RemoteFiles.StartClientTraceLog(RemoteFiles.DefaultTraceFileSpec, "TraceTest")
+        Trace.WriteLine("trace line for the test")
+        Assert.Contains("trace line for the test", RemoteFiles.GetTraceLogContents(False))
+        Assert.True(RemoteFiles.PauseTrace("pause"))
+        Trace.WriteLine("while paused")
+        Assert.True(RemoteFiles.ResumeTrace("resume"))
+        Assert.DoesNotContain("while paused", RemoteFiles.GetTraceLogContents(False))
+        Assert.True(RemoteFiles.CopyLogToBackupFolder())
+        Assert.True(File.Exists(Path.Combine(RemoteFiles.SFCatalogBackupFolderPath, Path.GetFileName(log))))
+        RemoteFiles.PauseTrace("end", True)
+    End Sub
+
+    <Fact>
+    Public Sub D8_ChecksForAndDownloadsAnUpdate()
+        Dim target As String = Path.Combine(Path.GetTempPath, "sfupdate-" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(target)
+        Dim host As String = "http://" & Site.BasePath & "/sfData.asmx"
+        Assert.True(ClientUpdater.sfCheckIfUpdateNeeded(host, "6.0.0.0", "DEMO", "demo", "sfClient", Path.Combine(target, "app.exe")))
+        Assert.False(ClientUpdater.sfCheckIfUpdateNeeded(host, "6.0.1.0", "DEMO", "demo", "sfClient", Path.Combine(target, "app.exe")))
+        Dim updater As New ClientUpdater("DEMO", "demo")
+        updater.CreateServiceProxy(host)
+        updater.TargetPath = target
+        updater.ManifestID = "sfClient"
+        updater.Execute()
+        Assert.Equal("Release notes 6.0.1" & vbLf, File.ReadAllText(Path.Combine(target, "doc", "notes.txt")))
+    End Sub
+
+    <Fact>
+    Public Sub D9_DocTypeKeysAndFilters()
+        Dim key As Guid = sfDocTypeIdentifiers.DocTypeKey(sfDocTypeIdentifiers.DocTypeName.Bid)
+        Assert.Equal(sfDocTypeIdentifiers.DocTypeName.Bid, sfDocTypeIdentifiers.DocTypeFromKey(key))
+        Assert.Equal(sfDocTypeIdentifiers.DocTypeName._None, sfDocTypeIdentifiers.DocTypeFromKey(Guid.NewGuid))
+        Assert.Equal(" AND FALSE ", sfDocTypeIdentifiers.FormatInList(New String() {}, True, "T"))
+        Assert.Equal(":", sfDocTypeIdentifiers.CatalogFileNameCheck("a:b"))
+    End Sub
+
+    <Fact>
+    Public Sub D10_CloudPathFromARow()
+        Dim t As New DataTable
+        t.Columns.Add("CloudPath")
+        t.Columns.Add("DocNo")
+        t.Columns.Add("Title")
+        t.Columns.Add("FileName")
+        t.Rows.Add("$HostName/$Num", "000123", "Pour plan.", "plan.pdf")
+        sfCloudPathBuilder.SetSitePath("Bradenex/Docs")
+        Assert.Equal("Bradenex/000123/plan.pdf", New sfCloudPathBuilder(t.Rows(0)).ToString)
+    End Sub
+
+End Class
