@@ -105,7 +105,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub D7_TraceLogIsWrittenPausedAndBackedUp()
-        Dim log As String = RemoteFiles.StartClientTraceLog(RemoteFiles.DefaultTraceFileSpec, "TraceTest")
+        Dim log As String = RemoteFiles.StartClientTraceLog(Path.Combine("{1}", "{2}@{0}.log"), "TraceTest")
         Trace.WriteLine("trace line for the test")
         Assert.Contains("trace line for the test", RemoteFiles.GetTraceLogContents(False))
         Assert.True(RemoteFiles.PauseTrace("pause"))

@@ -87,7 +87,7 @@ Public Class ClientUpdater
       Return _targetPath
     End Get
     Set(ByVal Value As String)
-      _targetPath = UtilityToolkit.Strings.AddBS(Value)
+      _targetPath = UtilityToolkit.Strings.AddBS(Value).Replace("\"c, Path.DirectorySeparatorChar)
     End Set
   End Property
   Public Property HashOnly() As Boolean
@@ -233,7 +233,7 @@ Public Class ClientUpdater
     Return mirs(0)
   End Function
   Private Function TargetFilePath(ByVal fn As String) As String
-    Dim combined As String = TargetPath & fn
+    Dim combined As String = (TargetPath & fn).Replace("\"c, Path.DirectorySeparatorChar)
     Dim basePath As String = Path.GetFullPath(If(String.IsNullOrEmpty(TargetPath), ".", TargetPath))
     If Not basePath.EndsWith(Path.DirectorySeparatorChar.ToString) Then basePath &= Path.DirectorySeparatorChar.ToString
     If Not Path.GetFullPath(combined).StartsWith(basePath, StringComparison.OrdinalIgnoreCase) Then
@@ -331,11 +331,11 @@ Public Class ClientUpdater
       If drow.getFile Then
         theFile = New FileInfo(TargetFilePath(drow.fn))
         If theFile.Exists Then
-          strCopyTo = strRollbackFolder.ToString & "\" & drow.fn
-          strCopyTo = strCopyTo.Substring(0, strCopyTo.LastIndexOf("\"))
+          Dim rbFile As String = Path.Combine(strRollbackFolder.ToString, drow.fn.Replace("\"c, Path.DirectorySeparatorChar))
+          strCopyTo = rbFile.Substring(0, rbFile.LastIndexOf(Path.DirectorySeparatorChar))
           CheckAndCreateFolderTree(strCopyTo)
-          theFile.CopyTo(strRollbackFolder.ToString & "\" & drow.fn, True)
-          File.SetAttributes(strRollbackFolder.ToString & "\" & drow.fn, FileAttributes.Normal)
+          theFile.CopyTo(rbFile, True)
+          File.SetAttributes(rbFile, FileAttributes.Normal)
           RaiseEvent SetStatus(Me, StatusEventType.Status, "Saving Rollback files... " & drow.fn)
         End If
       End If
@@ -437,7 +437,7 @@ Public Class ClientUpdater
         FullFileName = TargetFilePath(fn)
         Dim strCopyTo As String = FullFileName
 
-        strCopyTo = strCopyTo.Substring(0, strCopyTo.LastIndexOf("\"))
+        strCopyTo = strCopyTo.Substring(0, strCopyTo.LastIndexOf(Path.DirectorySeparatorChar))
         CheckAndCreateFolderTree(strCopyTo)
         If File.Exists(FullFileName) Then
           If Sys.BitsSet(CInt(File.GetAttributes(FullFileName)), CInt(FileAttributes.ReadOnly)) Then
@@ -463,8 +463,8 @@ Public Class ClientUpdater
         If FileMatchesHash(sourceName, sourceHash) Then
           Dim sourceFile As FileInfo = New FileInfo(sourceName)
           Dim copyTo As String = TargetFilePath(fn)
-          Dim fName As String = copyTo.Substring(0, copyTo.LastIndexOf("\"))
-          CheckAndCreateFolderTree(copyTo.Substring(0, copyTo.LastIndexOf("\")))
+          Dim fName As String = copyTo.Substring(0, copyTo.LastIndexOf(Path.DirectorySeparatorChar))
+          CheckAndCreateFolderTree(copyTo.Substring(0, copyTo.LastIndexOf(Path.DirectorySeparatorChar)))
           If File.Exists(copyTo) Then
             If Sys.BitsSet(CInt(File.GetAttributes(copyTo)), CInt(FileAttributes.ReadOnly)) Then
               File.SetAttributes(copyTo, FileAttributes.Normal)
