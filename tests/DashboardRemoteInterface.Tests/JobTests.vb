@@ -94,6 +94,7 @@ Public Class JobTests
         Assert.Equal(RemoteFiles.AddOrUpdateResults.Attached, RemoteFiles.AddOrUpdateAttachment(ws, ds, user, fn, "kw", "note", "/Documents/Test", "Y"c))
         Assert.True(ws.GetDoc(ds, docKey.ToString))
         Assert.Equal(1, ds.DocAttachedFile.Count)
+        Assert.Equal("note", RemoteFiles.GetFileData(ws, ds.DocAttachedFile(0).DocKey).AttachNote)
         Assert.Equal(RemoteFiles.AddOrUpdateResults.Identical, RemoteFiles.AddOrUpdateAttachment(ws, ds, user, fn, "kw", "note", "/Documents/Test", "Y"c))
         File.WriteAllText(fn, "second")
         Assert.Equal(RemoteFiles.AddOrUpdateResults.CheckedIn, RemoteFiles.AddOrUpdateAttachment(ws, ds, user, fn, "kw", "note", "/Documents/Test", "Y"c))

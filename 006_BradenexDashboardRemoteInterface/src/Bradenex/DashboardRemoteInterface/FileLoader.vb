@@ -381,6 +381,7 @@ Public NotInheritable Class FileLoader
 				  attDocMasterKey, attDocItemKey, mailIncludeFlag, referenceDate, _
 				  fileProject, fileKeywords, otherKeywords, sourceDocNo, sourceRevNo, sourceBatchNo)
 				If useDirect Then
+					FileKey = DirectFileLoader.LastStoredCatalogKey
 					TraceMsg("Catalog of " & sourceFileName & " succeeded; Mode=Direct; Key=" & FileKey.ToString)
 				Else
 					SetLastFailureMsg(DirectFileLoader.LastError)

@@ -952,7 +952,7 @@ Namespace Global.Bradenex.DashboardRemoteInterface
           Dim localFn As String = Path.GetFileName(fullFileSpec)
           Dim newImageKey As New Guid
 
-          Dim success As Boolean = FileLoader.StoreIntoCatalog(newImageKey, localFn, memoryImage, fileHash, currentUserKey, .DocTypeKey, FileLoader.NullGuid, folderKey, currentUserKey, currentUserKey, .DocMasterKey, Guid.Empty, String.Empty, includeFlag, fileTime, .Project.Trim, useKeywords, String.Empty, String.Empty, String.Empty, String.Empty)
+          Dim success As Boolean = FileLoader.StoreIntoCatalog(newImageKey, localFn, memoryImage, fileHash, currentUserKey, .DocTypeKey, FileLoader.NullGuid, folderKey, currentUserKey, currentUserKey, .DocMasterKey, Guid.Empty, useNote, includeFlag, fileTime, .Project.Trim, useKeywords, String.Empty, String.Empty, String.Empty, String.Empty)
 
           Return success
         Finally
