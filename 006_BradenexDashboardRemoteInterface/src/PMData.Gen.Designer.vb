@@ -15050,7 +15050,7 @@ Partial Public Class PMData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Function AddPageStringRow( _
                     ByVal HashID As String,  _
-                    ByVal Value As Decimal) As PageStringRow
+                    ByVal Value As String) As PageStringRow
             Dim rowPageStringRow As PageStringRow = CType(Me.NewRow,PageStringRow)
             Dim columnValuesArray() As Object = New Object() {HashID, Value}
             rowPageStringRow.ItemArray = columnValuesArray
@@ -15090,7 +15090,7 @@ Partial Public Class PMData
         Private Sub InitClass()
             Me.columnHashID = New Global.System.Data.DataColumn("HashID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHashID)
-            Me.columnValue = New Global.System.Data.DataColumn("Value", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnValue = New Global.System.Data.DataColumn("Value", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnValue)
         End Sub
         
@@ -36956,10 +36956,10 @@ Partial Public Class PMData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Value() As Decimal
+        Public Property Value() As String
             Get
                 Try 
-                    Return CType(Me(Me.tablePageString.ValueColumn),Decimal)
+                    Return CType(Me(Me.tablePageString.ValueColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Value' in table 'PageString' is DBNull.", e)
                 End Try
