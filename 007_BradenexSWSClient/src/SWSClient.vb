@@ -463,6 +463,7 @@ Public Class SWSClient
         Dim savedPath As String = ""
         Dim rbDir As New IO.DirectoryInfo(TargetPath & "RB" & Date.Now.ToString("yyyyMMdd_HHmm"))
         If Not rbDir.Exists Then rbDir.Create()
+        rbDir.Refresh()  'Mono keeps the state read before Create and refuses the attributes
         rbDir.Attributes = IO.FileAttributes.Normal
         For Each dr As SWS.SUData.fileInfoRow In theTable.Rows
             If dr.getFile Then
@@ -483,7 +484,7 @@ Public Class SWSClient
     'Prune active rollback folders when settings not = 0
     Private Sub PruneRollbackFolders()
         Dim di As New IO.DirectoryInfo(TargetPath)
-        Dim diArr() As IO.DirectoryInfo = di.GetDirectories("rb*")
+        Dim diArr() As IO.DirectoryInfo = di.GetDirectories("RB*")
         'Step One - delete older than rbDays
         If RBDays >= 3 Then
             For Each dri As IO.DirectoryInfo In diArr
@@ -505,7 +506,7 @@ Public Class SWSClient
         End If
         'Step Two - keep no more than RBFolders - delete in alpha order (oldest)
         'use arraylist to sort in ascending alpha order
-        diArr = di.GetDirectories("rb*")
+        diArr = di.GetDirectories("RB*")
         If diArr.Length > RBFolders AndAlso RBFolders >= 3 Then
             Dim theList As New ArrayList(CInt(diArr.Length - RBFolders + 1))
             Dim limit As Integer = CInt(diArr.Length - RBFolders + 1)
