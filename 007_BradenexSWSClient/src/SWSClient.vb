@@ -18,7 +18,7 @@ Public Class SWSClient
     Private _uid As String
     Private _ManifestID As String 'This is the manifestID for the update files and determines what what version being pushed.  Note that we don't send a manifest list - if a client has a different update list, it is by definition a different ManifestID.
     Private _targetPath As String
-    Private Shared _proxy As String = String.Empty
+    Private Shared _proxy As String
     'Private proxy fields
     Private oSWS As New SWS.SiteUpdateService
     Private _HashOnly As Boolean = False  'If true, checks file hash for any and all files (slow!).  Default false does quicker date/size
@@ -200,7 +200,7 @@ Public Class SWSClient
     Private Shared Function DecidePortAndGetVersion(ByRef theClient As SWS.SiteUpdateService) As String
         Dim response As String
 
-        If Proxy.Length > 0 Then
+        If Len(Proxy) > 0 Then
             RaiseEvent SetStatus(Nothing, StatusEventType.Status, "via Proxy: " & Proxy)
             theClient.Proxy = New System.Net.WebProxy(Proxy, True, Nothing, System.Net.CredentialCache.DefaultCredentials)
         End If
@@ -220,7 +220,7 @@ Public Class SWSClient
         End If
 
         'test if not between two firewalls - if on Proxy, we will be between two firewalls
-        For test = 1 To CInt(IIf(Proxy.Length = 0, 1, 2))
+        For test = 1 To CInt(IIf(Len(Proxy) = 0, 1, 2))
             Try
                 response = theClient.GetVersion()
                 Return response
@@ -229,7 +229,7 @@ Public Class SWSClient
                 If webex.InnerException IsNot Nothing Then failInfo &= " and " & webex.InnerException.Message
                 If failInfo.IndexOf("407") >= 0 Then  'Proxy Authentication issue - deal with it - probably first failure but only on Proxy
                     RaiseEvent SetStatus(Nothing, StatusEventType.Status, "Proxy Authentication required")
-                ElseIf failInfo.IndexOf("501") >= 0 AndAlso Proxy.Length > 0 Then  'bad proxy domain - 2nd failure
+                ElseIf failInfo.IndexOf("501") >= 0 AndAlso Len(Proxy) > 0 Then  'bad proxy domain - 2nd failure
                     RaiseEvent SetStatus(Nothing, StatusEventType.Alert, response & " generated the response 501:Not implemented - verify your proxy server settings!")
                     response &= " - ""501:Not Implemented"" from proxy server"
                     Return String.Empty
@@ -241,7 +241,7 @@ Public Class SWSClient
                 response &= " - " & ex.Message
                 RaiseEvent SetStatus(Nothing, StatusEventType.Status, response)
             End Try
-            If test = 1 AndAlso Proxy.Length > 0 Then RaiseEvent GetProxyCredentials(Nothing, theClient.Proxy.Credentials)
+            If test = 1 AndAlso Len(Proxy) > 0 Then RaiseEvent GetProxyCredentials(Nothing, theClient.Proxy.Credentials)
         Next
 
         'Initial try has failed
