@@ -139,7 +139,7 @@ Public Class ClientUpdater
     If NewVersion.Length = 0 Then Return False
     If lastVerifiedVersion.Length > 0 Then
       If lastVerifiedVersion = NewVersion Then Return False
-      If Sys.CompareFileVersionStrings(lastVerifiedVersion, NewVersion) <> Sys.CompareFileVersionResult.First_IsNewer Then Return False
+      If Sys.CompareFileVersionStrings(lastVerifiedVersion, NewVersion) <> Sys.CompareFileVersionResult.BaseIsOlder Then Return False
     End If
     RaiseEvent SetStatus(Me, StatusEventType.Status, "Connecting...")
     If Not Authenticate(SiteID, UID) Then Throw New ApplicationException("Unable to authenticate!")
@@ -202,7 +202,7 @@ Public Class ClientUpdater
         Return
       End If
       UpdatingToInfo = GetManifestInfo(ds, ManifestID)
-      If ds Is Nothing Then
+      If UpdatingToInfo Is Nothing Then
         RaiseEvent SetStatus(Me, StatusEventType.Alert, _
             "Unable to find manifest info in the server response:  Please try again later.")
         Return
@@ -613,7 +613,7 @@ Public Class ClientUpdater
                ByVal manifest As String, ByVal localPath As String) As Boolean
     Dim myClient As ClientUpdater = New ClientUpdater(siteID, uID)
     myClient.CreateServiceProxy(hostPath)
-    localPath = localPath.Substring(0, localPath.LastIndexOf("\"))
+    localPath = localPath.Substring(0, localPath.LastIndexOfAny(New Char() {"\"c, "/"c}))
     myClient.TargetPath = localPath
     myClient.ManifestID = manifest
     Return myClient.CheckIfUpdateNeeded(lastVerifiedVersion)
