@@ -30,7 +30,14 @@ done
 nohup mono stubs/src/WebHost/bin/Debug/WebHost.exe --address $ADDRESS --port $PORT --applications "$APPS" >"$LOG" 2>&1 &
 echo $! >"$PIDFILE"
 for i in $(seq 1 60); do
-  if answers; then echo "stubs: serving $APPS on $ADDRESS:$PORT (log $LOG)"; exit 0; fi
+  if answers; then
+    # The first request to each service starts its application: make it here, not in a test.
+    for asmx in stubs/web/*/*.asmx; do
+      app=$(basename "$(dirname "$asmx")")
+      curl -s -o /dev/null --max-time 120 "http://$ADDRESS:$PORT/$app/$(basename "$asmx")" || true
+    done
+    echo "stubs: serving $APPS on $ADDRESS:$PORT (log $LOG)"; exit 0
+  fi
   sleep 1
 done
 echo "stubs: server did not answer within 60s; see $LOG" >&2
