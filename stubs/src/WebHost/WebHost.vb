@@ -8,7 +8,10 @@ Imports System.Web
 Imports System.Web.Hosting
 
 Module WebHost
-    Private ReadOnly Apps As New List(Of KeyValuePair(Of String, AppHost))
+    Private Class App
+        Public VPath As String, Folder As String, Host As AppHost
+    End Class
+    Private ReadOnly Apps As New List(Of App)
     Private Port As Integer = 8080
 
     Sub Main(ByVal args As String())
@@ -20,11 +23,12 @@ Module WebHost
                 Case "--applications" : appList = args(i + 1)
             End Select
         Next
-        For Each app In appList.Split(","c)
-            Dim parts = app.Split(New Char() {":"c}, 2)
+        For Each given In appList.Split(","c)
+            Dim parts = given.Split(New Char() {":"c}, 2)
             If parts.Length < 2 Then Continue For
-            Dim host = CType(ApplicationHost.CreateApplicationHost(GetType(AppHost), parts(0), IO.Path.GetFullPath(parts(1))), AppHost)
-            Apps.Add(New KeyValuePair(Of String, AppHost)(parts(0).TrimEnd("/"c), host))
+            Dim entry As New App With {.VPath = parts(0).TrimEnd("/"c), .Folder = IO.Path.GetFullPath(parts(1))}
+            StartApp(entry)
+            Apps.Add(entry)
         Next
         Dim listener As New HttpListener()
         listener.Prefixes.Add(String.Format("http://{0}:{1}/", address, Port))
@@ -36,11 +40,16 @@ Module WebHost
         Loop
     End Sub
 
+    'ASP.NET unloads an application's domain when its bin or web.config changes; it then starts again on the next request
+    Private Sub StartApp(ByVal app As App)
+        app.Host = CType(ApplicationHost.CreateApplicationHost(GetType(AppHost), app.VPath, app.Folder), AppHost)
+    End Sub
+
     Private Sub Serve(ByVal ctx As HttpListenerContext)
         Try
             Dim path = ctx.Request.Url.AbsolutePath
-            Dim app = Apps.FirstOrDefault(Function(a) path.StartsWith(a.Key & "/", StringComparison.OrdinalIgnoreCase))
-            If app.Value Is Nothing Then
+            Dim app = Apps.FirstOrDefault(Function(a) path.StartsWith(a.VPath & "/", StringComparison.OrdinalIgnoreCase))
+            If app Is Nothing Then
                 ctx.Response.StatusCode = 404
             Else
                 Dim body As Byte()
@@ -52,9 +61,21 @@ Module WebHost
                 For Each name As String In ctx.Request.Headers.AllKeys
                     headers.Add(New String() {name, ctx.Request.Headers(name)})
                 Next
-                Dim page = Uri.UnescapeDataString(path.Substring(app.Key.Length + 1))
+                Dim page = Uri.UnescapeDataString(path.Substring(app.VPath.Length + 1))
                 Dim query = ctx.Request.Url.Query.TrimStart("?"c)
-                Dim result = app.Value.Process(ctx.Request.HttpMethod, page, query, headers.ToArray(), body, Port)
+                Dim result As Object()
+                Try
+                    result = app.Host.Process(ctx.Request.HttpMethod, page, query, headers.ToArray(), body, Port)
+                Catch ex As AppDomainUnloadedException
+                    SyncLock app
+                        Try
+                            app.Host.Ping()
+                        Catch unloaded As AppDomainUnloadedException
+                            StartApp(app)
+                        End Try
+                    End SyncLock
+                    result = app.Host.Process(ctx.Request.HttpMethod, page, query, headers.ToArray(), body, Port)
+                End Try
                 ctx.Response.StatusCode = CInt(result(0))
                 For Each h As String() In CType(result(1), String()())
                     Select Case h(0).ToLowerInvariant()
@@ -89,6 +110,9 @@ Public Class AppHost
     Public Overrides Function InitializeLifetimeService() As Object
         Return Nothing
     End Function
+
+    Public Sub Ping()
+    End Sub
 
     Public Function Process(ByVal verb As String, ByVal page As String, ByVal query As String, ByVal headers As String()(), ByVal body As Byte(), ByVal port As Integer) As Object()
         Dim wr As New ListenerWorkerRequest(page, query, verb, headers, body, port)
