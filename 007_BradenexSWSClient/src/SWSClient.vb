@@ -200,7 +200,7 @@ Public Class SWSClient
     Private Shared Function DecidePortAndGetVersion(ByRef theClient As SWS.SiteUpdateService) As String
         Dim response As String
 
-        If Proxy.Length > 0 Then
+        If Len(Proxy) > 0 Then
             RaiseEvent SetStatus(Nothing, StatusEventType.Status, "via Proxy: " & Proxy)
             theClient.Proxy = New System.Net.WebProxy(Proxy, True, Nothing, System.Net.CredentialCache.DefaultCredentials)
         End If
@@ -213,13 +213,14 @@ Public Class SWSClient
         secureURL = theClient.Url.Replace(":3280", "").Replace("http:", "https:")  'Our secure port is the standard 443 for TLS
         If forcedURL.Length > 0 Then
             theClient.Url = forcedURL
+            secureURL = forcedURL  'a configured URL is also the login URL
             response = "Configured URL (" & forcedURL & ")"
         Else
             response = "Attempted port 3280"
         End If
 
         'test if not between two firewalls - if on Proxy, we will be between two firewalls
-        For test = 1 To CInt(IIf(Proxy.Length = 0, 1, 2))
+        For test = 1 To CInt(IIf(Len(Proxy) = 0, 1, 2))
             Try
                 response = theClient.GetVersion()
                 Return response
@@ -228,7 +229,7 @@ Public Class SWSClient
                 If webex.InnerException IsNot Nothing Then failInfo &= " and " & webex.InnerException.Message
                 If failInfo.IndexOf("407") >= 0 Then  'Proxy Authentication issue - deal with it - probably first failure but only on Proxy
                     RaiseEvent SetStatus(Nothing, StatusEventType.Status, "Proxy Authentication required")
-                ElseIf failInfo.IndexOf("501") >= 0 AndAlso Proxy.Length > 0 Then  'bad proxy domain - 2nd failure
+                ElseIf failInfo.IndexOf("501") >= 0 AndAlso Len(Proxy) > 0 Then  'bad proxy domain - 2nd failure
                     RaiseEvent SetStatus(Nothing, StatusEventType.Alert, response & " generated the response 501:Not implemented - verify your proxy server settings!")
                     response &= " - ""501:Not Implemented"" from proxy server"
                     Return String.Empty
@@ -240,7 +241,7 @@ Public Class SWSClient
                 response &= " - " & ex.Message
                 RaiseEvent SetStatus(Nothing, StatusEventType.Status, response)
             End Try
-            If test = 1 AndAlso Proxy.Length > 0 Then RaiseEvent GetProxyCredentials(Nothing, theClient.Proxy.Credentials)
+            If test = 1 AndAlso Len(Proxy) > 0 Then RaiseEvent GetProxyCredentials(Nothing, theClient.Proxy.Credentials)
         Next
 
         'Initial try has failed
@@ -462,19 +463,19 @@ Public Class SWSClient
         Dim savedPath As String = ""
         Dim rbDir As New IO.DirectoryInfo(TargetPath & "RB" & Date.Now.ToString("yyyyMMdd_HHmm"))
         If Not rbDir.Exists Then rbDir.Create()
+        rbDir.Refresh()  'Mono keeps the state read before Create and refuses the attributes
         rbDir.Attributes = IO.FileAttributes.Normal
         For Each dr As SWS.SUData.fileInfoRow In theTable.Rows
             If dr.getFile Then
                 Dim fi As New IO.FileInfo(TargetPath & dr.fn)
                 If fi.Exists Then
                     'Create destiantion directory
-                    savedPath = rbDir.ToString & "\" & dr.fn
-                    savedPath = savedPath.Substring(0, savedPath.LastIndexOf("\"))
-                    CheckAndCreateFolderTree(savedPath)
+                    savedPath = IO.Path.Combine(rbDir.FullName, dr.fn)
+                    CheckAndCreateFolderTree(IO.Path.GetDirectoryName(savedPath))
 
                     'Copy the file
-                    fi.CopyTo(rbDir.ToString & "\" & dr.fn, True)
-                    IO.File.SetAttributes(rbDir.ToString & "\" & dr.fn, IO.FileAttributes.Normal)
+                    fi.CopyTo(savedPath, True)
+                    IO.File.SetAttributes(savedPath, IO.FileAttributes.Normal)
                     RaiseEvent SetStatus(Me, StatusEventType.Status, "Saving Rollback files... " & dr.fn)
                 End If
             End If
@@ -483,7 +484,7 @@ Public Class SWSClient
     'Prune active rollback folders when settings not = 0
     Private Sub PruneRollbackFolders()
         Dim di As New IO.DirectoryInfo(TargetPath)
-        Dim diArr() As IO.DirectoryInfo = di.GetDirectories("rb*")
+        Dim diArr() As IO.DirectoryInfo = di.GetDirectories("RB*")
         'Step One - delete older than rbDays
         If RBDays >= 3 Then
             For Each dri As IO.DirectoryInfo In diArr
@@ -505,7 +506,7 @@ Public Class SWSClient
         End If
         'Step Two - keep no more than RBFolders - delete in alpha order (oldest)
         'use arraylist to sort in ascending alpha order
-        diArr = di.GetDirectories("rb*")
+        diArr = di.GetDirectories("RB*")
         If diArr.Length > RBFolders AndAlso RBFolders >= 3 Then
             Dim theList As New ArrayList(CInt(diArr.Length - RBFolders + 1))
             Dim limit As Integer = CInt(diArr.Length - RBFolders + 1)
@@ -616,7 +617,7 @@ Public Class SWSClient
                     If FileMatchesHash(TargetPath & dr.fn, sourceHash) Then
                         Dim fi As New IO.FileInfo(TargetPath & dr.fn)
                         Dim targetFn As String = TargetPath & fn
-                        CheckAndCreateFolderTree(targetFn.Substring(0, targetFn.LastIndexOf("\")))
+                        CheckAndCreateFolderTree(IO.Path.GetDirectoryName(targetFn))
                         If IO.File.Exists(targetFn) AndAlso BitsSet(IO.File.GetAttributes(targetFn), IO.FileAttributes.ReadOnly) Then IO.File.SetAttributes(targetFn, IO.FileAttributes.Normal)
                         If fi.Exists Then
                             fi.CopyTo(TargetPath & fn, True)
@@ -761,7 +762,7 @@ Public Class SWSClient
 
             'Create the file directory/ies in case it is the first time for this file
             Dim tempfn As String = targetfn
-            tempfn = tempfn.Substring(0, tempfn.LastIndexOf("\"))
+            tempfn = IO.Path.GetDirectoryName(tempfn)
             CheckAndCreateFolderTree(tempfn)
 
             'Check file exists, already set to read only (still worthwhile to delete for repair cases) and remove RO if so 
