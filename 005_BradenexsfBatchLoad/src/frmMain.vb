@@ -135,7 +135,7 @@ Public Class frmMain
 
             ' A Replace before every "." gives each terminal server session its own log. For
             ' example, session 2 writes to sfBatchLoad2.log.
-            If Environment.OSVersion.Platform = PlatformID.Win32NT Then LocalLoggingFN = LocalLoggingFN.Replace(".", UtilityToolkit.Sys.TerminalServerSessionID.ToString & ".")
+            LocalLoggingFN = LocalLoggingFN.Replace(".", UtilityToolkit.Sys.TerminalServerSessionID.ToString & ".")
             AddHandler AppDomain.CurrentDomain.AssemblyResolve, AddressOf AssemblyResolver
 
             Me.grdStatus.Visible = False
