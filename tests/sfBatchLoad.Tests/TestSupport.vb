@@ -1,12 +1,12 @@
 ''' <summary>
 ''' Shared set-up for the batch loader tests: scanned pages made as PDF and TIFF files, the saved
 ''' configuration, the main window started as the program starts it, and modal dialogs answered.
-''' The tests run against the web data portal replacement (stubs/start-servers.sh); SFPMS_SITE
+''' The tests run against the web data portal replacement (stubs/start-servers.sh); SFPMS_BASEPATH
 ''' may point them at another one, e.g. "127.0.0.1:8085/sfPMS".
 ''' </summary>
 Friend Module TestSupport
 
-    Friend ReadOnly ServiceUrl As String = If(Environment.GetEnvironmentVariable("SFPMS_SITE"), "127.0.0.1:8080/sfPMS")
+    Friend ReadOnly ServiceUrl As String = If(Environment.GetEnvironmentVariable("SFPMS_BASEPATH"), "127.0.0.1:8080/sfPMS")
     Friend Const UserName As String = "scanner"
     ' Until the replacement server answers as these tests need (they pass against one that does),
     ' the tests that rest on it are skipped: drop the Skip once stubs/src/sfPMS has these.
