@@ -68,7 +68,7 @@ Public Class JobTests
         End Using
     End Sub
 
-    <Fact(Skip:=NeedsPortalFixes)>
+    <Fact>
     Public Sub Process_OcrsSplitsUploadsAndRemovesTheScans()
         Dim dir As String = NewFolder("inv")
         MakeTiff(IO.Path.Combine(dir, "batch.tif"), Separator, Page(1), Page(2), Page(3))
@@ -97,7 +97,7 @@ Public Class JobTests
         End Using
     End Sub
 
-    <Fact(Skip:=NeedsUpdateServiceFix)>
+    <Fact>
     Public Sub CheckForUpdate_AsksTheUpdateService()
         SaveConfig(NewFolder(), 1, True)
         Using main As frmMain = StartMain()

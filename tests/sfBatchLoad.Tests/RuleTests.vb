@@ -25,7 +25,7 @@ Public Class RuleTests
         Return main.dsPMData.FileImage.Rows.Cast(Of Bradenex.DashboardRemoteInterface.WebDataPortal.PMData.FileImageRow)()
     End Function
 
-    <Fact(Skip:=NeedsPortalFixes)>
+    <Fact>
     Public Sub SeparatorSheet_SetsVendorTypeAndPagesPerDocument()
         Dim b = Batch(-9, 0, Separator, Page(1), Page(2), Page(3))
         Using b.Main
@@ -36,7 +36,7 @@ Public Class RuleTests
         End Using
     End Sub
 
-    <Fact(Skip:=NeedsPortalFixes)>
+    <Fact>
     Public Sub SeparatorSheet_TimecardContentAndUnknownContent()
         Dim timecard As String() = {"BRADENEX SCAN SEPARATOR", "Content: timecard"}
         Dim b = Batch(-9, 0, timecard, Page(1), Page(2))
@@ -49,7 +49,7 @@ Public Class RuleTests
         End Using
     End Sub
 
-    <Fact(Skip:=NeedsPortalFixes)>
+    <Fact>
     Public Sub WithoutSeparator_SplitsByTheFoldersPagesPerDocument()
         Dim b = Batch(2, 0, Page(1), Page(2), Page(3), Page(4), Page(5))
         Using b.Main
@@ -58,7 +58,7 @@ Public Class RuleTests
         End Using
     End Sub
 
-    <Fact(Skip:=NeedsPortalFixes)>
+    <Fact>
     Public Sub SeparatorRequired_RejectsAScanWithout()
         Dim b = Batch(0, 0, Page(1), Page(2))
         Using b.Main

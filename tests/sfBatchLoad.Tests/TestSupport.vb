@@ -8,10 +8,6 @@ Friend Module TestSupport
 
     Friend ReadOnly ServiceUrl As String = If(Environment.GetEnvironmentVariable("SFPMS_BASEPATH"), "127.0.0.1:8080/sfPMS")
     Friend Const UserName As String = "scanner"
-    ' Until the replacement server answers as these tests need (they pass against one that does),
-    ' the tests that rest on it are skipped: drop the Skip once stubs/src/sfPMS has these.
-    Friend Const NeedsPortalFixes As String = "sfPMS replacement: catinfo without a CurrentUser row, NewDocMaster without a DocRoute row, SaveDocMaster not cataloging FileImage rows that carry binData"
-    Friend Const NeedsUpdateServiceFix As String = "sfUpdateService replacement: refuses the empty-Guid site and user ids of a tool update; no sfBatchLoad manifest"
     Friend Const Password As String = "scan-2026"
 
     Friend ReadOnly Separator As String() = {"BRADENEX SCAN SEPARATOR", "Vendor: ACME #IOS", "Content: Invoice", "Pages per: two"}

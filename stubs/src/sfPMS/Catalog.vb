@@ -153,7 +153,7 @@ Public Module Catalog
         End Try
     End Function
 
-    Private Function StoreRevision(ByVal user As DataRow, ByVal fi As DataRow, ByVal checkIn As Boolean) As String
+    Friend Function StoreRevision(ByVal user As DataRow, ByVal fi As DataRow, ByVal checkIn As Boolean) As String
         Dim key As String = fi("DocKey").ToString
         Dim prior() As DataRow = Revisions(key)
         If checkIn AndAlso prior.Length = 0 Then Return "File not found in catalog: " & key

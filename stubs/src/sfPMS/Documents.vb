@@ -1,6 +1,6 @@
 ' Replacement for the web data portal's documents (part of the sfPMS stand-in server): new
-' document masters numbered in turn, routing rows, saving a document with the file images
-' attached to it, and reading it back with its attached files.
+' document masters numbered in turn with their first routing step, routing rows, saving a
+' document with the file images attached to it, and reading it back with its attached files.
 Imports System.IO
 Imports Bradenex.DashboardRemoteInterface.WebDataPortal
 
@@ -31,6 +31,15 @@ Public Module Documents
         Portal.SetIf(d, "ResponsibleParty", Portal.UserKey(user))
         If Not String.IsNullOrEmpty(project) Then Portal.SetIf(d, "Project", project)
         docs.Rows.Add(d)
+        ' The new document starts routed to its author: the first step of its route.
+        Dim route As DataRow = Portal.NewRow(ds.Tables("DocRoute"))
+        route("DocMasterKey") = d("DocMasterKey")
+        route("UserKey") = Portal.UserKey(user)
+        route("UserName") = user("UID")
+        route("Stage") = 1
+        route("Sequence") = 1
+        route("Status") = "P"
+        ds.Tables("DocRoute").Rows.Add(route)
         Return ds
     End Function
 
@@ -47,10 +56,11 @@ Public Module Documents
     End Function
 
     ''' <summary>
-    ''' Stores each document of ds. A FileImage row without data attaches that cataloged file; a
-    ''' file already attached to another document is copied under a new key for this one.
+    ''' Stores each document of ds. A FileImage row with data that is not cataloged yet is cataloged
+    ''' as its first revision; a row without data attaches that cataloged file; a file already
+    ''' attached to another document is copied under a new key for this one.
     ''' </summary>
-    Public Function SaveDocMaster(ByVal ds As PMData) As String
+    Public Function SaveDocMaster(ByVal user As DataRow, ByVal ds As PMData) As String
         If ds Is Nothing OrElse ds.Tables("DocMasterDetail").Rows.Count = 0 Then Return "No document to save"
         SyncLock Catalog.Lock
             Dim files As DataTable = Catalog.Store.Tables("Files")
@@ -59,6 +69,11 @@ Public Module Documents
                 For Each fi As DataRow In ds.Tables("FileImage").Rows
                     If fi.IsNull("DocMasterKey") OrElse Not CType(fi("DocMasterKey"), Guid).Equals(docKey) Then Continue For
                     Dim revs() As DataRow = files.Select(String.Format("DocKey = '{0}'", fi("DocKey")), "RevID DESC")
+                    If revs.Length = 0 AndAlso Not fi.IsNull("binData") Then
+                        Dim msg As String = Catalog.StoreRevision(user, fi, False)
+                        If msg.Length > 0 Then Return msg
+                        revs = files.Select(String.Format("DocKey = '{0}'", fi("DocKey")), "RevID DESC")
+                    End If
                     If revs.Length = 0 Then Return "File not in catalog: " & fi("DocKey").ToString
                     Dim current As DataRow = revs(0)
                     If current.IsNull("DocMasterKey") OrElse CType(current("DocMasterKey"), Guid).Equals(Guid.Empty) OrElse CType(current("DocMasterKey"), Guid).Equals(docKey) Then

@@ -161,11 +161,14 @@ Public Module Portal
         Return lv
     End Function
 
-    ''' <summary>"catinfo": the doc types as PMData.DocTypeList; other kinds give an empty set.</summary>
-    Public Function GetDataSet(ByVal sID As String, ByVal sType As String) As DataSet
+    ''' <summary>"catinfo": the signed-in user as PMData.CurrentUser and the doc types as DocTypeList; other kinds give an empty set.</summary>
+    Public Function GetDataSet(ByVal user As DataRow, ByVal sID As String, ByVal sType As String) As DataSet
         If String.Compare(sType, "catinfo", True) <> 0 Then Return New DataSet("Empty")
         Dim pm As New PMData
         pm.EnforceConstraints = False
+        Dim cu As DataRow = NewRow(pm.Tables("CurrentUser"))
+        CopyColumns(user, cu)
+        pm.Tables("CurrentUser").Rows.Add(cu)
         For Each dt As DataRow In Site.Tables("DocTypes").Rows
             Dim r As DataRow = NewRow(pm.Tables("DocTypeList"))
             CopyColumns(dt, r)

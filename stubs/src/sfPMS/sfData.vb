@@ -144,8 +144,7 @@ Public Class sfData
      System.Web.Services.Protocols.SoapHeaderAttribute("SessionHeaderValue", Direction:=System.Web.Services.Protocols.SoapHeaderDirection.InOut),  _
      System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://BradenexManagement.com/sfPMS/sfData/GetDataSet", RequestNamespace:="http://BradenexManagement.com/sfPMS/sfData", ResponseNamespace:="http://BradenexManagement.com/sfPMS/sfData", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function GetDataSet(ByVal sID As String, ByVal sType As String) As System.Data.DataSet
-        User()
-        Return Portal.GetDataSet(sID, sType)
+        Return Portal.GetDataSet(User(), sID, sType)
     End Function
 
     <System.Web.Services.WebMethodAttribute(),  _
@@ -284,8 +283,7 @@ Public Class sfData
      System.Web.Services.Protocols.SoapHeaderAttribute("SessionHeaderValue"),  _
      System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://BradenexManagement.com/sfPMS/sfData/SaveDocMaster", RequestNamespace:="http://BradenexManagement.com/sfPMS/sfData", ResponseNamespace:="http://BradenexManagement.com/sfPMS/sfData", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function SaveDocMaster(ByVal ds As PMData) As Boolean
-        User()
-        Dim msg As String = Documents.SaveDocMaster(ds)
+        Dim msg As String = Documents.SaveDocMaster(User(), ds)
         If msg.Length > 0 Then Return Fail(msg)
         Return True
     End Function

@@ -32,11 +32,15 @@ Public Class sfUpdateService
         Return Portal.SiteSetting("UpdateVersion")
     End Function
 
-    ''' <summary>The site id must be this site's and the user one of its users.</summary>
+    ''' <summary>
+    ''' The site id must be this site's and the user one of its users, except for a tool's update,
+    ''' which names neither (both ids the empty Guid).
+    ''' </summary>
     <WebMethod(), SoapHeader("SessionHeaderValue", Direction:=SoapHeaderDirection.InOut), SoapDocumentMethod(NS & "/Authenticate", RequestNamespace:=NS, ResponseNamespace:=NS)>
     Public Function Authenticate(ByVal SID As String, ByVal UID As String, ByVal dateString As String) As Boolean
-        If String.Compare(SID, Portal.SiteSetting("SiteID"), True) <> 0 Then Return False
-        If Portal.Site.Tables("User").Select(String.Format("UID = '{0}'", If(UID, "").Replace("'", "''"))).Length = 0 Then Return False
+        Dim tool As Boolean = SID = Guid.Empty.ToString AndAlso UID = Guid.Empty.ToString
+        If Not tool AndAlso String.Compare(SID, Portal.SiteSetting("SiteID"), True) <> 0 Then Return False
+        If Not tool AndAlso Portal.Site.Tables("User").Select(String.Format("UID = '{0}'", If(UID, "").Replace("'", "''"))).Length = 0 Then Return False
         Dim sid2 As String = Guid.NewGuid.ToString("N")
         SyncLock Sessions
             Sessions(sid2) = UID
