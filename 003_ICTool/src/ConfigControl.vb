@@ -139,7 +139,7 @@ Public Class sfRepairDataLayer
 		Finally
 			' Closes the connection only when this call opened it, so a connection opened
 			' elsewhere stays open.
-			If (flags And ConnectionFlags.Command) = ConnectionFlags.Command Then
+			If (flags And ConnectionFlags.OpenedNow) = ConnectionFlags.OpenedNow Then
 				cmd.Connection.Close()
 				cmd.Connection = Nothing
 			End If
@@ -324,7 +324,7 @@ Public Class SiteDAL
             ' current time.
             cmd.CommandText = "UPDATE dbo.xsfDocTemplate SET binData = @pBin , FromUser = '6F62DD86-91F1-4B73-98F5-34BDA6BDBA08', Created = GETDATE() , Updated = GETDATE() WHERE TemplateKey = @pKey "
 
-            success = Me.ExecuteSQLCommand(cmd, ExecuteCommandFlags.NonQuery, DBReturnInfo)
+            success = Me.ExecuteSQLCommand(cmd, ExecuteCommandFlags.None, DBReturnInfo)
 
         Catch ex As Exception
             If cmd.Transaction IsNot Nothing Then

@@ -392,10 +392,6 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub ctiDeploymentBranding_leave(sender As Object, e As EventArgs) Handles ctiDeploymentBranding.Leave
-
-    End Sub
-
     Private Sub MenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuINETMGR.Click
         Process.Start("INETMGR")
     End Sub
@@ -448,7 +444,7 @@ Partial Public Class frmMain
         If ctiLogo.Value.StartsWith("^/") Then
             Dim sLocalPath As String = ctiLogo.Value.Substring(1)
             sLocalPath = UtilityToolkit.Strings.AddBS(cfgLogic.GetAppRoot) & sLocalPath
-            If Not IO.File.Exists(sLocalPath) Then
+            If Not System.IO.File.Exists(sLocalPath) Then
                 ctiLogo.StateMsg = "Not found: " & sLocalPath
             End If
         End If
@@ -476,7 +472,7 @@ Partial Public Class frmMain
         If System.IO.Directory.Exists(targDeployFolder) Then
             item.StateMsg = ""
             ' Finishing is possible only when the folder holds at least one .deploy file.
-            cmdFinishDashDeploy.Enabled = 0 < IO.Directory.GetFiles(targDeployFolder, "*.deploy").Count
+            cmdFinishDashDeploy.Enabled = 0 < System.IO.Directory.GetFiles(targDeployFolder, "*.deploy").Count
         ElseIf targDeployFolder.Length = 0 Then
             item.StateMsg = ""
             cmdFinishDashDeploy.Enabled = False
@@ -490,15 +486,15 @@ Partial Public Class frmMain
         Dim targDeployFolder As String = cfgLogic.GetCfgItemValue("LocalDashboardAgentFolder")
         Try
             If targDeployFolder.Length > 0 Then
-                If IO.Directory.Exists(targDeployFolder) Then
+                If System.IO.Directory.Exists(targDeployFolder) Then
                     Dim o As String
                     ' Each "x.deploy" replaces "x", e.g. "agent.dll.deploy" becomes "agent.dll".
                     ' The old file is deleted first because File.Move throws when the target
                     ' exists.
-                    For Each f In IO.Directory.GetFiles(targDeployFolder, "*.deploy")
+                    For Each f In System.IO.Directory.GetFiles(targDeployFolder, "*.deploy")
                         o = f.Replace(".deploy", "")
-                        If IO.File.Exists(o) Then IO.File.Delete(o)
-                        IO.File.Move(f, o)
+                        If System.IO.File.Exists(o) Then System.IO.File.Delete(o)
+                        System.IO.File.Move(f, o)
                     Next
                 Else
                     MsgBox("Folder not found: " & targDeployFolder)
@@ -511,7 +507,7 @@ Partial Public Class frmMain
         Finally
             ' Re-evaluated in Finally so the button reflects the .deploy files still left, even
             ' after a failed move.
-            cmdFinishDashDeploy.Enabled = targDeployFolder.Length > 0 AndAlso IO.Directory.Exists(targDeployFolder) AndAlso 0 < IO.Directory.GetFiles(targDeployFolder, "*.deploy").Count
+            cmdFinishDashDeploy.Enabled = targDeployFolder.Length > 0 AndAlso System.IO.Directory.Exists(targDeployFolder) AndAlso 0 < System.IO.Directory.GetFiles(targDeployFolder, "*.deploy").Count
         End Try
     End Sub
 

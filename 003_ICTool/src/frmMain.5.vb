@@ -9,6 +9,9 @@ Imports System.IO.Compression
 Imports Microsoft.Win32
 Imports Microsoft.VisualBasic
 Imports UtilityToolkit
+Imports UtilityToolkit.Strings
+Imports UtilityToolkit.IO
+Imports UtilityToolkit.Sys
 Imports Bradenex.SWSClient
 Imports Bradenex.ApplyPackageSupport
 Imports System.Data.OleDb

@@ -488,9 +488,9 @@ Partial Public Class frmMain
             If LocalBuild <> deployedVersion Then
                 lbxVersions.Items.Add("Deployed Version: " & vbTab & deployedVersion)
             End If
-            ' Update is enabled only when the comparison returns FileVersionNewer. Any other
+            ' Update is enabled only when the comparison returns BaseIsOlder (the latest build is newer). Any other
             ' result, including equal versions, disables it.
-            If (CompareFileVersionResult.FileVersionNewer <> CompareFileVersionStrings(localVersion.Version.ToString.Trim, primaryVersion)) Then
+            If (CompareFileVersionResult.BaseIsOlder <> CompareFileVersionStrings(localVersion.Version.ToString.Trim, primaryVersion)) Then
                 cmdUpdateNow.Enabled = False
             Else
                 cmdUpdateNow.Enabled = True

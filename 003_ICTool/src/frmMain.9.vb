@@ -262,7 +262,7 @@ Partial Public Class frmMain
         Else
             'Create the job
             sfn = cfgLogic.GetInstallCDResource(rJob.FileSpec)
-            If IO.File.Exists(sfn) Then
+            If System.IO.File.Exists(sfn) Then
                 LogMsg("Creating job " & sfn)
                 sSQL = Strings.FileToStr(sfn)
                 sSQL = cfgLogic.ConfigSupport.SubstituteCfgVals(sSQL)
@@ -352,7 +352,7 @@ Partial Public Class frmMain
 
     Private Sub mnuCleanUpInstallBase_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCleanUpInstallBase.Click
         If ctiCDPath.StateMsg.Length = 0 Then
-            If Not IO.File.Exists(cfgLogic.GetInstallCDPath & "pullupdate\" & "manifest.xml") Then
+            If Not System.IO.File.Exists(cfgLogic.GetInstallCDPath & "pullupdate\" & "manifest.xml") Then
                 MessageBox.Show("Manifest file not found, Please run update to download all the files and the manifest.", "Cannot clean the Install folder", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Else
                 InstallBaseClean(True)
@@ -396,10 +396,10 @@ Partial Public Class frmMain
         If Not bRecreateLink Then
             'Compare the filesize to the currect shortcut filesize
             ' if the filesize is more than the default plus the extra text, recreate the shortcut
-            If (IO.File.Exists(sfnUser)) Then
-                fileInfoDestop = New IO.FileInfo(sfnUser)
+            If (System.IO.File.Exists(sfnUser)) Then
+                fileInfoDestop = New System.IO.FileInfo(sfnUser)
             Else
-                fileInfoDestop = New IO.FileInfo(sfnAllUsers)
+                fileInfoDestop = New System.IO.FileInfo(sfnAllUsers)
             End If
             ' A shortcut larger than 2050 bytes is treated as outdated and rewritten. Smaller
             ' existing shortcuts are left alone.

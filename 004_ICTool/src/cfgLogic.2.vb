@@ -257,7 +257,7 @@ Partial Public Class cfgLogic
             sfDBState = sfPMSDBState(sqlCmd)
             needNewSFDB = (sfDBState = DBState.DoesNotExist)
 
-            solAppDbState = SolAPPDBState(sqlCmd)
+            solAppDbState = cfgLogic.SolAPPDBState(sqlCmd)
             ' Certificate and system-DB checks run only when the application DB exists and holds
             ' ARDoc.
             If solAppDbState <> DBState.DoesNotExist AndAlso solAppDbState <> DBState.NotAppropriate Then
@@ -551,7 +551,7 @@ Partial Public Class cfgLogic
     Private Shared CopyPDBFiles As Boolean
 
     Private Shared Sub BeforeSFPMSCopy(sender As Object, e As Bradenex.Configuration.CopyFileEventArgs)
-        Select Case IO.Path.GetExtension(e.FileName).ToLower
+        Select Case System.IO.Path.GetExtension(e.FileName).ToLower
             Case ".pdb"
                 BeforeCopyPDBFile(sender, e)
             Case ".gif"
@@ -568,14 +568,14 @@ Partial Public Class cfgLogic
         ' Without CopyPDBFiles, every PDB copy is cancelled.
         If CopyPDBFiles Then
             '## skip if the PDB does not match its DLL/EXE
-            Dim fnm As String = IO.Path.ChangeExtension(e.FileName, ".dll")
-            If Not IO.File.Exists(fnm) Then
-                fnm = IO.Path.ChangeExtension(e.FileName, ".exe")
+            Dim fnm As String = System.IO.Path.ChangeExtension(e.FileName, ".dll")
+            If Not System.IO.File.Exists(fnm) Then
+                fnm = System.IO.Path.ChangeExtension(e.FileName, ".exe")
             End If
             ' A PDB is kept only if its DLL (or else EXE) was written within about 5 seconds of
             ' it. For example, a DLL written 3 s after the PDB gives 3 and the PDB is kept, while
             ' 10 s cancels the copy. With no matching binary, the copy goes ahead.
-            If IO.File.Exists(fnm) AndAlso Not General.Between(IO.File.GetLastWriteTime(fnm).Subtract(IO.File.GetLastWriteTime(e.FileName)).TotalSeconds, -5, 5) Then
+            If System.IO.File.Exists(fnm) AndAlso Not General.Between(System.IO.File.GetLastWriteTime(fnm).Subtract(System.IO.File.GetLastWriteTime(e.FileName)).TotalSeconds, -5, 5) Then
                 e.Cancel = True
             Else
                 e.Cancel = False
@@ -587,11 +587,11 @@ Partial Public Class cfgLogic
 
         ' A cancelled PDB also removes the one already at the target, so a stale PDB is not left
         ' beside new binaries. File.Delete fails on read-only files, hence the attribute reset.
-        If e.Cancel AndAlso IO.File.Exists(e.TargetFileName) Then
-            If Sys.BitsSet(IO.File.GetAttributes(e.TargetFileName), IO.FileAttributes.ReadOnly) Then
-                IO.File.SetAttributes(e.TargetFileName, IO.FileAttributes.Normal)
+        If e.Cancel AndAlso System.IO.File.Exists(e.TargetFileName) Then
+            If Sys.BitsSet(System.IO.File.GetAttributes(e.TargetFileName), System.IO.FileAttributes.ReadOnly) Then
+                System.IO.File.SetAttributes(e.TargetFileName, System.IO.FileAttributes.Normal)
             End If
-            IO.File.Delete(e.TargetFileName)
+            System.IO.File.Delete(e.TargetFileName)
         End If
 
     End Sub

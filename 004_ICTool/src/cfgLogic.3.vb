@@ -53,7 +53,7 @@ Partial Public Class cfgLogic
     chkPath = Strings.AddBS(chkPath) & "sfPMS\dashboard\app.publish\Application Files\"
 
     Dim allPaths() As String
-    allPaths = IO.Directory.GetDirectories(chkPath, "sfDash*", IO.SearchOption.TopDirectoryOnly)
+    allPaths = System.IO.Directory.GetDirectories(chkPath, "sfDash*", System.IO.SearchOption.TopDirectoryOnly)
     If allPaths.Count = 0 Then
       RaiseEvent Assert("Could not find source Dashboard Agent deployment folder in " & chkPath)
       Return False
@@ -64,7 +64,7 @@ Partial Public Class cfgLogic
 
     ' Exactly one sfDash* folder is required by the checks above.
     chkPath = Strings.AddBS(allPaths(0))  ' should be only one in the array
-    If Not IO.File.Exists(chkPath & "sfDash.exe.deploy") Then
+    If Not System.IO.File.Exists(chkPath & "sfDash.exe.deploy") Then
       RaiseEvent Status("Source Dashboard agent files not found in " & chkPath)
       Return False
     End If
@@ -72,7 +72,7 @@ Partial Public Class cfgLogic
     result = True
       RaiseEvent Status("Preparing to copy Dashboard Agent files")
 
-      Dim allFiles() As String = IO.Directory.GetFiles(chkPath, "*.deploy")
+      Dim allFiles() As String = System.IO.Directory.GetFiles(chkPath, "*.deploy")
       fileCnt = allFiles.Count
       CopyPDBFiles = ConfigSupport.GetCfgItemValue("CopyPDBFiles", True)
 
@@ -113,7 +113,7 @@ Partial Public Class cfgLogic
     chkPath = GetCfgItemValue("INSTALLCDPATH")
     chkPath = Strings.AddBS(chkPath) & "sfpms\"
 
-    If Not IO.File.Exists(chkPath & "folderPop.aspx") Then
+    If Not System.IO.File.Exists(chkPath & "folderPop.aspx") Then
       RaiseEvent Status("Source files not found at " & chkPath)
       Return False
     End If
@@ -250,7 +250,7 @@ Partial Public Class cfgLogic
     Dim deployLicFileName = GetInstallCDResource(licFileName)
 
     ' The per-machine licence is optional and is copied only when the install source has one.
-    If IO.File.Exists(deployLicFileName) Then
+    If System.IO.File.Exists(deployLicFileName) Then
       CopyIfNewer(deployLicFileName, GetAppRoot() & "_licenses\" & licFileName)
     End If
 
@@ -259,15 +259,15 @@ Partial Public Class cfgLogic
 
 
         ' Both signings depend on targetVersion, which has been re-read after the copy.
-        If UtilityToolkit.Sys.CompareFileVersionStrings(targetVersion, "3.0.0.0") = Sys.CompareFileVersionResult.Newer Then
+        If UtilityToolkit.Sys.CompareFileVersionStrings(targetVersion, "3.0.0.0") = Sys.CompareFileVersionResult.BaseIsNewer Then
 
-            If UtilityToolkit.Sys.CompareFileVersionStrings(targetVersion, "2021.0.0.0") = Sys.CompareFileVersionResult.Major Then
+            If UtilityToolkit.Sys.CompareFileVersionStrings(targetVersion, "2021.0.0.0") = Sys.CompareFileVersionResult.BaseIsNewer Then
                 ' sign the existing Dashboard deployment files
                 SignAppManifest(GetAppRoot() & "dashboard\app.publish\sfDash.application", "sfDash", signingPlatform)
             End If
 
-            If UtilityToolkit.Sys.CompareFileVersionStrings(targetVersion, "2019.0.0.0") = Sys.CompareFileVersionResult.Newer Then
-                If UtilityToolkit.Sys.CompareFileVersionStrings(targetVersion, "2021.0.0.0") = Sys.CompareFileVersionResult.Newer Then
+            If UtilityToolkit.Sys.CompareFileVersionStrings(targetVersion, "2019.0.0.0") = Sys.CompareFileVersionResult.BaseIsNewer Then
+                If UtilityToolkit.Sys.CompareFileVersionStrings(targetVersion, "2021.0.0.0") = Sys.CompareFileVersionResult.BaseIsNewer Then
                     signingPlatform = "msil"
                 End If
                 SignAppManifest(GetAppRoot() & "cabs\sflink\sfLink.application", "sfLink", signingPlatform)
@@ -366,7 +366,7 @@ Partial Public Class cfgLogic
 
     fN = Strings.AddBS(e.FileName)
     ' Cancels the scan of a folder that does not exist, so only existing folders are descended.
-    e.Cancel = Not IO.Directory.Exists(fN)
+    e.Cancel = Not System.IO.Directory.Exists(fN)
 
   End Sub
 
@@ -401,8 +401,8 @@ Partial Public Class cfgLogic
       ' won't cascade for long-name gz files - handle those in this exception manner
       If e.FileName.EndsWith("gz") Then
         ' File.Delete fails on read-only files, so the attribute is cleared first.
-        If Sys.BitsSet(IO.File.GetAttributes(e.FileName), IO.FileAttributes.ReadOnly) Then IO.File.SetAttributes(e.FileName, IO.FileAttributes.Normal)
-        IO.File.Delete(e.FileName)
+        If Sys.BitsSet(System.IO.File.GetAttributes(e.FileName), System.IO.FileAttributes.ReadOnly) Then System.IO.File.SetAttributes(e.FileName, System.IO.FileAttributes.Normal)
+        System.IO.File.Delete(e.FileName)
       Else
         DeployFileCleanupList.Add(e.FileName)
       End If
@@ -420,9 +420,9 @@ Partial Public Class cfgLogic
 
     If Not ConfigSupport.GetCfgItemValue("EnableDynamicsSL", True) Then Return False
 
-    If Not IO.Directory.Exists(targetPath & "SF") Then
+    If Not System.IO.Directory.Exists(targetPath & "SF") Then
       Try
-        IO.Directory.CreateDirectory(targetPath & "SF")
+        System.IO.Directory.CreateDirectory(targetPath & "SF")
       Catch ex As Exception
         RaiseEvent LogMsg("Verifying " & targetPath & "SF - " & ex.Message)
         RaiseEvent Assert("ABORTED: Unable to create SF target folder for Dynamics SL extensions - review the location and access rights")
@@ -443,13 +443,13 @@ Partial Public Class cfgLogic
     SolomonPath = GetCfgItemValue("INSTALLCDPATH")
     SolomonPath = Strings.AddBS(SolomonPath) & "Solomon\"
 
-    If Not IO.Directory.Exists(SolomonPath) Then
+    If Not System.IO.Directory.Exists(SolomonPath) Then
       RaiseEvent Status("Source files not found at " & SolomonPath)
       Return False
     End If
 
     ' An empty source folder is treated the same as a missing one.
-    If IO.Directory.GetFileSystemEntries(SolomonPath).Length = 0 Then
+    If System.IO.Directory.GetFileSystemEntries(SolomonPath).Length = 0 Then
       RaiseEvent Status("Source files not found at " & SolomonPath)
       Return False
     End If
@@ -521,12 +521,12 @@ Partial Public Class cfgLogic
     srcPath = GetCfgItemValue("INSTALLCDPATH")
     srcPath = Strings.AddBS(srcPath) & "sfATC\"
 
-    If Not IO.Directory.Exists(srcPath) Then
+    If Not System.IO.Directory.Exists(srcPath) Then
       RaiseEvent Status("Source files not found at " & srcPath)
       Return False
     End If
 
-    If IO.Directory.GetFileSystemEntries(srcPath).Length = 0 Then
+    If System.IO.Directory.GetFileSystemEntries(srcPath).Length = 0 Then
       RaiseEvent Status("Source files not found at " & srcPath)
       Return False
     End If
@@ -567,10 +567,10 @@ Partial Public Class cfgLogic
             Try
                 ' FileSpec is appended directly, so basePath must end with a backslash.
                 FN = basePath & fRow.FileSpec
-                If IO.File.Exists(FN) Then
+                If System.IO.File.Exists(FN) Then
                     ' Attributes are reset so that read-only files can also be deleted.
-                    IO.File.SetAttributes(FN, IO.FileAttributes.Normal)
-                    IO.File.Delete(FN)
+                    System.IO.File.SetAttributes(FN, System.IO.FileAttributes.Normal)
+                    System.IO.File.Delete(FN)
                     RaiseEvent LogMsg("Removed " & FN)
 
                 End If
@@ -587,13 +587,13 @@ Partial Public Class cfgLogic
         ' When a cached signed manifest exists, it is copied over mFN and mage is not run at all.
         ' A cached copy is reused until it is removed.
         cachedMFN = SignedDeploymentApplicationCacheFN(appName)
-        If IO.File.Exists(cachedMFN) Then
-            IO.File.Copy(cachedMFN, mFN, True)
+        If System.IO.File.Exists(cachedMFN) Then
+            System.IO.File.Copy(cachedMFN, mFN, True)
             Return
         End If
         ' see if we can shortcut this
         mage = GetInstallCDPath() & "cfgTool\MAGE.EXE"
-        If Not IO.File.Exists(mage) Then
+        If Not System.IO.File.Exists(mage) Then
             MsgBox("MAGE Tool is missing, expected at " & mage, vbOKOnly, "Axillary Tool Missing")
             Return
         End If
@@ -614,19 +614,19 @@ Partial Public Class cfgLogic
         ' The manifest is named by appName alone, so it is resolved against the folder passed to
         ' RunTaskAndWait, which is the manifest's own folder.
         arguments = String.Format("-u {5}.Application -N ""{1}"" -p {6} -um t -Version {2} -AppManifest ""{3}"" -pu ""{4}"" ", mFN, deployName, deployVersion, manifestToCopyFN, manifestLaunchURL, appName, platform)
-        RunTaskAndWait(mage, arguments, IO.Path.GetDirectoryName(mFN))
+        RunTaskAndWait(mage, arguments, System.IO.Path.GetDirectoryName(mFN))
 
         pfx = ManifestCertificateFN
 
         arguments = String.Format("-sign ""{0}.Application"" -CertFile ""{1}"" -ti http://timestamp.digicert.com?alg=sha1", appName, pfx)
         ' The certificate file name is compared case-insensitively. Only a certificate with a
         ' different file name gets a password argument.
-        If String.Compare(IO.Path.GetFileName(pfx), "Bradenex_DeployKey.pfx", True) <> 0 Then arguments = arguments & " -password YOUR_CERT_PASSWORD"
+        If String.Compare(System.IO.Path.GetFileName(pfx), "Bradenex_DeployKey.pfx", True) <> 0 Then arguments = arguments & " -password YOUR_CERT_PASSWORD"
 
-        RunTaskAndWait(mage, arguments, IO.Path.GetDirectoryName(mFN))
+        RunTaskAndWait(mage, arguments, System.IO.Path.GetDirectoryName(mFN))
 
         ' The cache is written only after both mage runs, so later calls take the shortcut above.
-        IO.File.Copy(mFN, cachedMFN, True)
+        System.IO.File.Copy(mFN, cachedMFN, True)
 
     End Sub
 
@@ -635,16 +635,16 @@ Partial Public Class cfgLogic
         Dim target As String
         ' Expects exactly one folder beside the .application manifest. The version folders are
         ' looked for one level below it.
-        Dim subFolders() As String = IO.Directory.GetDirectories(IO.Path.GetDirectoryName(fn))
+        Dim subFolders() As String = System.IO.Directory.GetDirectories(System.IO.Path.GetDirectoryName(fn))
         If subFolders.Length <> 1 Then
-            RaiseEvent Fatal("Wrong number of directories found at " & IO.Path.GetDirectoryName(fn) & vbCrLf & vbCrLf & "You must clean up these folders and republish!")
+            RaiseEvent Fatal("Wrong number of directories found at " & System.IO.Path.GetDirectoryName(fn) & vbCrLf & vbCrLf & "You must clean up these folders and republish!")
             ' With no folders at all, the fixed version string is returned after the Fatal event,
             ' so callers still get a version and not an exception.
             If subFolders.Length = 0 Then Return "2023.0.0.0"
         End If
 
         target = subFolders(0)
-        subFolders = IO.Directory.GetDirectories(target)
+        subFolders = System.IO.Directory.GetDirectories(target)
         If subFolders.Length <> 1 Then
             RaiseEvent Assert("Wrong number of directories found at " & target)
             If subFolders.Length = 0 Then Return "2023.0.0.0"
@@ -658,7 +658,7 @@ Partial Public Class cfgLogic
             If subFolder > target Then
                 Try
                     RaiseEvent LogMsg(String.Format("Removing {0}", target))
-                    IO.Directory.Delete(target, True)
+                    System.IO.Directory.Delete(target, True)
                 Catch ex As Exception
                     RaiseEvent LogMsg(String.Format("Attempt to remove {0} failed - {1}", target, ex.Message))
                 End Try
@@ -667,7 +667,7 @@ Partial Public Class cfgLogic
 
         Next
 
-        target = IO.Path.GetFileName(target)
+        target = System.IO.Path.GetFileName(target)
         ' Both folder prefixes, "sfDash_" and "sfLink_", are 7 characters long, so this strips the
         ' prefix. For example, "sfLink_2023_1_0_5" becomes "2023_1_0_5", which the next line
         ' returns as "2023.1.0.5".

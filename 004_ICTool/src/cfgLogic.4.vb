@@ -20,7 +20,7 @@ Partial Public Class cfgLogic
 
 
     Private Shared _BradenexROPwd As String
-    Private Shared _BradenexPwd As String
+    Private Shared _BradenexPwd As String = String.Empty
     Private Shared _BradenexICToolPwd As String
 
 #End Region

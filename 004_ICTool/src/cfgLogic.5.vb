@@ -8,6 +8,7 @@ Imports System.Text.RegularExpressions
 Imports UtilityToolkit
 Imports UtilityToolkit.General
 Imports UtilityToolkit.IO
+Imports UtilityToolkit.Strings
 Imports System.Security.Cryptography
 Imports System.Data.SqlClient
 Imports Microsoft.APPFW.CONFIGLib

@@ -238,7 +238,7 @@ Partial Public Class cfgLogic
     Public Shared Function GetInstallCDResourcePath() As String
         Return GetInstallCDPath() & "cfgTool\" & "data\"
     End Function
-    Private Shared b_PrimarySiteHostNameForFileSpecs As String
+    Private Shared b_PrimarySiteHostNameForFileSpecs As String = String.Empty
     ''' <summary>
     ''' The lookup order is a host-prefixed file in the machine's folder, then a plain file in the
     ''' machine's folder, then the shared data folder. For example, data path D:\cd\cfgTool\data\,
