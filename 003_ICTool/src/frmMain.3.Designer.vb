@@ -905,7 +905,6 @@ Partial Class frmMain
 		Me.bsReleaseList.DataMember = "ManifestIDList"
 		Me.bsReleaseList.DataSource = Me.ConfigControl
 		Me.bsReleaseList.Filter = "NOT IDTag LIKE 'S*'"
-		Me.bsReleaseList.Sort = "Description"
 		'
 		'ConfigControl
 		'

@@ -359,7 +359,6 @@ Partial Class frmMain
     Me.bsIconHeightList.DataMember = "IconSizeChoices"
     Me.bsIconHeightList.DataSource = Me.ConfigControl
     Me.bsIconHeightList.Filter = ""
-    Me.bsIconHeightList.Sort = "Info"
     '
     'Label98
     '

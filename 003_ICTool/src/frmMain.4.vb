@@ -66,7 +66,6 @@ Partial Public Class frmMain
         Me.bsXTSPartners.DataMember = "xtsPartners"
         Me.bsXTSPartners.DataSource = Me.ConfigControl
         Me.bsXTSPartners.Filter = ""
-        Me.bsXTSPartners.Sort = "PartnerType"
         '
         'chkEnableXTSERP
         '

@@ -763,7 +763,6 @@ Partial Public Class frmMain
         Me.bsLDAPSSLMode.DataMember = "POPSSLModes"
         Me.bsLDAPSSLMode.DataSource = Me.ConfigControl
         Me.bsLDAPSSLMode.Filter = ""
-        Me.bsLDAPSSLMode.Sort = "Descript"
         '
         'chkExpiredOK
         '

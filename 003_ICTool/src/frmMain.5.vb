@@ -256,7 +256,7 @@ Partial Public Class frmMain
             End Try
             UpdateConfigFromUI(False)
         End If
-        If cfgLogic.GetCfgItemValue("DisableJVUE") Then
+        If cfgLogic.ConfigSupport.GetCfgItemValue("DisableJVUE", False) Then
             tcMain.TabPages.Remove(tpjVue)
         End If
         Me.FormReady = True

@@ -1033,7 +1033,6 @@ Partial Class frmMain
         '
         Me.BrowserAgentTagBindingSource.DataMember = "BrowserAgentTag"
         Me.BrowserAgentTagBindingSource.DataSource = Me.ConfigControl
-        Me.BrowserAgentTagBindingSource.Sort = "Description"
         '
         'NumericUpDown8
         '

@@ -152,6 +152,8 @@ Partial Class frmMain
         Me.tpStart.PerformLayout()
         CType(Me.bsReleaseList, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ConfigControl, System.ComponentModel.ISupportInitialize).EndInit()
+        ' A BindingSource sorts only once it and its data set are initialized (Mono rejects a sort before).
+        Me.bsReleaseList.Sort = "Description"
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
         Me.tpSol.ResumeLayout(False)
@@ -160,6 +162,7 @@ Partial Class frmMain
         Me.tpXTS.ResumeLayout(False)
         Me.tpXTS.PerformLayout()
         CType(Me.bsXTSPartners, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.bsXTSPartners.Sort = "PartnerType"
         Me.tpCloud.ResumeLayout(False)
         Me.tpDSL.ResumeLayout(False)
         Me.GroupBox3.ResumeLayout(False)
@@ -194,6 +197,7 @@ Partial Class frmMain
         Me.GroupBox7.ResumeLayout(False)
         Me.GroupBox7.PerformLayout()
         CType(Me.bsIconHeightList, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.bsIconHeightList.Sort = "Info"
         Me.GroupBox6.ResumeLayout(False)
         Me.GroupBox6.PerformLayout()
         Me.tpMember.ResumeLayout(False)
@@ -235,6 +239,7 @@ Partial Class frmMain
         Me.GroupBox10.ResumeLayout(False)
         Me.GroupBox10.PerformLayout()
         CType(Me.bsLDAPSSLMode, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.bsLDAPSSLMode.Sort = "Descript"
         CType(Me.NumericUpDown12, System.ComponentModel.ISupportInitialize).EndInit()
         Me.tpAgents.ResumeLayout(False)
         Me.tpAdmin.ResumeLayout(False)
@@ -286,6 +291,7 @@ Partial Class frmMain
         CType(Me.spnMaxMailKB, System.ComponentModel.ISupportInitialize).EndInit()
         Me.tpFinish.ResumeLayout(False)
         CType(Me.BrowserAgentTagBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.BrowserAgentTagBindingSource.Sort = "Description"
         CType(Me.NumericUpDown8, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NumericUpDown9, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NumericUpDown10, System.ComponentModel.ISupportInitialize).EndInit()

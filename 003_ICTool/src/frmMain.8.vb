@@ -387,7 +387,7 @@ Partial Public Class frmMain
                     ' The sfPMS item targets SQLDBN. The other item targets the system database
                     ' and is the only one that can include screen customizations.
                     Dim targetDB As String = cfgLogic.GetCfgItemValue(IIf(isSolDB, "SQLDBN", "SQLSOLSYSDBN"))
-                    Dim withScreenCustomizations As Boolean = (Not isSolDB AndAlso cfgLogic.GetCfgItemValue("ApplyCST"))
+                    Dim withScreenCustomizations As Boolean = (Not isSolDB AndAlso cfgLogic.ConfigSupport.GetCfgItemValue("ApplyCST", False))
                     ' The target database is checked before asking for confirmation, so a bad
                     ' configuration stops without a prompt.
                     If Not cfgLogic.DBExists(Nothing, targetDB) Then

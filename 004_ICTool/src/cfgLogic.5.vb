@@ -263,7 +263,7 @@ Partial Public Class cfgLogic
 
             AssureSFTargetFolder(ihsoimpv4aFolderName)
 
-            If Not ApplySFPackage(GetInstallCDPath() & "PackageData\sf4c_package_2.xml", GetCfgItemValue("SQLSOLSYSDBN"), CBool(GetCfgItemValue("ApplyCST"))) Then
+            If Not ApplySFPackage(GetInstallCDPath() & "PackageData\sf4c_package_2.xml", GetCfgItemValue("SQLSOLSYSDBN"), ConfigSupport.GetCfgItemValue("ApplyCST", False)) Then
                 RaiseEvent Status("Failed to apply external database package")
                 MsgBox("Failed to apply external database package -- see log")
             Else

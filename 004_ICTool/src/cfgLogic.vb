@@ -399,9 +399,9 @@ Partial Public Class cfgLogic
         End If
 
         ' XTS is switched off for creation, CfgSQL and the first PDM package, then restored and
-        ' followed by CfgSQL, the XTS package and the PDM package again. EnableXTS must hold text
-        ' that CBool accepts or this throws.
-        Dim lxts As Boolean = CBool(GetCfgItemValue("EnableXTS"))
+        ' followed by CfgSQL, the XTS package and the PDM package again. An empty or unreadable
+        ' EnableXTS counts as off.
+        Dim lxts As Boolean = ConfigSupport.GetCfgItemValue("EnableXTS", False)
         If lxts Then ' as per case 14108
             SetCfgItemValue("EnableXTS", CStr(False))
         End If
@@ -446,7 +446,7 @@ Partial Public Class cfgLogic
 
             ' Load External DB package
             If Not ApplySFPackage(GetInstallCDPath() & "PackageData\sf4c_package_2.xml", GetCfgItemValue("SQLSOLSYSDBN"),
-                                  CBool(GetCfgItemValue("ApplyCST"))) Then
+                                  ConfigSupport.GetCfgItemValue("ApplyCST", False)) Then
                 RaiseEvent Status("Failed to apply External DB package")
                 MsgBox("Failed to apply External DB package -- see log")
             End If
