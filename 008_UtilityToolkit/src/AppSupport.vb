@@ -13,7 +13,7 @@ Imports Microsoft.Win32
 ''' This component is the owner of a lot of misc. utility stuff <br />
 ''' The name is sort of like "Miscellaneous" - but it may have a better purpose in the future
 ''' </summary>
-Public NotInheritable Class AppSupport
+Public NotInheritable Class Sys
 
     Private Shared CIMObjectLocator As Object
     ''' <summary>
@@ -280,6 +280,8 @@ Public NotInheritable Class AppSupport
         BaseIsNewer = 1
         ''' <summary> Base is LOWER version than CHECK version - DEFINITELY UPDATE</summary>
         BaseIsOlder = 2
+        ''' <summary> The versions were not compared</summary>
+        NoCheck = 3
     End Enum
 
 
@@ -543,7 +545,12 @@ Public NotInheritable Class AppSupport
             ' -1 marks "not read yet". If the API call fails and leaves it below 0, it is
             ' tried again on the next read.
             If b_TerminalServerSessionID < 0 Then
-                ProcessIdToSessionId(Process.GetCurrentProcess.Id, b_TerminalServerSessionID)
+                Try
+                    ProcessIdToSessionId(Process.GetCurrentProcess.Id, b_TerminalServerSessionID)
+                Catch ex As Exception When TypeOf ex Is EntryPointNotFoundException OrElse TypeOf ex Is DllNotFoundException
+                    ' No kernel32 on this host (Mono): there are no terminal server sessions.
+                    b_TerminalServerSessionID = 0
+                End Try
             End If
             Return b_TerminalServerSessionID
 
@@ -1031,8 +1038,8 @@ Public NotInheritable Class AppSupport
 
         Try
             ' Without a From address, the last-used configuration sends the message and
-            ' supplies the address. Otherwise the From address must equal the UID of a
-            ' registered configuration.
+            ' supplies the address. Otherwise the From address must equal the UID or the From
+            ' address of a registered configuration.
             If MessageObject.From Is Nothing Then
                 smtpCfg = SMTPServerCFG.GetLastSMTP()
                 MessageObject.From = smtpCfg.GetFromAddress()
@@ -2132,6 +2139,11 @@ Public NotInheritable Class AppSupport
             ' Dictionary.Add throws ArgumentException for a UID already registered.
             ' SetSMTPConfiguration checks for an existing UID first.
             ServerCollection.Add(UID, Me)
+            ' Notify looks the configuration up by the message's From address, so it is
+            ' registered under that address too (unless another account holds it).
+            If Not ServerCollection.ContainsKey(b_MailFrom) Then
+                ServerCollection.Add(b_MailFrom, Me)
+            End If
         End Sub
 
         Public Sub SMTPExceptionEncountered(ByVal failMsg As String)
@@ -2213,7 +2225,7 @@ Public NotInheritable Class AppSupport
         End Function
 
         ''' <summary>
-        ''' Signatures used by SMTPServerCFG to read and store the refresh token; AppSupport's
+        ''' Signatures used by SMTPServerCFG to read and store the refresh token; Sys's
         ''' GetRefreshToken and StoreRefreshToken match them.
         ''' </summary>
         Public Delegate Function GetRefreshTokenDelegate(ByVal resourceName As String, ByVal xtsSecret As String, ByRef bearerToken As String, ByRef refreshToken As String, ByRef expiry As String) As Boolean
