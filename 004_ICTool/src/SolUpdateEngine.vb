@@ -72,8 +72,8 @@ Public Class SolUpdateEngine
         If oRow.ScreenType = "S" Then
             ' SIVPath is joined without a separator here, so it must already end with one.
             Base64ToFile(oRow.APPDATA, SIVPath & "SF\" & sID & ".exe", oRow("EncodeMethod"))
-            SqlSysCmd.Parameters.Clear()
         End If
+        SqlSysCmd.Parameters.Clear()
     End Sub
 
 
