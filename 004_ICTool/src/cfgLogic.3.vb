@@ -27,9 +27,9 @@ Partial Public Class cfgLogic
   Public Shared ExcludeWindowsUI As Boolean
 
 
-  Private Shared ReadOnly IgnoreDeployedFileOrphans() As String
+  Private Shared ReadOnly IgnoreDeployedFileOrphans() As String = {"_config", "_licenses", "App_Data", "aspnet_client", "Application Files", "web.config", "app_offline.htm", ".log"}
 
-  Private Shared ReadOnly ProcessDeployedFileOrphans() As String
+  Private Shared ReadOnly ProcessDeployedFileOrphans() As String = {".tmp", ".bak"}
 
   Public Shared RestartsfATCService As Boolean
 
