@@ -144,15 +144,15 @@ Public Class frmXtsActions
         ' removing or moving a column there changes which field each value lands in.
         With e.Row
             .Cells(0).Value = Guid.NewGuid
-            .Cells(1).Value = Guid.Empty
-            .Cells(2).Value = "(new)"
-            .Cells(3).Value = "H"
-            .Cells(4).Value = "NA"
-            .Cells(5).Value = False
+            .Cells(2).Value = Guid.Empty
+            .Cells(3).Value = "(new)"
+            .Cells(4).Value = "H"
+            .Cells(5).Value = "NA"
             .Cells(6).Value = False 'td get
             .Cells(7).Value = False 'td send
-            .Cells(8).Value = 0
-            .Cells(9).Value = Now
+            .Cells(8).Value = False
+            .Cells(9).Value = 0
+            .Cells(10).Value = Now
 
         End With
     End Sub
