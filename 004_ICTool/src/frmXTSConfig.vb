@@ -72,6 +72,7 @@ Public Class frmXTSConfig
                 If defaults.Columns.Contains(col.ColumnName) AndAlso Not d.IsNull(col.ColumnName) Then r(col) = d(col.ColumnName)
             Next
             If r.IsNull("XTSValueKey") Then r("XTSValueKey") = Guid.NewGuid()
+            If r.IsNull("ValueLength") Then r("ValueLength") = -1
             xtsConfig.Rows.Add(r)
             added += 1
         Next

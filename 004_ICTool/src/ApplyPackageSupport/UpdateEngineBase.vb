@@ -297,6 +297,8 @@ Namespace Global.Bradenex.ApplyPackageSupport
         End Function
 
         Public Sub Base64ToFile(ByVal data As String, ByVal fn As String, ByVal encodeMethod As String)
+            ' Package paths use backslashes; they name folders on any system.
+            fn = fn.Replace("\"c, Path.DirectorySeparatorChar)
             Dim folder As String = Path.GetDirectoryName(fn)
             If Not String.IsNullOrEmpty(folder) Then Directory.CreateDirectory(folder)
             File.WriteAllBytes(fn, DecodeBase64(data, encodeMethod))
