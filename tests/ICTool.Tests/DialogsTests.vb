@@ -114,4 +114,40 @@ Public Class DialogsTests
         End Using
     End Sub
 
+    ' Update Now: the release named in the registry is pulled from the SiteUpdateService
+    ' replacement into the install path, with its manifest kept in pullupdate.
+    <Fact>
+    Public Sub UpdateNowPullsTheReleaseIntoTheInstallPath()
+        Dim root = AppDomain.CurrentDomain.BaseDirectory
+        While Not File.Exists(Path.Combine(root, "Backend.sln"))
+            root = Path.GetDirectoryName(root.TrimEnd(Path.DirectorySeparatorChar))
+        End While
+        Dim starter = Process.Start(New ProcessStartInfo("sh", Path.Combine(root, "stubs", "start-servers.sh")) With {.UseShellExecute = False})
+        starter.WaitForExit()
+        Dim release = Path.Combine(root, "stubs", "web", "SWS", "App_Data", "Tests", "ICToolUpdateNow")
+        Directory.CreateDirectory(release)
+        File.WriteAllText(Path.Combine(release, "readme.txt"), "release notes")
+        Using reg = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Bradenex\sfPMSiConfig")
+            reg.SetValue("ManifestID", "ICToolUpdateNow")
+        End Using
+        Bradenex.SWSClient.SWSClient.SetServiceURL("http://127.0.0.1:8080/SWS/SiteUpdateService.asmx")
+        Bradenex.SWSClient.SWSClient.FlushManifestInfo()
+        Dim cd = Path.Combine(Path.GetTempPath(), "ictool-cd-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(cd)
+        cfgLogic.SetCfgItemValue("INSTALLCDPATH", cd)
+        cfgLogic.SetCfgItemValue("SiteID", "TestSite")
+        cfgLogic.SetCfgItemValue("Proxy", "")
+
+        Using dlg As New frmUpdateNow
+            dlg.Show()
+            Ctl(Of Button)(dlg, "btnStart").PerformClick()
+            Dim status = Ctl(Of ListBox)(dlg, "lbStatus")
+            WaitFor(Function() status.Items.Cast(Of String).Any(Function(s) s.StartsWith("Update ")), 60)
+            Assert.Contains("Update complete", status.Items.Cast(Of String))
+            dlg.Close()
+        End Using
+        Assert.Equal("release notes", File.ReadAllText(Path.Combine(cd, "readme.txt")))
+        Assert.True(File.Exists(Path.Combine(cd, "pullupdate", "manifest.xml")))
+    End Sub
+
 End Class
