@@ -50,6 +50,7 @@ Partial Public Class frmMain
         End Try
 
         LogMsg(cfgLogic.LogBreaker)     'New line for file data entry
+        cfgLogic.LoadControlData()
         Try
             ConfigControl.Merge(cfgLogic.controlData)
         Catch ex As ConstraintException
@@ -435,7 +436,7 @@ Partial Public Class frmMain
         ' A second key per startup folder lets separate installs on one machine remember their own
         ' file.
         oReg.SetValue("cfgStoreFN", configFN)
-        oReg.SetValue("cfgFn-" & Application.StartupPath, configFN)
+        oReg.SetValue("cfgFN-" & Application.StartupPath, configFN)
     End Sub
 
     Private Sub IncrementThermom()

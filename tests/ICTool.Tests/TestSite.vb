@@ -1,0 +1,67 @@
+Imports System.IO
+Imports Microsoft.Win32
+
+' A configuration file and an install path (cfgTool\data with the shipped control.xml, PullUpdate)
+' in a new temporary folder, and frmMain started on it the way the program starts.
+Friend Class TestSite
+    Public ReadOnly Root As String = Path.Combine(Path.GetTempPath(), "ictool-" & Guid.NewGuid.ToString("N"))
+    Public ReadOnly InstallPath As String = Path.Combine(Root, "cd") & "/"
+    Public ReadOnly ConfigFile As String = Path.Combine(Root, "cfgFiles", "site.xml")
+
+    Public Sub New(Optional ByVal values As String = "")
+        Directory.CreateDirectory(Path.Combine(InstallPath, "cfgTool", "data"))
+        Directory.CreateDirectory(Path.Combine(InstallPath, "PullUpdate"))
+        Directory.CreateDirectory(Path.GetDirectoryName(ConfigFile))
+        Dim repo As String = AppDomain.CurrentDomain.BaseDirectory
+        While Not Directory.Exists(Path.Combine(repo, "004_ICTool"))
+            repo = Path.GetDirectoryName(repo.TrimEnd("/"c))
+        End While
+        File.Copy(Path.Combine(repo, "004_ICTool", "cfgTool", "data", "control.xml"), Path.Combine(InstallPath, "cfgTool", "data", "control.xml"))
+        File.WriteAllText(Path.Combine(InstallPath, "cfgTool", "data", "wrapup.sql"), "")
+        Dim items As String = "INSTALLCDPATH=" & InstallPath & ";SQLSERVER=127.0.0.1,1;SQLDBN=sfdocsys;HOSTNAME=localhost;sfPMSAppRoot=sfPMS;" &
+            "TraceEnabled=False;ASPDBG=False;CopyPDBFiles=False;DALTraceLevel=None;" & values
+        Dim xml As New Text.StringBuilder("<?xml version=""1.0"" standalone=""yes""?>" & vbLf & "<ConfigStore xmlns=""http://tempuri.org/configstore.xsd"">" & vbLf)
+        For Each item In items.Split({";"c}, StringSplitOptions.RemoveEmptyEntries)
+            Dim kv = item.Split({"="c}, 2)
+            xml.AppendFormat("  <cfgValue><ItemName>{0}</ItemName><Value>{1}</Value></cfgValue>", kv(0), kv(1)).Append(vbLf)
+        Next
+        File.WriteAllText(ConfigFile, xml.Append("</ConfigStore>").ToString)
+    End Sub
+
+    ''' <summary>The program's registry key, naming this site's file as the one to reopen.</summary>
+    Public Sub NameInRegistry()
+        Using reg As RegistryKey = Registry.LocalMachine.CreateSubKey("SOFTWARE\Bradenex\sfPMSiConfig")
+            reg.SetValue("cfgFN-" & Application.StartupPath, ConfigFile)
+            reg.SetValue("SWSURL", "http://127.0.0.1:8080/SWS/SiteUpdateService.asmx")
+        End Using
+    End Sub
+
+    Public Shared Function Start() As frmMain
+        Dim frm As New frmMain
+        frm.Show()
+        Pump(1)
+        Return frm
+    End Function
+
+    Public Shared Sub Pump(ByVal seconds As Double)
+        Dim until = Now.AddSeconds(seconds)
+        While Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    Public Shared Function Ctl(Of T As Control)(ByVal frm As Form, ByVal name As String) As T
+        Return CType(frm.Controls.Find(name, True)(0), T)
+    End Function
+
+    Public Shared Function MenuItem(ByVal frm As Form, ByVal path As String) As MenuItem
+        Dim items As Menu.MenuItemCollection = frm.Menu.MenuItems
+        Dim found As MenuItem = Nothing
+        For Each caption In path.Split("|"c)
+            found = items.Cast(Of MenuItem).First(Function(m) m.Text.Replace("&", "") = caption)
+            items = found.MenuItems
+        Next
+        Return found
+    End Function
+End Class
