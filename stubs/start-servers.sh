@@ -9,7 +9,7 @@ set -e
 cd "$(dirname "$0")/.."
 ROOT=$(pwd)
 ADDRESS=127.0.0.1
-PORT=8080
+PORT=${STUBS_PORT:-8080}
 LOG="${TMPDIR:-/tmp}/backend-stubs.log"
 PIDFILE="${TMPDIR:-/tmp}/backend-stubs.pid"
 
@@ -18,6 +18,7 @@ if answers; then echo "stubs: already running on $ADDRESS:$PORT"; exit 0; fi
 
 dotnet build -v q -nologo stubs/src/WebHost/WebHost.vbproj >/dev/null
 dotnet build -v q -nologo stubs/src/SWS/SWSStub.vbproj >/dev/null
+dotnet build -v q -nologo stubs/src/sfPMS/sfPMS.vbproj >/dev/null
 APPS="/SWS:$ROOT/stubs/web/SWS"
 [ -d stubs/web/sfPMS ] && APPS="$APPS,/sfPMS:$ROOT/stubs/web/sfPMS"
 for app in $(echo "$APPS" | tr ',' ' '); do
@@ -29,7 +30,14 @@ done
 nohup mono stubs/src/WebHost/bin/Debug/WebHost.exe --address $ADDRESS --port $PORT --applications "$APPS" >"$LOG" 2>&1 &
 echo $! >"$PIDFILE"
 for i in $(seq 1 60); do
-  if answers; then echo "stubs: serving $APPS on $ADDRESS:$PORT (log $LOG)"; exit 0; fi
+  if answers; then
+    # The first request to each service starts its application: make it here, not in a test.
+    for asmx in stubs/web/*/*.asmx; do
+      app=$(basename "$(dirname "$asmx")")
+      curl -s -o /dev/null --max-time 120 "http://$ADDRESS:$PORT/$app/$(basename "$asmx")" || true
+    done
+    echo "stubs: serving $APPS on $ADDRESS:$PORT (log $LOG)"; exit 0
+  fi
   sleep 1
 done
 echo "stubs: server did not answer within 60s; see $LOG" >&2

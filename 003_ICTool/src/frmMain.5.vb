@@ -12,6 +12,7 @@ Imports UtilityToolkit
 Imports UtilityToolkit.Strings
 Imports UtilityToolkit.IO
 Imports UtilityToolkit.Sys
+Imports Bradenex.Configuration
 Imports Bradenex.SWSClient
 Imports Bradenex.ApplyPackageSupport
 Imports System.Data.OleDb

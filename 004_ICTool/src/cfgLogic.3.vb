@@ -123,7 +123,7 @@ Partial Public Class cfgLogic
 
     Dim targetPath As String = GetAppRoot()
 
-    If Not ConfigSupport.HasDotNetVersion(CheckDotNetVersions.NETFW.FW45) Then
+    If Not CheckDotNetVersions.HasDotNetVersion(CheckDotNetVersions.NETFW.FW45) Then
       RaiseEvent Status("Microsoft .NET v4.5 is required!")
       RaiseEvent Assert("The version of SFPMS you are about to publish requires Microsoft .NET v4.5 -- cannot continue!")
       Return False

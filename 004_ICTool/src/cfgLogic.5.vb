@@ -9,6 +9,7 @@ Imports UtilityToolkit
 Imports UtilityToolkit.General
 Imports UtilityToolkit.IO
 Imports UtilityToolkit.Strings
+Imports Bradenex.Configuration
 Imports System.Security.Cryptography
 Imports System.Data.SqlClient
 Imports Microsoft.APPFW.CONFIGLib

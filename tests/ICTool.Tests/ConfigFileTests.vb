@@ -16,14 +16,14 @@ Public Class ConfigFileTests
             Assert.Contains("<Value>127.0.0.1,1</Value>", File.ReadAllText(Path.ChangeExtension(site.ConfigFile, "BAK")))
             TestSite.Ctl(Of CfgTextItem)(frm, "ctiSQL").Value = "sqlhost3"
         Finally
-            frm.Close()
+            TestSite.Close(frm)
         End Try
         Assert.Contains("<ServerName>SHARED</ServerName>", File.ReadAllText(site.ConfigFile))
         frm = TestSite.Start()
         Try
             Assert.Equal("sqlhost3", TestSite.Ctl(Of CfgTextItem)(frm, "ctiSQL").Value)
         Finally
-            frm.Close()
+            TestSite.Close(frm)
         End Try
     End Sub
 

@@ -18,7 +18,7 @@ Public Class StartupTests
             Assert.True((File.GetAttributes(backup) And FileAttributes.ReadOnly) <> 0)
             Assert.Contains("Loaded", File.ReadAllText(Path.ChangeExtension(site.ConfigFile, "log")))
         Finally
-            frm.Close()
+            TestSite.Close(frm)
         End Try
     End Sub
 

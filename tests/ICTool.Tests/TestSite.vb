@@ -43,6 +43,33 @@ Friend Class TestSite
         Return frm
     End Function
 
+    ''' <summary>
+    ''' Closes the form and takes its handlers off cfgLogic's shared events and the engine's,
+    ''' where a closed form would still answer the next test's messages.
+    ''' </summary>
+    Public Shared Sub Close(ByVal frm As frmMain)
+        frm.Close()
+        Dim owners As New List(Of Tuple(Of Type, Object)) From {Tuple.Create(GetType(cfgLogic), CObj(Nothing))}
+        Dim t As Type = cfgLogic.oEngine.GetType
+        While t IsNot Nothing
+            owners.Add(Tuple.Create(t, CObj(cfgLogic.oEngine)))
+            t = t.BaseType
+        End While
+        Const all = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.DeclaredOnly
+        For Each owner In owners
+            For Each f In owner.Item1.GetFields(all)
+                Dim target As Object = If(f.IsStatic, Nothing, owner.Item2)
+                Dim handlers = TryCast(f.GetValue(target), [Delegate])
+                If handlers Is Nothing Then Continue For
+                Dim kept As [Delegate] = Nothing
+                For Each d In handlers.GetInvocationList
+                    If d.Target IsNot frm Then kept = [Delegate].Combine(kept, d)
+                Next
+                f.SetValue(target, kept)
+            Next
+        Next
+    End Sub
+
     Public Shared Sub Pump(ByVal seconds As Double)
         Dim until = Now.AddSeconds(seconds)
         While Now < until
