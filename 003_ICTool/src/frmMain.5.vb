@@ -181,10 +181,10 @@ Partial Public Class frmMain
         ' Lookup order is the key for this startup folder, then "cfgStoreFN", then
         ' DefaultSettingsFile.
         If configFN.Length = 0 Then configFN = cfgLogic.GetRegValue(oReg, "cfgFN-" & Application.StartupPath, cfgLogic.GetRegValue(oReg, "cfgStoreFN", DefaultSettingsFile))
-        If File.Exists(configFN) Then
+        If File.Exists(configFN) AndAlso New FileInfo(configFN).Length > 0 Then
             LoadConfiguration(configFN)
             chkAutoSave.Checked = True
-        Else 'if no registry entry, e.g. because RegDelete was run earlier, then set some default values
+        Else 'if no registry entry, e.g. because RegDelete was run earlier, or an empty file, then set some default values
             StatusMsg("Proceed to Start Tab and load prior configuration")
             Dim sStartupFolder As String = JustPath(Application.ExecutablePath)
             cfgLogic.SetCfgItemValue("ICFGXPATH", sStartupFolder)
@@ -255,6 +255,8 @@ Partial Public Class frmMain
                 Trace.WriteLine(exFolder.ToString)
                 LogMsg("Unable to create folders - " & exFolder.ToString)
             End Try
+            ' The screen shows the values just set, so that saving it keeps them.
+            cfgLogic.ConfigSupport.ProcessControls(tcMain.Controls, True)
             UpdateConfigFromUI(False)
         End If
         If cfgLogic.ConfigSupport.GetCfgItemValue("DisableJVUE", False) Then

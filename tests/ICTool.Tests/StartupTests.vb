@@ -1,3 +1,4 @@
+Imports Bradenex.Configuration
 Imports System.IO
 
 ' I0: start-up from the registry's file name: the configuration is loaded into the screen, the
@@ -20,6 +21,25 @@ Public Class StartupTests
         Finally
             TestSite.Close(frm)
         End Try
+    End Sub
+
+    ' An empty (or missing) file starts the first run: it is written with generated SQL
+    ' passwords and this machine as the hosts, and its first-run flag cleared.
+    <Fact>
+    Public Sub EmptyConfigurationStartsTheFirstRun()
+        Dim site As New TestSite()
+        File.WriteAllText(site.ConfigFile, "")
+        site.NameInRegistry()
+        cfgLogic.dsConfig.Clear()
+        Using TestSite.AnswerDialogs()
+            Dim frm = TestSite.Start()
+            TestSite.Close(frm)
+        End Using
+        Dim saved As New ConfigStore
+        saved.ReadXml(site.ConfigFile)
+        Assert.StartsWith("sF^", saved.cfgValue.FindByItemName("BradenexSQLPW").Value)
+        Assert.Equal(Environment.MachineName, saved.cfgValue.FindByItemName("ATCHOST").Value)
+        Assert.Equal("false", saved.cfgValue.FindByItemName("ICFirstTimeInitNeeded").Value)
     End Sub
 
 End Class

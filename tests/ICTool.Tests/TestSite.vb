@@ -36,6 +36,19 @@ Friend Class TestSite
         End Using
     End Sub
 
+    ''' <summary>Answers OK to every dialog the program opens while the timer runs.</summary>
+    Public Shared Function AnswerDialogs() As Timer
+        Dim tm As New Timer With {.Interval = 200}
+        AddHandler tm.Tick, Sub()
+                                For Each dlg In Application.OpenForms.Cast(Of Form).Where(Function(f) Not TypeOf f Is frmMain).ToList
+                                    dlg.DialogResult = DialogResult.OK
+                                    dlg.Close()
+                                Next
+                            End Sub
+        tm.Start()
+        Return tm
+    End Function
+
     Public Shared Function Start() As frmMain
         Dim frm As New frmMain
         frm.Show()
