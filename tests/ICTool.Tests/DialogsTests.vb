@@ -138,14 +138,20 @@ Public Class DialogsTests
         cfgLogic.SetCfgItemValue("SiteID", "TestSite")
         cfgLogic.SetCfgItemValue("Proxy", "")
 
-        Using dlg As New frmUpdateNow
-            dlg.Show()
-            Ctl(Of Button)(dlg, "btnStart").PerformClick()
-            Dim status = Ctl(Of ListBox)(dlg, "lbStatus")
-            WaitFor(Function() status.Items.Cast(Of String).Any(Function(s) s.StartsWith("Update ")), 60)
-            Assert.Contains("Update complete", status.Items.Cast(Of String))
-            dlg.Close()
-        End Using
+        Try
+            Using dlg As New frmUpdateNow
+                dlg.Show()
+                Ctl(Of Button)(dlg, "btnStart").PerformClick()
+                Dim status = Ctl(Of ListBox)(dlg, "lbStatus")
+                WaitFor(Function() status.Items.Cast(Of String).Any(Function(s) s.StartsWith("Update ")), 60)
+                Assert.Contains("Update complete", status.Items.Cast(Of String))
+                dlg.Close()
+            End Using
+        Finally
+            Using reg = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Bradenex\sfPMSiConfig")
+                reg.DeleteValue("ManifestID", False)
+            End Using
+        End Try
         Assert.Equal("release notes", File.ReadAllText(Path.Combine(cd, "readme.txt")))
         Assert.True(File.Exists(Path.Combine(cd, "pullupdate", "manifest.xml")))
     End Sub
