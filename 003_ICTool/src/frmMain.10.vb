@@ -389,8 +389,9 @@ Partial Public Class frmMain
         If Not FormReady Then Exit Sub
         Dim cfgShared As ConfigControl.FarmPointRow = ConfigControl.FarmPoint.FindByServerNameAppName("SHARED", "CFG")
         Dim newRow As ConfigControl.FarmPointRow
-        ' FarmPoint(1) is the table row at index 1; the new row takes its defaults from it.
-        Dim lastRow As ConfigControl.FarmPointRow = ConfigControl.FarmPoint(1)
+        ' The grid's new row is not yet in the table, so the table's last row is the last member;
+        ' the new row takes its defaults from it.
+        Dim lastRow As ConfigControl.FarmPointRow = ConfigControl.FarmPoint(ConfigControl.FarmPoint.Count - 1)
 
         ' A missing SHARED/CFG row only warns; the new row is still filled in.
         If cfgShared Is Nothing Then

@@ -178,7 +178,7 @@ Partial Public Class frmMain
             ' CInt throws on a non-numeric port. The Catch below reports it like any other send
             ' failure.
             Sys.SetSMTPConfiguration(cfgLogic.GetCfgItemValue("MAIL.SmtpServer"), CInt(cfgLogic.GetCfgItemValue("MAIL.SmtpServerPort")), sHdr, sSMTPUID, cfgLogic.GetCfgItemValue("MAIL.SmtpPWD"))
-            Sys.Notify(message)
+            If Not Sys.Notify(message) Then Throw New ApplicationException("The SMTP server did not accept the message - see the trace log")
 
             StatusMsg($"Sent.  Used {cfgLogic.GetCfgItemValue("MAIL.SmtpServer")}:{cfgLogic.GetCfgItemValue("MAIL.SmtpServerPort")} as {sSMTPUID}")
 

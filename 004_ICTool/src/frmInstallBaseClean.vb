@@ -114,7 +114,7 @@ Public Class frmInstallBaseClean
 
             ' The manifest itself and site_wrapup.sql are always kept, even though they are not
             ' listed.
-            If e.FileName.Equals(strInstallCDPath & "pullupdate\manifest.xml", StringComparison.OrdinalIgnoreCase) OrElse _
+            If WinPath(e.FileName).Equals(WinPath(strInstallCDPath) & "pullupdate\manifest.xml", StringComparison.OrdinalIgnoreCase) OrElse _
                 e.FileName.ToLower.EndsWith("site_wrapup.sql") Then
                 Exit Sub
             End If
@@ -156,9 +156,9 @@ Public Class frmInstallBaseClean
         ' two publish folders match case-insensitively anywhere in the path.
         If System.IO.Directory.GetParent(fn).Name = "gz" AndAlso System.IO.Path.GetExtension(fn).ToLower = ".gz" Then
             Return True
-        ElseIf (fn.IndexOf("\dashboard\app.publish\Application Files\", StringComparison.CurrentCultureIgnoreCase) >= 0) Then
+        ElseIf (WinPath(fn).IndexOf("\dashboard\app.publish\Application Files\", StringComparison.CurrentCultureIgnoreCase) >= 0) Then
             Return True
-        ElseIf (fn.IndexOf("\cabs\sfLink\Application Files\", StringComparison.CurrentCultureIgnoreCase) >= 0) Then
+        ElseIf (WinPath(fn).IndexOf("\cabs\sfLink\Application Files\", StringComparison.CurrentCultureIgnoreCase) >= 0) Then
             Return True
         Else
             Return False
@@ -171,7 +171,7 @@ Public Class frmInstallBaseClean
 
         ' Makes the path relative to the install location, e.g. "C:\Inst\RB1" becomes "RB1". The
         ' RB checks are case-sensitive.
-        Dim fn As String = e.FileName.Replace(strInstallCDPath, String.Empty)
+        Dim fn As String = WinPath(e.FileName).Replace(WinPath(strInstallCDPath), String.Empty)
         'avoid processing the RB dirs
         If fn.StartsWith("RB") OrElse fn.StartsWith("PullUpdate\RB") Then
             e.Cancel = True
@@ -185,7 +185,7 @@ Public Class frmInstallBaseClean
 
     Private Function IsFileInManifest(ByVal strFileName As String) As Boolean
 
-        strFileName = strFileName.Replace(strInstallCDPath, "")
+        strFileName = WinPath(strFileName).Replace(WinPath(strInstallCDPath), "")
         ' Single quotes are doubled so a name like "O'Brien.txt" does not break the Select filter.
         If ds.fileInfo.Select("fn='" & strFileName.Replace("'", "''") & "'").Length > 0 Then
             Return True
@@ -193,6 +193,15 @@ Public Class frmInstallBaseClean
         Return False
     End Function
 #End Region
+
+    ''' <summary>
+    ''' A path as the manifest and the checks above write it, with backslashes, on any system: on
+    ''' Mono "/tmp/cd/\sfpms/x.dll" becomes "\tmp\cd\sfpms\x.dll".
+    ''' </summary>
+    Private Shared Function WinPath(ByVal fn As String) As String
+        If System.IO.Path.DirectorySeparatorChar = "\"c Then Return fn
+        Return fn.Replace("/"c, "\"c).Replace("\\", "\")
+    End Function
 
     Private Sub StatusMsg(ByVal sMsg As String)
         StatusBar1.Text = sMsg
