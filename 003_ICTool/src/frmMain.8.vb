@@ -387,7 +387,7 @@ Partial Public Class frmMain
                     ' The sfPMS item targets SQLDBN. The other item targets the system database
                     ' and is the only one that can include screen customizations.
                     Dim targetDB As String = cfgLogic.GetCfgItemValue(IIf(isSolDB, "SQLDBN", "SQLSOLSYSDBN"))
-                    Dim withScreenCustomizations As Boolean = (Not isSolDB AndAlso cfgLogic.GetCfgItemValue("ApplyCST"))
+                    Dim withScreenCustomizations As Boolean = (Not isSolDB AndAlso cfgLogic.ConfigSupport.GetCfgItemValue("ApplyCST", False))
                     ' The target database is checked before asking for confirmation, so a bad
                     ' configuration stops without a prompt.
                     If Not cfgLogic.DBExists(Nothing, targetDB) Then
@@ -488,9 +488,9 @@ Partial Public Class frmMain
             If LocalBuild <> deployedVersion Then
                 lbxVersions.Items.Add("Deployed Version: " & vbTab & deployedVersion)
             End If
-            ' Update is enabled only when the comparison returns FileVersionNewer. Any other
+            ' Update is enabled only when the comparison returns BaseIsOlder (the latest build is newer). Any other
             ' result, including equal versions, disables it.
-            If (CompareFileVersionResult.FileVersionNewer <> CompareFileVersionStrings(localVersion.Version.ToString.Trim, primaryVersion)) Then
+            If (CompareFileVersionResult.BaseIsOlder <> CompareFileVersionStrings(localVersion.Version.ToString.Trim, primaryVersion)) Then
                 cmdUpdateNow.Enabled = False
             Else
                 cmdUpdateNow.Enabled = True

@@ -238,7 +238,7 @@ Partial Public Class cfgLogic
     Public Shared Function GetInstallCDResourcePath() As String
         Return GetInstallCDPath() & "cfgTool\" & "data\"
     End Function
-    Private Shared b_PrimarySiteHostNameForFileSpecs As String
+    Private Shared b_PrimarySiteHostNameForFileSpecs As String = String.Empty
     ''' <summary>
     ''' The lookup order is a host-prefixed file in the machine's folder, then a plain file in the
     ''' machine's folder, then the shared data folder. For example, data path D:\cd\cfgTool\data\,
@@ -399,9 +399,9 @@ Partial Public Class cfgLogic
         End If
 
         ' XTS is switched off for creation, CfgSQL and the first PDM package, then restored and
-        ' followed by CfgSQL, the XTS package and the PDM package again. EnableXTS must hold text
-        ' that CBool accepts or this throws.
-        Dim lxts As Boolean = CBool(GetCfgItemValue("EnableXTS"))
+        ' followed by CfgSQL, the XTS package and the PDM package again. An empty or unreadable
+        ' EnableXTS counts as off.
+        Dim lxts As Boolean = ConfigSupport.GetCfgItemValue("EnableXTS", False)
         If lxts Then ' as per case 14108
             SetCfgItemValue("EnableXTS", CStr(False))
         End If
@@ -446,7 +446,7 @@ Partial Public Class cfgLogic
 
             ' Load External DB package
             If Not ApplySFPackage(GetInstallCDPath() & "PackageData\sf4c_package_2.xml", GetCfgItemValue("SQLSOLSYSDBN"),
-                                  CBool(GetCfgItemValue("ApplyCST"))) Then
+                                  ConfigSupport.GetCfgItemValue("ApplyCST", False)) Then
                 RaiseEvent Status("Failed to apply External DB package")
                 MsgBox("Failed to apply External DB package -- see log")
             End If
