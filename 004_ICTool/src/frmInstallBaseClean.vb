@@ -195,12 +195,12 @@ Public Class frmInstallBaseClean
 #End Region
 
     ''' <summary>
-    ''' A path as the manifest and the checks above write it, with backslashes, on any system: on
-    ''' Mono "/tmp/cd/\sfpms/x.dll" becomes "\tmp\cd\sfpms\x.dll".
+    ''' A path as the manifest and the checks above write it, with single backslashes, on any
+    ''' system: on Mono "/tmp/cd/\/sfpms/x.dll" becomes "\tmp\cd\sfpms\x.dll".
     ''' </summary>
     Private Shared Function WinPath(ByVal fn As String) As String
         If System.IO.Path.DirectorySeparatorChar = "\"c Then Return fn
-        Return fn.Replace("/"c, "\"c).Replace("\\", "\")
+        Return System.Text.RegularExpressions.Regex.Replace(fn.Replace("/"c, "\"c), "\\+", "\")
     End Function
 
     Private Sub StatusMsg(ByVal sMsg As String)

@@ -36,17 +36,28 @@ Friend Class TestSite
         End Using
     End Sub
 
-    ''' <summary>Answers OK to every dialog the program opens while the timer runs.</summary>
-    Public Shared Function AnswerDialogs() As Timer
-        Dim tm As New Timer With {.Interval = 200}
-        AddHandler tm.Tick, Sub()
-                                For Each dlg In Application.OpenForms.Cast(Of Form).Where(Function(f) Not TypeOf f Is frmMain).ToList
-                                    dlg.DialogResult = DialogResult.OK
-                                    dlg.Close()
-                                Next
-                            End Sub
-        tm.Start()
-        Return tm
+    ''' <summary>
+    ''' Clicks OK on the dialogs the program shows until disposed. It watches from its own thread,
+    ''' as a modal dialog opened while a form loads holds the UI thread's timers.
+    ''' </summary>
+    Public Shared Function AnswerDialogs() As IDisposable
+        Dim cts As New Threading.CancellationTokenSource
+        Dim watcher As New Threading.Thread(
+            Sub()
+                While Not cts.IsCancellationRequested
+                    Threading.Thread.Sleep(200)
+                    For Each dlg In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible AndAlso Not TypeOf f Is frmMain).ToList
+                        Dim ok = Buttons(dlg).FirstOrDefault(Function(b) b.Text.Replace("&", "").Trim.ToUpper = "OK")
+                        If ok IsNot Nothing Then dlg.BeginInvoke(New Action(AddressOf ok.PerformClick))
+                    Next
+                End While
+            End Sub) With {.IsBackground = True}
+        watcher.Start()
+        Return cts
+    End Function
+
+    Private Shared Function Buttons(ByVal parent As Control) As IEnumerable(Of Button)
+        Return parent.Controls.OfType(Of Button).Concat(parent.Controls.Cast(Of Control).SelectMany(Function(c) Buttons(c)))
     End Function
 
     Public Shared Function Start() As frmMain
@@ -94,6 +105,18 @@ Friend Class TestSite
     Public Shared Function Ctl(Of T As Control)(ByVal frm As Form, ByVal name As String) As T
         Return CType(frm.Controls.Find(name, True)(0), T)
     End Function
+
+    ''' <summary>Shows the tab pages that hold the button, as a user does, and clicks it.</summary>
+    Public Shared Sub Click(ByVal frm As Form, ByVal name As String)
+        Dim btn = Ctl(Of Button)(frm, name)
+        Dim c As Control = btn
+        While c IsNot Nothing
+            If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
+            c = c.Parent
+        End While
+        Pump(0.2)
+        btn.PerformClick()
+    End Sub
 
     Public Shared Function MenuItem(ByVal frm As Form, ByVal path As String) As MenuItem
         Dim items As Menu.MenuItemCollection = frm.Menu.MenuItems

@@ -1,0 +1,95 @@
+Imports System.IO
+Imports netDumbster.smtp
+
+' #13: the controls that had no handler, the mail test (I10) and the install base clean (I12),
+' run from the started program.
+Public Class ControlsTests
+
+    <Fact>
+    Public Sub FormerlyDeadControlsDoTheirJob()
+        Dim site As New TestSite()
+        site.NameInRegistry()
+        Dim frm = TestSite.Start()
+        Try
+            TestSite.Ctl(Of CfgTextItem)(frm, "ctiMailFrom").Value = "site@example.test"
+            TestSite.Click(frm, "cmdDefaultFrom")
+            Assert.Equal("site@example.test", TestSite.Ctl(Of CfgTextItem)(frm, "CfgATCMailAddr").Value)
+            TestSite.Ctl(Of CfgTextItem)(frm, "ctsSMTPUI").Value = "other@example.test"
+            Assert.StartsWith("Warning:", TestSite.Ctl(Of CfgTextItem)(frm, "ctsSMTPUI").StateMsg)
+            TestSite.Click(frm, "cmdESignTest")
+            Assert.Contains("demo", TestSite.Ctl(Of TextBox)(frm, "txtEsignAPIURL").Text)
+            TestSite.Ctl(Of CheckBox)(frm, "chkPublishUpdates").Checked = False
+            TestSite.Ctl(Of CheckBox)(frm, "chkATCPulls").Checked = False
+            TestSite.Ctl(Of CheckBox)(frm, "chkPublishUpdates").Checked = True
+            Assert.True(TestSite.Ctl(Of CheckBox)(frm, "chkATCPulls").Checked)
+            TestSite.Ctl(Of TextBox)(frm, "txtEncryptID").Text = "Partner.Secret"
+            TestSite.Ctl(Of TextBox)(frm, "txtEncryptWhat").Text = "s3cret"
+            TestSite.Click(frm, "cmdStoreEncrypted")
+            Assert.Equal("s3cret", UtilityToolkit.Strings.Decrypt(cfgLogic.GetCfgItemValue("Partner.Secret"), cfgLogic.GetCfgItemValue("MachineDecryptionKey")))
+            Assert.Equal("=MachineDecryptionKey", cfgLogic.GetCfgItemValue("obf.Partner.Secret"))
+        Finally
+            TestSite.Close(frm)
+        End Try
+    End Sub
+
+    ' I10: the test mail reaches the SMTP server named in the MAIL settings; a server that does not
+    ' answer is reported as a problem, not as sent.
+    <Fact>
+    Public Sub TestMailArrivesOrItsFailureIsReported()
+        Dim port As Integer = New Random().Next(21000, 39000)
+        Dim site As New TestSite("MAIL.From=site@example.test;MAIL.ErrorsTo=admin@example.test;MAIL.SmtpUID=site@example.test;" &
+                                 "MAIL.SmtpServer=127.0.0.1;MAIL.SmtpServerPort=" & port)
+        site.NameInRegistry()
+        Dim frm = TestSite.Start()
+        Try
+            Using answers = TestSite.AnswerDialogs()
+                Using server = SimpleSmtpServer.Start(port)
+                    TestSite.Click(frm, "cmdTestMail")
+                    Assert.Equal(1, server.ReceivedEmailCount)
+                    Assert.Equal("site@example.test", server.ReceivedEmail(0).FromAddress.ToString())
+                End Using
+                TestSite.Click(frm, "cmdTestMail")
+            End Using
+        Finally
+            TestSite.Close(frm)
+        End Try
+        Dim log = File.ReadAllText(Path.ChangeExtension(site.ConfigFile, "log"))
+        Assert.Contains("Test message passed to SMTP", log)
+        Assert.Contains("Problem sending test email message", log)
+    End Sub
+
+    ' I12: files the manifest does not list go (silently in a publish folder, through
+    ' frmRemoveFile otherwise); listed files, the manifest and site_wrapup.sql stay.
+    <Fact>
+    Public Sub InstallBaseCleanRemovesWhatTheManifestDoesNotList()
+        Dim site As New TestSite()
+        Dim cd = site.InstallPath
+        Dim files = {"sfpms/keep.dll", "sfpms/old.dll", "sfpms/dashboard/app.publish/Application Files/v1/old.deploy", "cfgTool/data/site_wrapup.sql"}
+        For Each f In files
+            Directory.CreateDirectory(Path.GetDirectoryName(cd & f))
+            File.WriteAllText(cd & f, f)
+        Next
+        Dim manifest As New Bradenex.SWSClient.SWS.SUData
+        For Each f In {"sfpms\keep.dll", "cfgTool\data\control.xml", "cfgTool\data\wrapup.sql"}
+            manifest.fileInfo.AddfileInfoRow(f, 0, "", False, Now, Now, "")
+        Next
+        Directory.CreateDirectory(cd & "pullupdate")
+        manifest.WriteXml(cd & "pullupdate/manifest.xml")
+        File.SetLastWriteTime(cd & "pullupdate/manifest.xml", Now.AddDays(-1)) ' today's manifest would clean at start
+        site.NameInRegistry()
+        Dim frm = TestSite.Start()
+        Try
+            Using TestSite.AnswerDialogs()
+                TestSite.MenuItem(frm, "Tools|Clean Install Base").PerformClick()
+            End Using
+        Finally
+            TestSite.Close(frm)
+        End Try
+        Assert.True(File.Exists(cd & "sfpms/keep.dll"))
+        Assert.True(File.Exists(cd & "cfgTool/data/site_wrapup.sql"))
+        Assert.True(File.Exists(cd & "pullupdate/manifest.xml"))
+        Assert.False(File.Exists(cd & "sfpms/old.dll"))
+        Assert.False(Directory.Exists(cd & "sfpms/dashboard"))
+    End Sub
+
+End Class
