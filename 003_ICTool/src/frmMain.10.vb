@@ -41,6 +41,7 @@ Partial Public Class frmMain
                 End If
                 ' File.Copy does not overwrite. If the target already exists, the error message is
                 ' shown and Notepad is not opened.
+                UtilityToolkit.IO.CheckAndCreateFolderTree(Path.GetDirectoryName(strCDPath))
                 File.Copy(strSitePath, strCDPath)
             End If
             Process.Start("notepad.exe", strCDPath)
@@ -61,6 +62,7 @@ Partial Public Class frmMain
                 ' Unlike SiteConfig.xml and dictionary.txt, this copy has no host prefix and
                 ' always starts from the default resource.
                 strCDPath = $"{GetInstallCDResourcePath()}{Environment.MachineName}\Site_Wrapup.sql"
+                UtilityToolkit.IO.CheckAndCreateFolderTree(Path.GetDirectoryName(strCDPath))
                 File.Copy(strInstallPath, strCDPath)
             End If
             Process.Start("notepad.exe", strCDPath)
@@ -88,6 +90,7 @@ Partial Public Class frmMain
                     strSitePath = GetInstallCDResource("dictionary.txt")
                     MsgBox($"FYI: Creating custom copy of default dictionary.txt into {strCDPath}")
                 End If
+                UtilityToolkit.IO.CheckAndCreateFolderTree(Path.GetDirectoryName(strCDPath))
                 File.Copy(strSitePath, strCDPath)
             End If
             Process.Start("notepad.exe", strCDPath)

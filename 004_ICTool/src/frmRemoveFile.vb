@@ -59,9 +59,8 @@ Public Class frmRemoveFile
             Do While fl.MoveNext
                 strMsg = "Deleted file " & fl.Current
                 If Not mainForm Is Nothing Then mainForm.LogMsg(strMsg)
-                cfgLogic.RemoveFile(fl.Current)
-                If Not cleanerForm Is Nothing Then
-                    ' Counted only after RemoveFile returns.
+                ' Counted only when RemoveFile deleted the file (it returns False for a kept one).
+                If cfgLogic.RemoveFile(fl.Current) AndAlso Not cleanerForm Is Nothing Then
                     cleanerForm.DeletedFilecount += 1
                 End If
             Loop

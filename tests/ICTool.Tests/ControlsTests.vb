@@ -59,12 +59,13 @@ Public Class ControlsTests
     End Sub
 
     ' I12: files the manifest does not list go (silently in a publish folder, through
-    ' frmRemoveFile otherwise); listed files, the manifest and site_wrapup.sql stay.
+    ' frmRemoveFile otherwise); listed files, the manifest and site_wrapup.sql stay; the summary
+    ' counts only the files deleted.
     <Fact>
     Public Sub InstallBaseCleanRemovesWhatTheManifestDoesNotList()
         Dim site As New TestSite()
         Dim cd = site.InstallPath
-        Dim files = {"sfpms/keep.dll", "sfpms/old.dll", "sfpms/dashboard/app.publish/Application Files/v1/old.deploy", "cfgTool/data/site_wrapup.sql"}
+        Dim files = {"sfpms/keep.dll", "sfpms/old.dll", "sfpms/_ref/kept.dll", "sfpms/dashboard/app.publish/Application Files/v1/old.deploy", "cfgTool/data/site_wrapup.sql"}
         For Each f In files
             Directory.CreateDirectory(Path.GetDirectoryName(cd & f))
             File.WriteAllText(cd & f, f)
@@ -90,6 +91,8 @@ Public Class ControlsTests
         Assert.True(File.Exists(cd & "pullupdate/manifest.xml"))
         Assert.False(File.Exists(cd & "sfpms/old.dll"))
         Assert.False(Directory.Exists(cd & "sfpms/dashboard"))
+        Assert.True(File.Exists(cd & "sfpms/_ref/kept.dll")) ' RemoveFile keeps "/_" paths: not counted
+        Assert.Contains("2 files deleted", File.ReadAllText(Path.ChangeExtension(site.ConfigFile, "log")))
     End Sub
 
 End Class
