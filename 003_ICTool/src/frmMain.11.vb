@@ -414,6 +414,9 @@ Partial Public Class frmMain
             If cboManifestPick.SelectedValue <> Bradenex.SWSClient.SWSClient.ManifestListID Then
                 Bradenex.SWSClient.SWSClient.ManifestListID = CStr(cboManifestPick.SelectedValue)
                 oReg.SetValue("ManifestListID", Bradenex.SWSClient.SWSClient.ManifestListID)
+                ' The cached manifest list is the old list's: read the picked one and show it.
+                Bradenex.SWSClient.SWSClient.FlushManifestInfo()
+                tpWelcome_Click(Nothing, Nothing)
             End If
         Catch ex As Exception
             MsgBox("Could not save release list selection - " & ex.Message)
