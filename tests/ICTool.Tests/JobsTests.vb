@@ -45,6 +45,115 @@ Public Class JobsTests
         End Try
     End Sub
 
+    ''' <summary>Leaves the control, as a user tabbing on does.</summary>
+    Private Shared Sub Leave(ByVal c As Control, ByVal value As String)
+        CType(c, CfgTextItem).Value = value
+        GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ' Servers tab: the install path must hold PullUpdate, host names must resolve, and a config
+    ' path must hold the file the program writes there (WEB.CONFIG, as publish names it).
+    <Fact>
+    Public Sub ServersTabChecksPathsAndHostNames()
+        Dim site As New TestSite()
+        Dim web = site.Root & "/web\"
+        Directory.CreateDirectory(web)
+        site.NameInRegistry()
+        Dim frm = TestSite.Start()
+        Try
+            Dim cd = TestSite.Ctl(Of CfgTextItem)(frm, "ctiCDPath")
+            Leave(cd, site.InstallPath)
+            Assert.Equal("", cd.StateMsg)
+            Leave(cd, site.Root)
+            Assert.Equal("This path is not valid.", cd.StateMsg)
+            Dim smtp = TestSite.Ctl(Of CfgTextItem)(frm, "ctiSMPT")
+            Leave(smtp, "localhost:25")
+            Assert.Equal("", smtp.StateMsg)
+            Leave(smtp, "nohost.invalid")
+            Assert.Equal("DNS lookup failed", smtp.StateMsg)
+            Dim webPath = TestSite.Ctl(Of CfgTextItem)(frm, "ctiWebConfigPath")
+            webPath.Value = web
+            Assert.StartsWith("Warning: file not found", webPath.StateMsg)
+            File.WriteAllText(web & "WEB.CONFIG", "")
+            webPath.Value = ""
+            webPath.Value = web
+            Assert.Equal("", webPath.StateMsg)
+        Finally
+            TestSite.Close(frm)
+        End Try
+    End Sub
+
+    ' sfATC tab: entering it lists the sites' TaskConfig@<host>.xml files; the spinners write
+    ' minutes and minutes set the spinners.
+    <Fact>
+    Public Sub AtcTabListsSitesAndKeepsTheScheduleInMinutes()
+        Dim atc = Path.Combine(Path.GetTempPath(), "ictool-atc-" & Guid.NewGuid.ToString("N")) & "\"
+        Directory.CreateDirectory(atc)
+        File.WriteAllText(atc & "TaskConfig.XML", "")
+        File.WriteAllText(atc & "TaskConfig@web1.xml", "")
+        Dim site As New TestSite("ATCCONFIGPATH=" & atc)
+        site.NameInRegistry()
+        Dim frm = TestSite.Start()
+        Try
+            Dim tabs = TestSite.Ctl(Of TabControl)(frm, "tcMain")
+            tabs.SelectedTab = tabs.TabPages("tpATC")
+            Assert.Equal({"web1.xml"}, TestSite.Ctl(Of ListBox)(frm, "lbATCSites").Items.Cast(Of String))
+            TestSite.Ctl(Of NumericUpDown)(frm, "spnATCWorkStopAt").Value = 20
+            Assert.Equal("1200", TestSite.Ctl(Of TextBox)(frm, "txtATCWorkStopAt").Text)
+            TestSite.Ctl(Of TextBox)(frm, "txtWeatherStartAt").Text = "150"
+            Assert.Equal(2.5D, TestSite.Ctl(Of NumericUpDown)(frm, "spnWeatherStartAt").Value)
+        Finally
+            TestSite.Close(frm)
+        End Try
+    End Sub
+
+    ' sfPMS tab: a password is tested against the site's own rule, and a rule that is no pattern
+    ' is reported.
+    <Fact>
+    Public Sub PasswordTesterAppliesTheSiteRule()
+        Dim site As New TestSite()
+        site.NameInRegistry()
+        Dim frm = TestSite.Start()
+        Try
+            Dim rule = TestSite.Ctl(Of CfgTextItem)(frm, "ctiPWRX")
+            Dim tester = TestSite.Ctl(Of CfgTextItem)(frm, "ctiPWTester")
+            Leave(rule, "^.{8,}$")
+            Assert.Equal("", rule.StateMsg)
+            Leave(tester, "abc1")
+            Assert.Equal("Does not pass", tester.StateMsg)
+            Leave(tester, "abcdefg1")
+            Assert.Equal("", tester.StateMsg)
+            Leave(rule, "(")
+            Assert.NotEqual("", rule.StateMsg)
+        Finally
+            TestSite.Close(frm)
+        End Try
+    End Sub
+
+    ' Trace logs older than the days to keep go; newer ones stay.
+    <Fact>
+    Public Sub TraceLogCleanupRemovesOnlyOldLogs()
+        Dim site As New TestSite("TraceLogNoOfDays=7")
+        Dim logs = site.Root & "/logs\"
+        Directory.CreateDirectory(logs)
+        File.WriteAllText(logs & "sfpms-old.log", "")
+        File.SetLastWriteTime(logs & "sfpms-old.log", Now.AddDays(-9))
+        File.WriteAllText(logs & "sfpms-new.log", "")
+        File.SetLastWriteTime(logs & "sfpms-new.log", Now.AddDays(-7))
+        site.NameInRegistry()
+        Dim frm = TestSite.Start()
+        Try
+            TestSite.Ctl(Of CfgTextItem)(frm, "ctisfPMSLogFN").Value = logs & "sfpms.log"
+            Using TestSite.AnswerDialogs()
+                TestSite.Click(frm, "btnCleanupTraceLogs")
+            End Using
+        Finally
+            TestSite.Close(frm)
+        End Try
+        Assert.False(File.Exists(logs & "sfpms-old.log"))
+        Assert.True(File.Exists(logs & "sfpms-new.log"))
+    End Sub
+
     ' The Tools menu edits copy the shared resource into this machine's folder (notepad.exe, which
     ' opens the copy, exists only on Windows).
     <Fact>
