@@ -121,13 +121,11 @@ Public Class frmInstallBaseClean
 
             If IsFileInManifest(e.FileName) = False Then
                 If SilentDeleteOk(e.FileName) Then
-                    Me.DeletedFilecount = Me.DeletedFilecount + 1
                     Me.strMsg = "Deleting file " & e.FileName
                     StatusMsg(Me.strMsg)
                     MainForm.LogMsg(strMsg)
-                    ' The count and log entry come before the delete. If the delete throws, the
-                    ' count still includes the file.
-                    cfgLogic.RemoveFile(e.FileName)
+                    ' Counted only when RemoveFile deleted the file (it returns False for a kept one).
+                    If cfgLogic.RemoveFile(e.FileName) Then Me.DeletedFilecount = Me.DeletedFilecount + 1
                     Dim dName As String = System.IO.Path.GetDirectoryName(e.FileName)
                     'Remove directories that are left empty, walking up the tree.
                     Do While (System.IO.Directory.GetFiles(dName).Length + System.IO.Directory.GetDirectories(dName).Length) = 0

@@ -65,7 +65,7 @@ Public Class ControlsTests
     Public Sub InstallBaseCleanRemovesWhatTheManifestDoesNotList()
         Dim site As New TestSite()
         Dim cd = site.InstallPath
-        Dim files = {"sfpms/keep.dll", "sfpms/old.dll", "sfpms/_ref/kept.dll", "sfpms/dashboard/app.publish/Application Files/v1/old.deploy", "cfgTool/data/site_wrapup.sql"}
+        Dim files = {"sfpms/keep.dll", "sfpms/old.dll", "sfpms/_ref/kept.dll", "sfpms/dashboard/app.publish/Application Files/_v/kept.deploy", "sfpms/dashboard/app.publish/Application Files/v1/old.deploy", "cfgTool/data/site_wrapup.sql"}
         For Each f In files
             Directory.CreateDirectory(Path.GetDirectoryName(cd & f))
             File.WriteAllText(cd & f, f)
@@ -90,8 +90,9 @@ Public Class ControlsTests
         Assert.True(File.Exists(cd & "cfgTool/data/site_wrapup.sql"))
         Assert.True(File.Exists(cd & "pullupdate/manifest.xml"))
         Assert.False(File.Exists(cd & "sfpms/old.dll"))
-        Assert.False(Directory.Exists(cd & "sfpms/dashboard"))
+        Assert.False(Directory.Exists(cd & "sfpms/dashboard/app.publish/Application Files/v1"))
         Assert.True(File.Exists(cd & "sfpms/_ref/kept.dll")) ' RemoveFile keeps "/_" paths: not counted
+        Assert.True(File.Exists(cd & "sfpms/dashboard/app.publish/Application Files/_v/kept.deploy"))
         Assert.Contains("2 files deleted", File.ReadAllText(Path.ChangeExtension(site.ConfigFile, "log")))
     End Sub
 
