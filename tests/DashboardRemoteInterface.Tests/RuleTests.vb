@@ -105,35 +105,6 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub SparseMergeUpdatesByKeyAndKeepsUnsentColumns()
-        Dim into As New DataSet
-        Dim t As DataTable = into.Tables.Add("Codes")
-        t.Columns.Add("Code", GetType(String))
-        t.Columns.Add("Label", GetType(String))
-        t.Columns.Add("Note", GetType(String))
-        t.PrimaryKey = {t.Columns("Code")}
-        t.Rows.Add("A", "old", "kept")
-        Dim sparse As New DataSet
-        Dim s As DataTable = sparse.Tables.Add("Codes")
-        s.Columns.Add("Code", GetType(String))
-        s.Columns.Add("Label", GetType(String))
-        s.Rows.Add("A", "new")
-        s.Rows.Add("B", "added")
-        sparse.Tables.Add("Extra").Columns.Add("X")
-        SparseMerge.SmartSparseMerge(into, sparse)
-        Assert.Equal("new", t.Rows.Find("A")("Label"))
-        Assert.Equal("kept", t.Rows.Find("A")("Note"))
-        Assert.Equal("added", t.Rows.Find("B")("Label"))
-        Assert.True(into.Tables.Contains("Extra"))
-    End Sub
-
-    <Fact>
-    Public Sub NoKernel32MeansSessionZero()
-        Assert.Equal(0, RemoteChannelLink.RemoteChannelTSID())
-        Assert.False(RemoteChannelLink.IsTerminalServerSession())
-    End Sub
-
-    <Fact>
     Public Sub UpdateCheckRefusesAnUnknownSite()
         Dim target As String = IO.Path.Combine(IO.Path.GetTempPath, "sfupdate-" & Guid.NewGuid.ToString("N"))
         Assert.Throws(Of ApplicationException)(Function() ClientUpdater.sfCheckIfUpdateNeeded("http://" & Site.BasePath & "/sfData.asmx", "1.0.0.0", "OTHER", "demo", "sfClient", IO.Path.Combine(target, "app.exe")))

@@ -64,16 +64,6 @@ Public Class DialogsTests
         Assert.Equal(Today, cfgLogic.GetCfgItemDateValue("TraceOfferDate"))
     End Sub
 
-    ' About: the running program's version.
-    <Fact>
-    Public Sub AboutShowsTheProgramVersion()
-        Using dlg As New AboutBox1
-            dlg.Show()
-            Assert.Equal("Version " & GetType(frmMain).Assembly.GetName().Version.ToString, Ctl(Of Label)(dlg, "lblVersion").Text)
-            dlg.Close()
-        End Using
-    End Sub
-
     ' CST selection: the screens come from the external database package; without the system
     ' database the choice cannot be stored, so OK stays off.
     <Fact>

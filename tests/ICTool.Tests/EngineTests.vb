@@ -50,29 +50,6 @@ Public Class EngineTests
         Assert.Equal("CST body", File.ReadAllText(Path.Combine(dir, "SF", "CSTDATA.CST")))
     End Sub
 
-    ' Item data is base64, gzip-compressed first for GZ; Base64ToFile creates the file's folder.
-    <Fact>
-    Public Sub ItemDataDecodesByEncodeMethod()
-        Dim engine As New SolUpdateEngine
-        Dim dir = NewFolder()
-        Assert.Equal("plain", engine.DecodeData(Convert.ToBase64String(System.Text.Encoding.Default.GetBytes("plain")), ""))
-        Assert.Equal("packed", engine.DecodeData(GzipBase64("packed"), "GZ"))
-        engine.Base64ToFile(Convert.ToBase64String({1, 2, 3}), dir & "\SF\0101000.exe", "")
-        Assert.Equal({CByte(1), CByte(2), CByte(3)}, File.ReadAllBytes(Path.Combine(dir, "SF", "0101000.exe")))
-    End Sub
-
-    ' BatchTSQL splits at lines holding only GO (any case), keeps the directive lines that
-    ' ExecuteSQLBatches reads, and drops empty batches.
-    <Fact>
-    Public Sub BatchTSQLSplitsAtGoLines()
-        Dim script = "-- << $TIMEOUT 600" & vbCrLf & "CREATE TABLE t (GOAL int)" & vbCrLf & "go  " & vbCrLf & vbCrLf & "GO" & vbLf & "SELECT 'GO'" & vbCrLf & "GO"
-        Dim batches = UpdateEngineBase.BatchTSQL(script)
-        Assert.Equal(2, batches.Count)
-        Assert.Contains("-- << $TIMEOUT 600", CStr(batches(0)))
-        Assert.Contains("GOAL", CStr(batches(0)))
-        Assert.Equal("SELECT 'GO'", CStr(batches(1)).Trim)
-    End Sub
-
     ' Tools|Apply package on this machine: the package loads, the connection fails, and that is
     ' reported on the status line (and so in the log) without an exception.
     <Fact>

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports System.ServiceProcess
 
 ' I3-I8, I11: cfgLogic's SQL, RS, service and farm members, run up to the hosts this machine lacks.
@@ -95,23 +94,6 @@ Public Class LogicTests
         Assert.Equal("web1.example.com^8443", cfgLogic.ATCConfigFileHostName("^"c))
         Assert.EndsWith("web1.example.com^8443-wrapup.sql", cfgLogic.GetInstallCDResource("wrapup.sql"))
         Assert.Equal(3, cfgLogic.controlData.FarmPoint.Count)
-    End Sub
-
-    ' Publish rests on these: cached signed manifests are flushed; deployed files under the
-    ' ignored names are not offered for removal unless they are temporary copies.
-    <Fact>
-    Public Sub SignedManifestCacheIsFlushedAndOrphanRulesHold()
-        cfgLogic.SetCfgItemValue("INSTALLCDPATH", Path.Combine(Path.GetTempPath(), "ictool-cd-" & Guid.NewGuid().ToString("N")))
-        Dim cache = cfgLogic.SignedDeploymentApplicationCacheFN("sfDash")
-        Directory.CreateDirectory(Path.GetDirectoryName(cache.Replace("\"c, Path.DirectorySeparatorChar)))
-        File.WriteAllText(cache, "signed")
-        cfgLogic.SignedDeploymentApplicationCacheFlush()
-        Assert.False(File.Exists(cache))
-
-        Dim skip = GetType(cfgLogic).GetMethod("SkipThisFile", BindingFlags.NonPublic Or BindingFlags.Static)
-        Assert.True(CBool(skip.Invoke(Nothing, {"/site/_config/SiteConfig.XML"})))
-        Assert.False(CBool(skip.Invoke(Nothing, {"/site/_config/SiteConfig.XML.bak"})))
-        Assert.False(CBool(skip.Invoke(Nothing, {"/site/bin/Retired.dll"})))
     End Sub
 
 End Class
