@@ -100,8 +100,14 @@ Public Class JobTests
         Assert.Equal(RemoteFiles.AddOrUpdateResults.CheckedIn, RemoteFiles.AddOrUpdateAttachment(ws, ds, user, fn, "kw", "note", "/Documents/Test", "Y"c))
         Assert.Equal("second", Text.Encoding.ASCII.GetString(RemoteFiles.GetFileData(ws, ds.DocAttachedFile(0).DocKey).binData))
         Dim result As Integer
-        Dim template As String = RemoteFiles.DownloadTemplateToFile(result, ws, New Guid("5d1f2a3b-4c5d-4e6f-8a9b-0c1d2e3f4a5b"), "html", "html", Date.MinValue, "test", Sub(m) Console.WriteLine(m))
-        Assert.Contains("Transmittal", File.ReadAllText(template))
+        Dim traced As New List(Of String)
+        For i As Integer = 1 To 3  'each fetched afresh: a response left open holds one of the two connections to the host
+            Dim template As String = RemoteFiles.DownloadTemplateToFile(result, ws, New Guid("5d1f2a3b-4c5d-4e6f-8a9b-0c1d2e3f4a5b"), "html", "html", Date.MaxValue, "test", AddressOf traced.Add)
+            Assert.Contains("Transmittal", File.ReadAllText(template))
+        Next
+        Assert.Equal(String.Empty, RemoteFiles.DownloadTemplateToFile(result, ws, Guid.NewGuid, "html", "html", Date.MaxValue, "missing", AddressOf traced.Add))
+        Assert.Contains(traced, Function(m) m.Contains("(404)"))
+        Assert.True(ws.NewDocMasterForProject(New PMData, InvoiceType, "10-100"))
     End Sub
 
     <Fact>

@@ -625,6 +625,8 @@ Namespace Global.Bradenex.DashboardRemoteInterface
             infoTrace(String.Format("Unable get {0}; failed to copy response stream to file: {1}", downloadID, ex.Message))
             resultCode = 16
             Return String.Empty
+          Finally
+            src.Close()
           End Try
 
         Catch ex As Exception
