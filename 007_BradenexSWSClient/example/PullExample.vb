@@ -23,7 +23,12 @@ Module PullExample
         Dim client As New SWSClient(If(args.Length > 2, args(2), "ExampleSite"), If(args.Length > 3, args(3), "example"))
         client.TargetPath = target
         client.ManifestID = If(args.Length > 1, args(1), "Sample")
-        client.Execute()
+        Try
+            client.Execute()
+        Catch ex As Exception
+            Console.WriteLine("Pull failed: {0}", ex.Message)
+            Return 1
+        End Try
         Console.WriteLine("Fetched {0} file(s) into {1}", updated, target)
         Return 0
     End Function

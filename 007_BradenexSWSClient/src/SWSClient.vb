@@ -644,6 +644,9 @@ Public Class SWSClient
 
         'Copy the URL from the existing connection
         myServiceConnection.Url = remoteDAL.Url
+        myServiceConnection.Proxy = remoteDAL.Proxy
+        myServiceConnection.UserAgent = remoteDAL.UserAgent
+        myServiceConnection.Credentials = remoteDAL.Credentials
 
         myServiceConnection.CookieContainer = New System.Net.CookieContainer()
         If remoteDAL.CookieContainer IsNot Nothing Then

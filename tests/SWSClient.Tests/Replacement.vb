@@ -3,7 +3,7 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Module Replacement
-    Public Const ServiceURL As String = "http://127.0.0.1:8080/SWS/SiteUpdateService.asmx"
+    Public ReadOnly ServiceURL As String = "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("STUBS_PORT"), "8080") & "/SWS/SiteUpdateService.asmx"
     Private started As Boolean = False
 
     Public ReadOnly Property RepoRoot() As String
@@ -46,6 +46,46 @@ Public Module Replacement
         Next
         Return folder
     End Function
+
+    'A logging HTTP proxy on 127.0.0.1: each request (one a connection) goes to the replacement whatever its host; log gets its SOAPAction
+    Public Function StartLoggingProxy(ByVal log As List(Of String)) As String
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        Dim accept As New Threading.Thread(Sub()
+                                               Do
+                                                   Dim client = listener.AcceptTcpClient()
+                                                   Threading.ThreadPool.QueueUserWorkItem(Sub() Relay(client, log))
+                                               Loop
+                                           End Sub) With {.IsBackground = True}
+        accept.Start()
+        Return "http://127.0.0.1:" & CType(listener.LocalEndpoint, Net.IPEndPoint).Port
+    End Function
+
+    Private Sub Relay(ByVal client As Net.Sockets.TcpClient, ByVal log As List(Of String))
+        Dim target As New Uri(ServiceURL)
+        Try
+            Using server As New Net.Sockets.TcpClient(target.Host, target.Port), fromClient = client.GetStream()
+                Dim toServer = server.GetStream()
+                Dim head As New Text.StringBuilder
+                While Not head.ToString().EndsWith(vbCrLf & vbCrLf)
+                    head.Append(ChrW(fromClient.ReadByte()))
+                End While
+                Dim lines = head.ToString().Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries).ToList()
+                Dim request = lines(0).Split(" "c)
+                SyncLock log
+                    log.Add(lines.FirstOrDefault(Function(l) l.StartsWith("SOAPAction:")))
+                End SyncLock
+                lines(0) = String.Join(" ", request(0), New Uri(request(1)).PathAndQuery, request(2))
+                lines.RemoveAll(Function(l) l.StartsWith("Host:") OrElse l.Contains("Connection:"))
+                lines.AddRange({"Host: " & target.Authority, "Connection: close", "", ""})
+                Dim newHead = Text.Encoding.ASCII.GetBytes(String.Join(vbCrLf, lines))
+                toServer.Write(newHead, 0, newHead.Length)
+                fromClient.CopyToAsync(toServer)
+                toServer.CopyTo(fromClient)
+            End Using
+        Catch ex As Exception  'a client gone early ends its relay
+        End Try
+    End Sub
 
     Public Function NewTarget() As String
         Dim target = IO.Path.Combine(IO.Path.GetTempPath(), "swstest-" & Guid.NewGuid().ToString("N")) & IO.Path.DirectorySeparatorChar

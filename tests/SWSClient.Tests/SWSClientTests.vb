@@ -125,6 +125,25 @@ Public Class SWSClientTests
         End Try
     End Sub
 
+    'S4: with Proxy set, the pull fetches each file through it (the service's host name is known to the proxy alone)
+    <Fact>
+    Public Sub PullFetchesEachFileThroughTheProxy()
+        UseReplacement()
+        NewManifest("ViaProxy", {"readme.txt", "release"}, {IO.Path.Combine("bin", "app.config"), "<configuration />"})
+        Dim log As New List(Of String)
+        SWSClient.Proxy = StartLoggingProxy(log)
+        SWSClient.SetServiceURL(ServiceURL.Replace("127.0.0.1", "sws.test"))
+        Try
+            Dim target = NewTarget()
+            Assert.Equal(2, Pull("ViaProxy", target))
+            Assert.Equal("release", IO.File.ReadAllText(target & "readme.txt"))
+            Assert.Equal(2, log.Where(Function(l) l = "SOAPAction: ""http://tempuri.org/sws/SiteUpdateService/GetData""").Count())
+        Finally
+            SWSClient.Proxy = Nothing
+            SWSClient.SetServiceURL(ServiceURL)
+        End Try
+    End Sub
+
     'S5: a manifest.xml written by SUData reads back, and its files are found by name
     <Fact>
     Public Sub ManifestXmlReadsBack()
