@@ -426,28 +426,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddUCFunctionMapRow(ByVal row As UCFunctionMapRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddUCFunctionMapRow( _
-                    ByVal UCPartMapKey As System.Guid,  _
-                    ByVal UCFunctionKey As System.Guid,  _
-                    ByVal PartName As String,  _
-                    ByVal Notes As String,  _
-                    ByVal Active As Boolean,  _
-                    ByVal UpdateTS() As Byte) As UCFunctionMapRow
-            Dim rowUCFunctionMapRow As UCFunctionMapRow = CType(Me.NewRow,UCFunctionMapRow)
-            Dim columnValuesArray() As Object = New Object() {UCPartMapKey, UCFunctionKey, PartName, Notes, Active, UpdateTS}
-            rowUCFunctionMapRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowUCFunctionMapRow)
-            Return rowUCFunctionMapRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
         End Function
@@ -496,12 +474,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewUCFunctionMapRow() As UCFunctionMapRow
-            Return CType(Me.NewRow,UCFunctionMapRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New UCFunctionMapRow(builder)
         End Function
@@ -546,12 +518,6 @@ Partial Public Class LVData
             If (Not (Me.UCFunctionMapRowDeletingEvent) Is Nothing) Then
                 RaiseEvent UCFunctionMapRowDeleting(Me, New UCFunctionMapRowChangeEvent(CType(e.Row,UCFunctionMapRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveUCFunctionMapRow(ByVal row As UCFunctionMapRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -653,12 +619,6 @@ Partial Public Class LVData
     End Class
     
     Partial Public Class CODE_ASOFDataTable
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveCODE_ASOFRow(ByVal row As CODE_ASOFRow)
-            Me.Rows.Remove(row)
-        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -987,52 +947,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddTemplateDefinitionsRow(ByVal row As TemplateDefinitionsRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddTemplateDefinitionsRow( _
-                    ByVal TemplateKey As System.Guid,  _
-                    ByVal DocTypeKey As System.Guid,  _
-                    ByVal FromUser As System.Guid,  _
-                    ByVal TemplateName As String,  _
-                    ByVal Description As String,  _
-                    ByVal Active As Boolean,  _
-                    ByVal IsLoaded As Boolean,  _
-                    ByVal binLength As Integer,  _
-                    ByVal HasBookmarks As Boolean,  _
-                    ByVal ESign As Boolean,  _
-                    ByVal DivisionID As String,  _
-                    ByVal CustomerID As String,  _
-                    ByVal Subtype As String,  _
-                    ByVal ProjectSubtype As String,  _
-                    ByVal SourceID As String,  _
-                    ByVal DocReference As System.Guid,  _
-                    ByVal SeqData As Short,  _
-                    ByVal TemplateType As String,  _
-                    ByVal DefaultInclude As String,  _
-                    ByVal binType As String,  _
-                    ByVal Created As Date,  _
-                    ByVal Updated As Date,  _
-                    ByVal UpdateTS() As Byte,  _
-                    ByVal DocType As String) As TemplateDefinitionsRow
-            Dim rowTemplateDefinitionsRow As TemplateDefinitionsRow = CType(Me.NewRow,TemplateDefinitionsRow)
-            Dim columnValuesArray() As Object = New Object() {TemplateKey, DocTypeKey, FromUser, TemplateName, Description, Active, IsLoaded, binLength, HasBookmarks, ESign, DivisionID, CustomerID, Subtype, ProjectSubtype, SourceID, DocReference, SeqData, TemplateType, DefaultInclude, binType, Created, Updated, UpdateTS, DocType}
-            rowTemplateDefinitionsRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowTemplateDefinitionsRow)
-            Return rowTemplateDefinitionsRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByTemplateKey(ByVal TemplateKey As System.Guid) As TemplateDefinitionsRow
-            Return CType(Me.Rows.Find(New Object() {TemplateKey}),TemplateDefinitionsRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
         End Function
@@ -1183,29 +1097,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddAuditDataRow(ByVal row As AuditDataRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddAuditDataRow( _
-                    ByVal TableID As String,  _
-                    ByVal ColID As String,  _
-                    ByVal KeyValue As String,  _
-                    ByVal UserKey As String,  _
-                    ByVal ChangeWhen As Date,  _
-                    ByVal PriorValue As Object,  _
-                    ByVal NewValue As Object) As AuditDataRow
-            Dim rowAuditDataRow As AuditDataRow = CType(Me.NewRow,AuditDataRow)
-            Dim columnValuesArray() As Object = New Object() {TableID, ColID, KeyValue, UserKey, ChangeWhen, PriorValue, NewValue}
-            rowAuditDataRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowAuditDataRow)
-            Return rowAuditDataRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
         End Function
@@ -1257,12 +1148,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewAuditDataRow() As AuditDataRow
-            Return CType(Me.NewRow,AuditDataRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New AuditDataRow(builder)
         End Function
@@ -1307,12 +1192,6 @@ Partial Public Class LVData
             If (Not (Me.AuditDataRowDeletingEvent) Is Nothing) Then
                 RaiseEvent AuditDataRowDeleting(Me, New AuditDataRowChangeEvent(CType(e.Row,AuditDataRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveAuditDataRow(ByVal row As AuditDataRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1647,25 +1526,9 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property PayPercentColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPayPercent
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property WorkflowScriptColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnWorkflowScript
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property AutoControlColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAutoControl
             End Get
         End Property
         
@@ -1687,97 +1550,9 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property AllowDescriptionColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAllowDescription
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property AllowCarrierColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAllowCarrier
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property AllowProofColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAllowProof
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property AllowAmountColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAllowAmount
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property AllowEffectiveColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAllowEffective
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property AllowExpirationColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAllowExpiration
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property AllowLeadDaysColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAllowLeadDays
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property AllowRecursColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAllowRecurs
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property AllowMultipleColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnAllowMultiple
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property VendorCanCoverColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnVendorCanCover
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property PeerCanCoverColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPeerCanCover
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property CheckAmountColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCheckAmount
             End Get
         End Property
         
@@ -1794,22 +1569,6 @@ Partial Public Class LVData
         Public ReadOnly Property UpdateTSColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnUpdateTS
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property HasCommitmentMapsColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnHasCommitmentMaps
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property HasVendorMapsColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnHasVendorMaps
             End Get
         End Property
         
@@ -1841,47 +1600,6 @@ Partial Public Class LVData
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event ComplianceTypeListRowDeleted As ComplianceTypeListRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddComplianceTypeListRow(ByVal row As ComplianceTypeListRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddComplianceTypeListRow( _
-                    ByVal ComplianceTypeKey As System.Guid,  _
-                    ByVal ComplianceName As String,  _
-                    ByVal Recurs As String,  _
-                    ByVal LeadDays As Short,  _
-                    ByVal PayPercent As Short,  _
-                    ByVal WorkflowScript As String,  _
-                    ByVal AutoControl As Boolean,  _
-                    ByVal PayControl As Boolean,  _
-                    ByVal Alert As Boolean,  _
-                    ByVal AllowDescription As Boolean,  _
-                    ByVal AllowCarrier As Boolean,  _
-                    ByVal AllowProof As Boolean,  _
-                    ByVal AllowAmount As Boolean,  _
-                    ByVal AllowEffective As Boolean,  _
-                    ByVal AllowExpiration As Boolean,  _
-                    ByVal AllowLeadDays As Boolean,  _
-                    ByVal AllowRecurs As Boolean,  _
-                    ByVal AllowMultiple As Boolean,  _
-                    ByVal VendorCanCover As Boolean,  _
-                    ByVal PeerCanCover As Boolean,  _
-                    ByVal CheckAmount As Boolean,  _
-                    ByVal Active As Boolean,  _
-                    ByVal UpdateTS() As Byte,  _
-                    ByVal HasCommitmentMaps As Boolean,  _
-                    ByVal HasVendorMaps As Boolean) As ComplianceTypeListRow
-            Dim rowComplianceTypeListRow As ComplianceTypeListRow = CType(Me.NewRow,ComplianceTypeListRow)
-            Dim columnValuesArray() As Object = New Object() {ComplianceTypeKey, ComplianceName, Recurs, LeadDays, PayPercent, WorkflowScript, AutoControl, PayControl, Alert, AllowDescription, AllowCarrier, AllowProof, AllowAmount, AllowEffective, AllowExpiration, AllowLeadDays, AllowRecurs, AllowMultiple, VendorCanCover, PeerCanCover, CheckAmount, Active, UpdateTS, HasCommitmentMaps, HasVendorMaps}
-            rowComplianceTypeListRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowComplianceTypeListRow)
-            Return rowComplianceTypeListRow
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -1967,12 +1685,6 @@ Partial Public Class LVData
             If (Not (Me.RouteListMasterRowDeletingEvent) Is Nothing) Then
                 RaiseEvent RouteListMasterRowDeleting(Me, New RouteListMasterRowChangeEvent(CType(e.Row,RouteListMasterRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveRouteListMasterRow(ByVal row As RouteListMasterRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2081,33 +1793,9 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property RouteListKeyColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnRouteListKey
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property RouteKeyColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnRouteKey
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property SeqNoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSeqNo
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property GroupNoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnGroupNo
             End Get
         End Property
         
@@ -2137,38 +1825,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DefaultStatusColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDefaultStatus
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DefaultViaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDefaultVia
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DueInDaysColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDueInDays
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property DefaultNoteColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDefaultNote
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property DescriptionColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnDescription
@@ -2180,46 +1836,6 @@ Partial Public Class LVData
         Public ReadOnly Property WorkflowScriptColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnWorkflowScript
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property SendAlertsColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSendAlerts
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property UseTransmittalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnUseTransmittal
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property AtSourceContactColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAtSourceContact
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property NoRepeatsColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNoRepeats
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property SetEmailFromColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSetEmailFrom
             End Get
         End Property
         
@@ -2255,48 +1871,6 @@ Partial Public Class LVData
                 Return CType(Me.Rows(index),RouteListDetailRow)
             End Get
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddRouteListDetailRow(ByVal row As RouteListDetailRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddRouteListDetailRow( _
-                    ByVal RouteListKey As System.Guid,  _
-                    ByVal RouteKey As System.Guid,  _
-                    ByVal SeqNo As Short,  _
-                    ByVal GroupNo As Short,  _
-                    ByVal UserKey As System.Guid,  _
-                    ByVal UCRoleKey As System.Guid,  _
-                    ByVal AccessLevel As String,  _
-                    ByVal DefaultStatus As String,  _
-                    ByVal DefaultVia As String,  _
-                    ByVal DueInDays As Decimal,  _
-                    ByVal DefaultNote As String,  _
-                    ByVal Description As String,  _
-                    ByVal WorkflowScript As String,  _
-                    ByVal SendAlerts As Boolean,  _
-                    ByVal UseTransmittal As Boolean,  _
-                    ByVal AtSourceContact As Boolean,  _
-                    ByVal NoRepeats As Short,  _
-                    ByVal SetEmailFrom As Boolean,  _
-                    ByVal UpdateTS() As Byte,  _
-                    ByVal RType As String) As RouteListDetailRow
-            Dim rowRouteListDetailRow As RouteListDetailRow = CType(Me.NewRow,RouteListDetailRow)
-            Dim columnValuesArray() As Object = New Object() {RouteListKey, RouteKey, SeqNo, GroupNo, UserKey, UCRoleKey, AccessLevel, DefaultStatus, DefaultVia, DueInDays, DefaultNote, Description, WorkflowScript, SendAlerts, UseTransmittal, AtSourceContact, NoRepeats, SetEmailFrom, UpdateTS, RType}
-            rowRouteListDetailRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowRouteListDetailRow)
-            Return rowRouteListDetailRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByRouteListKey(ByVal RouteListKey As System.Guid) As RouteListDetailRow
-            Return CType(Me.Rows.Find(New Object() {RouteListKey}),RouteListDetailRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -2380,12 +1954,6 @@ Partial Public Class LVData
             If (Not (Me.UsePhoneRowDeletingEvent) Is Nothing) Then
                 RaiseEvent UsePhoneRowDeleting(Me, New UsePhoneRowChangeEvent(CType(e.Row,UsePhoneRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveUsePhoneRow(ByVal row As UsePhoneRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2530,12 +2098,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddPriorityListRow(ByVal row As PriorityListRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
         End Function
@@ -2563,12 +2125,6 @@ Partial Public Class LVData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewPriorityListRow() As PriorityListRow
-            Return CType(Me.NewRow,PriorityListRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -2616,12 +2172,6 @@ Partial Public Class LVData
             If (Not (Me.PriorityListRowDeletingEvent) Is Nothing) Then
                 RaiseEvent PriorityListRowDeleting(Me, New PriorityListRowChangeEvent(CType(e.Row,PriorityListRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemovePriorityListRow(ByVal row As PriorityListRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2745,14 +2295,6 @@ Partial Public Class LVData
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property OnAddColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnOnAdd
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -2796,31 +2338,6 @@ Partial Public Class LVData
                 Return CType(Me.Rows(index),FlexKeyInfoRow)
             End Get
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddFlexKeyInfoRow(ByVal row As FlexKeyInfoRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddFlexKeyInfoRow( _
-                    ByVal FlexSegmentKey As System.Guid,  _
-                    ByVal FlexName As String,  _
-                    ByVal SegNumber As Short,  _
-                    ByVal SegName As String,  _
-                    ByVal SegLen As Short,  _
-                    ByVal SegMaskType As String,  _
-                    ByVal SegLookup As String,  _
-                    ByVal SegValues As String,  _
-                    ByVal UpdateTS() As Byte) As FlexKeyInfoRow
-            Dim rowFlexKeyInfoRow As FlexKeyInfoRow = CType(Me.NewRow,FlexKeyInfoRow)
-            Dim columnValuesArray() As Object = New Object() {FlexSegmentKey, FlexName, SegNumber, SegName, SegLen, SegMaskType, SegLookup, SegValues, UpdateTS}
-            rowFlexKeyInfoRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowFlexKeyInfoRow)
-            Return rowFlexKeyInfoRow
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -2881,12 +2398,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewFlexKeyInfoRow() As FlexKeyInfoRow
-            Return CType(Me.NewRow,FlexKeyInfoRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New FlexKeyInfoRow(builder)
         End Function
@@ -2931,12 +2442,6 @@ Partial Public Class LVData
             If (Not (Me.FlexKeyInfoRowDeletingEvent) Is Nothing) Then
                 RaiseEvent FlexKeyInfoRowDeleting(Me, New FlexKeyInfoRowChangeEvent(CType(e.Row,FlexKeyInfoRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveFlexKeyInfoRow(ByVal row As FlexKeyInfoRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3091,12 +2596,6 @@ Partial Public Class LVData
                 Return CType(Me.Rows(index),SysCatalogRow)
             End Get
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub AddSysCatalogRow(ByVal row As SysCatalogRow)
-            Me.Rows.Add(row)
-        End Sub
     End Class
     
     Partial Public Class UCRoleFunctionsDataTable
@@ -3135,12 +2634,6 @@ Partial Public Class LVData
             If (Not (Me.UCRoleFunctionsRowDeletingEvent) Is Nothing) Then
                 RaiseEvent UCRoleFunctionsRowDeleting(Me, New UCRoleFunctionsRowChangeEvent(CType(e.Row,UCRoleFunctionsRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveUCRoleFunctionsRow(ByVal row As UCRoleFunctionsRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3279,12 +2772,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddUCRoleNonFunctionsRow(ByVal row As UCRoleNonFunctionsRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
         End Function
@@ -3312,12 +2799,6 @@ Partial Public Class LVData
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewUCRoleNonFunctionsRow() As UCRoleNonFunctionsRow
-            Return CType(Me.NewRow,UCRoleNonFunctionsRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -3366,28 +2847,9 @@ Partial Public Class LVData
                 RaiseEvent UCRoleNonFunctionsRowDeleting(Me, New UCRoleNonFunctionsRowChangeEvent(CType(e.Row,UCRoleNonFunctionsRow), e.Action))
             End If
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveUCRoleNonFunctionsRow(ByVal row As UCRoleNonFunctionsRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
     
     Partial Public Class RuleItemValidationIssueDataTable
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddRuleItemValidationIssueRow( _
-                    ByVal ProblemIs As String,  _
-                    ByVal RuleItemKey As System.Guid,  _
-                    ByVal RuleItemValidationKey As System.Guid) As RuleItemValidationIssueRow
-            Dim rowRuleItemValidationIssueRow As RuleItemValidationIssueRow = CType(Me.NewRow,RuleItemValidationIssueRow)
-            Dim columnValuesArray() As Object = New Object() {ProblemIs, RuleItemKey, RuleItemValidationKey}
-            rowRuleItemValidationIssueRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowRuleItemValidationIssueRow)
-            Return rowRuleItemValidationIssueRow
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -3427,12 +2889,6 @@ Partial Public Class LVData
             Me.columnRuleItemValidationKey = New Global.System.Data.DataColumn("RuleItemValidationKey", GetType(System.Guid), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRuleItemValidationKey)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function NewRuleItemValidationIssueRow() As RuleItemValidationIssueRow
-            Return CType(Me.NewRow,RuleItemValidationIssueRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -3480,12 +2936,6 @@ Partial Public Class LVData
             If (Not (Me.RuleItemValidationIssueRowDeletingEvent) Is Nothing) Then
                 RaiseEvent RuleItemValidationIssueRowDeleting(Me, New RuleItemValidationIssueRowChangeEvent(CType(e.Row,RuleItemValidationIssueRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub RemoveRuleItemValidationIssueRow(ByVal row As RuleItemValidationIssueRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3701,35 +3151,6 @@ Partial Public Class LVData
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event ComplianceTypeMapRowDeleted As ComplianceTypeMapRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddComplianceTypeMapRow(ByVal row As ComplianceTypeMapRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddComplianceTypeMapRow( _
-                    ByVal ComplTypeMapKey As System.Guid,  _
-                    ByVal ComplianceTypeKey As System.Guid,  _
-                    ByVal DocTypeKey As System.Guid,  _
-                    ByVal ForSubtype As String,  _
-                    ByVal IsRequired As Boolean,  _
-                    ByVal Active As Boolean,  _
-                    ByVal UpdateTS() As Byte) As ComplianceTypeMapRow
-            Dim rowComplianceTypeMapRow As ComplianceTypeMapRow = CType(Me.NewRow,ComplianceTypeMapRow)
-            Dim columnValuesArray() As Object = New Object() {ComplTypeMapKey, ComplianceTypeKey, DocTypeKey, ForSubtype, IsRequired, Active, UpdateTS, Nothing, Nothing}
-            rowComplianceTypeMapRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowComplianceTypeMapRow)
-            Return rowComplianceTypeMapRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByComplTypeMapKey(ByVal ComplTypeMapKey As System.Guid) As ComplianceTypeMapRow
-            Return CType(Me.Rows.Find(New Object() {ComplTypeMapKey}),ComplianceTypeMapRow)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -4127,56 +3548,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddUIPartItemRow(ByVal row As UIPartItemRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddUIPartItemRow( _
-                    ByVal PartItemKey As System.Guid,  _
-                    ByVal PartName As String,  _
-                    ByVal ItemName As String,  _
-                    ByVal ItemType As String,  _
-                    ByVal DisplayItem As String,  _
-                    ByVal DataMember As String,  _
-                    ByVal DataField As String,  _
-                    ByVal DefaultLabel As String,  _
-                    ByVal DefaultFormat As String,  _
-                    ByVal DefaultLookup As String,  _
-                    ByVal DefaultDV As String,  _
-                    ByVal DefaultDependsOn As String,  _
-                    ByVal DefaultCSS As String,  _
-                    ByVal DefaultPlaceholder As String,  _
-                    ByVal DefaultValidation As String,  _
-                    ByVal DefaultFilter As String,  _
-                    ByVal SortFlag As String,  _
-                    ByVal GuideImage As String,  _
-                    ByVal DefaultAction As String,  _
-                    ByVal DefaultHelpText As String,  _
-                    ByVal DefaultSeq As Integer,  _
-                    ByVal DefaultWidth As Integer,  _
-                    ByVal MaxLen As Short,  _
-                    ByVal DefaultVisible As Boolean,  _
-                    ByVal IsRO As Boolean,  _
-                    ByVal ViaUI As Boolean,  _
-                    ByVal wxbUI As Boolean,  _
-                    ByVal UIFlags As Integer) As UIPartItemRow
-            Dim rowUIPartItemRow As UIPartItemRow = CType(Me.NewRow,UIPartItemRow)
-            Dim columnValuesArray() As Object = New Object() {PartItemKey, PartName, ItemName, ItemType, DisplayItem, DataMember, DataField, DefaultLabel, DefaultFormat, DefaultLookup, DefaultDV, DefaultDependsOn, DefaultCSS, DefaultPlaceholder, DefaultValidation, DefaultFilter, SortFlag, GuideImage, DefaultAction, DefaultHelpText, DefaultSeq, DefaultWidth, MaxLen, DefaultVisible, IsRO, ViaUI, wxbUI, UIFlags}
-            rowUIPartItemRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowUIPartItemRow)
-            Return rowUIPartItemRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByPartItemKey(ByVal PartItemKey As System.Guid) As UIPartItemRow
-            Return CType(Me.Rows.Find(New Object() {PartItemKey}),UIPartItemRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
             Return Me.Rows.GetEnumerator
         End Function
@@ -4229,69 +3600,6 @@ Partial Public Class LVData
         End Sub
     End Class
     
-    Partial Public Class UCFunctionMapRow
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUCPartMapKeyNull() As Boolean
-            Return Me.IsNull(Me.tableUCFunctionMap.UCPartMapKeyColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUCPartMapKeyNull()
-            Me(Me.tableUCFunctionMap.UCPartMapKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUCFunctionKeyNull() As Boolean
-            Return Me.IsNull(Me.tableUCFunctionMap.UCFunctionKeyColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUCFunctionKeyNull()
-            Me(Me.tableUCFunctionMap.UCFunctionKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsPartNameNull() As Boolean
-            Return Me.IsNull(Me.tableUCFunctionMap.PartNameColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetPartNameNull()
-            Me(Me.tableUCFunctionMap.PartNameColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsNotesNull() As Boolean
-            Return Me.IsNull(Me.tableUCFunctionMap.NotesColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetNotesNull()
-            Me(Me.tableUCFunctionMap.NotesColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsActiveNull() As Boolean
-            Return Me.IsNull(Me.tableUCFunctionMap.ActiveColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetActiveNull()
-            Me(Me.tableUCFunctionMap.ActiveColumn) = Global.System.Convert.DBNull
-        End Sub
-    End Class
-    
     Partial Public Class TemplateDefinitionsRow
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -4302,75 +3610,15 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsTemplateTypeNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateDefinitions.TemplateTypeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetTemplateTypeNull()
-            Me(Me.tableTemplateDefinitions.TemplateTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDefaultIncludeNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateDefinitions.DefaultIncludeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDefaultIncludeNull()
-            Me(Me.tableTemplateDefinitions.DefaultIncludeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsbinTypeNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateDefinitions.binTypeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetbinTypeNull()
-            Me(Me.tableTemplateDefinitions.binTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsUpdatedNull() As Boolean
             Return Me.IsNull(Me.tableTemplateDefinitions.UpdatedColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdatedNull()
-            Me(Me.tableTemplateDefinitions.UpdatedColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUpdateTSNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateDefinitions.UpdateTSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdateTSNull()
-            Me(Me.tableTemplateDefinitions.UpdateTSColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsDocTypeNull() As Boolean
             Return Me.IsNull(Me.tableTemplateDefinitions.DocTypeColumn)
         End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDocTypeNull()
-            Me(Me.tableTemplateDefinitions.DocTypeColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -4438,84 +3686,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property OnDashboard() As String
-            Get
-                Return CType(Me(Me.tableDocTypeList.OnDashboardColumn),String)
-            End Get
-            Set
-                Me(Me.tableDocTypeList.OnDashboardColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property OpenVia() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocTypeList.OpenViaColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'OpenVia' in table 'DocTypeList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocTypeList.OpenViaColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property CheckCompliance() As Boolean
-            Get
-                Return CType(Me(Me.tableDocTypeList.CheckComplianceColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableDocTypeList.CheckComplianceColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ProjectDashboard() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocTypeList.ProjectDashboardColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ProjectDashboard' in table 'DocTypeList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocTypeList.ProjectDashboardColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NewFromDashboard() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocTypeList.NewFromDashboardColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'NewFromDashboard' in table 'DocTypeList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocTypeList.NewFromDashboardColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property PlanRoom() As Boolean
-            Get
-                Return CType(Me(Me.tableDocTypeList.PlanRoomColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableDocTypeList.PlanRoomColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property CloudSync() As Boolean
             Get
                 Return CType(Me(Me.tableDocTypeList.CloudSyncColumn),Boolean)
@@ -4549,32 +3719,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ParentType() As System.Guid
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocTypeList.ParentTypeColumn),Global.System.Guid)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ParentType' in table 'DocTypeList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocTypeList.ParentTypeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property UseItemRegister() As Boolean
-            Get
-                Return CType(Me(Me.tableDocTypeList.UseItemRegisterColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableDocTypeList.UseItemRegisterColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property UpdateTS() As Byte()
             Get
                 Try 
@@ -4587,171 +3731,6 @@ Partial Public Class LVData
                 Me(Me.tableDocTypeList.UpdateTSColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property EmailSubjID() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocTypeList.EmailSubjIDColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'EmailSubjID' in table 'DocTypeList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocTypeList.EmailSubjIDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DirectInboundMode() As String
-            Get
-                Return CType(Me(Me.tableDocTypeList.DirectInboundModeColumn),String)
-            End Get
-            Set
-                Me(Me.tableDocTypeList.DirectInboundModeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ItemAttachments() As Boolean
-            Get
-                Return CType(Me(Me.tableDocTypeList.ItemAttachmentsColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableDocTypeList.ItemAttachmentsColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property LimitWebRouting() As Boolean
-            Get
-                Return CType(Me(Me.tableDocTypeList.LimitWebRoutingColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableDocTypeList.LimitWebRoutingColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property MobileAttViaEml() As Boolean
-            Get
-                Return CType(Me(Me.tableDocTypeList.MobileAttViaEmlColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableDocTypeList.MobileAttViaEmlColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ProjectIsOptional() As Boolean
-            Get
-                Return CType(Me(Me.tableDocTypeList.ProjectIsOptionalColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableDocTypeList.ProjectIsOptionalColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property CreateFromParent() As Boolean
-            Get
-                Return CType(Me(Me.tableDocTypeList.CreateFromParentColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableDocTypeList.CreateFromParentColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsSiteNameNull() As Boolean
-            Return Me.IsNull(Me.tableDocTypeList.SiteNameColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetSiteNameNull()
-            Me(Me.tableDocTypeList.SiteNameColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsOpenViaNull() As Boolean
-            Return Me.IsNull(Me.tableDocTypeList.OpenViaColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetOpenViaNull()
-            Me(Me.tableDocTypeList.OpenViaColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsProjectDashboardNull() As Boolean
-            Return Me.IsNull(Me.tableDocTypeList.ProjectDashboardColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetProjectDashboardNull()
-            Me(Me.tableDocTypeList.ProjectDashboardColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsNewFromDashboardNull() As Boolean
-            Return Me.IsNull(Me.tableDocTypeList.NewFromDashboardColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetNewFromDashboardNull()
-            Me(Me.tableDocTypeList.NewFromDashboardColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsParentTypeNull() As Boolean
-            Return Me.IsNull(Me.tableDocTypeList.ParentTypeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetParentTypeNull()
-            Me(Me.tableDocTypeList.ParentTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUpdateTSNull() As Boolean
-            Return Me.IsNull(Me.tableDocTypeList.UpdateTSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdateTSNull()
-            Me(Me.tableDocTypeList.UpdateTSColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsEmailSubjIDNull() As Boolean
-            Return Me.IsNull(Me.tableDocTypeList.EmailSubjIDColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetEmailSubjIDNull()
-            Me(Me.tableDocTypeList.EmailSubjIDColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -4768,17 +3747,6 @@ Partial Public Class LVData
             MyBase.New(rb)
             Me.tableDocTypeSubcodes = CType(Me.Table,DocTypeSubcodesDataTable)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DocSubtypeKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableDocTypeSubcodes.DocSubtypeKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableDocTypeSubcodes.DocSubtypeKeyColumn) = value
-            End Set
-        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -4826,32 +3794,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NextSet() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocTypeSubcodes.NextSetColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'NextSet' in table 'DocTypeSubcodes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocTypeSubcodes.NextSetColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property CodeFlag() As Boolean
-            Get
-                Return CType(Me(Me.tableDocTypeSubcodes.CodeFlagColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableDocTypeSubcodes.CodeFlagColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Active() As Boolean
             Get
                 Return CType(Me(Me.tableDocTypeSubcodes.ActiveColumn),Boolean)
@@ -4860,18 +3802,6 @@ Partial Public Class LVData
                 Me(Me.tableDocTypeSubcodes.ActiveColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsNextSetNull() As Boolean
-            Return Me.IsNull(Me.tableDocTypeSubcodes.NextSetColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetNextSetNull()
-            Me(Me.tableDocTypeSubcodes.NextSetColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -4888,17 +3818,6 @@ Partial Public Class LVData
             MyBase.New(rb)
             Me.tableCodeList = CType(Me.Table,CodeListDataTable)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property CodeValueKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableCodeList.CodeValueKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableCodeList.CodeValueKeyColumn) = value
-            End Set
-        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -4947,45 +3866,6 @@ Partial Public Class LVData
                 Me(Me.tableCodeList.ActiveColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property OnAdd() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableCodeList.OnAddColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'OnAdd' in table 'CodeList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableCodeList.OnAddColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsActiveNull() As Boolean
-            Return Me.IsNull(Me.tableCodeList.ActiveColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetActiveNull()
-            Me(Me.tableCodeList.ActiveColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsOnAddNull() As Boolean
-            Return Me.IsNull(Me.tableCodeList.OnAddColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetOnAddNull()
-            Me(Me.tableCodeList.OnAddColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -5005,108 +3885,12 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property CodeSetKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableCodeSet.CodeSetKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableCodeSet.CodeSetKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property SetName() As String
             Get
                 Return CType(Me(Me.tableCodeSet.SetNameColumn),String)
             End Get
             Set
                 Me(Me.tableCodeSet.SetNameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property SetType() As String
-            Get
-                Return CType(Me(Me.tableCodeSet.SetTypeColumn),String)
-            End Get
-            Set
-                Me(Me.tableCodeSet.SetTypeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ShowName() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableCodeSet.ShowNameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShowName' in table 'CodeSet' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableCodeSet.ShowNameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property CodeFlagLabel() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableCodeSet.CodeFlagLabelColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodeFlagLabel' in table 'CodeSet' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableCodeSet.CodeFlagLabelColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AllowEdit() As Boolean
-            Get
-                Return CType(Me(Me.tableCodeSet.AllowEditColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableCodeSet.AllowEditColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AllowAdd() As Boolean
-            Get
-                Return CType(Me(Me.tableCodeSet.AllowAddColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableCodeSet.AllowAddColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AllowNextSet() As Boolean
-            Get
-                Return CType(Me(Me.tableCodeSet.AllowNextSetColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableCodeSet.AllowNextSetColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property CodeSize() As Short
-            Get
-                Return CType(Me(Me.tableCodeSet.CodeSizeColumn),Short)
-            End Get
-            Set
-                Me(Me.tableCodeSet.CodeSizeColumn) = value
             End Set
         End Property
         
@@ -5124,42 +3908,6 @@ Partial Public Class LVData
                 Me(Me.tableCodeSet.UpdateTSColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsShowNameNull() As Boolean
-            Return Me.IsNull(Me.tableCodeSet.ShowNameColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetShowNameNull()
-            Me(Me.tableCodeSet.ShowNameColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsCodeFlagLabelNull() As Boolean
-            Return Me.IsNull(Me.tableCodeSet.CodeFlagLabelColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetCodeFlagLabelNull()
-            Me(Me.tableCodeSet.CodeFlagLabelColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUpdateTSNull() As Boolean
-            Return Me.IsNull(Me.tableCodeSet.UpdateTSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdateTSNull()
-            Me(Me.tableCodeSet.UpdateTSColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -5281,90 +4029,6 @@ Partial Public Class LVData
                 Me(Me.tableAuditData.NewValueColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsTableIDNull() As Boolean
-            Return Me.IsNull(Me.tableAuditData.TableIDColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetTableIDNull()
-            Me(Me.tableAuditData.TableIDColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsColIDNull() As Boolean
-            Return Me.IsNull(Me.tableAuditData.ColIDColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetColIDNull()
-            Me(Me.tableAuditData.ColIDColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsKeyValueNull() As Boolean
-            Return Me.IsNull(Me.tableAuditData.KeyValueColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetKeyValueNull()
-            Me(Me.tableAuditData.KeyValueColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUserKeyNull() As Boolean
-            Return Me.IsNull(Me.tableAuditData.UserKeyColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUserKeyNull()
-            Me(Me.tableAuditData.UserKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsChangeWhenNull() As Boolean
-            Return Me.IsNull(Me.tableAuditData.ChangeWhenColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetChangeWhenNull()
-            Me(Me.tableAuditData.ChangeWhenColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsPriorValueNull() As Boolean
-            Return Me.IsNull(Me.tableAuditData.PriorValueColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetPriorValueNull()
-            Me(Me.tableAuditData.PriorValueColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsNewValueNull() As Boolean
-            Return Me.IsNull(Me.tableAuditData.NewValueColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetNewValueNull()
-            Me(Me.tableAuditData.NewValueColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -5395,17 +4059,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property UserLoginName() As String
-            Get
-                Return CType(Me(Me.tableCurrentUser.UserLoginNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableCurrentUser.UserLoginNameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property FullName() As String
             Get
                 Return CType(Me(Me.tableCurrentUser.FullNameColumn),String)
@@ -5429,126 +4082,6 @@ Partial Public Class LVData
                 Me(Me.tableCurrentUser.emailColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property SolomonUser() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableCurrentUser.SolomonUserColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SolomonUser' in table 'CurrentUser' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableCurrentUser.SolomonUserColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property MasterSession() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableCurrentUser.MasterSessionColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'MasterSession' in table 'CurrentUser' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableCurrentUser.MasterSessionColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property PDSKey() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableCurrentUser.PDSKeyColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PDSKey' in table 'CurrentUser' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableCurrentUser.PDSKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property IsDSProtected() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableCurrentUser.IsDSProtectedColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'IsDSProtected' in table 'CurrentUser' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableCurrentUser.IsDSProtectedColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsemailNull() As Boolean
-            Return Me.IsNull(Me.tableCurrentUser.emailColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetemailNull()
-            Me(Me.tableCurrentUser.emailColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsSolomonUserNull() As Boolean
-            Return Me.IsNull(Me.tableCurrentUser.SolomonUserColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetSolomonUserNull()
-            Me(Me.tableCurrentUser.SolomonUserColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsMasterSessionNull() As Boolean
-            Return Me.IsNull(Me.tableCurrentUser.MasterSessionColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetMasterSessionNull()
-            Me(Me.tableCurrentUser.MasterSessionColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsPDSKeyNull() As Boolean
-            Return Me.IsNull(Me.tableCurrentUser.PDSKeyColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetPDSKeyNull()
-            Me(Me.tableCurrentUser.PDSKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsIsDSProtectedNull() As Boolean
-            Return Me.IsNull(Me.tableCurrentUser.IsDSProtectedColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetIsDSProtectedNull()
-            Me(Me.tableCurrentUser.IsDSProtectedColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -5605,21 +4138,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ResultType() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableRuleList.ResultTypeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ResultType' in table 'RuleList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRuleList.ResultTypeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Description() As String
             Get
                 Try 
@@ -5632,62 +4150,6 @@ Partial Public Class LVData
                 Me(Me.tableRuleList.DescriptionColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsFilterInfoNull() As Boolean
-            Return Me.IsNull(Me.tableRuleList.FilterInfoColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetFilterInfoNull()
-            Me(Me.tableRuleList.FilterInfoColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsResultTypeNull() As Boolean
-            Return Me.IsNull(Me.tableRuleList.ResultTypeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetResultTypeNull()
-            Me(Me.tableRuleList.ResultTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDescriptionNull() As Boolean
-            Return Me.IsNull(Me.tableRuleList.DescriptionColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDescriptionNull()
-            Me(Me.tableRuleList.DescriptionColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function GetRuleItemsRows() As RuleItemsRow()
-            If (Me.Table.ChildRelations("RuleListRuleItems") Is Nothing) Then
-                Return New RuleItemsRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("RuleListRuleItems")),RuleItemsRow())
-            End If
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function GetRuleItemValidationRows() As RuleItemValidationRow()
-            If (Me.Table.ChildRelations("RuleList_RuleItemValidation") Is Nothing) Then
-                Return New RuleItemValidationRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("RuleList_RuleItemValidation")),RuleItemValidationRow())
-            End If
-        End Function
     End Class
     
     '''<summary>
@@ -5707,56 +4169,12 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property RuleItemKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableRuleItems.RuleItemKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableRuleItems.RuleItemKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property RuleKey() As System.Guid
             Get
                 Return CType(Me(Me.tableRuleItems.RuleKeyColumn),Global.System.Guid)
             End Get
             Set
                 Me(Me.tableRuleItems.RuleKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property IsDistributed() As Boolean
-            Get
-                Return CType(Me(Me.tableRuleItems.IsDistributedColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableRuleItems.IsDistributedColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Immutable() As Boolean
-            Get
-                Return CType(Me(Me.tableRuleItems.ImmutableColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableRuleItems.ImmutableColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property TestValue() As String
-            Get
-                Return CType(Me(Me.tableRuleItems.TestValueColumn),String)
-            End Get
-            Set
-                Me(Me.tableRuleItems.TestValueColumn) = value
             End Set
         End Property
         
@@ -5772,36 +4190,6 @@ Partial Public Class LVData
             End Get
             Set
                 Me(Me.tableRuleItems.FilterValueColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ResultValue() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableRuleItems.ResultValueColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ResultValue' in table 'RuleItems' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRuleItems.ResultValueColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Purpose() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableRuleItems.PurposeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Purpose' in table 'RuleItems' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRuleItems.PurposeColumn) = value
             End Set
         End Property
         
@@ -5834,87 +4222,6 @@ Partial Public Class LVData
                 Me(Me.tableRuleItems.WeightColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsFilterValueNull() As Boolean
-            Return Me.IsNull(Me.tableRuleItems.FilterValueColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetFilterValueNull()
-            Me(Me.tableRuleItems.FilterValueColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsResultValueNull() As Boolean
-            Return Me.IsNull(Me.tableRuleItems.ResultValueColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetResultValueNull()
-            Me(Me.tableRuleItems.ResultValueColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsPurposeNull() As Boolean
-            Return Me.IsNull(Me.tableRuleItems.PurposeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetPurposeNull()
-            Me(Me.tableRuleItems.PurposeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUpdateTSNull() As Boolean
-            Return Me.IsNull(Me.tableRuleItems.UpdateTSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdateTSNull()
-            Me(Me.tableRuleItems.UpdateTSColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsWeightNull() As Boolean
-            Return Me.IsNull(Me.tableRuleItems.WeightColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetWeightNull()
-            Me(Me.tableRuleItems.WeightColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property RuleListRow() As RuleListRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("RuleListRuleItems")),RuleListRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("RuleListRuleItems"))
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function GetRuleItemValidationIssueRows() As RuleItemValidationIssueRow()
-            If (Me.Table.ChildRelations("RuleItemValidationIssues") Is Nothing) Then
-                Return New RuleItemValidationIssueRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("RuleItemValidationIssues")),RuleItemValidationIssueRow())
-            End If
-        End Function
     End Class
     
     '''<summary>
@@ -5931,17 +4238,6 @@ Partial Public Class LVData
             MyBase.New(rb)
             Me.tableComplianceTypeList = CType(Me.Table,ComplianceTypeListDataTable)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ComplianceTypeKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableComplianceTypeList.ComplianceTypeKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableComplianceTypeList.ComplianceTypeKeyColumn) = value
-            End Set
-        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -5967,69 +4263,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property LeadDays() As Short
-            Get
-                Return CType(Me(Me.tableComplianceTypeList.LeadDaysColumn),Short)
-            End Get
-            Set
-                Me(Me.tableComplianceTypeList.LeadDaysColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property PayPercent() As Short
-            Get
-                Try 
-                    Return CType(Me(Me.tableComplianceTypeList.PayPercentColumn),Short)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PayPercent' in table 'ComplianceTypeList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableComplianceTypeList.PayPercentColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property WorkflowScript() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableComplianceTypeList.WorkflowScriptColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'WorkflowScript' in table 'ComplianceTypeList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableComplianceTypeList.WorkflowScriptColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AutoControl() As Boolean
-            Get
-                Return CType(Me(Me.tableComplianceTypeList.AutoControlColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableComplianceTypeList.AutoControlColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property PayControl() As Boolean
-            Get
-                Return CType(Me(Me.tableComplianceTypeList.PayControlColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableComplianceTypeList.PayControlColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Alert() As Boolean
             Get
                 Return CType(Me(Me.tableComplianceTypeList.AlertColumn),Boolean)
@@ -6041,133 +4274,12 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AllowDescription() As Boolean
-            Get
-                Return CType(Me(Me.tableComplianceTypeList.AllowDescriptionColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableComplianceTypeList.AllowDescriptionColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AllowCarrier() As Boolean
-            Get
-                Return CType(Me(Me.tableComplianceTypeList.AllowCarrierColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableComplianceTypeList.AllowCarrierColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AllowProof() As Boolean
-            Get
-                Return CType(Me(Me.tableComplianceTypeList.AllowProofColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableComplianceTypeList.AllowProofColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AllowAmount() As Boolean
-            Get
-                Return CType(Me(Me.tableComplianceTypeList.AllowAmountColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableComplianceTypeList.AllowAmountColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AllowEffective() As Boolean
-            Get
-                Return CType(Me(Me.tableComplianceTypeList.AllowEffectiveColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableComplianceTypeList.AllowEffectiveColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AllowExpiration() As Boolean
-            Get
-                Return CType(Me(Me.tableComplianceTypeList.AllowExpirationColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableComplianceTypeList.AllowExpirationColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AllowLeadDays() As Boolean
-            Get
-                Return CType(Me(Me.tableComplianceTypeList.AllowLeadDaysColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableComplianceTypeList.AllowLeadDaysColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AllowRecurs() As Boolean
-            Get
-                Return CType(Me(Me.tableComplianceTypeList.AllowRecursColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableComplianceTypeList.AllowRecursColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property AllowMultiple() As Boolean
             Get
                 Return CType(Me(Me.tableComplianceTypeList.AllowMultipleColumn),Boolean)
             End Get
             Set
                 Me(Me.tableComplianceTypeList.AllowMultipleColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property VendorCanCover() As Boolean
-            Get
-                Return CType(Me(Me.tableComplianceTypeList.VendorCanCoverColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableComplianceTypeList.VendorCanCoverColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property PeerCanCover() As Boolean
-            Get
-                Return CType(Me(Me.tableComplianceTypeList.PeerCanCoverColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableComplianceTypeList.PeerCanCoverColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property CheckAmount() As Boolean
-            Get
-                Return CType(Me(Me.tableComplianceTypeList.CheckAmountColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableComplianceTypeList.CheckAmountColumn) = value
             End Set
         End Property
         
@@ -6196,84 +4308,6 @@ Partial Public Class LVData
                 Me(Me.tableComplianceTypeList.UpdateTSColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property HasCommitmentMaps() As Boolean
-            Get
-                Return CType(Me(Me.tableComplianceTypeList.HasCommitmentMapsColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableComplianceTypeList.HasCommitmentMapsColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property HasVendorMaps() As Boolean
-            Get
-                Return CType(Me(Me.tableComplianceTypeList.HasVendorMapsColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableComplianceTypeList.HasVendorMapsColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsPayPercentNull() As Boolean
-            Return Me.IsNull(Me.tableComplianceTypeList.PayPercentColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetPayPercentNull()
-            Me(Me.tableComplianceTypeList.PayPercentColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsWorkflowScriptNull() As Boolean
-            Return Me.IsNull(Me.tableComplianceTypeList.WorkflowScriptColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetWorkflowScriptNull()
-            Me(Me.tableComplianceTypeList.WorkflowScriptColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUpdateTSNull() As Boolean
-            Return Me.IsNull(Me.tableComplianceTypeList.UpdateTSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdateTSNull()
-            Me(Me.tableComplianceTypeList.UpdateTSColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function GetComplianceTypeMapRows() As ComplianceTypeMapRow()
-            If (Me.Table.ChildRelations("FK_ComplianceTypeList_ComplianceTypeMap") Is Nothing) Then
-                Return New ComplianceTypeMapRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_ComplianceTypeList_ComplianceTypeMap")),ComplianceTypeMapRow())
-            End If
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function GetComplianceMapInfoRows() As ComplianceMapInfoRow()
-            If (Me.Table.ChildRelations("ComplianceTypeMapInfo") Is Nothing) Then
-                Return New ComplianceMapInfoRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("ComplianceTypeMapInfo")),ComplianceMapInfoRow())
-            End If
-        End Function
     End Class
     
     '''<summary>
@@ -6293,38 +4327,12 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property RouteKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableRouteListMaster.RouteKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableRouteListMaster.RouteKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property RouteName() As String
             Get
                 Return CType(Me(Me.tableRouteListMaster.RouteNameColumn),String)
             End Get
             Set
                 Me(Me.tableRouteListMaster.RouteNameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Purpose() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableRouteListMaster.PurposeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Purpose' in table 'RouteListMaster' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRouteListMaster.PurposeColumn) = value
             End Set
         End Property
         
@@ -6368,62 +4376,6 @@ Partial Public Class LVData
                 Me(Me.tableRouteListMaster.UseCountColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsPurposeNull() As Boolean
-            Return Me.IsNull(Me.tableRouteListMaster.PurposeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetPurposeNull()
-            Me(Me.tableRouteListMaster.PurposeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUpdateTSNull() As Boolean
-            Return Me.IsNull(Me.tableRouteListMaster.UpdateTSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdateTSNull()
-            Me(Me.tableRouteListMaster.UpdateTSColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUseCountNull() As Boolean
-            Return Me.IsNull(Me.tableRouteListMaster.UseCountColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUseCountNull()
-            Me(Me.tableRouteListMaster.UseCountColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function GetRouteListDetailRows() As RouteListDetailRow()
-            If (Me.Table.ChildRelations("RouteListMasterDetail") Is Nothing) Then
-                Return New RouteListDetailRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("RouteListMasterDetail")),RouteListDetailRow())
-            End If
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function GetRouteRuleListRows() As RouteRuleListRow()
-            If (Me.Table.ChildRelations("RouteListMasterRule") Is Nothing) Then
-                Return New RouteRuleListRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("RouteListMasterRule")),RouteRuleListRow())
-            End If
-        End Function
     End Class
     
     Partial Public Class RouteListDetailRow
@@ -6434,50 +4386,6 @@ Partial Public Class LVData
             MyBase.New(rb)
             Me.tableRouteListDetail = CType(Me.Table,RouteListDetailDataTable)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property RouteListKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableRouteListDetail.RouteListKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableRouteListDetail.RouteListKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property RouteKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableRouteListDetail.RouteKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableRouteListDetail.RouteKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property SeqNo() As Short
-            Get
-                Return CType(Me(Me.tableRouteListDetail.SeqNoColumn),Short)
-            End Get
-            Set
-                Me(Me.tableRouteListDetail.SeqNoColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property GroupNo() As Short
-            Get
-                Return CType(Me(Me.tableRouteListDetail.GroupNoColumn),Short)
-            End Get
-            Set
-                Me(Me.tableRouteListDetail.GroupNoColumn) = value
-            End Set
-        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -6522,62 +4430,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DefaultStatus() As String
-            Get
-                Return CType(Me(Me.tableRouteListDetail.DefaultStatusColumn),String)
-            End Get
-            Set
-                Me(Me.tableRouteListDetail.DefaultStatusColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DefaultVia() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableRouteListDetail.DefaultViaColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'DefaultVia' in table 'RouteListDetail' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRouteListDetail.DefaultViaColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DueInDays() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableRouteListDetail.DueInDaysColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'DueInDays' in table 'RouteListDetail' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRouteListDetail.DueInDaysColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DefaultNote() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableRouteListDetail.DefaultNoteColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'DefaultNote' in table 'RouteListDetail' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRouteListDetail.DefaultNoteColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Description() As String
             Get
                 Try 
@@ -6593,76 +4445,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property WorkflowScript() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableRouteListDetail.WorkflowScriptColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'WorkflowScript' in table 'RouteListDetail' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRouteListDetail.WorkflowScriptColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property SendAlerts() As Boolean
-            Get
-                Return CType(Me(Me.tableRouteListDetail.SendAlertsColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableRouteListDetail.SendAlertsColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property UseTransmittal() As Boolean
-            Get
-                Return CType(Me(Me.tableRouteListDetail.UseTransmittalColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableRouteListDetail.UseTransmittalColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AtSourceContact() As Boolean
-            Get
-                Return CType(Me(Me.tableRouteListDetail.AtSourceContactColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableRouteListDetail.AtSourceContactColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property NoRepeats() As Short
-            Get
-                Return CType(Me(Me.tableRouteListDetail.NoRepeatsColumn),Short)
-            End Get
-            Set
-                Me(Me.tableRouteListDetail.NoRepeatsColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property SetEmailFrom() As Boolean
-            Get
-                Return CType(Me(Me.tableRouteListDetail.SetEmailFromColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableRouteListDetail.SetEmailFromColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property UpdateTS() As Byte()
             Get
                 Try 
@@ -6673,128 +4455,6 @@ Partial Public Class LVData
             End Get
             Set
                 Me(Me.tableRouteListDetail.UpdateTSColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property RType() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableRouteListDetail.RTypeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'RType' in table 'RouteListDetail' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRouteListDetail.RTypeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUserKeyNull() As Boolean
-            Return Me.IsNull(Me.tableRouteListDetail.UserKeyColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUserKeyNull()
-            Me(Me.tableRouteListDetail.UserKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUCRoleKeyNull() As Boolean
-            Return Me.IsNull(Me.tableRouteListDetail.UCRoleKeyColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUCRoleKeyNull()
-            Me(Me.tableRouteListDetail.UCRoleKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDefaultViaNull() As Boolean
-            Return Me.IsNull(Me.tableRouteListDetail.DefaultViaColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDefaultViaNull()
-            Me(Me.tableRouteListDetail.DefaultViaColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDueInDaysNull() As Boolean
-            Return Me.IsNull(Me.tableRouteListDetail.DueInDaysColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDueInDaysNull()
-            Me(Me.tableRouteListDetail.DueInDaysColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDefaultNoteNull() As Boolean
-            Return Me.IsNull(Me.tableRouteListDetail.DefaultNoteColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDefaultNoteNull()
-            Me(Me.tableRouteListDetail.DefaultNoteColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDescriptionNull() As Boolean
-            Return Me.IsNull(Me.tableRouteListDetail.DescriptionColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDescriptionNull()
-            Me(Me.tableRouteListDetail.DescriptionColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsWorkflowScriptNull() As Boolean
-            Return Me.IsNull(Me.tableRouteListDetail.WorkflowScriptColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetWorkflowScriptNull()
-            Me(Me.tableRouteListDetail.WorkflowScriptColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUpdateTSNull() As Boolean
-            Return Me.IsNull(Me.tableRouteListDetail.UpdateTSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdateTSNull()
-            Me(Me.tableRouteListDetail.UpdateTSColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property RouteListMasterRow() As RouteListMasterRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("RouteListMasterDetail")),RouteListMasterRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("RouteListMasterDetail"))
             End Set
         End Property
     End Class
@@ -6828,17 +4488,6 @@ Partial Public Class LVData
             End Get
             Set
                 Me(Me.tableTemplateList.DocReferenceColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property SeqData() As Short
-            Get
-                Return CType(Me(Me.tableTemplateList.SeqDataColumn),Short)
-            End Get
-            Set
-                Me(Me.tableTemplateList.SeqDataColumn) = value
             End Set
         End Property
         
@@ -6889,32 +4538,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DefaultInclude() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableTemplateList.DefaultIncludeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'DefaultInclude' in table 'TemplateList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTemplateList.DefaultIncludeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property HasBookmarks() As Boolean
-            Get
-                Return CType(Me(Me.tableTemplateList.HasBookmarksColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableTemplateList.HasBookmarksColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property ESign() As Boolean
             Get
                 Return CType(Me(Me.tableTemplateList.ESignColumn),Boolean)
@@ -6956,30 +4579,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDescriptionNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateList.DescriptionColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDescriptionNull()
-            Me(Me.tableTemplateList.DescriptionColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsCustomerIDNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateList.CustomerIDColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetCustomerIDNull()
-            Me(Me.tableTemplateList.CustomerIDColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsDocReferenceNull() As Boolean
             Return Me.IsNull(Me.tableTemplateList.DocReferenceColumn)
         End Function
@@ -6992,75 +4591,15 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsTemplateTypeNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateList.TemplateTypeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetTemplateTypeNull()
-            Me(Me.tableTemplateList.TemplateTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsSubtypeNull() As Boolean
             Return Me.IsNull(Me.tableTemplateList.SubtypeColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetSubtypeNull()
-            Me(Me.tableTemplateList.SubtypeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsProjectSubtypeNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateList.ProjectSubtypeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetProjectSubtypeNull()
-            Me(Me.tableTemplateList.ProjectSubtypeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDefaultIncludeNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateList.DefaultIncludeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDefaultIncludeNull()
-            Me(Me.tableTemplateList.DefaultIncludeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsbinTypeNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateList.binTypeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetbinTypeNull()
-            Me(Me.tableTemplateList.binTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsUpdatedNull() As Boolean
             Return Me.IsNull(Me.tableTemplateList.UpdatedColumn)
         End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdatedNull()
-            Me(Me.tableTemplateList.UpdatedColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -7103,45 +4642,6 @@ Partial Public Class LVData
                 Me(Me.tableRouteStatusList.DescriptColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property OnAdd() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableRouteStatusList.OnAddColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'OnAdd' in table 'RouteStatusList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRouteStatusList.OnAddColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDescriptNull() As Boolean
-            Return Me.IsNull(Me.tableRouteStatusList.DescriptColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDescriptNull()
-            Me(Me.tableRouteStatusList.DescriptColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsOnAddNull() As Boolean
-            Return Me.IsNull(Me.tableRouteStatusList.OnAddColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetOnAddNull()
-            Me(Me.tableRouteStatusList.OnAddColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -7158,17 +4658,6 @@ Partial Public Class LVData
             MyBase.New(rb)
             Me.tableDocReferenceList = CType(Me.Table,DocReferenceListDataTable)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DocReferenceKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableDocReferenceList.DocReferenceKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableDocReferenceList.DocReferenceKeyColumn) = value
-            End Set
-        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -7208,21 +4697,6 @@ Partial Public Class LVData
             End Get
             Set
                 Me(Me.tableDocReferenceList.FutureColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Rollup() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocReferenceList.RollupColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rollup' in table 'DocReferenceList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocReferenceList.RollupColumn) = value
             End Set
         End Property
         
@@ -7269,63 +4743,9 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDocTypeKeyNull() As Boolean
-            Return Me.IsNull(Me.tableDocReferenceList.DocTypeKeyColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDocTypeKeyNull()
-            Me(Me.tableDocReferenceList.DocTypeKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsFutureNull() As Boolean
-            Return Me.IsNull(Me.tableDocReferenceList.FutureColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetFutureNull()
-            Me(Me.tableDocReferenceList.FutureColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsRollupNull() As Boolean
-            Return Me.IsNull(Me.tableDocReferenceList.RollupColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetRollupNull()
-            Me(Me.tableDocReferenceList.RollupColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUpdateTSNull() As Boolean
-            Return Me.IsNull(Me.tableDocReferenceList.UpdateTSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdateTSNull()
-            Me(Me.tableDocReferenceList.UpdateTSColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsDocTypeNull() As Boolean
             Return Me.IsNull(Me.tableDocReferenceList.DocTypeColumn)
         End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDocTypeNull()
-            Me(Me.tableDocReferenceList.DocTypeColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -7345,53 +4765,12 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property UniReferenceKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableUniReferenceList.UniReferenceKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableUniReferenceList.UniReferenceKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Description() As String
             Get
                 Return CType(Me(Me.tableUniReferenceList.DescriptionColumn),String)
             End Get
             Set
                 Me(Me.tableUniReferenceList.DescriptionColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DivCode() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUniReferenceList.DivCodeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'DivCode' in table 'UniReferenceList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUniReferenceList.DivCodeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Rollup() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUniReferenceList.RollupColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rollup' in table 'UniReferenceList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUniReferenceList.RollupColumn) = value
             End Set
         End Property
         
@@ -7420,42 +4799,6 @@ Partial Public Class LVData
                 Me(Me.tableUniReferenceList.UpdateTSColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDivCodeNull() As Boolean
-            Return Me.IsNull(Me.tableUniReferenceList.DivCodeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDivCodeNull()
-            Me(Me.tableUniReferenceList.DivCodeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsRollupNull() As Boolean
-            Return Me.IsNull(Me.tableUniReferenceList.RollupColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetRollupNull()
-            Me(Me.tableUniReferenceList.RollupColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUpdateTSNull() As Boolean
-            Return Me.IsNull(Me.tableUniReferenceList.UpdateTSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdateTSNull()
-            Me(Me.tableUniReferenceList.UpdateTSColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -7475,17 +4818,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DocDateTypeKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableDocDateTypeList.DocDateTypeKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableDocDateTypeList.DocDateTypeKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property DocTypeKey() As System.Guid
             Get
                 Try 
@@ -7501,56 +4833,12 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DocDateName() As String
-            Get
-                Return CType(Me(Me.tableDocDateTypeList.DocDateNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableDocDateTypeList.DocDateNameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Sequence() As Short
             Get
                 Return CType(Me(Me.tableDocDateTypeList.SequenceColumn),Short)
             End Get
             Set
                 Me(Me.tableDocDateTypeList.SequenceColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property IncludeStart() As Boolean
-            Get
-                Return CType(Me(Me.tableDocDateTypeList.IncludeStartColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableDocDateTypeList.IncludeStartColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property IncludeFinish() As Boolean
-            Get
-                Return CType(Me(Me.tableDocDateTypeList.IncludeFinishColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableDocDateTypeList.IncludeFinishColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property IsRequired() As Boolean
-            Get
-                Return CType(Me(Me.tableDocDateTypeList.IsRequiredColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableDocDateTypeList.IsRequiredColumn) = value
             End Set
         End Property
         
@@ -7590,57 +4878,6 @@ Partial Public Class LVData
                 Me(Me.tableDocDateTypeList.UpdateTSColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property InUse() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocDateTypeList.InUseColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'InUse' in table 'DocDateTypeList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocDateTypeList.InUseColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDocTypeKeyNull() As Boolean
-            Return Me.IsNull(Me.tableDocDateTypeList.DocTypeKeyColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDocTypeKeyNull()
-            Me(Me.tableDocDateTypeList.DocTypeKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUpdateTSNull() As Boolean
-            Return Me.IsNull(Me.tableDocDateTypeList.UpdateTSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdateTSNull()
-            Me(Me.tableDocDateTypeList.UpdateTSColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsInUseNull() As Boolean
-            Return Me.IsNull(Me.tableDocDateTypeList.InUseColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetInUseNull()
-            Me(Me.tableDocDateTypeList.InUseColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -7660,17 +4897,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property UsePhone() As Short
-            Get
-                Return CType(Me(Me.tableUsePhone.UsePhoneColumn),Short)
-            End Get
-            Set
-                Me(Me.tableUsePhone.UsePhoneColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Descript() As String
             Get
                 Try 
@@ -7683,18 +4909,6 @@ Partial Public Class LVData
                 Me(Me.tableUsePhone.DescriptColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDescriptNull() As Boolean
-            Return Me.IsNull(Me.tableUsePhone.DescriptColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDescriptNull()
-            Me(Me.tableUsePhone.DescriptColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -7753,45 +4967,6 @@ Partial Public Class LVData
                 Me(Me.tablePayControlList.DescriptColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property OnAdd() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tablePayControlList.OnAddColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'OnAdd' in table 'PayControlList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePayControlList.OnAddColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDescriptNull() As Boolean
-            Return Me.IsNull(Me.tablePayControlList.DescriptColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDescriptNull()
-            Me(Me.tablePayControlList.DescriptColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsOnAddNull() As Boolean
-            Return Me.IsNull(Me.tablePayControlList.OnAddColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetOnAddNull()
-            Me(Me.tablePayControlList.OnAddColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -7808,17 +4983,6 @@ Partial Public Class LVData
             MyBase.New(rb)
             Me.tableUCModuleList = CType(Me.Table,UCModuleListDataTable)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property UCModule() As String
-            Get
-                Return CType(Me(Me.tableUCModuleList.UCModuleColumn),String)
-            End Get
-            Set
-                Me(Me.tableUCModuleList.UCModuleColumn) = value
-            End Set
-        End Property
     End Class
     
     '''<summary>
@@ -7838,84 +5002,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property UCFunctionKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableUCFunction.UCFunctionKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableUCFunction.UCFunctionKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property UCModule() As String
-            Get
-                Return CType(Me(Me.tableUCFunction.UCModuleColumn),String)
-            End Get
-            Set
-                Me(Me.tableUCFunction.UCModuleColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property UCName() As String
-            Get
-                Return CType(Me(Me.tableUCFunction.UCNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableUCFunction.UCNameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property PermitMask() As Short
-            Get
-                Try 
-                    Return CType(Me(Me.tableUCFunction.PermitMaskColumn),Short)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PermitMask' in table 'UCFunction' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUCFunction.PermitMaskColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property P1Name() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUCFunction.P1NameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'P1Name' in table 'UCFunction' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUCFunction.P1NameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property P5Name() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUCFunction.P5NameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'P5Name' in table 'UCFunction' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUCFunction.P5NameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Description() As String
             Get
                 Try 
@@ -7928,54 +5014,6 @@ Partial Public Class LVData
                 Me(Me.tableUCFunction.DescriptionColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsPermitMaskNull() As Boolean
-            Return Me.IsNull(Me.tableUCFunction.PermitMaskColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetPermitMaskNull()
-            Me(Me.tableUCFunction.PermitMaskColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsP1NameNull() As Boolean
-            Return Me.IsNull(Me.tableUCFunction.P1NameColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetP1NameNull()
-            Me(Me.tableUCFunction.P1NameColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsP5NameNull() As Boolean
-            Return Me.IsNull(Me.tableUCFunction.P5NameColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetP5NameNull()
-            Me(Me.tableUCFunction.P5NameColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDescriptionNull() As Boolean
-            Return Me.IsNull(Me.tableUCFunction.DescriptionColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDescriptionNull()
-            Me(Me.tableUCFunction.DescriptionColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     Partial Public Class AlertTypeRow
@@ -7989,45 +5027,12 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AlertTypeKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableAlertType.AlertTypeKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableAlertType.AlertTypeKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property AlertName() As String
-            Get
-                Return CType(Me(Me.tableAlertType.AlertNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableAlertType.AlertNameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Recurs() As String
             Get
                 Return CType(Me(Me.tableAlertType.RecursColumn),String)
             End Get
             Set
                 Me(Me.tableAlertType.RecursColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property LeadTime() As Short
-            Get
-                Return CType(Me(Me.tableAlertType.LeadTimeColumn),Short)
-            End Get
-            Set
-                Me(Me.tableAlertType.LeadTimeColumn) = value
             End Set
         End Property
         
@@ -8044,32 +5049,6 @@ Partial Public Class LVData
     End Class
     
     Partial Public Class CompanyDivisionListRow
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property csWhen() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableCompanyDivisionList.csWhenColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'csWhen' in table 'CompanyDivisionList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableCompanyDivisionList.csWhenColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property IsPrimary() As Boolean
-            Get
-                Return CType(Me(Me.tableCompanyDivisionList.IsPrimaryColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableCompanyDivisionList.IsPrimaryColumn) = value
-            End Set
-        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -8096,306 +5075,6 @@ Partial Public Class LVData
                 Me(Me.tableCompanyDivisionList.UpdateTSColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsEMailNull() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.EMailColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetEMailNull()
-            Me(Me.tableCompanyDivisionList.EMailColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsWebsiteNull() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.WebsiteColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetWebsiteNull()
-            Me(Me.tableCompanyDivisionList.WebsiteColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsLogoNull() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.LogoColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetLogoNull()
-            Me(Me.tableCompanyDivisionList.LogoColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsHeaderNull() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.HeaderColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetHeaderNull()
-            Me(Me.tableCompanyDivisionList.HeaderColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsFooterNull() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.FooterColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetFooterNull()
-            Me(Me.tableCompanyDivisionList.FooterColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IscsAmountNull() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.csAmountColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetcsAmountNull()
-            Me(Me.tableCompanyDivisionList.csAmountColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IscsValueNull() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.csValueColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetcsValueNull()
-            Me(Me.tableCompanyDivisionList.csValueColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IscsQtyNull() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.csQtyColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetcsQtyNull()
-            Me(Me.tableCompanyDivisionList.csQtyColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IscsNumberNull() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.csNumberColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetcsNumberNull()
-            Me(Me.tableCompanyDivisionList.csNumberColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IscsNoteNull() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.csNoteColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetcsNoteNull()
-            Me(Me.tableCompanyDivisionList.csNoteColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IscsCodeNull() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.csCodeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetcsCodeNull()
-            Me(Me.tableCompanyDivisionList.csCodeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IscsString016Null() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.csString016Column)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetcsString016Null()
-            Me(Me.tableCompanyDivisionList.csString016Column) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IscsString030Null() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.csString030Column)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetcsString030Null()
-            Me(Me.tableCompanyDivisionList.csString030Column) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IscsString040Null() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.csString040Column)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetcsString040Null()
-            Me(Me.tableCompanyDivisionList.csString040Column) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IscsString050Null() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.csString050Column)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetcsString050Null()
-            Me(Me.tableCompanyDivisionList.csString050Column) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IscsString060Null() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.csString060Column)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetcsString060Null()
-            Me(Me.tableCompanyDivisionList.csString060Column) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IscsString080Null() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.csString080Column)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetcsString080Null()
-            Me(Me.tableCompanyDivisionList.csString080Column) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IscsString100Null() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.csString100Column)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetcsString100Null()
-            Me(Me.tableCompanyDivisionList.csString100Column) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IscsString120Null() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.csString120Column)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetcsString120Null()
-            Me(Me.tableCompanyDivisionList.csString120Column) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IscsString240Null() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.csString240Column)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetcsString240Null()
-            Me(Me.tableCompanyDivisionList.csString240Column) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IscsContactKeyNull() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.csContactKeyColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetcsContactKeyNull()
-            Me(Me.tableCompanyDivisionList.csContactKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IscsKeyNull() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.csKeyColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetcsKeyNull()
-            Me(Me.tableCompanyDivisionList.csKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IscsDateNull() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.csDateColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetcsDateNull()
-            Me(Me.tableCompanyDivisionList.csDateColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IscsWhenNull() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.csWhenColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetcsWhenNull()
-            Me(Me.tableCompanyDivisionList.csWhenColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUpdateTSNull() As Boolean
-            Return Me.IsNull(Me.tableCompanyDivisionList.UpdateTSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdateTSNull()
-            Me(Me.tableCompanyDivisionList.UpdateTSColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -8415,86 +5094,12 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property WBPartKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableWBPartList.WBPartKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableWBPartList.WBPartKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property WBPart() As String
-            Get
-                Return CType(Me(Me.tableWBPartList.WBPartColumn),String)
-            End Get
-            Set
-                Me(Me.tableWBPartList.WBPartColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property LongName() As String
-            Get
-                Return CType(Me(Me.tableWBPartList.LongNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableWBPartList.LongNameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property WBType() As String
-            Get
-                Return CType(Me(Me.tableWBPartList.WBTypeColumn),String)
-            End Get
-            Set
-                Me(Me.tableWBPartList.WBTypeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property WBClass() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableWBPartList.WBClassColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'WBClass' in table 'WBPartList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableWBPartList.WBClassColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Sequence() As Short
             Get
                 Return CType(Me(Me.tableWBPartList.SequenceColumn),Short)
             End Get
             Set
                 Me(Me.tableWBPartList.SequenceColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property GLAcct() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableWBPartList.GLAcctColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'GLAcct' in table 'WBPartList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableWBPartList.GLAcctColumn) = value
             End Set
         End Property
         
@@ -8510,28 +5115,6 @@ Partial Public Class LVData
             End Get
             Set
                 Me(Me.tableWBPartList.NoteColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property BudgetTemplate() As Boolean
-            Get
-                Return CType(Me(Me.tableWBPartList.BudgetTemplateColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableWBPartList.BudgetTemplateColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ChangeOrders() As Boolean
-            Get
-                Return CType(Me(Me.tableWBPartList.ChangeOrdersColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableWBPartList.ChangeOrdersColumn) = value
             End Set
         End Property
         
@@ -8563,51 +5146,9 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsWBClassNull() As Boolean
-            Return Me.IsNull(Me.tableWBPartList.WBClassColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetWBClassNull()
-            Me(Me.tableWBPartList.WBClassColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsGLAcctNull() As Boolean
-            Return Me.IsNull(Me.tableWBPartList.GLAcctColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetGLAcctNull()
-            Me(Me.tableWBPartList.GLAcctColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsNoteNull() As Boolean
             Return Me.IsNull(Me.tableWBPartList.NoteColumn)
         End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetNoteNull()
-            Me(Me.tableWBPartList.NoteColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUpdateTSNull() As Boolean
-            Return Me.IsNull(Me.tableWBPartList.UpdateTSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdateTSNull()
-            Me(Me.tableWBPartList.UpdateTSColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     Partial Public Class FlexKeyItemRow
@@ -8618,127 +5159,6 @@ Partial Public Class LVData
             MyBase.New(rb)
             Me.tableFlexKeyItem = CType(Me.Table,FlexKeyItemDataTable)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property FlexKeyName() As String
-            Get
-                Return CType(Me(Me.tableFlexKeyItem.FlexKeyNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableFlexKeyItem.FlexKeyNameColumn) = value
-            End Set
-        End Property
-    End Class
-    
-    Partial Public Class FlexKeyInfoRow
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsFlexSegmentKeyNull() As Boolean
-            Return Me.IsNull(Me.tableFlexKeyInfo.FlexSegmentKeyColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetFlexSegmentKeyNull()
-            Me(Me.tableFlexKeyInfo.FlexSegmentKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsFlexNameNull() As Boolean
-            Return Me.IsNull(Me.tableFlexKeyInfo.FlexNameColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetFlexNameNull()
-            Me(Me.tableFlexKeyInfo.FlexNameColumn) = Global.System.Convert.DBNull
-        End Sub
-    End Class
-    
-    Partial Public Class UCRoleListRow
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUpdateTSNull() As Boolean
-            Return Me.IsNull(Me.tableUCRoleList.UpdateTSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdateTSNull()
-            Me(Me.tableUCRoleList.UpdateTSColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsRoleMemberCountNull() As Boolean
-            Return Me.IsNull(Me.tableUCRoleList.RoleMemberCountColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetRoleMemberCountNull()
-            Me(Me.tableUCRoleList.RoleMemberCountColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsRoleRouteCountNull() As Boolean
-            Return Me.IsNull(Me.tableUCRoleList.RoleRouteCountColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetRoleRouteCountNull()
-            Me(Me.tableUCRoleList.RoleRouteCountColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsRoleCapabilityCountNull() As Boolean
-            Return Me.IsNull(Me.tableUCRoleList.RoleCapabilityCountColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetRoleCapabilityCountNull()
-            Me(Me.tableUCRoleList.RoleCapabilityCountColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsRoleEmbedCountNull() As Boolean
-            Return Me.IsNull(Me.tableUCRoleList.RoleEmbedCountColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetRoleEmbedCountNull()
-            Me(Me.tableUCRoleList.RoleEmbedCountColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function GetUCSubRoleListRowsBySubRoleUsage() As UCSubRoleListRow()
-            If (Me.Table.ChildRelations("SubRoleUsage") Is Nothing) Then
-                Return New UCSubRoleListRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("SubRoleUsage")),UCSubRoleListRow())
-            End If
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function GetUCSubRoleListRowsBySubRoles() As UCSubRoleListRow()
-            If (Me.Table.ChildRelations("SubRoles") Is Nothing) Then
-                Return New UCSubRoleListRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("SubRoles")),UCSubRoleListRow())
-            End If
-        End Function
     End Class
     
     '''<summary>
@@ -8758,89 +5178,12 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property PermitKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableUCRoleFunctions.PermitKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableUCRoleFunctions.PermitKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property UCFunctionKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableUCRoleFunctions.UCFunctionKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableUCRoleFunctions.UCFunctionKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property UCRoleKey() As System.Guid
             Get
                 Return CType(Me(Me.tableUCRoleFunctions.UCRoleKeyColumn),Global.System.Guid)
             End Get
             Set
                 Me(Me.tableUCRoleFunctions.UCRoleKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ReadOK() As Boolean
-            Get
-                Return CType(Me(Me.tableUCRoleFunctions.ReadOKColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableUCRoleFunctions.ReadOKColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property InsOK() As Boolean
-            Get
-                Return CType(Me(Me.tableUCRoleFunctions.InsOKColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableUCRoleFunctions.InsOKColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property UpdOk() As Boolean
-            Get
-                Return CType(Me(Me.tableUCRoleFunctions.UpdOkColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableUCRoleFunctions.UpdOkColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DelOK() As Boolean
-            Get
-                Return CType(Me(Me.tableUCRoleFunctions.DelOKColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableUCRoleFunctions.DelOKColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property BlanketOK() As Boolean
-            Get
-                Return CType(Me(Me.tableUCRoleFunctions.BlanketOKColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableUCRoleFunctions.BlanketOKColumn) = value
             End Set
         End Property
         
@@ -8861,73 +5204,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property UCModule() As String
-            Get
-                Return CType(Me(Me.tableUCRoleFunctions.UCModuleColumn),String)
-            End Get
-            Set
-                Me(Me.tableUCRoleFunctions.UCModuleColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property UCName() As String
-            Get
-                Return CType(Me(Me.tableUCRoleFunctions.UCNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableUCRoleFunctions.UCNameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property PermitMask() As Short
-            Get
-                Try 
-                    Return CType(Me(Me.tableUCRoleFunctions.PermitMaskColumn),Short)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PermitMask' in table 'UCRoleFunctions' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUCRoleFunctions.PermitMaskColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property P1Name() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUCRoleFunctions.P1NameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'P1Name' in table 'UCRoleFunctions' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUCRoleFunctions.P1NameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property P5Name() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUCRoleFunctions.P5NameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'P5Name' in table 'UCRoleFunctions' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUCRoleFunctions.P5NameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Description() As String
             Get
                 Try 
@@ -8940,66 +5216,6 @@ Partial Public Class LVData
                 Me(Me.tableUCRoleFunctions.DescriptionColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUpdateTSNull() As Boolean
-            Return Me.IsNull(Me.tableUCRoleFunctions.UpdateTSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdateTSNull()
-            Me(Me.tableUCRoleFunctions.UpdateTSColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsPermitMaskNull() As Boolean
-            Return Me.IsNull(Me.tableUCRoleFunctions.PermitMaskColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetPermitMaskNull()
-            Me(Me.tableUCRoleFunctions.PermitMaskColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsP1NameNull() As Boolean
-            Return Me.IsNull(Me.tableUCRoleFunctions.P1NameColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetP1NameNull()
-            Me(Me.tableUCRoleFunctions.P1NameColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsP5NameNull() As Boolean
-            Return Me.IsNull(Me.tableUCRoleFunctions.P5NameColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetP5NameNull()
-            Me(Me.tableUCRoleFunctions.P5NameColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDescriptionNull() As Boolean
-            Return Me.IsNull(Me.tableUCRoleFunctions.DescriptionColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDescriptionNull()
-            Me(Me.tableUCRoleFunctions.DescriptionColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -9035,34 +5251,12 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property SubRoleKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableUCSubRoleList.SubRoleKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableUCSubRoleList.SubRoleKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property UCRoleKey() As System.Guid
             Get
                 Return CType(Me(Me.tableUCSubRoleList.UCRoleKeyColumn),Global.System.Guid)
             End Get
             Set
                 Me(Me.tableUCSubRoleList.UCRoleKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property SubUCRoleKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableUCSubRoleList.SubUCRoleKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableUCSubRoleList.SubUCRoleKeyColumn) = value
             End Set
         End Property
         
@@ -9086,34 +5280,6 @@ Partial Public Class LVData
         Public Function IsDocTypeNull() As Boolean
             Return Me.IsNull(Me.tableUCSubRoleList.DocTypeColumn)
         End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDocTypeNull()
-            Me(Me.tableUCSubRoleList.DocTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property UCRoleListRowBySubRoleUsage() As UCRoleListRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("SubRoleUsage")),UCRoleListRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("SubRoleUsage"))
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property UCRoleListRowBySubRoles() As UCRoleListRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("SubRoles")),UCRoleListRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("SubRoles"))
-            End Set
-        End Property
     End Class
     
     Partial Public Class ItemPermitsRow
@@ -9127,17 +5293,6 @@ Partial Public Class LVData
     End Class
     
     Partial Public Class PartConfigRow
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property IsDistributed() As Boolean
-            Get
-                Return CType(Me(Me.tablePartConfig.IsDistributedColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tablePartConfig.IsDistributedColumn) = value
-            End Set
-        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -9213,449 +5368,6 @@ Partial Public Class LVData
                 Me(Me.tablePartConfig.HTMLColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Overlay() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablePartConfig.OverlayColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Overlay' in table 'PartConfig' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePartConfig.OverlayColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ShownWhen() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablePartConfig.ShownWhenColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShownWhen' in table 'PartConfig' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePartConfig.ShownWhenColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property SortHint() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablePartConfig.SortHintColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SortHint' in table 'PartConfig' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePartConfig.SortHintColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ValidateAgainst() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablePartConfig.ValidateAgainstColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ValidateAgainst' in table 'PartConfig' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePartConfig.ValidateAgainstColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ValidateTextAgainst() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablePartConfig.ValidateTextAgainstColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ValidateTextAgainst' in table 'PartConfig' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePartConfig.ValidateTextAgainstColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ValidationMax() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablePartConfig.ValidationMaxColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ValidationMax' in table 'PartConfig' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePartConfig.ValidationMaxColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ValidationMin() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablePartConfig.ValidationMinColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ValidationMin' in table 'PartConfig' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePartConfig.ValidationMinColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ValidationMode() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablePartConfig.ValidationModeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ValidationMode' in table 'PartConfig' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePartConfig.ValidationModeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsItemNameNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.ItemNameColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetItemNameNull()
-            Me(Me.tablePartConfig.ItemNameColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDocTypeKeyNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.DocTypeKeyColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDocTypeKeyNull()
-            Me(Me.tablePartConfig.DocTypeKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUCFunctionKeyNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.UCFunctionKeyColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUCFunctionKeyNull()
-            Me(Me.tablePartConfig.UCFunctionKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsContainerNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.ContainerColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetContainerNull()
-            Me(Me.tablePartConfig.ContainerColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsFilterNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.FilterColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetFilterNull()
-            Me(Me.tablePartConfig.FilterColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsLabelNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.LabelColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetLabelNull()
-            Me(Me.tablePartConfig.LabelColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsLookupNameNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.LookupNameColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetLookupNameNull()
-            Me(Me.tablePartConfig.LookupNameColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDisplayFormatNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.DisplayFormatColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDisplayFormatNull()
-            Me(Me.tablePartConfig.DisplayFormatColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsAuxDataNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.AuxDataColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetAuxDataNull()
-            Me(Me.tablePartConfig.AuxDataColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsTipTextNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.TipTextColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetTipTextNull()
-            Me(Me.tablePartConfig.TipTextColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsHelpTextNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.HelpTextColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetHelpTextNull()
-            Me(Me.tablePartConfig.HelpTextColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsLimitToNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.LimitToColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetLimitToNull()
-            Me(Me.tablePartConfig.LimitToColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsSeqDataNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.SeqDataColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetSeqDataNull()
-            Me(Me.tablePartConfig.SeqDataColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUpdateTSNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.UpdateTSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdateTSNull()
-            Me(Me.tablePartConfig.UpdateTSColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsCSSNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.CSSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetCSSNull()
-            Me(Me.tablePartConfig.CSSColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDVNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.DVColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDVNull()
-            Me(Me.tablePartConfig.DVColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDependsOnNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.DependsOnColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDependsOnNull()
-            Me(Me.tablePartConfig.DependsOnColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsHTMLNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.HTMLColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetHTMLNull()
-            Me(Me.tablePartConfig.HTMLColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsOverlayNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.OverlayColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetOverlayNull()
-            Me(Me.tablePartConfig.OverlayColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsShownWhenNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.ShownWhenColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetShownWhenNull()
-            Me(Me.tablePartConfig.ShownWhenColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsSortHintNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.SortHintColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetSortHintNull()
-            Me(Me.tablePartConfig.SortHintColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsValidateAgainstNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.ValidateAgainstColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetValidateAgainstNull()
-            Me(Me.tablePartConfig.ValidateAgainstColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsValidateTextAgainstNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.ValidateTextAgainstColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetValidateTextAgainstNull()
-            Me(Me.tablePartConfig.ValidateTextAgainstColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsValidationMaxNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.ValidationMaxColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetValidationMaxNull()
-            Me(Me.tablePartConfig.ValidationMaxColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsValidationMinNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.ValidationMinColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetValidationMinNull()
-            Me(Me.tablePartConfig.ValidationMinColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsValidationModeNull() As Boolean
-            Return Me.IsNull(Me.tablePartConfig.ValidationModeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetValidationModeNull()
-            Me(Me.tablePartConfig.ValidationModeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property UIPartItemRow() As UIPartItemRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("PartConfigItem")),UIPartItemRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("PartConfigItem"))
-            End Set
-        End Property
     End Class
     
     Partial Public Class RuleItemValidationIssueRow
@@ -9666,163 +5378,6 @@ Partial Public Class LVData
             MyBase.New(rb)
             Me.tableRuleItemValidationIssue = CType(Me.Table,RuleItemValidationIssueDataTable)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ProblemIs() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableRuleItemValidationIssue.ProblemIsColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ProblemIs' in table 'RuleItemValidationIssue' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRuleItemValidationIssue.ProblemIsColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property RuleItemKey() As System.Guid
-            Get
-                Try 
-                    Return CType(Me(Me.tableRuleItemValidationIssue.RuleItemKeyColumn),Global.System.Guid)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'RuleItemKey' in table 'RuleItemValidationIssue' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRuleItemValidationIssue.RuleItemKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsProblemIsNull() As Boolean
-            Return Me.IsNull(Me.tableRuleItemValidationIssue.ProblemIsColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetProblemIsNull()
-            Me(Me.tableRuleItemValidationIssue.ProblemIsColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsRuleItemKeyNull() As Boolean
-            Return Me.IsNull(Me.tableRuleItemValidationIssue.RuleItemKeyColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetRuleItemKeyNull()
-            Me(Me.tableRuleItemValidationIssue.RuleItemKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-    End Class
-    
-    Partial Public Class UIPartItemRow
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDefaultHelpTextNull()
-            Me(Me.tableUIPartItem.DefaultHelpTextColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDefaultSeqNull() As Boolean
-            Return Me.IsNull(Me.tableUIPartItem.DefaultSeqColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDefaultSeqNull()
-            Me(Me.tableUIPartItem.DefaultSeqColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDefaultWidthNull() As Boolean
-            Return Me.IsNull(Me.tableUIPartItem.DefaultWidthColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDefaultWidthNull()
-            Me(Me.tableUIPartItem.DefaultWidthColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsMaxLenNull() As Boolean
-            Return Me.IsNull(Me.tableUIPartItem.MaxLenColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetMaxLenNull()
-            Me(Me.tableUIPartItem.MaxLenColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDefaultVisibleNull() As Boolean
-            Return Me.IsNull(Me.tableUIPartItem.DefaultVisibleColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDefaultVisibleNull()
-            Me(Me.tableUIPartItem.DefaultVisibleColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsIsRONull() As Boolean
-            Return Me.IsNull(Me.tableUIPartItem.IsROColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetIsRONull()
-            Me(Me.tableUIPartItem.IsROColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsViaUINull() As Boolean
-            Return Me.IsNull(Me.tableUIPartItem.ViaUIColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetViaUINull()
-            Me(Me.tableUIPartItem.ViaUIColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUIFlagsNull() As Boolean
-            Return Me.IsNull(Me.tableUIPartItem.UIFlagsColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUIFlagsNull()
-            Me(Me.tableUIPartItem.UIFlagsColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function GetPartConfigRows() As PartConfigRow()
-            If (Me.Table.ChildRelations("PartConfigItem") Is Nothing) Then
-                Return New PartConfigRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("PartConfigItem")),PartConfigRow())
-            End If
-        End Function
     End Class
     
     '''<summary>
@@ -9839,28 +5394,6 @@ Partial Public Class LVData
             MyBase.New(rb)
             Me.tableRouteListMap = CType(Me.Table,RouteListMapDataTable)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property RouteSpecialKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableRouteListMap.RouteSpecialKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableRouteListMap.RouteSpecialKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property RouteKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableRouteListMap.RouteKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableRouteListMap.RouteKeyColumn) = value
-            End Set
-        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -9888,39 +5421,6 @@ Partial Public Class LVData
             MyBase.New(rb)
             Me.tableProgramList = CType(Me.Table,ProgramListDataTable)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ProgramKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableProgramList.ProgramKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableProgramList.ProgramKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ProgramID() As String
-            Get
-                Return CType(Me(Me.tableProgramList.ProgramIDColumn),String)
-            End Get
-            Set
-                Me(Me.tableProgramList.ProgramIDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ProgramTitle() As String
-            Get
-                Return CType(Me(Me.tableProgramList.ProgramTitleColumn),String)
-            End Get
-            Set
-                Me(Me.tableProgramList.ProgramTitleColumn) = value
-            End Set
-        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -9962,51 +5462,6 @@ Partial Public Class LVData
                 Me(Me.tableProgramList.UpdateTSColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property UseCnt() As Integer
-            Get
-                Return CType(Me(Me.tableProgramList.UseCntColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableProgramList.UseCntColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsLogoNull() As Boolean
-            Return Me.IsNull(Me.tableProgramList.LogoColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetLogoNull()
-            Me(Me.tableProgramList.LogoColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUpdateTSNull() As Boolean
-            Return Me.IsNull(Me.tableProgramList.UpdateTSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdateTSNull()
-            Me(Me.tableProgramList.UpdateTSColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function GetProgramMapRows() As ProgramMapRow()
-            If (Me.Table.ChildRelations("ProgramProjectList") Is Nothing) Then
-                Return New ProgramMapRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("ProgramProjectList")),ProgramMapRow())
-            End If
-        End Function
     End Class
     
     '''<summary>
@@ -10023,39 +5478,6 @@ Partial Public Class LVData
             MyBase.New(rb)
             Me.tableProgramMap = CType(Me.Table,ProgramMapDataTable)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property PgmPjtMapKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableProgramMap.PgmPjtMapKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableProgramMap.PgmPjtMapKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ProgramKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableProgramMap.ProgramKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableProgramMap.ProgramKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ProjectKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableProgramMap.ProjectKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableProgramMap.ProjectKeyColumn) = value
-            End Set
-        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -10096,29 +5518,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ProjectInfo() As String
-            Get
-                Return CType(Me(Me.tableProgramMap.ProjectInfoColumn),String)
-            End Get
-            Set
-                Me(Me.tableProgramMap.ProjectInfoColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUpdateTSNull() As Boolean
-            Return Me.IsNull(Me.tableProgramMap.UpdateTSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdateTSNull()
-            Me(Me.tableProgramMap.UpdateTSColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property ProgramListRow() As ProgramListRow
             Get
                 Return CType(Me.GetParentRow(Me.Table.ParentRelations("ProgramProjectList")),ProgramListRow)
@@ -10143,39 +5542,6 @@ Partial Public Class LVData
             MyBase.New(rb)
             Me.tableComplianceMapInfo = CType(Me.Table,ComplianceMapInfoDataTable)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ComplianceTypeKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableComplianceMapInfo.ComplianceTypeKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableComplianceMapInfo.ComplianceTypeKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property MapInfo() As String
-            Get
-                Return CType(Me(Me.tableComplianceMapInfo.MapInfoColumn),String)
-            End Get
-            Set
-                Me(Me.tableComplianceMapInfo.MapInfoColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ComplianceTypeListRow() As ComplianceTypeListRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("ComplianceTypeMapInfo")),ComplianceTypeListRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("ComplianceTypeMapInfo"))
-            End Set
-        End Property
     End Class
     
     '''<summary>
@@ -10195,17 +5561,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property PartName() As String
-            Get
-                Return CType(Me(Me.tableUIPart.PartNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableUIPart.PartNameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property FilterParam() As String
             Get
                 Return CType(Me(Me.tableUIPart.FilterParamColumn),String)
@@ -10217,75 +5572,12 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DisplayName() As String
-            Get
-                Return CType(Me(Me.tableUIPart.DisplayNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableUIPart.DisplayNameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Description() As String
             Get
                 Return CType(Me(Me.tableUIPart.DescriptionColumn),String)
             End Get
             Set
                 Me(Me.tableUIPart.DescriptionColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property GetAPI() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUIPart.GetAPIColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'GetAPI' in table 'UIPart' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUIPart.GetAPIColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property PartType() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableUIPart.PartTypeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PartType' in table 'UIPart' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUIPart.PartTypeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ViaUI() As Boolean
-            Get
-                Return CType(Me(Me.tableUIPart.ViaUIColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableUIPart.ViaUIColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property wxbUI() As Boolean
-            Get
-                Return CType(Me(Me.tableUIPart.wxbUIColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableUIPart.wxbUIColumn) = value
             End Set
         End Property
         
@@ -10314,52 +5606,6 @@ Partial Public Class LVData
                 Me(Me.tableUIPart.UpdateTSColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsGetAPINull() As Boolean
-            Return Me.IsNull(Me.tableUIPart.GetAPIColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetGetAPINull()
-            Me(Me.tableUIPart.GetAPIColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsPartTypeNull() As Boolean
-            Return Me.IsNull(Me.tableUIPart.PartTypeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetPartTypeNull()
-            Me(Me.tableUIPart.PartTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUpdateTSNull() As Boolean
-            Return Me.IsNull(Me.tableUIPart.UpdateTSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdateTSNull()
-            Me(Me.tableUIPart.UpdateTSColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function GetUIPartItemRows() As UIPartItemRow()
-            If (Me.Table.ChildRelations("UIPartItems") Is Nothing) Then
-                Return New UIPartItemRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("UIPartItems")),UIPartItemRow())
-            End If
-        End Function
     End Class
     
     '''<summary>
@@ -10376,95 +5622,6 @@ Partial Public Class LVData
             MyBase.New(rb)
             Me.tableWorkflowScriptLib = CType(Me.Table,WorkflowScriptLibDataTable)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property WorkflowScriptKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableWorkflowScriptLib.WorkflowScriptKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableWorkflowScriptLib.WorkflowScriptKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property WorkflowScriptName() As String
-            Get
-                Return CType(Me(Me.tableWorkflowScriptLib.WorkflowScriptNameColumn),String)
-            End Get
-            Set
-                Me(Me.tableWorkflowScriptLib.WorkflowScriptNameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property WorkflowScript() As String
-            Get
-                Return CType(Me(Me.tableWorkflowScriptLib.WorkflowScriptColumn),String)
-            End Get
-            Set
-                Me(Me.tableWorkflowScriptLib.WorkflowScriptColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Purpose() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableWorkflowScriptLib.PurposeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Purpose' in table 'WorkflowScriptLib' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableWorkflowScriptLib.PurposeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property LastLog() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableWorkflowScriptLib.LastLogColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'LastLog' in table 'WorkflowScriptLib' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableWorkflowScriptLib.LastLogColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property LastRan() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableWorkflowScriptLib.LastRanColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'LastRan' in table 'WorkflowScriptLib' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableWorkflowScriptLib.LastRanColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property IsDistributed() As Boolean
-            Get
-                Return CType(Me(Me.tableWorkflowScriptLib.IsDistributedColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableWorkflowScriptLib.IsDistributedColumn) = value
-            End Set
-        End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -10491,64 +5648,6 @@ Partial Public Class LVData
                 Me(Me.tableWorkflowScriptLib.UpdateTSColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsPurposeNull() As Boolean
-            Return Me.IsNull(Me.tableWorkflowScriptLib.PurposeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetPurposeNull()
-            Me(Me.tableWorkflowScriptLib.PurposeColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsLastLogNull() As Boolean
-            Return Me.IsNull(Me.tableWorkflowScriptLib.LastLogColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetLastLogNull()
-            Me(Me.tableWorkflowScriptLib.LastLogColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsLastRanNull() As Boolean
-            Return Me.IsNull(Me.tableWorkflowScriptLib.LastRanColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetLastRanNull()
-            Me(Me.tableWorkflowScriptLib.LastRanColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUpdateTSNull() As Boolean
-            Return Me.IsNull(Me.tableWorkflowScriptLib.UpdateTSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdateTSNull()
-            Me(Me.tableWorkflowScriptLib.UpdateTSColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function GetWorkflowScriptEventsRows() As WorkflowScriptEventsRow()
-            If (Me.Table.ChildRelations("FK_WorkflowScriptLib_xsfDocWorkflow") Is Nothing) Then
-                Return New WorkflowScriptEventsRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_WorkflowScriptLib_xsfDocWorkflow")),WorkflowScriptEventsRow())
-            End If
-        End Function
     End Class
     
     '''<summary>
@@ -10568,17 +5667,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property DocWorkflowKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableWorkflowScriptEvents.DocWorkflowKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableWorkflowScriptEvents.DocWorkflowKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property DocTypeKey() As System.Guid
             Get
                 Return CType(Me(Me.tableWorkflowScriptEvents.DocTypeKeyColumn),Global.System.Guid)
@@ -10590,67 +5678,12 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property TriggerWhen() As Short
-            Get
-                Return CType(Me(Me.tableWorkflowScriptEvents.TriggerWhenColumn),Short)
-            End Get
-            Set
-                Me(Me.tableWorkflowScriptEvents.TriggerWhenColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Sequence() As Short
             Get
                 Return CType(Me(Me.tableWorkflowScriptEvents.SequenceColumn),Short)
             End Get
             Set
                 Me(Me.tableWorkflowScriptEvents.SequenceColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property TriggerWhere() As String
-            Get
-                Return CType(Me(Me.tableWorkflowScriptEvents.TriggerWhereColumn),String)
-            End Get
-            Set
-                Me(Me.tableWorkflowScriptEvents.TriggerWhereColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property WorkflowScriptKey() As System.Guid
-            Get
-                Return CType(Me(Me.tableWorkflowScriptEvents.WorkflowScriptKeyColumn),Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableWorkflowScriptEvents.WorkflowScriptKeyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property StopCascade() As Boolean
-            Get
-                Return CType(Me(Me.tableWorkflowScriptEvents.StopCascadeColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableWorkflowScriptEvents.StopCascadeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property IsDistributed() As Boolean
-            Get
-                Return CType(Me(Me.tableWorkflowScriptEvents.IsDistributedColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableWorkflowScriptEvents.IsDistributedColumn) = value
             End Set
         End Property
         
@@ -10677,29 +5710,6 @@ Partial Public Class LVData
             End Get
             Set
                 Me(Me.tableWorkflowScriptEvents.UpdateTSColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUpdateTSNull() As Boolean
-            Return Me.IsNull(Me.tableWorkflowScriptEvents.UpdateTSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdateTSNull()
-            Me(Me.tableWorkflowScriptEvents.UpdateTSColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property WorkflowScriptLibRow() As WorkflowScriptLibRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_WorkflowScriptLib_xsfDocWorkflow")),WorkflowScriptLibRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("FK_WorkflowScriptLib_xsfDocWorkflow"))
             End Set
         End Property
     End Class
@@ -10765,51 +5775,6 @@ Partial Public Class LVData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property HaveDriveSecret() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableCloudStore.HaveDriveSecretColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'HaveDriveSecret' in table 'CloudStore' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableCloudStore.HaveDriveSecretColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property HaveAccountSecret() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableCloudStore.HaveAccountSecretColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'HaveAccountSecret' in table 'CloudStore' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableCloudStore.HaveAccountSecretColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property HaveUserSecret() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableCloudStore.HaveUserSecretColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'HaveUserSecret' in table 'CloudStore' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableCloudStore.HaveUserSecretColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property DefaultPathPattern() As String
             Get
                 Try 
@@ -10848,77 +5813,6 @@ Partial Public Class LVData
                 Me(Me.tableCloudStore.UpdateTSColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property UseCnt() As Integer
-            Get
-                Return CType(Me(Me.tableCloudStore.UseCntColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableCloudStore.UseCntColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsHaveDriveSecretNull() As Boolean
-            Return Me.IsNull(Me.tableCloudStore.HaveDriveSecretColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetHaveDriveSecretNull()
-            Me(Me.tableCloudStore.HaveDriveSecretColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsHaveAccountSecretNull() As Boolean
-            Return Me.IsNull(Me.tableCloudStore.HaveAccountSecretColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetHaveAccountSecretNull()
-            Me(Me.tableCloudStore.HaveAccountSecretColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsHaveUserSecretNull() As Boolean
-            Return Me.IsNull(Me.tableCloudStore.HaveUserSecretColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetHaveUserSecretNull()
-            Me(Me.tableCloudStore.HaveUserSecretColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsDefaultPathPatternNull() As Boolean
-            Return Me.IsNull(Me.tableCloudStore.DefaultPathPatternColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetDefaultPathPatternNull()
-            Me(Me.tableCloudStore.DefaultPathPatternColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsUpdateTSNull() As Boolean
-            Return Me.IsNull(Me.tableCloudStore.UpdateTSColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetUpdateTSNull()
-            Me(Me.tableCloudStore.UpdateTSColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
     
     '''<summary>
@@ -10955,17 +5849,6 @@ Partial Public Class LVData
             End Get
             Set
                 Me(Me.tableAttachmentSummary.IconColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Hits() As Short
-            Get
-                Return CType(Me(Me.tableAttachmentSummary.HitsColumn),Short)
-            End Get
-            Set
-                Me(Me.tableAttachmentSummary.HitsColumn) = value
             End Set
         End Property
         
