@@ -360,18 +360,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddxtsConfigRow(ByVal row As xtsConfigRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddxtsConfigRow(ByVal XTSValueKey As Global.System.Guid, ByVal PartnerType As String, ByVal ValueName As String, ByVal ValueType As String, ByVal ValueLength As Integer, ByVal Value As String, ByVal UpdateTS As Byte()) As xtsConfigRow
-            Dim rowxtsConfigRow As xtsConfigRow = CType(Me.NewRow, xtsConfigRow)
-            Dim columnValuesArray() As Object = New Object() {XTSValueKey, PartnerType, ValueName, ValueType, ValueLength, Value, UpdateTS}
-            rowxtsConfigRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowxtsConfigRow)
-            Return rowxtsConfigRow
-        End Function
-
         Public Function FindByPartnerTypeValueName(ByVal PartnerType As String, ByVal ValueName As String) As xtsConfigRow
             Return CType(Me.Rows.Find(New Object() {PartnerType, ValueName}), xtsConfigRow)
         End Function
@@ -416,10 +404,6 @@ Partial Public Class ConfigControl
             Me.columnValueName.AllowDBNull = false
         End Sub
 
-        Public Function NewxtsConfigRow() As xtsConfigRow
-            Return CType(Me.NewRow, xtsConfigRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New xtsConfigRow(builder)
         End Function
@@ -427,10 +411,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(xtsConfigRow)
         End Function
-
-        Public Sub RemovextsConfigRow(ByVal row As xtsConfigRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class xtsConfigRow
@@ -526,37 +506,9 @@ Partial Public Class ConfigControl
             End Set
         End Property
 
-        Public Function IsXTSValueKeyNull() As Boolean
-            Return Me.IsNull(Me.tablextsConfig.XTSValueKeyColumn)
-        End Function
-
-        Public Sub SetXTSValueKeyNull()
-            Me(Me.tablextsConfig.XTSValueKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsValueTypeNull() As Boolean
-            Return Me.IsNull(Me.tablextsConfig.ValueTypeColumn)
-        End Function
-
-        Public Sub SetValueTypeNull()
-            Me(Me.tablextsConfig.ValueTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsValueLengthNull() As Boolean
-            Return Me.IsNull(Me.tablextsConfig.ValueLengthColumn)
-        End Function
-
-        Public Sub SetValueLengthNull()
-            Me(Me.tablextsConfig.ValueLengthColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsValueNull() As Boolean
             Return Me.IsNull(Me.tablextsConfig.ValueColumn)
         End Function
-
-        Public Sub SetValueNull()
-            Me(Me.tablextsConfig.ValueColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsUpdateTSNull() As Boolean
             Return Me.IsNull(Me.tablextsConfig.UpdateTSColumn)
@@ -778,10 +730,6 @@ Partial Public Class ConfigControl
             Me.columnTDActionKey.Unique = true
         End Sub
 
-        Public Function NewxtsActionRow() As xtsActionRow
-            Return CType(Me.NewRow, xtsActionRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New xtsActionRow(builder)
         End Function
@@ -789,10 +737,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(xtsActionRow)
         End Function
-
-        Public Sub RemovextsActionRow(ByVal row As xtsActionRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class xtsActionRow
@@ -991,94 +935,6 @@ Partial Public Class ConfigControl
             Me(Me.tablextsAction.TDKeyMapKeyColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsTDGroupNull() As Boolean
-            Return Me.IsNull(Me.tablextsAction.TDGroupColumn)
-        End Function
-
-        Public Sub SetTDGroupNull()
-            Me(Me.tablextsAction.TDGroupColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTDActionTypeNull() As Boolean
-            Return Me.IsNull(Me.tablextsAction.TDActionTypeColumn)
-        End Function
-
-        Public Sub SetTDActionTypeNull()
-            Me(Me.tablextsAction.TDActionTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTDStatusNull() As Boolean
-            Return Me.IsNull(Me.tablextsAction.TDStatusColumn)
-        End Function
-
-        Public Sub SetTDStatusNull()
-            Me(Me.tablextsAction.TDStatusColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRecursNull() As Boolean
-            Return Me.IsNull(Me.tablextsAction.RecursColumn)
-        End Function
-
-        Public Sub SetRecursNull()
-            Me(Me.tablextsAction.RecursColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTDGetNull() As Boolean
-            Return Me.IsNull(Me.tablextsAction.TDGetColumn)
-        End Function
-
-        Public Sub SetTDGetNull()
-            Me(Me.tablextsAction.TDGetColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTDSendNull() As Boolean
-            Return Me.IsNull(Me.tablextsAction.TDSendColumn)
-        End Function
-
-        Public Sub SetTDSendNull()
-            Me(Me.tablextsAction.TDSendColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDeltaSinceNull() As Boolean
-            Return Me.IsNull(Me.tablextsAction.DeltaSinceColumn)
-        End Function
-
-        Public Sub SetDeltaSinceNull()
-            Me(Me.tablextsAction.DeltaSinceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFailCountNull() As Boolean
-            Return Me.IsNull(Me.tablextsAction.FailCountColumn)
-        End Function
-
-        Public Sub SetFailCountNull()
-            Me(Me.tablextsAction.FailCountColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsScheduledNull() As Boolean
-            Return Me.IsNull(Me.tablextsAction.ScheduledColumn)
-        End Function
-
-        Public Sub SetScheduledNull()
-            Me(Me.tablextsAction.ScheduledColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLastStartedNull() As Boolean
-            Return Me.IsNull(Me.tablextsAction.LastStartedColumn)
-        End Function
-
-        Public Sub SetLastStartedNull()
-            Me(Me.tablextsAction.LastStartedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCompletedNull() As Boolean
-            Return Me.IsNull(Me.tablextsAction.CompletedColumn)
-        End Function
-
-        Public Sub SetCompletedNull()
-            Me(Me.tablextsAction.CompletedColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsUpdateTSNull() As Boolean
             Return Me.IsNull(Me.tablextsAction.UpdateTSColumn)
         End Function
@@ -1257,22 +1113,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddxtsKeyMapRow(ByVal row As xtsKeyMapRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddxtsKeyMapRow(ByVal TDKeyMapKey As Global.System.Guid, ByVal sfRecordKey As Global.System.Guid, ByVal sfRecordCode As String, ByVal AlienSet As String, ByVal AlienPKey As String, ByVal AlienKey As String, ByVal AlienCompoundParts As String, ByVal AlienLink As String, ByVal BlockIn As Boolean, ByVal BlockOut As Boolean, ByVal RevisionsIn As Integer, ByVal RevisionsOut As Integer, ByVal Created As Date, ByVal LastUpdated As Date, ByVal LastInboundAsOf As Date, ByVal LastOutboundAsOf As Date, ByVal LastLocalTS As Long, ByVal LastAlienTS As Long, ByVal UpdateTS As Byte()) As xtsKeyMapRow
-            Dim rowxtsKeyMapRow As xtsKeyMapRow = CType(Me.NewRow, xtsKeyMapRow)
-            Dim columnValuesArray() As Object = New Object() {TDKeyMapKey, sfRecordKey, sfRecordCode, AlienSet, AlienPKey, AlienKey, AlienCompoundParts, AlienLink, BlockIn, BlockOut, RevisionsIn, RevisionsOut, Created, LastUpdated, LastInboundAsOf, LastOutboundAsOf, LastLocalTS, LastAlienTS, UpdateTS}
-            rowxtsKeyMapRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowxtsKeyMapRow)
-            Return rowxtsKeyMapRow
-        End Function
-
-        Public Function FindByTDKeyMapKey(ByVal TDKeyMapKey As Global.System.Guid) As xtsKeyMapRow
-            Return CType(Me.Rows.Find(New Object() {TDKeyMapKey}), xtsKeyMapRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As xtsKeyMapDataTable = CType(MyBase.Clone, xtsKeyMapDataTable)
             cln.InitVars
@@ -1349,10 +1189,6 @@ Partial Public Class ConfigControl
             Me.columnTDKeyMapKey.Unique = true
         End Sub
 
-        Public Function NewxtsKeyMapRow() As xtsKeyMapRow
-            Return CType(Me.NewRow, xtsKeyMapRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New xtsKeyMapRow(builder)
         End Function
@@ -1360,10 +1196,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(xtsKeyMapRow)
         End Function
-
-        Public Sub RemovextsKeyMapRow(ByVal row As xtsKeyMapRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class xtsKeyMapRow
@@ -1619,141 +1451,9 @@ Partial Public Class ConfigControl
             End Set
         End Property
 
-        Public Function IssfRecordKeyNull() As Boolean
-            Return Me.IsNull(Me.tablextsKeyMap.sfRecordKeyColumn)
-        End Function
-
-        Public Sub SetsfRecordKeyNull()
-            Me(Me.tablextsKeyMap.sfRecordKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IssfRecordCodeNull() As Boolean
-            Return Me.IsNull(Me.tablextsKeyMap.sfRecordCodeColumn)
-        End Function
-
-        Public Sub SetsfRecordCodeNull()
-            Me(Me.tablextsKeyMap.sfRecordCodeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAlienSetNull() As Boolean
-            Return Me.IsNull(Me.tablextsKeyMap.AlienSetColumn)
-        End Function
-
-        Public Sub SetAlienSetNull()
-            Me(Me.tablextsKeyMap.AlienSetColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAlienPKeyNull() As Boolean
-            Return Me.IsNull(Me.tablextsKeyMap.AlienPKeyColumn)
-        End Function
-
-        Public Sub SetAlienPKeyNull()
-            Me(Me.tablextsKeyMap.AlienPKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAlienKeyNull() As Boolean
-            Return Me.IsNull(Me.tablextsKeyMap.AlienKeyColumn)
-        End Function
-
-        Public Sub SetAlienKeyNull()
-            Me(Me.tablextsKeyMap.AlienKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAlienCompoundPartsNull() As Boolean
-            Return Me.IsNull(Me.tablextsKeyMap.AlienCompoundPartsColumn)
-        End Function
-
-        Public Sub SetAlienCompoundPartsNull()
-            Me(Me.tablextsKeyMap.AlienCompoundPartsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAlienLinkNull() As Boolean
-            Return Me.IsNull(Me.tablextsKeyMap.AlienLinkColumn)
-        End Function
-
-        Public Sub SetAlienLinkNull()
-            Me(Me.tablextsKeyMap.AlienLinkColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBlockInNull() As Boolean
-            Return Me.IsNull(Me.tablextsKeyMap.BlockInColumn)
-        End Function
-
-        Public Sub SetBlockInNull()
-            Me(Me.tablextsKeyMap.BlockInColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBlockOutNull() As Boolean
-            Return Me.IsNull(Me.tablextsKeyMap.BlockOutColumn)
-        End Function
-
-        Public Sub SetBlockOutNull()
-            Me(Me.tablextsKeyMap.BlockOutColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRevisionsInNull() As Boolean
-            Return Me.IsNull(Me.tablextsKeyMap.RevisionsInColumn)
-        End Function
-
-        Public Sub SetRevisionsInNull()
-            Me(Me.tablextsKeyMap.RevisionsInColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRevisionsOutNull() As Boolean
-            Return Me.IsNull(Me.tablextsKeyMap.RevisionsOutColumn)
-        End Function
-
-        Public Sub SetRevisionsOutNull()
-            Me(Me.tablextsKeyMap.RevisionsOutColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsCreatedNull() As Boolean
             Return Me.IsNull(Me.tablextsKeyMap.CreatedColumn)
         End Function
-
-        Public Sub SetCreatedNull()
-            Me(Me.tablextsKeyMap.CreatedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLastUpdatedNull() As Boolean
-            Return Me.IsNull(Me.tablextsKeyMap.LastUpdatedColumn)
-        End Function
-
-        Public Sub SetLastUpdatedNull()
-            Me(Me.tablextsKeyMap.LastUpdatedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLastInboundAsOfNull() As Boolean
-            Return Me.IsNull(Me.tablextsKeyMap.LastInboundAsOfColumn)
-        End Function
-
-        Public Sub SetLastInboundAsOfNull()
-            Me(Me.tablextsKeyMap.LastInboundAsOfColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLastOutboundAsOfNull() As Boolean
-            Return Me.IsNull(Me.tablextsKeyMap.LastOutboundAsOfColumn)
-        End Function
-
-        Public Sub SetLastOutboundAsOfNull()
-            Me(Me.tablextsKeyMap.LastOutboundAsOfColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLastLocalTSNull() As Boolean
-            Return Me.IsNull(Me.tablextsKeyMap.LastLocalTSColumn)
-        End Function
-
-        Public Sub SetLastLocalTSNull()
-            Me(Me.tablextsKeyMap.LastLocalTSColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLastAlienTSNull() As Boolean
-            Return Me.IsNull(Me.tablextsKeyMap.LastAlienTSColumn)
-        End Function
-
-        Public Sub SetLastAlienTSNull()
-            Me(Me.tablextsKeyMap.LastAlienTSColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsUpdateTSNull() As Boolean
             Return Me.IsNull(Me.tablextsKeyMap.UpdateTSColumn)
@@ -1863,18 +1563,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddxsfCloudStoreRow(ByVal row As xsfCloudStoreRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddxsfCloudStoreRow(ByVal CldStoreKey As Global.System.Guid, ByVal CldStoreType As String, ByVal DriveName As String, ByVal APIURL As String, ByVal DriveSecret As String, ByVal AccountSecret As String, ByVal UserSecret As String, ByVal DefaultPathPattern As String, ByVal Active As Boolean) As xsfCloudStoreRow
-            Dim rowxsfCloudStoreRow As xsfCloudStoreRow = CType(Me.NewRow, xsfCloudStoreRow)
-            Dim columnValuesArray() As Object = New Object() {CldStoreKey, CldStoreType, DriveName, APIURL, DriveSecret, AccountSecret, UserSecret, DefaultPathPattern, Active}
-            rowxsfCloudStoreRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowxsfCloudStoreRow)
-            Return rowxsfCloudStoreRow
-        End Function
-
         Public Function FindByCldStoreKey(ByVal CldStoreKey As Global.System.Guid) As xsfCloudStoreRow
             Return CType(Me.Rows.Find(New Object() {CldStoreKey}), xsfCloudStoreRow)
         End Function
@@ -1925,10 +1613,6 @@ Partial Public Class ConfigControl
             Me.columnCldStoreKey.Unique = true
         End Sub
 
-        Public Function NewxsfCloudStoreRow() As xsfCloudStoreRow
-            Return CType(Me.NewRow, xsfCloudStoreRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New xsfCloudStoreRow(builder)
         End Function
@@ -1936,10 +1620,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(xsfCloudStoreRow)
         End Function
-
-        Public Sub RemovexsfCloudStoreRow(ByVal row As xsfCloudStoreRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class xsfCloudStoreRow
@@ -2065,70 +1745,6 @@ Partial Public Class ConfigControl
             End Set
         End Property
 
-        Public Function IsCldStoreTypeNull() As Boolean
-            Return Me.IsNull(Me.tablexsfCloudStore.CldStoreTypeColumn)
-        End Function
-
-        Public Sub SetCldStoreTypeNull()
-            Me(Me.tablexsfCloudStore.CldStoreTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDriveNameNull() As Boolean
-            Return Me.IsNull(Me.tablexsfCloudStore.DriveNameColumn)
-        End Function
-
-        Public Sub SetDriveNameNull()
-            Me(Me.tablexsfCloudStore.DriveNameColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAPIURLNull() As Boolean
-            Return Me.IsNull(Me.tablexsfCloudStore.APIURLColumn)
-        End Function
-
-        Public Sub SetAPIURLNull()
-            Me(Me.tablexsfCloudStore.APIURLColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDriveSecretNull() As Boolean
-            Return Me.IsNull(Me.tablexsfCloudStore.DriveSecretColumn)
-        End Function
-
-        Public Sub SetDriveSecretNull()
-            Me(Me.tablexsfCloudStore.DriveSecretColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAccountSecretNull() As Boolean
-            Return Me.IsNull(Me.tablexsfCloudStore.AccountSecretColumn)
-        End Function
-
-        Public Sub SetAccountSecretNull()
-            Me(Me.tablexsfCloudStore.AccountSecretColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUserSecretNull() As Boolean
-            Return Me.IsNull(Me.tablexsfCloudStore.UserSecretColumn)
-        End Function
-
-        Public Sub SetUserSecretNull()
-            Me(Me.tablexsfCloudStore.UserSecretColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDefaultPathPatternNull() As Boolean
-            Return Me.IsNull(Me.tablexsfCloudStore.DefaultPathPatternColumn)
-        End Function
-
-        Public Sub SetDefaultPathPatternNull()
-            Me(Me.tablexsfCloudStore.DefaultPathPatternColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsActiveNull() As Boolean
-            Return Me.IsNull(Me.tablexsfCloudStore.ActiveColumn)
-        End Function
-
-        Public Sub SetActiveNull()
-            Me(Me.tablexsfCloudStore.ActiveColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     Partial Public Class RSFolderDataTable
@@ -2187,22 +1803,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddRSFolderRow(ByVal row As RSFolderRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddRSFolderRow(ByVal Target As String, ByVal Source As String, ByVal Description As String) As RSFolderRow
-            Dim rowRSFolderRow As RSFolderRow = CType(Me.NewRow, RSFolderRow)
-            Dim columnValuesArray() As Object = New Object() {Target, Source, Description}
-            rowRSFolderRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowRSFolderRow)
-            Return rowRSFolderRow
-        End Function
-
-        Public Function FindByTarget(ByVal Target As String) As RSFolderRow
-            Return CType(Me.Rows.Find(New Object() {Target}), RSFolderRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As RSFolderDataTable = CType(MyBase.Clone, RSFolderDataTable)
             cln.InitVars
@@ -2231,10 +1831,6 @@ Partial Public Class ConfigControl
             Me.columnTarget.Unique = true
         End Sub
 
-        Public Function NewRSFolderRow() As RSFolderRow
-            Return CType(Me.NewRow, RSFolderRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New RSFolderRow(builder)
         End Function
@@ -2242,10 +1838,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(RSFolderRow)
         End Function
-
-        Public Sub RemoveRSFolderRow(ByVal row As RSFolderRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class RSFolderRow
@@ -2292,22 +1884,6 @@ Partial Public Class ConfigControl
                 Me(Me.tableRSFolder.DescriptionColumn) = value
             End Set
         End Property
-
-        Public Function IsSourceNull() As Boolean
-            Return Me.IsNull(Me.tableRSFolder.SourceColumn)
-        End Function
-
-        Public Sub SetSourceNull()
-            Me(Me.tableRSFolder.SourceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescriptionNull() As Boolean
-            Return Me.IsNull(Me.tableRSFolder.DescriptionColumn)
-        End Function
-
-        Public Sub SetDescriptionNull()
-            Me(Me.tableRSFolder.DescriptionColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -2360,18 +1936,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddFileCleanupRow(ByVal row As FileCleanupRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddFileCleanupRow(ByVal GroupID As String, ByVal FileSpec As String) As FileCleanupRow
-            Dim rowFileCleanupRow As FileCleanupRow = CType(Me.NewRow, FileCleanupRow)
-            Dim columnValuesArray() As Object = New Object() {GroupID, FileSpec}
-            rowFileCleanupRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowFileCleanupRow)
-            Return rowFileCleanupRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As FileCleanupDataTable = CType(MyBase.Clone, FileCleanupDataTable)
             cln.InitVars
@@ -2394,10 +1958,6 @@ Partial Public Class ConfigControl
             MyBase.Columns.Add(Me.columnFileSpec)
         End Sub
 
-        Public Function NewFileCleanupRow() As FileCleanupRow
-            Return CType(Me.NewRow, FileCleanupRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New FileCleanupRow(builder)
         End Function
@@ -2405,10 +1965,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(FileCleanupRow)
         End Function
-
-        Public Sub RemoveFileCleanupRow(ByVal row As FileCleanupRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class FileCleanupRow
@@ -2446,22 +2002,6 @@ Partial Public Class ConfigControl
                 Me(Me.tableFileCleanup.FileSpecColumn) = value
             End Set
         End Property
-
-        Public Function IsGroupIDNull() As Boolean
-            Return Me.IsNull(Me.tableFileCleanup.GroupIDColumn)
-        End Function
-
-        Public Sub SetGroupIDNull()
-            Me(Me.tableFileCleanup.GroupIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFileSpecNull() As Boolean
-            Return Me.IsNull(Me.tableFileCleanup.FileSpecColumn)
-        End Function
-
-        Public Sub SetFileSpecNull()
-            Me(Me.tableFileCleanup.FileSpecColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -2514,18 +2054,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddFileCleanupGroupRow(ByVal row As FileCleanupGroupRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddFileCleanupGroupRow(ByVal GroupID As String, ByVal Description As String) As FileCleanupGroupRow
-            Dim rowFileCleanupGroupRow As FileCleanupGroupRow = CType(Me.NewRow, FileCleanupGroupRow)
-            Dim columnValuesArray() As Object = New Object() {GroupID, Description}
-            rowFileCleanupGroupRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowFileCleanupGroupRow)
-            Return rowFileCleanupGroupRow
-        End Function
-
         Public Function FindByGroupID(ByVal GroupID As String) As FileCleanupGroupRow
             Return CType(Me.Rows.Find(New Object() {GroupID}), FileCleanupGroupRow)
         End Function
@@ -2555,10 +2083,6 @@ Partial Public Class ConfigControl
             Me.columnGroupID.Unique = true
         End Sub
 
-        Public Function NewFileCleanupGroupRow() As FileCleanupGroupRow
-            Return CType(Me.NewRow, FileCleanupGroupRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New FileCleanupGroupRow(builder)
         End Function
@@ -2566,10 +2090,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(FileCleanupGroupRow)
         End Function
-
-        Public Sub RemoveFileCleanupGroupRow(ByVal row As FileCleanupGroupRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class FileCleanupGroupRow
@@ -2603,14 +2123,6 @@ Partial Public Class ConfigControl
                 Me(Me.tableFileCleanupGroup.DescriptionColumn) = value
             End Set
         End Property
-
-        Public Function IsDescriptionNull() As Boolean
-            Return Me.IsNull(Me.tableFileCleanupGroup.DescriptionColumn)
-        End Function
-
-        Public Sub SetDescriptionNull()
-            Me(Me.tableFileCleanupGroup.DescriptionColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -2663,22 +2175,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddIISMappingRow(ByVal row As IISMappingRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddIISMappingRow(ByVal extension As String, ByVal Status As String) As IISMappingRow
-            Dim rowIISMappingRow As IISMappingRow = CType(Me.NewRow, IISMappingRow)
-            Dim columnValuesArray() As Object = New Object() {extension, Status}
-            rowIISMappingRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowIISMappingRow)
-            Return rowIISMappingRow
-        End Function
-
-        Public Function FindByextension(ByVal extension As String) As IISMappingRow
-            Return CType(Me.Rows.Find(New Object() {extension}), IISMappingRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As IISMappingDataTable = CType(MyBase.Clone, IISMappingDataTable)
             cln.InitVars
@@ -2704,10 +2200,6 @@ Partial Public Class ConfigControl
             Me.columnextension.Unique = true
         End Sub
 
-        Public Function NewIISMappingRow() As IISMappingRow
-            Return CType(Me.NewRow, IISMappingRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New IISMappingRow(builder)
         End Function
@@ -2715,10 +2207,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(IISMappingRow)
         End Function
-
-        Public Sub RemoveIISMappingRow(ByVal row As IISMappingRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class IISMappingRow
@@ -2833,18 +2321,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddSQLJobRow(ByVal row As SQLJobRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddSQLJobRow(ByVal ddText As String, ByVal JobName As String, ByVal Description As String, ByVal Status As String, ByVal FileSpec As String) As SQLJobRow
-            Dim rowSQLJobRow As SQLJobRow = CType(Me.NewRow, SQLJobRow)
-            Dim columnValuesArray() As Object = New Object() {ddText, JobName, Description, Status, FileSpec}
-            rowSQLJobRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowSQLJobRow)
-            Return rowSQLJobRow
-        End Function
-
         Public Function FindByddText(ByVal ddText As String) As SQLJobRow
             Return CType(Me.Rows.Find(New Object() {ddText}), SQLJobRow)
         End Function
@@ -2883,10 +2359,6 @@ Partial Public Class ConfigControl
             Me.columnddText.Unique = true
         End Sub
 
-        Public Function NewSQLJobRow() As SQLJobRow
-            Return CType(Me.NewRow, SQLJobRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New SQLJobRow(builder)
         End Function
@@ -2894,10 +2366,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(SQLJobRow)
         End Function
-
-        Public Sub RemoveSQLJobRow(ByVal row As SQLJobRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class SQLJobRow
@@ -2975,32 +2443,12 @@ Partial Public Class ConfigControl
             Return Me.IsNull(Me.tableSQLJob.JobNameColumn)
         End Function
 
-        Public Sub SetJobNameNull()
-            Me(Me.tableSQLJob.JobNameColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescriptionNull() As Boolean
-            Return Me.IsNull(Me.tableSQLJob.DescriptionColumn)
-        End Function
-
-        Public Sub SetDescriptionNull()
-            Me(Me.tableSQLJob.DescriptionColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsStatusNull() As Boolean
             Return Me.IsNull(Me.tableSQLJob.StatusColumn)
         End Function
 
         Public Sub SetStatusNull()
             Me(Me.tableSQLJob.StatusColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFileSpecNull() As Boolean
-            Return Me.IsNull(Me.tableSQLJob.FileSpecColumn)
-        End Function
-
-        Public Sub SetFileSpecNull()
-            Me(Me.tableSQLJob.FileSpecColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
@@ -3054,22 +2502,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddUCRoleRow(ByVal row As UCRoleRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddUCRoleRow(ByVal RoleName As String, ByVal Description As String) As UCRoleRow
-            Dim rowUCRoleRow As UCRoleRow = CType(Me.NewRow, UCRoleRow)
-            Dim columnValuesArray() As Object = New Object() {RoleName, Description}
-            rowUCRoleRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowUCRoleRow)
-            Return rowUCRoleRow
-        End Function
-
-        Public Function FindByRoleName(ByVal RoleName As String) As UCRoleRow
-            Return CType(Me.Rows.Find(New Object() {RoleName}), UCRoleRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As UCRoleDataTable = CType(MyBase.Clone, UCRoleDataTable)
             cln.InitVars
@@ -3095,10 +2527,6 @@ Partial Public Class ConfigControl
             Me.columnRoleName.Unique = true
         End Sub
 
-        Public Function NewUCRoleRow() As UCRoleRow
-            Return CType(Me.NewRow, UCRoleRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New UCRoleRow(builder)
         End Function
@@ -3106,10 +2534,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(UCRoleRow)
         End Function
-
-        Public Sub RemoveUCRoleRow(ByVal row As UCRoleRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class UCRoleRow
@@ -3144,14 +2568,6 @@ Partial Public Class ConfigControl
             End Set
         End Property
 
-        Public Function IsDescriptionNull() As Boolean
-            Return Me.IsNull(Me.tableUCRole.DescriptionColumn)
-        End Function
-
-        Public Sub SetDescriptionNull()
-            Me(Me.tableUCRole.DescriptionColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     Partial Public Class RSFolderPermitDataTable
@@ -3185,12 +2601,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public ReadOnly Property GroupUserNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnGroupUserName
-            End Get
-        End Property
-
         Public ReadOnly Property RoleNameColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnRoleName
@@ -3209,18 +2619,6 @@ Partial Public Class ConfigControl
                 Return CType(Me.Rows(index), RSFolderPermitRow)
             End Get
         End Property
-
-        Public Overloads Sub AddRSFolderPermitRow(ByVal row As RSFolderPermitRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddRSFolderPermitRow(ByVal Target As String, ByVal GroupUserName As String, ByVal RoleName As String) As RSFolderPermitRow
-            Dim rowRSFolderPermitRow As RSFolderPermitRow = CType(Me.NewRow, RSFolderPermitRow)
-            Dim columnValuesArray() As Object = New Object() {Target, GroupUserName, RoleName}
-            rowRSFolderPermitRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowRSFolderPermitRow)
-            Return rowRSFolderPermitRow
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As RSFolderPermitDataTable = CType(MyBase.Clone, RSFolderPermitDataTable)
@@ -3247,10 +2645,6 @@ Partial Public Class ConfigControl
             MyBase.Columns.Add(Me.columnRoleName)
         End Sub
 
-        Public Function NewRSFolderPermitRow() As RSFolderPermitRow
-            Return CType(Me.NewRow, RSFolderPermitRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New RSFolderPermitRow(builder)
         End Function
@@ -3258,10 +2652,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(RSFolderPermitRow)
         End Function
-
-        Public Sub RemoveRSFolderPermitRow(ByVal row As RSFolderPermitRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class RSFolderPermitRow
@@ -3287,19 +2677,6 @@ Partial Public Class ConfigControl
             End Set
         End Property
 
-        Public Property GroupUserName() As String
-            Get
-                Try
-                    Return CType(Me(Me.tableRSFolderPermit.GroupUserNameColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'GroupUserName' in table 'RSFolderPermit' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRSFolderPermit.GroupUserNameColumn) = value
-            End Set
-        End Property
-
         Public Property RoleName() As String
             Get
                 Try
@@ -3312,30 +2689,6 @@ Partial Public Class ConfigControl
                 Me(Me.tableRSFolderPermit.RoleNameColumn) = value
             End Set
         End Property
-
-        Public Function IsTargetNull() As Boolean
-            Return Me.IsNull(Me.tableRSFolderPermit.TargetColumn)
-        End Function
-
-        Public Sub SetTargetNull()
-            Me(Me.tableRSFolderPermit.TargetColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGroupUserNameNull() As Boolean
-            Return Me.IsNull(Me.tableRSFolderPermit.GroupUserNameColumn)
-        End Function
-
-        Public Sub SetGroupUserNameNull()
-            Me(Me.tableRSFolderPermit.GroupUserNameColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRoleNameNull() As Boolean
-            Return Me.IsNull(Me.tableRSFolderPermit.RoleNameColumn)
-        End Function
-
-        Public Sub SetRoleNameNull()
-            Me(Me.tableRSFolderPermit.RoleNameColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -3376,12 +2729,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public ReadOnly Property KeyIndexColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnKeyIndex
-            End Get
-        End Property
-
         <Global.System.ComponentModel.Browsable(false)>
         Public ReadOnly Property Count() As Integer
             Get
@@ -3394,18 +2741,6 @@ Partial Public Class ConfigControl
                 Return CType(Me.Rows(index), SQLFullTextIndexRow)
             End Get
         End Property
-
-        Public Overloads Sub AddSQLFullTextIndexRow(ByVal row As SQLFullTextIndexRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddSQLFullTextIndexRow(ByVal TableName As String, ByVal ColumnName As String, ByVal KeyIndex As String) As SQLFullTextIndexRow
-            Dim rowSQLFullTextIndexRow As SQLFullTextIndexRow = CType(Me.NewRow, SQLFullTextIndexRow)
-            Dim columnValuesArray() As Object = New Object() {TableName, ColumnName, KeyIndex}
-            rowSQLFullTextIndexRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowSQLFullTextIndexRow)
-            Return rowSQLFullTextIndexRow
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As SQLFullTextIndexDataTable = CType(MyBase.Clone, SQLFullTextIndexDataTable)
@@ -3432,10 +2767,6 @@ Partial Public Class ConfigControl
             MyBase.Columns.Add(Me.columnKeyIndex)
         End Sub
 
-        Public Function NewSQLFullTextIndexRow() As SQLFullTextIndexRow
-            Return CType(Me.NewRow, SQLFullTextIndexRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New SQLFullTextIndexRow(builder)
         End Function
@@ -3443,10 +2774,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(SQLFullTextIndexRow)
         End Function
-
-        Public Sub RemoveSQLFullTextIndexRow(ByVal row As SQLFullTextIndexRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class SQLFullTextIndexRow
@@ -3485,43 +2812,6 @@ Partial Public Class ConfigControl
             End Set
         End Property
 
-        Public Property KeyIndex() As String
-            Get
-                Try
-                    Return CType(Me(Me.tableSQLFullTextIndex.KeyIndexColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'KeyIndex' in table 'SQLFullTextIndex' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSQLFullTextIndex.KeyIndexColumn) = value
-            End Set
-        End Property
-
-        Public Function IsTableNameNull() As Boolean
-            Return Me.IsNull(Me.tableSQLFullTextIndex.TableNameColumn)
-        End Function
-
-        Public Sub SetTableNameNull()
-            Me(Me.tableSQLFullTextIndex.TableNameColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsColumnNameNull() As Boolean
-            Return Me.IsNull(Me.tableSQLFullTextIndex.ColumnNameColumn)
-        End Function
-
-        Public Sub SetColumnNameNull()
-            Me(Me.tableSQLFullTextIndex.ColumnNameColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKeyIndexNull() As Boolean
-            Return Me.IsNull(Me.tableSQLFullTextIndex.KeyIndexColumn)
-        End Function
-
-        Public Sub SetKeyIndexNull()
-            Me(Me.tableSQLFullTextIndex.KeyIndexColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     Partial Public Class CSTListDataTable
@@ -3548,12 +2838,6 @@ Partial Public Class ConfigControl
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
-        Public ReadOnly Property CSTIDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCSTID
-            End Get
-        End Property
-
         Public ReadOnly Property DescriptionColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnDescription
@@ -3572,22 +2856,6 @@ Partial Public Class ConfigControl
                 Return CType(Me.Rows(index), CSTListRow)
             End Get
         End Property
-
-        Public Overloads Sub AddCSTListRow(ByVal row As CSTListRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddCSTListRow(ByVal CSTID As String, ByVal Description As String) As CSTListRow
-            Dim rowCSTListRow As CSTListRow = CType(Me.NewRow, CSTListRow)
-            Dim columnValuesArray() As Object = New Object() {CSTID, Description}
-            rowCSTListRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowCSTListRow)
-            Return rowCSTListRow
-        End Function
-
-        Public Function FindByCSTID(ByVal CSTID As String) As CSTListRow
-            Return CType(Me.Rows.Find(New Object() {CSTID}), CSTListRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As CSTListDataTable = CType(MyBase.Clone, CSTListDataTable)
@@ -3614,10 +2882,6 @@ Partial Public Class ConfigControl
             Me.columnCSTID.Unique = true
         End Sub
 
-        Public Function NewCSTListRow() As CSTListRow
-            Return CType(Me.NewRow, CSTListRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New CSTListRow(builder)
         End Function
@@ -3625,10 +2889,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(CSTListRow)
         End Function
-
-        Public Sub RemoveCSTListRow(ByVal row As CSTListRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class CSTListRow
@@ -3640,15 +2900,6 @@ Partial Public Class ConfigControl
             MyBase.New(rb)
             Me.tableCSTList = CType(Me.Table, CSTListDataTable)
         End Sub
-
-        Public Property CSTID() As String
-            Get
-                Return CType(Me(Me.tableCSTList.CSTIDColumn), String)
-            End Get
-            Set
-                Me(Me.tableCSTList.CSTIDColumn) = value
-            End Set
-        End Property
 
         Public Property Description() As String
             Get
@@ -3662,14 +2913,6 @@ Partial Public Class ConfigControl
                 Me(Me.tableCSTList.DescriptionColumn) = value
             End Set
         End Property
-
-        Public Function IsDescriptionNull() As Boolean
-            Return Me.IsNull(Me.tableCSTList.DescriptionColumn)
-        End Function
-
-        Public Sub SetDescriptionNull()
-            Me(Me.tableCSTList.DescriptionColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -3736,22 +2979,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddBFACFGItemRow(ByVal row As BFACFGItemRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddBFACFGItemRow(ByVal CfgItemKey As Global.System.Guid, ByVal CfgVersion As String, ByVal ItemName As String, ByVal Value As String) As BFACFGItemRow
-            Dim rowBFACFGItemRow As BFACFGItemRow = CType(Me.NewRow, BFACFGItemRow)
-            Dim columnValuesArray() As Object = New Object() {CfgItemKey, CfgVersion, ItemName, Value}
-            rowBFACFGItemRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowBFACFGItemRow)
-            Return rowBFACFGItemRow
-        End Function
-
-        Public Function FindByCfgItemKey(ByVal CfgItemKey As Global.System.Guid) As BFACFGItemRow
-            Return CType(Me.Rows.Find(New Object() {CfgItemKey}), BFACFGItemRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As BFACFGItemDataTable = CType(MyBase.Clone, BFACFGItemDataTable)
             cln.InitVars
@@ -3783,10 +3010,6 @@ Partial Public Class ConfigControl
             Me.columnCfgItemKey.Unique = true
         End Sub
 
-        Public Function NewBFACFGItemRow() As BFACFGItemRow
-            Return CType(Me.NewRow, BFACFGItemRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New BFACFGItemRow(builder)
         End Function
@@ -3794,10 +3017,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(BFACFGItemRow)
         End Function
-
-        Public Sub RemoveBFACFGItemRow(ByVal row As BFACFGItemRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class BFACFGItemRow
@@ -3809,28 +3028,6 @@ Partial Public Class ConfigControl
             MyBase.New(rb)
             Me.tableBFACFGItem = CType(Me.Table, BFACFGItemDataTable)
         End Sub
-
-        Public Property CfgItemKey() As Global.System.Guid
-            Get
-                Return CType(Me(Me.tableBFACFGItem.CfgItemKeyColumn), Global.System.Guid)
-            End Get
-            Set
-                Me(Me.tableBFACFGItem.CfgItemKeyColumn) = value
-            End Set
-        End Property
-
-        Public Property CfgVersion() As String
-            Get
-                Try
-                    Return CType(Me(Me.tableBFACFGItem.CfgVersionColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CfgVersion' in table 'BFACFGItem' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableBFACFGItem.CfgVersionColumn) = value
-            End Set
-        End Property
 
         Public Property ItemName() As String
             Get
@@ -3858,29 +3055,9 @@ Partial Public Class ConfigControl
             End Set
         End Property
 
-        Public Function IsCfgVersionNull() As Boolean
-            Return Me.IsNull(Me.tableBFACFGItem.CfgVersionColumn)
-        End Function
-
-        Public Sub SetCfgVersionNull()
-            Me(Me.tableBFACFGItem.CfgVersionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsItemNameNull() As Boolean
-            Return Me.IsNull(Me.tableBFACFGItem.ItemNameColumn)
-        End Function
-
-        Public Sub SetItemNameNull()
-            Me(Me.tableBFACFGItem.ItemNameColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsValueNull() As Boolean
             Return Me.IsNull(Me.tableBFACFGItem.ValueColumn)
         End Function
-
-        Public Sub SetValueNull()
-            Me(Me.tableBFACFGItem.ValueColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -3940,18 +3117,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddUserValuesRow(ByVal row As UserValuesRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddUserValuesRow(ByVal CfgItemKey As Global.System.Guid, ByVal UserKey As Global.System.Guid, ByVal Value As String) As UserValuesRow
-            Dim rowUserValuesRow As UserValuesRow = CType(Me.NewRow, UserValuesRow)
-            Dim columnValuesArray() As Object = New Object() {CfgItemKey, UserKey, Value}
-            rowUserValuesRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowUserValuesRow)
-            Return rowUserValuesRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As UserValuesDataTable = CType(MyBase.Clone, UserValuesDataTable)
             cln.InitVars
@@ -3977,10 +3142,6 @@ Partial Public Class ConfigControl
             MyBase.Columns.Add(Me.columnValue)
         End Sub
 
-        Public Function NewUserValuesRow() As UserValuesRow
-            Return CType(Me.NewRow, UserValuesRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New UserValuesRow(builder)
         End Function
@@ -3988,10 +3149,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(UserValuesRow)
         End Function
-
-        Public Sub RemoveUserValuesRow(ByVal row As UserValuesRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class UserValuesRow
@@ -4003,19 +3160,6 @@ Partial Public Class ConfigControl
             MyBase.New(rb)
             Me.tableUserValues = CType(Me.Table, UserValuesDataTable)
         End Sub
-
-        Public Property CfgItemKey() As Global.System.Guid
-            Get
-                Try
-                    Return CType(Me(Me.tableUserValues.CfgItemKeyColumn), Global.System.Guid)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CfgItemKey' in table 'UserValues' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableUserValues.CfgItemKeyColumn) = value
-            End Set
-        End Property
 
         Public Property UserKey() As Global.System.Guid
             Get
@@ -4043,29 +3187,9 @@ Partial Public Class ConfigControl
             End Set
         End Property
 
-        Public Function IsCfgItemKeyNull() As Boolean
-            Return Me.IsNull(Me.tableUserValues.CfgItemKeyColumn)
-        End Function
-
-        Public Sub SetCfgItemKeyNull()
-            Me(Me.tableUserValues.CfgItemKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUserKeyNull() As Boolean
-            Return Me.IsNull(Me.tableUserValues.UserKeyColumn)
-        End Function
-
-        Public Sub SetUserKeyNull()
-            Me(Me.tableUserValues.UserKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsValueNull() As Boolean
             Return Me.IsNull(Me.tableUserValues.ValueColumn)
         End Function
-
-        Public Sub SetValueNull()
-            Me(Me.tableUserValues.ValueColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -4118,22 +3242,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddBFACFGVersionRow(ByVal row As BFACFGVersionRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddBFACFGVersionRow(ByVal CfgVersion As String, ByVal Description As String) As BFACFGVersionRow
-            Dim rowBFACFGVersionRow As BFACFGVersionRow = CType(Me.NewRow, BFACFGVersionRow)
-            Dim columnValuesArray() As Object = New Object() {CfgVersion, Description}
-            rowBFACFGVersionRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowBFACFGVersionRow)
-            Return rowBFACFGVersionRow
-        End Function
-
-        Public Function FindByCfgVersion(ByVal CfgVersion As String) As BFACFGVersionRow
-            Return CType(Me.Rows.Find(New Object() {CfgVersion}), BFACFGVersionRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As BFACFGVersionDataTable = CType(MyBase.Clone, BFACFGVersionDataTable)
             cln.InitVars
@@ -4159,10 +3267,6 @@ Partial Public Class ConfigControl
             Me.columnCfgVersion.Unique = true
         End Sub
 
-        Public Function NewBFACFGVersionRow() As BFACFGVersionRow
-            Return CType(Me.NewRow, BFACFGVersionRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New BFACFGVersionRow(builder)
         End Function
@@ -4170,10 +3274,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(BFACFGVersionRow)
         End Function
-
-        Public Sub RemoveBFACFGVersionRow(ByVal row As BFACFGVersionRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class BFACFGVersionRow
@@ -4185,15 +3285,6 @@ Partial Public Class ConfigControl
             MyBase.New(rb)
             Me.tableBFACFGVersion = CType(Me.Table, BFACFGVersionDataTable)
         End Sub
-
-        Public Property CfgVersion() As String
-            Get
-                Return CType(Me(Me.tableBFACFGVersion.CfgVersionColumn), String)
-            End Get
-            Set
-                Me(Me.tableBFACFGVersion.CfgVersionColumn) = value
-            End Set
-        End Property
 
         Public Property Description() As String
             Get
@@ -4207,14 +3298,6 @@ Partial Public Class ConfigControl
                 Me(Me.tableBFACFGVersion.DescriptionColumn) = value
             End Set
         End Property
-
-        Public Function IsDescriptionNull() As Boolean
-            Return Me.IsNull(Me.tableBFACFGVersion.DescriptionColumn)
-        End Function
-
-        Public Sub SetDescriptionNull()
-            Me(Me.tableBFACFGVersion.DescriptionColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -4322,18 +3405,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public ReadOnly Property DefaultIncludeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDefaultInclude
-            End Get
-        End Property
-
-        Public ReadOnly Property HasBookmarksColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnHasBookmarks
-            End Get
-        End Property
-
         Public ReadOnly Property ESignColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnESign
@@ -4364,22 +3435,6 @@ Partial Public Class ConfigControl
                 Return CType(Me.Rows(index), TemplateListRow)
             End Get
         End Property
-
-        Public Overloads Sub AddTemplateListRow(ByVal row As TemplateListRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddTemplateListRow(ByVal TemplateKey As Global.System.Guid, ByVal DocTypeKey As Global.System.Guid, ByVal TemplateName As String, ByVal Description As String, ByVal DivisionID As String, ByVal CustomerID As String, ByVal DocReference As Global.System.Guid, ByVal SeqData As Short, ByVal TemplateType As String, ByVal Subtype As String, ByVal ProjectSubtype As String, ByVal DefaultInclude As String, ByVal HasBookmarks As Boolean, ByVal ESign As Boolean, ByVal binType As String, ByVal Updated As Date) As TemplateListRow
-            Dim rowTemplateListRow As TemplateListRow = CType(Me.NewRow, TemplateListRow)
-            Dim columnValuesArray() As Object = New Object() {TemplateKey, DocTypeKey, TemplateName, Description, DivisionID, CustomerID, DocReference, SeqData, TemplateType, Subtype, ProjectSubtype, DefaultInclude, HasBookmarks, ESign, binType, Updated}
-            rowTemplateListRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowTemplateListRow)
-            Return rowTemplateListRow
-        End Function
-
-        Public Function FindByTemplateKey(ByVal TemplateKey As Global.System.Guid) As TemplateListRow
-            Return CType(Me.Rows.Find(New Object() {TemplateKey}), TemplateListRow)
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As TemplateListDataTable = CType(MyBase.Clone, TemplateListDataTable)
@@ -4448,10 +3503,6 @@ Partial Public Class ConfigControl
             Me.columnTemplateKey.Unique = true
         End Sub
 
-        Public Function NewTemplateListRow() As TemplateListRow
-            Return CType(Me.NewRow, TemplateListRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New TemplateListRow(builder)
         End Function
@@ -4459,10 +3510,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(TemplateListRow)
         End Function
-
-        Public Sub RemoveTemplateListRow(ByVal row As TemplateListRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class TemplateListRow
@@ -4562,19 +3609,6 @@ Partial Public Class ConfigControl
             End Set
         End Property
 
-        Public Property SeqData() As Short
-            Get
-                Try
-                    Return CType(Me(Me.tableTemplateList.SeqDataColumn), Short)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SeqData' in table 'TemplateList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTemplateList.SeqDataColumn) = value
-            End Set
-        End Property
-
         Public Property TemplateType() As String
             Get
                 Try
@@ -4611,32 +3645,6 @@ Partial Public Class ConfigControl
             End Get
             Set
                 Me(Me.tableTemplateList.ProjectSubtypeColumn) = value
-            End Set
-        End Property
-
-        Public Property DefaultInclude() As String
-            Get
-                Try
-                    Return CType(Me(Me.tableTemplateList.DefaultIncludeColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'DefaultInclude' in table 'TemplateList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTemplateList.DefaultIncludeColumn) = value
-            End Set
-        End Property
-
-        Public Property HasBookmarks() As Boolean
-            Get
-                Try
-                    Return CType(Me(Me.tableTemplateList.HasBookmarksColumn), Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'HasBookmarks' in table 'TemplateList' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTemplateList.HasBookmarksColumn) = value
             End Set
         End Property
 
@@ -4679,46 +3687,6 @@ Partial Public Class ConfigControl
             End Set
         End Property
 
-        Public Function IsDocTypeKeyNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateList.DocTypeKeyColumn)
-        End Function
-
-        Public Sub SetDocTypeKeyNull()
-            Me(Me.tableTemplateList.DocTypeKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTemplateNameNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateList.TemplateNameColumn)
-        End Function
-
-        Public Sub SetTemplateNameNull()
-            Me(Me.tableTemplateList.TemplateNameColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescriptionNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateList.DescriptionColumn)
-        End Function
-
-        Public Sub SetDescriptionNull()
-            Me(Me.tableTemplateList.DescriptionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDivisionIDNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateList.DivisionIDColumn)
-        End Function
-
-        Public Sub SetDivisionIDNull()
-            Me(Me.tableTemplateList.DivisionIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCustomerIDNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateList.CustomerIDColumn)
-        End Function
-
-        Public Sub SetCustomerIDNull()
-            Me(Me.tableTemplateList.CustomerIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDocReferenceNull() As Boolean
             Return Me.IsNull(Me.tableTemplateList.DocReferenceColumn)
         End Function
@@ -4727,77 +3695,13 @@ Partial Public Class ConfigControl
             Me(Me.tableTemplateList.DocReferenceColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsSeqDataNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateList.SeqDataColumn)
-        End Function
-
-        Public Sub SetSeqDataNull()
-            Me(Me.tableTemplateList.SeqDataColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTemplateTypeNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateList.TemplateTypeColumn)
-        End Function
-
-        Public Sub SetTemplateTypeNull()
-            Me(Me.tableTemplateList.TemplateTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsSubtypeNull() As Boolean
             Return Me.IsNull(Me.tableTemplateList.SubtypeColumn)
         End Function
 
-        Public Sub SetSubtypeNull()
-            Me(Me.tableTemplateList.SubtypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsProjectSubtypeNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateList.ProjectSubtypeColumn)
-        End Function
-
-        Public Sub SetProjectSubtypeNull()
-            Me(Me.tableTemplateList.ProjectSubtypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDefaultIncludeNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateList.DefaultIncludeColumn)
-        End Function
-
-        Public Sub SetDefaultIncludeNull()
-            Me(Me.tableTemplateList.DefaultIncludeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHasBookmarksNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateList.HasBookmarksColumn)
-        End Function
-
-        Public Sub SetHasBookmarksNull()
-            Me(Me.tableTemplateList.HasBookmarksColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsESignNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateList.ESignColumn)
-        End Function
-
-        Public Sub SetESignNull()
-            Me(Me.tableTemplateList.ESignColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsbinTypeNull() As Boolean
-            Return Me.IsNull(Me.tableTemplateList.binTypeColumn)
-        End Function
-
-        Public Sub SetbinTypeNull()
-            Me(Me.tableTemplateList.binTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsUpdatedNull() As Boolean
             Return Me.IsNull(Me.tableTemplateList.UpdatedColumn)
         End Function
-
-        Public Sub SetUpdatedNull()
-            Me(Me.tableTemplateList.UpdatedColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -4955,22 +3859,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddxsfDocTemplateRow(ByVal row As xsfDocTemplateRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddxsfDocTemplateRow(ByVal TemplateKey As Global.System.Guid, ByVal DocTypeKey As Global.System.Guid, ByVal SiteName As String, ByVal UserName As String, ByVal FromUser As Global.System.Guid, ByVal TemplateName As String, ByVal Description As String, ByVal Active As Boolean, ByVal DivisionID As String, ByVal TemplateType As String, ByVal Subtype As String, ByVal SourceID As String, ByVal binType As String, ByVal Created As Date, ByVal Updated As Date, ByVal TTName As String, ByVal UpdateTS As Byte()) As xsfDocTemplateRow
-            Dim rowxsfDocTemplateRow As xsfDocTemplateRow = CType(Me.NewRow, xsfDocTemplateRow)
-            Dim columnValuesArray() As Object = New Object() {TemplateKey, DocTypeKey, SiteName, UserName, FromUser, TemplateName, Description, Active, DivisionID, TemplateType, Subtype, SourceID, binType, Created, Updated, TTName, UpdateTS}
-            rowxsfDocTemplateRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowxsfDocTemplateRow)
-            Return rowxsfDocTemplateRow
-        End Function
-
-        Public Function FindByTemplateKey(ByVal TemplateKey As Global.System.Guid) As xsfDocTemplateRow
-            Return CType(Me.Rows.Find(New Object() {TemplateKey}), xsfDocTemplateRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As xsfDocTemplateDataTable = CType(MyBase.Clone, xsfDocTemplateDataTable)
             cln.InitVars
@@ -5041,10 +3929,6 @@ Partial Public Class ConfigControl
             Me.columnTemplateKey.Unique = true
         End Sub
 
-        Public Function NewxsfDocTemplateRow() As xsfDocTemplateRow
-            Return CType(Me.NewRow, xsfDocTemplateRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New xsfDocTemplateRow(builder)
         End Function
@@ -5052,10 +3936,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(xsfDocTemplateRow)
         End Function
-
-        Public Sub RemovexsfDocTemplateRow(ByVal row As xsfDocTemplateRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class xsfDocTemplateRow
@@ -5285,14 +4165,6 @@ Partial Public Class ConfigControl
             End Set
         End Property
 
-        Public Function IsDocTypeKeyNull() As Boolean
-            Return Me.IsNull(Me.tablexsfDocTemplate.DocTypeKeyColumn)
-        End Function
-
-        Public Sub SetDocTypeKeyNull()
-            Me(Me.tablexsfDocTemplate.DocTypeKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsSiteNameNull() As Boolean
             Return Me.IsNull(Me.tablexsfDocTemplate.SiteNameColumn)
         End Function
@@ -5305,10 +4177,6 @@ Partial Public Class ConfigControl
             Return Me.IsNull(Me.tablexsfDocTemplate.UserNameColumn)
         End Function
 
-        Public Sub SetUserNameNull()
-            Me(Me.tablexsfDocTemplate.UserNameColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFromUserNull() As Boolean
             Return Me.IsNull(Me.tablexsfDocTemplate.FromUserColumn)
         End Function
@@ -5317,93 +4185,17 @@ Partial Public Class ConfigControl
             Me(Me.tablexsfDocTemplate.FromUserColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Function IsTemplateNameNull() As Boolean
-            Return Me.IsNull(Me.tablexsfDocTemplate.TemplateNameColumn)
-        End Function
-
-        Public Sub SetTemplateNameNull()
-            Me(Me.tablexsfDocTemplate.TemplateNameColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescriptionNull() As Boolean
-            Return Me.IsNull(Me.tablexsfDocTemplate.DescriptionColumn)
-        End Function
-
-        Public Sub SetDescriptionNull()
-            Me(Me.tablexsfDocTemplate.DescriptionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsActiveNull() As Boolean
-            Return Me.IsNull(Me.tablexsfDocTemplate.ActiveColumn)
-        End Function
-
-        Public Sub SetActiveNull()
-            Me(Me.tablexsfDocTemplate.ActiveColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDivisionIDNull() As Boolean
-            Return Me.IsNull(Me.tablexsfDocTemplate.DivisionIDColumn)
-        End Function
-
-        Public Sub SetDivisionIDNull()
-            Me(Me.tablexsfDocTemplate.DivisionIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTemplateTypeNull() As Boolean
-            Return Me.IsNull(Me.tablexsfDocTemplate.TemplateTypeColumn)
-        End Function
-
-        Public Sub SetTemplateTypeNull()
-            Me(Me.tablexsfDocTemplate.TemplateTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsSubtypeNull() As Boolean
             Return Me.IsNull(Me.tablexsfDocTemplate.SubtypeColumn)
         End Function
-
-        Public Sub SetSubtypeNull()
-            Me(Me.tablexsfDocTemplate.SubtypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSourceIDNull() As Boolean
-            Return Me.IsNull(Me.tablexsfDocTemplate.SourceIDColumn)
-        End Function
-
-        Public Sub SetSourceIDNull()
-            Me(Me.tablexsfDocTemplate.SourceIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsbinTypeNull() As Boolean
-            Return Me.IsNull(Me.tablexsfDocTemplate.binTypeColumn)
-        End Function
-
-        Public Sub SetbinTypeNull()
-            Me(Me.tablexsfDocTemplate.binTypeColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsCreatedNull() As Boolean
             Return Me.IsNull(Me.tablexsfDocTemplate.CreatedColumn)
         End Function
 
-        Public Sub SetCreatedNull()
-            Me(Me.tablexsfDocTemplate.CreatedColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsUpdatedNull() As Boolean
             Return Me.IsNull(Me.tablexsfDocTemplate.UpdatedColumn)
         End Function
-
-        Public Sub SetUpdatedNull()
-            Me(Me.tablexsfDocTemplate.UpdatedColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTTNameNull() As Boolean
-            Return Me.IsNull(Me.tablexsfDocTemplate.TTNameColumn)
-        End Function
-
-        Public Sub SetTTNameNull()
-            Me(Me.tablexsfDocTemplate.TTNameColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsUpdateTSNull() As Boolean
             Return Me.IsNull(Me.tablexsfDocTemplate.UpdateTSColumn)
@@ -5464,22 +4256,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddBrowserAgentTagRow(ByVal row As BrowserAgentTagRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddBrowserAgentTagRow(ByVal Tag As String, ByVal Description As String) As BrowserAgentTagRow
-            Dim rowBrowserAgentTagRow As BrowserAgentTagRow = CType(Me.NewRow, BrowserAgentTagRow)
-            Dim columnValuesArray() As Object = New Object() {Tag, Description}
-            rowBrowserAgentTagRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowBrowserAgentTagRow)
-            Return rowBrowserAgentTagRow
-        End Function
-
-        Public Function FindByTag(ByVal Tag As String) As BrowserAgentTagRow
-            Return CType(Me.Rows.Find(New Object() {Tag}), BrowserAgentTagRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As BrowserAgentTagDataTable = CType(MyBase.Clone, BrowserAgentTagDataTable)
             cln.InitVars
@@ -5505,10 +4281,6 @@ Partial Public Class ConfigControl
             Me.columnTag.Unique = true
         End Sub
 
-        Public Function NewBrowserAgentTagRow() As BrowserAgentTagRow
-            Return CType(Me.NewRow, BrowserAgentTagRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New BrowserAgentTagRow(builder)
         End Function
@@ -5516,10 +4288,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(BrowserAgentTagRow)
         End Function
-
-        Public Sub RemoveBrowserAgentTagRow(ByVal row As BrowserAgentTagRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class BrowserAgentTagRow
@@ -5553,14 +4321,6 @@ Partial Public Class ConfigControl
                 Me(Me.tableBrowserAgentTag.DescriptionColumn) = value
             End Set
         End Property
-
-        Public Function IsDescriptionNull() As Boolean
-            Return Me.IsNull(Me.tableBrowserAgentTag.DescriptionColumn)
-        End Function
-
-        Public Sub SetDescriptionNull()
-            Me(Me.tableBrowserAgentTag.DescriptionColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -5804,10 +4564,6 @@ Partial Public Class ConfigControl
             Me.columnAppName.AllowDBNull = false
         End Sub
 
-        Public Function NewFarmPointRow() As FarmPointRow
-            Return CType(Me.NewRow, FarmPointRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New FarmPointRow(builder)
         End Function
@@ -5815,10 +4571,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(FarmPointRow)
         End Function
-
-        Public Sub RemoveFarmPointRow(ByVal row As FarmPointRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class FarmPointRow
@@ -6044,125 +4796,9 @@ Partial Public Class ConfigControl
             End Set
         End Property
 
-        Public Function IsServerGroupNull() As Boolean
-            Return Me.IsNull(Me.tableFarmPoint.ServerGroupColumn)
-        End Function
-
-        Public Sub SetServerGroupNull()
-            Me(Me.tableFarmPoint.ServerGroupColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsServerIDNull() As Boolean
-            Return Me.IsNull(Me.tableFarmPoint.ServerIDColumn)
-        End Function
-
-        Public Sub SetServerIDNull()
-            Me(Me.tableFarmPoint.ServerIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAppPortNull() As Boolean
-            Return Me.IsNull(Me.tableFarmPoint.AppPortColumn)
-        End Function
-
-        Public Sub SetAppPortNull()
-            Me(Me.tableFarmPoint.AppPortColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsClientHttpNull() As Boolean
-            Return Me.IsNull(Me.tableFarmPoint.ClientHttpColumn)
-        End Function
-
-        Public Sub SetClientHttpNull()
-            Me(Me.tableFarmPoint.ClientHttpColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsClientUsesSSLNull() As Boolean
-            Return Me.IsNull(Me.tableFarmPoint.ClientUsesSSLColumn)
-        End Function
-
-        Public Sub SetClientUsesSSLNull()
-            Me(Me.tableFarmPoint.ClientUsesSSLColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAppRootNull() As Boolean
-            Return Me.IsNull(Me.tableFarmPoint.AppRootColumn)
-        End Function
-
-        Public Sub SetAppRootNull()
-            Me(Me.tableFarmPoint.AppRootColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAppLogPathNull() As Boolean
-            Return Me.IsNull(Me.tableFarmPoint.AppLogPathColumn)
-        End Function
-
-        Public Sub SetAppLogPathNull()
-            Me(Me.tableFarmPoint.AppLogPathColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNodeTypeNull() As Boolean
-            Return Me.IsNull(Me.tableFarmPoint.NodeTypeColumn)
-        End Function
-
-        Public Sub SetNodeTypeNull()
-            Me(Me.tableFarmPoint.NodeTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCachePDSSecNull() As Boolean
-            Return Me.IsNull(Me.tableFarmPoint.CachePDSSecColumn)
-        End Function
-
-        Public Sub SetCachePDSSecNull()
-            Me(Me.tableFarmPoint.CachePDSSecColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCacheVSSecNull() As Boolean
-            Return Me.IsNull(Me.tableFarmPoint.CacheVSSecColumn)
-        End Function
-
-        Public Sub SetCacheVSSecNull()
-            Me(Me.tableFarmPoint.CacheVSSecColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPDSPathNull() As Boolean
-            Return Me.IsNull(Me.tableFarmPoint.PDSPathColumn)
-        End Function
-
-        Public Sub SetPDSPathNull()
-            Me(Me.tableFarmPoint.PDSPathColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFDSPathNull() As Boolean
-            Return Me.IsNull(Me.tableFarmPoint.FDSPathColumn)
-        End Function
-
-        Public Sub SetFDSPathNull()
-            Me(Me.tableFarmPoint.FDSPathColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSessionStateServerNull() As Boolean
-            Return Me.IsNull(Me.tableFarmPoint.SessionStateServerColumn)
-        End Function
-
-        Public Sub SetSessionStateServerNull()
-            Me(Me.tableFarmPoint.SessionStateServerColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNodeStateNull() As Boolean
-            Return Me.IsNull(Me.tableFarmPoint.NodeStateColumn)
-        End Function
-
-        Public Sub SetNodeStateNull()
-            Me(Me.tableFarmPoint.NodeStateColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsNoteNull() As Boolean
             Return Me.IsNull(Me.tableFarmPoint.NoteColumn)
         End Function
-
-        Public Sub SetNoteNull()
-            Me(Me.tableFarmPoint.NoteColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -6215,22 +4851,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddFarmPointNodeStatesRow(ByVal row As FarmPointNodeStatesRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddFarmPointNodeStatesRow(ByVal Code As String, ByVal Descript As String) As FarmPointNodeStatesRow
-            Dim rowFarmPointNodeStatesRow As FarmPointNodeStatesRow = CType(Me.NewRow, FarmPointNodeStatesRow)
-            Dim columnValuesArray() As Object = New Object() {Code, Descript}
-            rowFarmPointNodeStatesRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowFarmPointNodeStatesRow)
-            Return rowFarmPointNodeStatesRow
-        End Function
-
-        Public Function FindByCode(ByVal Code As String) As FarmPointNodeStatesRow
-            Return CType(Me.Rows.Find(New Object() {Code}), FarmPointNodeStatesRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As FarmPointNodeStatesDataTable = CType(MyBase.Clone, FarmPointNodeStatesDataTable)
             cln.InitVars
@@ -6256,10 +4876,6 @@ Partial Public Class ConfigControl
             Me.columnCode.Unique = true
         End Sub
 
-        Public Function NewFarmPointNodeStatesRow() As FarmPointNodeStatesRow
-            Return CType(Me.NewRow, FarmPointNodeStatesRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New FarmPointNodeStatesRow(builder)
         End Function
@@ -6267,10 +4883,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(FarmPointNodeStatesRow)
         End Function
-
-        Public Sub RemoveFarmPointNodeStatesRow(ByVal row As FarmPointNodeStatesRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class FarmPointNodeStatesRow
@@ -6304,14 +4916,6 @@ Partial Public Class ConfigControl
                 Me(Me.tableFarmPointNodeStates.DescriptColumn) = value
             End Set
         End Property
-
-        Public Function IsDescriptNull() As Boolean
-            Return Me.IsNull(Me.tableFarmPointNodeStates.DescriptColumn)
-        End Function
-
-        Public Sub SetDescriptNull()
-            Me(Me.tableFarmPointNodeStates.DescriptColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -6364,22 +4968,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddFarmPointNodeTypesRow(ByVal row As FarmPointNodeTypesRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddFarmPointNodeTypesRow(ByVal Code As String, ByVal Descript As String) As FarmPointNodeTypesRow
-            Dim rowFarmPointNodeTypesRow As FarmPointNodeTypesRow = CType(Me.NewRow, FarmPointNodeTypesRow)
-            Dim columnValuesArray() As Object = New Object() {Code, Descript}
-            rowFarmPointNodeTypesRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowFarmPointNodeTypesRow)
-            Return rowFarmPointNodeTypesRow
-        End Function
-
-        Public Function FindByCode(ByVal Code As String) As FarmPointNodeTypesRow
-            Return CType(Me.Rows.Find(New Object() {Code}), FarmPointNodeTypesRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As FarmPointNodeTypesDataTable = CType(MyBase.Clone, FarmPointNodeTypesDataTable)
             cln.InitVars
@@ -6405,10 +4993,6 @@ Partial Public Class ConfigControl
             Me.columnCode.Unique = true
         End Sub
 
-        Public Function NewFarmPointNodeTypesRow() As FarmPointNodeTypesRow
-            Return CType(Me.NewRow, FarmPointNodeTypesRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New FarmPointNodeTypesRow(builder)
         End Function
@@ -6416,10 +5000,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(FarmPointNodeTypesRow)
         End Function
-
-        Public Sub RemoveFarmPointNodeTypesRow(ByVal row As FarmPointNodeTypesRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class FarmPointNodeTypesRow
@@ -6453,14 +5033,6 @@ Partial Public Class ConfigControl
                 Me(Me.tableFarmPointNodeTypes.DescriptColumn) = value
             End Set
         End Property
-
-        Public Function IsDescriptNull() As Boolean
-            Return Me.IsNull(Me.tableFarmPointNodeTypes.DescriptColumn)
-        End Function
-
-        Public Sub SetDescriptNull()
-            Me(Me.tableFarmPointNodeTypes.DescriptColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -6525,10 +5097,6 @@ Partial Public Class ConfigControl
             Return rowFarmPointCacheSecRow
         End Function
 
-        Public Function FindByValue(ByVal Value As Integer) As FarmPointCacheSecRow
-            Return CType(Me.Rows.Find(New Object() {Value}), FarmPointCacheSecRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As FarmPointCacheSecDataTable = CType(MyBase.Clone, FarmPointCacheSecDataTable)
             cln.InitVars
@@ -6554,10 +5122,6 @@ Partial Public Class ConfigControl
             Me.columnValue.Unique = true
         End Sub
 
-        Public Function NewFarmPointCacheSecRow() As FarmPointCacheSecRow
-            Return CType(Me.NewRow, FarmPointCacheSecRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New FarmPointCacheSecRow(builder)
         End Function
@@ -6565,10 +5129,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(FarmPointCacheSecRow)
         End Function
-
-        Public Sub RemoveFarmPointCacheSecRow(ByVal row As FarmPointCacheSecRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class FarmPointCacheSecRow
@@ -6602,14 +5162,6 @@ Partial Public Class ConfigControl
                 Me(Me.tableFarmPointCacheSec.DescriptColumn) = value
             End Set
         End Property
-
-        Public Function IsDescriptNull() As Boolean
-            Return Me.IsNull(Me.tableFarmPointCacheSec.DescriptColumn)
-        End Function
-
-        Public Sub SetDescriptNull()
-            Me(Me.tableFarmPointCacheSec.DescriptColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -6662,22 +5214,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddxsfArchiveDBRow(ByVal row As xsfArchiveDBRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddxsfArchiveDBRow(ByVal ArchiveDBN As String, ByVal Created As Date) As xsfArchiveDBRow
-            Dim rowxsfArchiveDBRow As xsfArchiveDBRow = CType(Me.NewRow, xsfArchiveDBRow)
-            Dim columnValuesArray() As Object = New Object() {ArchiveDBN, Created}
-            rowxsfArchiveDBRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowxsfArchiveDBRow)
-            Return rowxsfArchiveDBRow
-        End Function
-
-        Public Function FindByArchiveDBN(ByVal ArchiveDBN As String) As xsfArchiveDBRow
-            Return CType(Me.Rows.Find(New Object() {ArchiveDBN}), xsfArchiveDBRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As xsfArchiveDBDataTable = CType(MyBase.Clone, xsfArchiveDBDataTable)
             cln.InitVars
@@ -6703,10 +5239,6 @@ Partial Public Class ConfigControl
             Me.columnArchiveDBN.Unique = true
         End Sub
 
-        Public Function NewxsfArchiveDBRow() As xsfArchiveDBRow
-            Return CType(Me.NewRow, xsfArchiveDBRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New xsfArchiveDBRow(builder)
         End Function
@@ -6714,10 +5246,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(xsfArchiveDBRow)
         End Function
-
-        Public Sub RemovexsfArchiveDBRow(ByVal row As xsfArchiveDBRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class xsfArchiveDBRow
@@ -6755,10 +5283,6 @@ Partial Public Class ConfigControl
         Public Function IsCreatedNull() As Boolean
             Return Me.IsNull(Me.tablexsfArchiveDB.CreatedColumn)
         End Function
-
-        Public Sub SetCreatedNull()
-            Me(Me.tablexsfArchiveDB.CreatedColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -6818,18 +5342,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddAgentInfoRow(ByVal row As AgentInfoRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddAgentInfoRow(ByVal ddText As String, ByVal Description As String, ByVal AgentMask As String) As AgentInfoRow
-            Dim rowAgentInfoRow As AgentInfoRow = CType(Me.NewRow, AgentInfoRow)
-            Dim columnValuesArray() As Object = New Object() {ddText, Description, AgentMask}
-            rowAgentInfoRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowAgentInfoRow)
-            Return rowAgentInfoRow
-        End Function
-
         Public Function FindByddText(ByVal ddText As String) As AgentInfoRow
             Return CType(Me.Rows.Find(New Object() {ddText}), AgentInfoRow)
         End Function
@@ -6862,10 +5374,6 @@ Partial Public Class ConfigControl
             Me.columnddText.Unique = true
         End Sub
 
-        Public Function NewAgentInfoRow() As AgentInfoRow
-            Return CType(Me.NewRow, AgentInfoRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New AgentInfoRow(builder)
         End Function
@@ -6873,10 +5381,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(AgentInfoRow)
         End Function
-
-        Public Sub RemoveAgentInfoRow(ByVal row As AgentInfoRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class AgentInfoRow
@@ -6923,22 +5427,6 @@ Partial Public Class ConfigControl
                 Me(Me.tableAgentInfo.AgentMaskColumn) = value
             End Set
         End Property
-
-        Public Function IsDescriptionNull() As Boolean
-            Return Me.IsNull(Me.tableAgentInfo.DescriptionColumn)
-        End Function
-
-        Public Sub SetDescriptionNull()
-            Me(Me.tableAgentInfo.DescriptionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAgentMaskNull() As Boolean
-            Return Me.IsNull(Me.tableAgentInfo.AgentMaskColumn)
-        End Function
-
-        Public Sub SetAgentMaskNull()
-            Me(Me.tableAgentInfo.AgentMaskColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -6991,22 +5479,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddPOPSSLModesRow(ByVal row As POPSSLModesRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddPOPSSLModesRow(ByVal Code As String, ByVal Descript As String) As POPSSLModesRow
-            Dim rowPOPSSLModesRow As POPSSLModesRow = CType(Me.NewRow, POPSSLModesRow)
-            Dim columnValuesArray() As Object = New Object() {Code, Descript}
-            rowPOPSSLModesRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowPOPSSLModesRow)
-            Return rowPOPSSLModesRow
-        End Function
-
-        Public Function FindByCode(ByVal Code As String) As POPSSLModesRow
-            Return CType(Me.Rows.Find(New Object() {Code}), POPSSLModesRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As POPSSLModesDataTable = CType(MyBase.Clone, POPSSLModesDataTable)
             cln.InitVars
@@ -7032,10 +5504,6 @@ Partial Public Class ConfigControl
             Me.columnCode.Unique = true
         End Sub
 
-        Public Function NewPOPSSLModesRow() As POPSSLModesRow
-            Return CType(Me.NewRow, POPSSLModesRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New POPSSLModesRow(builder)
         End Function
@@ -7043,10 +5511,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(POPSSLModesRow)
         End Function
-
-        Public Sub RemovePOPSSLModesRow(ByVal row As POPSSLModesRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class POPSSLModesRow
@@ -7080,14 +5544,6 @@ Partial Public Class ConfigControl
                 Me(Me.tablePOPSSLModes.DescriptColumn) = value
             End Set
         End Property
-
-        Public Function IsDescriptNull() As Boolean
-            Return Me.IsNull(Me.tablePOPSSLModes.DescriptColumn)
-        End Function
-
-        Public Sub SetDescriptNull()
-            Me(Me.tablePOPSSLModes.DescriptColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -7140,22 +5596,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddManifestIDListRow(ByVal row As ManifestIDListRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddManifestIDListRow(ByVal IDTag As String, ByVal Description As String) As ManifestIDListRow
-            Dim rowManifestIDListRow As ManifestIDListRow = CType(Me.NewRow, ManifestIDListRow)
-            Dim columnValuesArray() As Object = New Object() {IDTag, Description}
-            rowManifestIDListRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowManifestIDListRow)
-            Return rowManifestIDListRow
-        End Function
-
-        Public Function FindByIDTag(ByVal IDTag As String) As ManifestIDListRow
-            Return CType(Me.Rows.Find(New Object() {IDTag}), ManifestIDListRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As ManifestIDListDataTable = CType(MyBase.Clone, ManifestIDListDataTable)
             cln.InitVars
@@ -7181,10 +5621,6 @@ Partial Public Class ConfigControl
             Me.columnIDTag.Unique = true
         End Sub
 
-        Public Function NewManifestIDListRow() As ManifestIDListRow
-            Return CType(Me.NewRow, ManifestIDListRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New ManifestIDListRow(builder)
         End Function
@@ -7192,10 +5628,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(ManifestIDListRow)
         End Function
-
-        Public Sub RemoveManifestIDListRow(ByVal row As ManifestIDListRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class ManifestIDListRow
@@ -7229,14 +5661,6 @@ Partial Public Class ConfigControl
                 Me(Me.tableManifestIDList.DescriptionColumn) = value
             End Set
         End Property
-
-        Public Function IsDescriptionNull() As Boolean
-            Return Me.IsNull(Me.tableManifestIDList.DescriptionColumn)
-        End Function
-
-        Public Sub SetDescriptionNull()
-            Me(Me.tableManifestIDList.DescriptionColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -7303,18 +5727,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddxtsDefaultsRow(ByVal row As xtsDefaultsRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddxtsDefaultsRow(ByVal PartnerType As String, ByVal ValueName As String, ByVal ValueType As String, ByVal Value As String) As xtsDefaultsRow
-            Dim rowxtsDefaultsRow As xtsDefaultsRow = CType(Me.NewRow, xtsDefaultsRow)
-            Dim columnValuesArray() As Object = New Object() {PartnerType, ValueName, ValueType, Value}
-            rowxtsDefaultsRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowxtsDefaultsRow)
-            Return rowxtsDefaultsRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As xtsDefaultsDataTable = CType(MyBase.Clone, xtsDefaultsDataTable)
             cln.InitVars
@@ -7343,10 +5755,6 @@ Partial Public Class ConfigControl
             MyBase.Columns.Add(Me.columnValue)
         End Sub
 
-        Public Function NewxtsDefaultsRow() As xtsDefaultsRow
-            Return CType(Me.NewRow, xtsDefaultsRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New xtsDefaultsRow(builder)
         End Function
@@ -7354,10 +5762,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(xtsDefaultsRow)
         End Function
-
-        Public Sub RemovextsDefaultsRow(ByVal row As xtsDefaultsRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class xtsDefaultsRow
@@ -7422,37 +5826,9 @@ Partial Public Class ConfigControl
             End Set
         End Property
 
-        Public Function IsPartnerTypeNull() As Boolean
-            Return Me.IsNull(Me.tablextsDefaults.PartnerTypeColumn)
-        End Function
-
-        Public Sub SetPartnerTypeNull()
-            Me(Me.tablextsDefaults.PartnerTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsValueNameNull() As Boolean
-            Return Me.IsNull(Me.tablextsDefaults.ValueNameColumn)
-        End Function
-
-        Public Sub SetValueNameNull()
-            Me(Me.tablextsDefaults.ValueNameColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsValueTypeNull() As Boolean
-            Return Me.IsNull(Me.tablextsDefaults.ValueTypeColumn)
-        End Function
-
-        Public Sub SetValueTypeNull()
-            Me(Me.tablextsDefaults.ValueTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsValueNull() As Boolean
             Return Me.IsNull(Me.tablextsDefaults.ValueColumn)
         End Function
-
-        Public Sub SetValueNull()
-            Me(Me.tablextsDefaults.ValueColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -7505,22 +5881,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddIconSizeChoicesRow(ByVal row As IconSizeChoicesRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddIconSizeChoicesRow(ByVal Value As String, ByVal Info As String) As IconSizeChoicesRow
-            Dim rowIconSizeChoicesRow As IconSizeChoicesRow = CType(Me.NewRow, IconSizeChoicesRow)
-            Dim columnValuesArray() As Object = New Object() {Value, Info}
-            rowIconSizeChoicesRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowIconSizeChoicesRow)
-            Return rowIconSizeChoicesRow
-        End Function
-
-        Public Function FindByValue(ByVal Value As String) As IconSizeChoicesRow
-            Return CType(Me.Rows.Find(New Object() {Value}), IconSizeChoicesRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As IconSizeChoicesDataTable = CType(MyBase.Clone, IconSizeChoicesDataTable)
             cln.InitVars
@@ -7546,10 +5906,6 @@ Partial Public Class ConfigControl
             Me.columnValue.Unique = true
         End Sub
 
-        Public Function NewIconSizeChoicesRow() As IconSizeChoicesRow
-            Return CType(Me.NewRow, IconSizeChoicesRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New IconSizeChoicesRow(builder)
         End Function
@@ -7557,10 +5913,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(IconSizeChoicesRow)
         End Function
-
-        Public Sub RemoveIconSizeChoicesRow(ByVal row As IconSizeChoicesRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class IconSizeChoicesRow
@@ -7594,14 +5946,6 @@ Partial Public Class ConfigControl
                 Me(Me.tableIconSizeChoices.InfoColumn) = value
             End Set
         End Property
-
-        Public Function IsInfoNull() As Boolean
-            Return Me.IsNull(Me.tableIconSizeChoices.InfoColumn)
-        End Function
-
-        Public Sub SetInfoNull()
-            Me(Me.tableIconSizeChoices.InfoColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 
@@ -7703,18 +6047,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddxtsActionDefaultsRow(ByVal row As xtsActionDefaultsRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddxtsActionDefaultsRow(ByVal TDActionKey As Global.System.Guid, ByVal TDGroup As String, ByVal TDActionType As String, ByVal TDStatus As String, ByVal Recurs As String, ByVal TDGet As Boolean, ByVal TDSend As Boolean, ByVal DeltaSince As Boolean, ByVal Description As String) As xtsActionDefaultsRow
-            Dim rowxtsActionDefaultsRow As xtsActionDefaultsRow = CType(Me.NewRow, xtsActionDefaultsRow)
-            Dim columnValuesArray() As Object = New Object() {TDActionKey, TDGroup, TDActionType, TDStatus, Recurs, TDGet, TDSend, DeltaSince, Description}
-            rowxtsActionDefaultsRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowxtsActionDefaultsRow)
-            Return rowxtsActionDefaultsRow
-        End Function
-
         Public Function FindByTDActionKey(ByVal TDActionKey As Global.System.Guid) As xtsActionDefaultsRow
             Return CType(Me.Rows.Find(New Object() {TDActionKey}), xtsActionDefaultsRow)
         End Function
@@ -7765,10 +6097,6 @@ Partial Public Class ConfigControl
             Me.columnTDActionKey.Unique = true
         End Sub
 
-        Public Function NewxtsActionDefaultsRow() As xtsActionDefaultsRow
-            Return CType(Me.NewRow, xtsActionDefaultsRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New xtsActionDefaultsRow(builder)
         End Function
@@ -7776,10 +6104,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(xtsActionDefaultsRow)
         End Function
-
-        Public Sub RemovextsActionDefaultsRow(ByVal row As xtsActionDefaultsRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class xtsActionDefaultsRow
@@ -7905,70 +6229,6 @@ Partial Public Class ConfigControl
             End Set
         End Property
 
-        Public Function IsTDGroupNull() As Boolean
-            Return Me.IsNull(Me.tablextsActionDefaults.TDGroupColumn)
-        End Function
-
-        Public Sub SetTDGroupNull()
-            Me(Me.tablextsActionDefaults.TDGroupColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTDActionTypeNull() As Boolean
-            Return Me.IsNull(Me.tablextsActionDefaults.TDActionTypeColumn)
-        End Function
-
-        Public Sub SetTDActionTypeNull()
-            Me(Me.tablextsActionDefaults.TDActionTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTDStatusNull() As Boolean
-            Return Me.IsNull(Me.tablextsActionDefaults.TDStatusColumn)
-        End Function
-
-        Public Sub SetTDStatusNull()
-            Me(Me.tablextsActionDefaults.TDStatusColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRecursNull() As Boolean
-            Return Me.IsNull(Me.tablextsActionDefaults.RecursColumn)
-        End Function
-
-        Public Sub SetRecursNull()
-            Me(Me.tablextsActionDefaults.RecursColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTDGetNull() As Boolean
-            Return Me.IsNull(Me.tablextsActionDefaults.TDGetColumn)
-        End Function
-
-        Public Sub SetTDGetNull()
-            Me(Me.tablextsActionDefaults.TDGetColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTDSendNull() As Boolean
-            Return Me.IsNull(Me.tablextsActionDefaults.TDSendColumn)
-        End Function
-
-        Public Sub SetTDSendNull()
-            Me(Me.tablextsActionDefaults.TDSendColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDeltaSinceNull() As Boolean
-            Return Me.IsNull(Me.tablextsActionDefaults.DeltaSinceColumn)
-        End Function
-
-        Public Sub SetDeltaSinceNull()
-            Me(Me.tablextsActionDefaults.DeltaSinceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescriptionNull() As Boolean
-            Return Me.IsNull(Me.tablextsActionDefaults.DescriptionColumn)
-        End Function
-
-        Public Sub SetDescriptionNull()
-            Me(Me.tablextsActionDefaults.DescriptionColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     Partial Public Class xtsPartnersDataTable
@@ -8041,18 +6301,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public Overloads Sub AddxtsPartnersRow(ByVal row As xtsPartnersRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddxtsPartnersRow(ByVal PartnerType As String, ByVal RuntimeType As String, ByVal AllowSQL As Boolean, ByVal AllowURL As Boolean, ByVal LoadedFrom As String) As xtsPartnersRow
-            Dim rowxtsPartnersRow As xtsPartnersRow = CType(Me.NewRow, xtsPartnersRow)
-            Dim columnValuesArray() As Object = New Object() {PartnerType, RuntimeType, AllowSQL, AllowURL, LoadedFrom}
-            rowxtsPartnersRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowxtsPartnersRow)
-            Return rowxtsPartnersRow
-        End Function
-
         Public Function FindByPartnerType(ByVal PartnerType As String) As xtsPartnersRow
             Return CType(Me.Rows.Find(New Object() {PartnerType}), xtsPartnersRow)
         End Function
@@ -8091,10 +6339,6 @@ Partial Public Class ConfigControl
             Me.columnPartnerType.Unique = true
         End Sub
 
-        Public Function NewxtsPartnersRow() As xtsPartnersRow
-            Return CType(Me.NewRow, xtsPartnersRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New xtsPartnersRow(builder)
         End Function
@@ -8102,10 +6346,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(xtsPartnersRow)
         End Function
-
-        Public Sub RemovextsPartnersRow(ByVal row As xtsPartnersRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class xtsPartnersRow
@@ -8179,38 +6419,6 @@ Partial Public Class ConfigControl
             End Set
         End Property
 
-        Public Function IsRuntimeTypeNull() As Boolean
-            Return Me.IsNull(Me.tablextsPartners.RuntimeTypeColumn)
-        End Function
-
-        Public Sub SetRuntimeTypeNull()
-            Me(Me.tablextsPartners.RuntimeTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAllowSQLNull() As Boolean
-            Return Me.IsNull(Me.tablextsPartners.AllowSQLColumn)
-        End Function
-
-        Public Sub SetAllowSQLNull()
-            Me(Me.tablextsPartners.AllowSQLColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAllowURLNull() As Boolean
-            Return Me.IsNull(Me.tablextsPartners.AllowURLColumn)
-        End Function
-
-        Public Sub SetAllowURLNull()
-            Me(Me.tablextsPartners.AllowURLColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLoadedFromNull() As Boolean
-            Return Me.IsNull(Me.tablextsPartners.LoadedFromColumn)
-        End Function
-
-        Public Sub SetLoadedFromNull()
-            Me(Me.tablextsPartners.LoadedFromColumn) = Global.System.Convert.DBNull
-        End Sub
-
     End Class
 
     Partial Public Class xtsActionSummaryDataTable
@@ -8250,12 +6458,6 @@ Partial Public Class ConfigControl
             End Get
         End Property
 
-        Public ReadOnly Property ActionCountColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnActionCount
-            End Get
-        End Property
-
         <Global.System.ComponentModel.Browsable(false)>
         Public ReadOnly Property Count() As Integer
             Get
@@ -8268,18 +6470,6 @@ Partial Public Class ConfigControl
                 Return CType(Me.Rows(index), xtsActionSummaryRow)
             End Get
         End Property
-
-        Public Overloads Sub AddxtsActionSummaryRow(ByVal row As xtsActionSummaryRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddxtsActionSummaryRow(ByVal TDGroup As String, ByVal TDActionType As String, ByVal ActionCount As Integer) As xtsActionSummaryRow
-            Dim rowxtsActionSummaryRow As xtsActionSummaryRow = CType(Me.NewRow, xtsActionSummaryRow)
-            Dim columnValuesArray() As Object = New Object() {TDGroup, TDActionType, ActionCount}
-            rowxtsActionSummaryRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowxtsActionSummaryRow)
-            Return rowxtsActionSummaryRow
-        End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As xtsActionSummaryDataTable = CType(MyBase.Clone, xtsActionSummaryDataTable)
@@ -8306,10 +6496,6 @@ Partial Public Class ConfigControl
             MyBase.Columns.Add(Me.columnActionCount)
         End Sub
 
-        Public Function NewxtsActionSummaryRow() As xtsActionSummaryRow
-            Return CType(Me.NewRow, xtsActionSummaryRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New xtsActionSummaryRow(builder)
         End Function
@@ -8317,10 +6503,6 @@ Partial Public Class ConfigControl
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(xtsActionSummaryRow)
         End Function
-
-        Public Sub RemovextsActionSummaryRow(ByVal row As xtsActionSummaryRow)
-            Me.Rows.Remove(row)
-        End Sub
     End Class
 
     Partial Public Class xtsActionSummaryRow
@@ -8358,43 +6540,6 @@ Partial Public Class ConfigControl
                 Me(Me.tablextsActionSummary.TDActionTypeColumn) = value
             End Set
         End Property
-
-        Public Property ActionCount() As Integer
-            Get
-                Try
-                    Return CType(Me(Me.tablextsActionSummary.ActionCountColumn), Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ActionCount' in table 'xtsActionSummary' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablextsActionSummary.ActionCountColumn) = value
-            End Set
-        End Property
-
-        Public Function IsTDGroupNull() As Boolean
-            Return Me.IsNull(Me.tablextsActionSummary.TDGroupColumn)
-        End Function
-
-        Public Sub SetTDGroupNull()
-            Me(Me.tablextsActionSummary.TDGroupColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTDActionTypeNull() As Boolean
-            Return Me.IsNull(Me.tablextsActionSummary.TDActionTypeColumn)
-        End Function
-
-        Public Sub SetTDActionTypeNull()
-            Me(Me.tablextsActionSummary.TDActionTypeColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsActionCountNull() As Boolean
-            Return Me.IsNull(Me.tablextsActionSummary.ActionCountColumn)
-        End Function
-
-        Public Sub SetActionCountNull()
-            Me(Me.tablextsActionSummary.ActionCountColumn) = Global.System.Convert.DBNull
-        End Sub
 
     End Class
 

@@ -1,5 +1,5 @@
 ' The tables and rows of SUData (SUData.vb holds the dataset and the head of fileInfoDataTable); fileInfo, EventLog
-' and ManifestInfo as in 006 UpdateServiceClient/UPData.Designer.vb.
+' and ManifestInfo as in 006 UpdateServiceClient/UPData.Designer.vb, with the members their callers use.
 Namespace SWS
 
     Partial Public Class SUData
@@ -205,11 +205,6 @@ Namespace SWS
             End Sub
 
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Sub RemovefileInfoRow(ByVal row As fileInfoRow)
-                Me.Rows.Remove(row)
-            End Sub
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
             Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
                 Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
                 Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
@@ -280,20 +275,6 @@ Namespace SWS
                 Me.InitVars()
             End Sub
 
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public ReadOnly Property EventTextColumn() As Global.System.Data.DataColumn
-                Get
-                    Return Me.columnEventText
-                End Get
-            End Property
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public ReadOnly Property EventWhenColumn() As Global.System.Data.DataColumn
-                Get
-                    Return Me.columnEventWhen
-                End Get
-            End Property
-
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.ComponentModel.Browsable(False)>
             Public ReadOnly Property Count() As Integer
                 Get
@@ -315,20 +296,6 @@ Namespace SWS
             Public Event EventLogRowDeleting As EventLogRowChangeEventHandler
 
             Public Event EventLogRowDeleted As EventLogRowChangeEventHandler
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Overloads Sub AddEventLogRow(ByVal row As EventLogRow)
-                Me.Rows.Add(row)
-            End Sub
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Overloads Function AddEventLogRow(ByVal EventText As String, ByVal EventWhen As Date) As EventLogRow
-                Dim rowEventLogRow As EventLogRow = CType(Me.NewRow, EventLogRow)
-                Dim columnValuesArray() As Object = New Object() {EventText, EventWhen}
-                rowEventLogRow.ItemArray = columnValuesArray
-                Me.Rows.Add(rowEventLogRow)
-                Return rowEventLogRow
-            End Function
 
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
             Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
@@ -362,11 +329,6 @@ Namespace SWS
             End Sub
 
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Function NewEventLogRow() As EventLogRow
-                Return CType(Me.NewRow, EventLogRow)
-            End Function
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
             Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
                 Return New EventLogRow(builder)
             End Function
@@ -398,11 +360,6 @@ Namespace SWS
             Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
                 MyBase.OnRowDeleting(e)
                 RaiseEvent EventLogRowDeleting(Me, New EventLogRowChangeEvent(CType(e.Row, EventLogRow), e.Action))
-            End Sub
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Sub RemoveEventLogRow(ByVal row As EventLogRow)
-                Me.Rows.Remove(row)
             End Sub
 
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
@@ -504,13 +461,6 @@ Namespace SWS
             End Property
 
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public ReadOnly Property PrimaryDateColumn() As Global.System.Data.DataColumn
-                Get
-                    Return Me.columnPrimaryDate
-                End Get
-            End Property
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
             Public ReadOnly Property BaseFnColumn() As Global.System.Data.DataColumn
                 Get
                     Return Me.columnBaseFn
@@ -594,11 +544,6 @@ Namespace SWS
             End Sub
 
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Function NewManifestInfoRow() As ManifestInfoRow
-                Return CType(Me.NewRow, ManifestInfoRow)
-            End Function
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
             Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
                 Return New ManifestInfoRow(builder)
             End Function
@@ -630,11 +575,6 @@ Namespace SWS
             Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
                 MyBase.OnRowDeleting(e)
                 RaiseEvent ManifestInfoRowDeleting(Me, New ManifestInfoRowChangeEvent(CType(e.Row, ManifestInfoRow), e.Action))
-            End Sub
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Sub RemoveManifestInfoRow(ByVal row As ManifestInfoRow)
-                Me.Rows.Remove(row)
             End Sub
 
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
@@ -775,54 +715,14 @@ Namespace SWS
             End Property
 
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Function IssizeNull() As Boolean
-                Return Me.IsNull(Me.tablefileInfo.sizeColumn)
-            End Function
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Sub SetsizeNull()
-                Me(Me.tablefileInfo.sizeColumn) = Global.System.Convert.DBNull
-            End Sub
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Function IshashNull() As Boolean
-                Return Me.IsNull(Me.tablefileInfo.hashColumn)
-            End Function
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Sub SethashNull()
-                Me(Me.tablefileInfo.hashColumn) = Global.System.Convert.DBNull
-            End Sub
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Function IsgetFileNull() As Boolean
-                Return Me.IsNull(Me.tablefileInfo.getFileColumn)
-            End Function
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Sub SetgetFileNull()
-                Me(Me.tablefileInfo.getFileColumn) = Global.System.Convert.DBNull
-            End Sub
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
             Public Function IscreatedNull() As Boolean
                 Return Me.IsNull(Me.tablefileInfo.createdColumn)
             End Function
 
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Sub SetcreatedNull()
-                Me(Me.tablefileInfo.createdColumn) = Global.System.Convert.DBNull
-            End Sub
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
             Public Function IsupdatedNull() As Boolean
                 Return Me.IsNull(Me.tablefileInfo.updatedColumn)
             End Function
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Sub SetupdatedNull()
-                Me(Me.tablefileInfo.updatedColumn) = Global.System.Convert.DBNull
-            End Sub
 
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
             Public Function IsversionNull() As Boolean
@@ -847,53 +747,6 @@ Namespace SWS
                 Me.tableEventLog = CType(Me.Table, EventLogDataTable)
             End Sub
 
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Property EventText() As String
-                Get
-                    Try
-                        Return CType(Me(Me.tableEventLog.EventTextColumn), String)
-                    Catch e As Global.System.InvalidCastException
-                        Throw New Global.System.Data.StrongTypingException("The value for column 'EventText' in table 'EventLog' is DBNull.", e)
-                    End Try
-                End Get
-                Set(ByVal value As String)
-                    Me(Me.tableEventLog.EventTextColumn) = value
-                End Set
-            End Property
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Property EventWhen() As Date
-                Get
-                    Try
-                        Return CType(Me(Me.tableEventLog.EventWhenColumn), Date)
-                    Catch e As Global.System.InvalidCastException
-                        Throw New Global.System.Data.StrongTypingException("The value for column 'EventWhen' in table 'EventLog' is DBNull.", e)
-                    End Try
-                End Get
-                Set(ByVal value As Date)
-                    Me(Me.tableEventLog.EventWhenColumn) = value
-                End Set
-            End Property
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Function IsEventTextNull() As Boolean
-                Return Me.IsNull(Me.tableEventLog.EventTextColumn)
-            End Function
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Sub SetEventTextNull()
-                Me(Me.tableEventLog.EventTextColumn) = Global.System.Convert.DBNull
-            End Sub
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Function IsEventWhenNull() As Boolean
-                Return Me.IsNull(Me.tableEventLog.EventWhenColumn)
-            End Function
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Sub SetEventWhenNull()
-                Me(Me.tableEventLog.EventWhenColumn) = Global.System.Convert.DBNull
-            End Sub
         End Class
 
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>
@@ -951,20 +804,6 @@ Namespace SWS
             End Property
 
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Property PrimaryDate() As String
-                Get
-                    Try
-                        Return CType(Me(Me.tableManifestInfo.PrimaryDateColumn), String)
-                    Catch e As Global.System.InvalidCastException
-                        Throw New Global.System.Data.StrongTypingException("The value for column 'PrimaryDate' in table 'ManifestInfo' is DBNull.", e)
-                    End Try
-                End Get
-                Set(ByVal value As String)
-                    Me(Me.tableManifestInfo.PrimaryDateColumn) = value
-                End Set
-            End Property
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
             Public Property BaseFn() As String
                 Get
                     Try
@@ -978,55 +817,6 @@ Namespace SWS
                 End Set
             End Property
 
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Function IsManifestIDNull() As Boolean
-                Return Me.IsNull(Me.tableManifestInfo.ManifestIDColumn)
-            End Function
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Sub SetManifestIDNull()
-                Me(Me.tableManifestInfo.ManifestIDColumn) = Global.System.Convert.DBNull
-            End Sub
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Function IsManifestNameNull() As Boolean
-                Return Me.IsNull(Me.tableManifestInfo.ManifestNameColumn)
-            End Function
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Sub SetManifestNameNull()
-                Me(Me.tableManifestInfo.ManifestNameColumn) = Global.System.Convert.DBNull
-            End Sub
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Function IsPrimaryVersionNull() As Boolean
-                Return Me.IsNull(Me.tableManifestInfo.PrimaryVersionColumn)
-            End Function
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Sub SetPrimaryVersionNull()
-                Me(Me.tableManifestInfo.PrimaryVersionColumn) = Global.System.Convert.DBNull
-            End Sub
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Function IsPrimaryDateNull() As Boolean
-                Return Me.IsNull(Me.tableManifestInfo.PrimaryDateColumn)
-            End Function
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Sub SetPrimaryDateNull()
-                Me(Me.tableManifestInfo.PrimaryDateColumn) = Global.System.Convert.DBNull
-            End Sub
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Function IsBaseFnNull() As Boolean
-                Return Me.IsNull(Me.tableManifestInfo.BaseFnColumn)
-            End Function
-
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
-            Public Sub SetBaseFnNull()
-                Me(Me.tableManifestInfo.BaseFnColumn) = Global.System.Convert.DBNull
-            End Sub
         End Class
 
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>
