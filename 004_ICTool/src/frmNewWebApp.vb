@@ -1,22 +1,5 @@
-''' <summary>The name and folder of a new IIS web application (frmIISAppDetails).</summary>
+''' <summary>The new IIS web application dialog that frmIISAppDetails creates (Create New Web App is not yet implemented).</summary>
 Public Class frmNewWebApp
-
-    Public Property AppName As String
-        Get
-            Return txtAppName.Text.Trim
-        End Get
-        Set(ByVal value As String)
-            txtAppName.Text = value
-        End Set
-    End Property
-
-    Public Property PhysicalPath As String
-        Get
-            Return txtPhysicalPath.Text.Trim
-        End Get
-        Set(ByVal value As String)
-            txtPhysicalPath.Text = value
-        End Set
-    End Property
+    Inherits System.Windows.Forms.Form
 
 End Class
