@@ -1,6 +1,6 @@
 ' Replacement for the site's web data portal (sfData.asmx): a small working SOAP service that
 ' answers the operations the Bradenex client libraries call. Built into stubs/web/sfPMS/bin and
-' served by xsp4 (stubs/start-servers.sh). State lives under stubs/web/sfPMS/App_Data.
+' served by stubs/src/WebHost (stubs/start-servers.sh). State lives under stubs/web/sfPMS/App_Data.
 Imports System.Web.Services
 Imports System.Web.Services.Protocols
 Imports Bradenex.DashboardRemoteInterface.WebDataPortal
