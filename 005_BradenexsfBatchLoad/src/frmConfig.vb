@@ -408,6 +408,7 @@ Public Class frmConfig
                 End If
 
             Next
+            Me.BindingContext(dsConfig, "Folder").CancelCurrentEdit()
         End If
 
     End Sub

@@ -287,6 +287,7 @@ Public Class frmMain
 
 
     Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
+        Me.Close()
         Application.Exit()
     End Sub
 

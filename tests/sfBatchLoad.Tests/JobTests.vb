@@ -17,6 +17,7 @@ Public Class JobTests
     Public Sub Start_FirstRunAsksForTheConfigurationAndSavesIt()
         Dim dir As String = NewFolder()
         frmConfig.SaveConfig(New dsBatchLoadConfig)
+        IO.File.Delete(UpdateLockFile) ' no update ran lately: the start checks for one
         Dim main As New frmMain()
         Dim dialogs As List(Of String) = WithDialogs(Sub() main.Show(),
             Function(f)
@@ -39,6 +40,7 @@ Public Class JobTests
             Assert.Equal("Configuration", dialogs(0)) ' then Password, unless an earlier sign-in is cached
             Assert.Equal(dir, main.dsConfig.Config(0).Path)
             Assert.Equal("Batch Upload Tool - " & ServiceUrl, main.Text)
+            Assert.Equal("Ready...", main.StatusBar1.Text)
         End Using
     End Sub
 
@@ -55,14 +57,18 @@ Public Class JobTests
                     ElseIf TypeOf f Is frmConfig Then
                         Dim cfg As frmConfig = CType(f, frmConfig)
                         cfg.TabControl1.SelectedTab = cfg.tpFolder
-                        ' The grid starts a new row when its tab shows; the user leaves it (Esc).
-                        cfg.BindingContext(cfg.dsConfig, "Folder").CancelCurrentEdit()
+                        ' Both folders made active (column 7), one split by two pages (column 4).
+                        For Each c In {(0, 7, CObj(True)), (1, 7, CObj(True)), (0, 4, CObj(2))}
+                            cfg.grdFolders.CurrentCell = cfg.grdFolders.Rows(c.Item1).Cells(c.Item2)
+                            cfg.grdFolders.CurrentCell.Value = c.Item3
+                        Next
                         cfg.cmdOK.PerformClick()
                     End If
                     Return TypeOf f Is frmPW OrElse TypeOf f Is frmConfig
                 End Function)
             Assert.Equal({"Password", "Configuration"}, dialogs)
             Assert.Equal({"inv", "timecards"}, main.dsConfig.Folder.Select(Function(r) r.Name).OrderBy(Function(n) n))
+            Assert.Equal({"-1 True", "2 True"}, main.dsConfig.Folder.Select(Function(r) r.PagesPer & " " & r.Active).OrderBy(Function(n) n))
             Dim saved As String = IO.File.ReadAllText(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), frmConfig.sConfigFn))
             Assert.Contains("9c0e5d7a-3b21-4d8f-a6e4-7f1b2c3d4e55", saved) ' a doc type the service offers
         End Using
@@ -101,15 +107,21 @@ Public Class JobTests
     Public Sub CheckForUpdate_AsksTheUpdateService()
         SaveConfig(NewFolder(), 1, True)
         Using main As frmMain = StartMain()
-            main.dsConfig.Config(0).ServiceVersion = "0.0.0.1"
-            Dim needed As Boolean
-            Assert.Empty(WithDialogs(Sub() needed = CBool(CallPrivate(main, "UpdateNeeded"))))
-            Assert.True(needed)
+            main.dsConfig.Config(0).ServiceVersion = String.Empty ' as after File|Configure
+            Dim fn As String = IO.Path.Combine(UpdateFolder, "readme.txt"), existed As Boolean = IO.Directory.Exists(UpdateFolder)
+            Assert.StartsWith("Update Available: This application seems up-to-date.", WithDialogs(Sub() main.mnuUpdate.PerformClick()).Single())
+            IO.Directory.CreateDirectory(UpdateFolder)
+            IO.File.WriteAllText(fn, "Batch Upload Tool update") ' the site publishes a file the program lacks
+            Try
+                Assert.StartsWith("Update Available: An update is available.", WithDialogs(Sub() main.mnuUpdate.PerformClick()).Single())
+            Finally
+                If existed Then IO.File.Delete(fn) Else IO.Directory.Delete(UpdateFolder, True)
+            End Try
         End Using
     End Sub
 
     <Fact>
-    Public Sub AboutAndClose_ShowTheVersionAndEndTheSession()
+    Public Sub AboutAndExit_ShowTheVersionAndEndTheSession()
         SaveConfig(NewFolder(), 1, True)
         Dim main As frmMain = StartMain()
         Dim about As String = Nothing
@@ -120,7 +132,7 @@ Public Class JobTests
         Assert.StartsWith(frmAbout.VersionNow, about)
         Assert.Equal("OK", frmConfig.AuthenticateWS(DAL(main), main.dsConfig))
         Assert.NotEqual("Hello World!", DAL(main).Hello())
-        main.Close()
+        main.mnuExit.PerformClick()
         Assert.Equal("Hello World!", DAL(main).Hello())
     End Sub
 

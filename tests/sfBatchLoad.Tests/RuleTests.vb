@@ -32,6 +32,8 @@ Public Class RuleTests
             CallPrivate(b.Main, "ProcessBatch", b.Fn, b.Folder)
             Assert.Equal({"pages=2", ""}, Notes(b.Main))
             Assert.All(Rows(b.Main), Sub(f) Assert.Equal("scan; vendor=ACME105", f.keyword))
+            ' Letters OCR reads for digits in a vendor number become digits; a word without "#" stays.
+            Assert.Equal({"105", "105", "501", "HOS"}, {"#IOS", "#lOS", "#SOl", "HOS"}.Select(Function(w) CStr(CallPrivate(b.Main, "ForceRecognizedTextToNumeric", w))))
             Assert.Equal(New Guid(frmConfig.APSCAN_DOCTYPE), b.Main.dsPMData.DocMasterDetail(0).DocTypeKey)
         End Using
     End Sub

@@ -10,7 +10,11 @@ Friend Module TestSupport
     Friend Const UserName As String = "scanner"
     Friend Const Password As String = "scan-2026"
 
-    Friend ReadOnly Separator As String() = {"BRADENEX SCAN SEPARATOR", "Vendor: ACME #IOS", "Content: Invoice", "Pages per: two"}
+    Friend ReadOnly UpdateLockFile As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "sfBatchLoaderUpdating.txt")
+    ''' <summary>This checkout's replacement update folder for the batch loader; none ships, so nothing waits.</summary>
+    Friend ReadOnly UpdateFolder As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "web", "sfPMS", "App_Data", "updates", "sfBatchLoad"))
+
+    Friend ReadOnly Separator As String() = {"BRADENEX SCAN SEPARATOR", "Vendor: ACME #105", "Content: Invoice", "Pages per: two"}
 
     Friend Function Page(ByVal n As Integer) As String()
         Return {"INVOICE " & (1000 + n).ToString, "Amount due " & n.ToString & "5.00"}
@@ -69,7 +73,7 @@ Friend Module TestSupport
 
     ''' <summary>
     ''' Saves the configuration where the program keeps it, and writes the fresh update lock so the
-    ''' start-up only records the service version instead of launching the updater.
+    ''' start-up only records the service version instead of checking for an update.
     ''' </summary>
     Friend Function SaveConfig(ByVal path As String, ByVal withoutSep As Integer, ByVal withPassword As Boolean, ParamArray folders As (Name As String, PagesPer As Integer)()) As dsBatchLoadConfig
         Dim ds As New dsBatchLoadConfig
@@ -86,7 +90,7 @@ Friend Module TestSupport
             ds.Folder.AddFolderRow(f.Name, "Scanned AP Doc", False, New Guid(frmConfig.APSCAN_DOCTYPE), "Varies", f.PagesPer, String.Empty, "AUTO", False, True)
         Next
         Assert.True(frmConfig.SaveConfig(ds))
-        IO.File.WriteAllText(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "sfBatchLoaderUpdating.txt"), Now.ToLongTimeString)
+        IO.File.WriteAllText(UpdateLockFile, Now.ToLongTimeString)
         Return ds
     End Function
 
