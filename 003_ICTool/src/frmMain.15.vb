@@ -74,16 +74,18 @@ Partial Public Class frmMain
     ''' <summary>Lists the items the report server holds under the site's base folder.</summary>
     Private Sub cmdListRSItems_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdListRSItems.Click
         UpdateConfigFromUI(False)
-        Dim srs As WebRS.ReportingService2005 = cfgLogic.GetRSConnection
+        Dim srs As WebRS.ReportingService2005 = Nothing
         Dim baseFolder As String = "/" & cfgLogic.GetCfgItemValue("RSBaseFolder")
         Try
+            srs = cfgLogic.GetRSConnection
             Dim items() As WebRS.CatalogItem = srs.ListChildren(baseFolder, True)
             Dim listing As String = String.Join(vbCrLf, items.Select(Function(i) i.Type & vbTab & i.Path))
             LogMsg(String.Format("RS items under {0}:{1}{2}", baseFolder, vbCrLf, listing))
             MsgBox(String.Format("{0} items under {1}{2}{2}{3}", items.Length, baseFolder, vbCrLf, listing), MsgBoxStyle.OkOnly, "List Reports")
         Catch ex As Exception
-            LogMsg(String.Format("RS {0} Error {1}", srs.Url, ex))
-            MsgBox("Could not list the reports of " & srs.Url & ": " & ex.Message)
+            Dim rsName As String = If(srs Is Nothing, cfgLogic.GetCfgItemValue("SQLRSSERVER"), srs.Url)
+            LogMsg(String.Format("RS {0} Error {1}", rsName, ex))
+            MsgBox("Could not list the reports of " & rsName & ": " & ex.Message)
         End Try
     End Sub
 

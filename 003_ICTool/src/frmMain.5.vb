@@ -181,10 +181,10 @@ Partial Public Class frmMain
         ' Lookup order is the key for this startup folder, then "cfgStoreFN", then
         ' DefaultSettingsFile.
         If configFN.Length = 0 Then configFN = cfgLogic.GetRegValue(oReg, "cfgFN-" & Application.StartupPath, cfgLogic.GetRegValue(oReg, "cfgStoreFN", DefaultSettingsFile))
-        If File.Exists(configFN) AndAlso New FileInfo(configFN).Length > 0 Then
+        If File.Exists(configFN) Then
             LoadConfiguration(configFN)
             chkAutoSave.Checked = True
-        Else 'if no registry entry, e.g. because RegDelete was run earlier, or an empty file, then set some default values
+        Else 'if no registry entry, e.g. because RegDelete was run earlier, then set some default values
             StatusMsg("Proceed to Start Tab and load prior configuration")
             Dim sStartupFolder As String = JustPath(Application.ExecutablePath)
             cfgLogic.SetCfgItemValue("ICFGXPATH", sStartupFolder)
@@ -219,6 +219,8 @@ Partial Public Class frmMain
         AddHandler cfgLogic.UpdateConfigDs, AddressOf AutoUpdateConfigFromUI
         AddHandler cfgLogic.SetRangeMeter, AddressOf ResetThermom
         AddHandler cfgLogic.Increment, AddressOf IncrementThermom
+        AddHandler cfgLogic.Fatal, AddressOf FatalMsg
+        AddHandler cfgLogic.InnerThermometerPct, AddressOf SetInnerThermom
 
         AddHandler cfgLogic.oEngine.Status, AddressOf StatusMsg
         AddHandler cfgLogic.oEngine.OnBeginNextStage, AddressOf BeginNewStage

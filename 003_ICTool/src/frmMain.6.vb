@@ -615,6 +615,9 @@ Partial Public Class frmMain
         End Try
         ' This saves only when autosave is checked.
         UpdateConfigFromUI()
+        ' Under Mono a form closed during Load (as a silent run exits) is still being created when
+        ' Load returns, and setting its menu then fails: a closing form lets its menu go.
+        If Not e.Cancel Then Me.Menu = Nothing
     End Sub
 
 End Class

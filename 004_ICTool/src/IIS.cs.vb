@@ -730,7 +730,7 @@ Public Class IISAdmin
             Dim d As DirectoryEntry
             For Each d In iisComp.Children
                 If (d.SchemaClassName = "IIsWebServer") Then
-                    Dim iiscomp2 As DirectoryEntry = New DirectoryEntry(d.Path + "\Root")
+                    Dim iiscomp2 As DirectoryEntry = New DirectoryEntry(d.Path + "/Root")
                     ' Search for a Virtual Directory under Root whose name is inputted "strVDName"   
                     Dim d2 As DirectoryEntry
                     For Each d2 In iiscomp2.Children

@@ -187,7 +187,7 @@ Partial Public Class cfgLogic
 
             RaiseEvent SwitchConfigActive(ConfigPublishSteps.XTSPackage)
 
-            If CfgSQL(SQLError) Then
+            If Not CfgSQL(SQLError) Then
                 blnPublishSqlErrors = True
                 RaiseEvent LogMsg(SQLError)
             Else
@@ -214,7 +214,7 @@ Partial Public Class cfgLogic
             RaiseEvent SwitchConfigActive(ConfigPublishSteps.sfPMSPackage)
 
             'Apply Migration DLL
-            If CfgSQL(SQLError) Then
+            If Not CfgSQL(SQLError) Then
                 blnPublishSqlErrors = True
                 RaiseEvent LogMsg(SQLError)
             Else
@@ -248,11 +248,11 @@ Partial Public Class cfgLogic
             RaiseEvent SwitchConfigActive(ConfigPublishSteps.SOLPackage)
 
             ' When an earlier package step already reported SQL errors, CfgSQL is not run again
-            ' here. CfgSQL returns True on error and leaves its message in SQLError.
+            ' here. CfgSQL returns False on error and leaves its message in SQLError.
             If Not blnPublishSqlErrors Then
 
                 'Apply Migration DLL
-                If CfgSQL(SQLError) Then
+                If Not CfgSQL(SQLError) Then
                     blnPublishSqlErrors = True
                     RaiseEvent LogMsg(SQLError)
                 Else

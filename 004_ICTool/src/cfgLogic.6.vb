@@ -472,6 +472,7 @@ Partial Public Class cfgLogic
         Dim sharedRow As ConfigControl.FarmPointRow = GetDefaultSiteMemberRow(ctl.FarmPoint)
         If sharedRow Is Nothing Then Return
         PushCurrentSite()
+        AddHandler IISAdmin.LogMsg, AddressOf HandleLogMsg
         Try
             For Each member As ConfigControl.FarmPointRow In ctl.FarmPoint
                 If member.RowState = DataRowState.Deleted OrElse member.NodeState = "XX" Then Continue For
@@ -479,6 +480,10 @@ Partial Public Class cfgLogic
                 Dim adsiPath As String = String.Empty
                 Try
                     adsiPath = IISAdmin.GetADSIPath(GetCfgItemValue("HostServerName"), GetCfgItemValue("iisSiteName"), GetCfgItemValue("sfPMSAppRoot"))
+                    If adsiPath.Length = 0 Then
+                        RaiseEvent LogMsg(String.Format("Application pool of {0} on {1} not found", GetCfgItemValue("sfPMSAppRoot"), GetCfgItemValue("HostServerName")))
+                        Continue For
+                    End If
                     IISAdmin.ApplicationPoolRunsNow(adsiPath, newState)
                     RaiseEvent LogMsg(String.Format("Application pool of {0} {1}", adsiPath, If(newState, "started", "stopped")))
                 Catch ex As Exception
@@ -487,6 +492,7 @@ Partial Public Class cfgLogic
                 End Try
             Next
         Finally
+            RemoveHandler IISAdmin.LogMsg, AddressOf HandleLogMsg
             RestoreCurrentSite()
         End Try
     End Sub

@@ -65,6 +65,11 @@ Public Class frmInstallBaseClean
 
             ds = New SWS.SUData
             ds.ReadXml(strInstallCDPath & "\pullupdate\manifest.xml")
+            ' Names are compared in "\" form, as IsFileInManifest writes the file's: a manifest may
+            ' name "docs/notes.txt".
+            For Each row As SWS.SUData.fileInfoRow In ds.fileInfo
+                row.fn = row.fn.Replace("/"c, "\"c)
+            Next
 
 
             ' The handlers must be attached before ProcessTree, which raises them during the walk.

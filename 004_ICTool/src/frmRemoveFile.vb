@@ -44,7 +44,8 @@ Public Class frmRemoveFile
         FList.Remove(CStr(LstFile.SelectedItem))
         ' StringCollection raises no change events, so rebinding is what refreshes the list.
         LstFile.DataSource = Nothing
-        LstFile.DataSource = FList
+        ' To a copy: Mono restores the same list's old position, past the end once the last line goes.
+        LstFile.DataSource = FList.Cast(Of String).ToList()
     End Sub
 
     Private Sub BtnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancel.Click

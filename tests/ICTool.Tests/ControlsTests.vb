@@ -59,19 +59,19 @@ Public Class ControlsTests
     End Sub
 
     ' I12: files the manifest does not list go (silently in a publish folder, through
-    ' frmRemoveFile otherwise); listed files, the manifest and site_wrapup.sql stay; the summary
-    ' counts only the files deleted.
+    ' frmRemoveFile otherwise); listed files (named with "\" or "/"), the manifest and
+    ' site_wrapup.sql stay; a double-clicked line is kept; the summary counts only the files deleted.
     <Fact>
     Public Sub InstallBaseCleanRemovesWhatTheManifestDoesNotList()
         Dim site As New TestSite()
         Dim cd = site.InstallPath
-        Dim files = {"sfpms/keep.dll", "sfpms/old.dll", "sfpms/_ref/kept.dll", "sfpms/dashboard/app.publish/Application Files/_v/kept.deploy", "sfpms/dashboard/app.publish/Application Files/v1/old.deploy", "cfgTool/data/site_wrapup.sql"}
+        Dim files = {"sfpms/keep.dll", "sfpms/old.dll", "sfpms/_ref/kept.dll", "sfpms/dashboard/app.publish/Application Files/_v/kept.deploy", "sfpms/dashboard/app.publish/Application Files/v1/old.deploy", "cfgTool/data/site_wrapup.sql", "sfpms/docs/notes.txt"}
         For Each f In files
             Directory.CreateDirectory(Path.GetDirectoryName(cd & f))
             File.WriteAllText(cd & f, f)
         Next
         Dim manifest As New Bradenex.SWSClient.SWS.SUData
-        For Each f In {"sfpms\keep.dll", "cfgTool\data\control.xml", "cfgTool\data\wrapup.sql"}
+        For Each f In {"sfpms\keep.dll", "cfgTool\data\control.xml", "cfgTool\data\wrapup.sql", "sfpms/docs/notes.txt"}
             manifest.fileInfo.AddfileInfoRow(f, 0, "", False, Now, Now, "")
         Next
         Directory.CreateDirectory(cd & "pullupdate")
@@ -79,21 +79,38 @@ Public Class ControlsTests
         File.SetLastWriteTime(cd & "pullupdate/manifest.xml", Now.AddDays(-1)) ' today's manifest would clean at start
         site.NameInRegistry()
         Dim frm = TestSite.Start()
+        Dim kept As String = Nothing, keepError As Exception = Nothing
         Try
-            Using TestSite.AnswerDialogs()
+            ' The last line (sfpms/_ref/kept.dll: files come before subfolders) is double-clicked.
+            Using TestSite.AnswerDialogs(Sub(dlg)
+                                             If Not TypeOf dlg Is frmRemoveFile OrElse kept IsNot Nothing Then Return
+                                             Dim list = TestSite.Ctl(Of ListBox)(dlg, "LstFile")
+                                             list.SelectedIndex = list.Items.Count - 1
+                                             kept = CStr(list.SelectedItem)
+                                             Try
+                                                 GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, {EventArgs.Empty})
+                                             Catch ex As Exception
+                                                 keepError = ex
+                                             End Try
+                                         End Sub)
                 TestSite.MenuItem(frm, "Tools|Clean Install Base").PerformClick()
             End Using
         Finally
             TestSite.Close(frm)
         End Try
+        Assert.Null(keepError)
         Assert.True(File.Exists(cd & "sfpms/keep.dll"))
+        Assert.True(File.Exists(cd & "sfpms/docs/notes.txt"))
         Assert.True(File.Exists(cd & "cfgTool/data/site_wrapup.sql"))
         Assert.True(File.Exists(cd & "pullupdate/manifest.xml"))
         Assert.False(File.Exists(cd & "sfpms/old.dll"))
         Assert.False(Directory.Exists(cd & "sfpms/dashboard/app.publish/Application Files/v1"))
         Assert.True(File.Exists(cd & "sfpms/_ref/kept.dll")) ' RemoveFile keeps "/_" paths: not counted
         Assert.True(File.Exists(cd & "sfpms/dashboard/app.publish/Application Files/_v/kept.deploy"))
-        Assert.Contains("2 files deleted", File.ReadAllText(Path.ChangeExtension(site.ConfigFile, "log")))
+        Dim log = File.ReadAllText(Path.ChangeExtension(site.ConfigFile, "log"))
+        Assert.Contains("2 files deleted", log)
+        Assert.EndsWith("kept.dll", kept)
+        Assert.DoesNotContain("Deleted file " & kept, log)
     End Sub
 
 End Class

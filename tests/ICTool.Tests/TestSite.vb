@@ -37,23 +37,29 @@ Friend Class TestSite
     End Sub
 
     ''' <summary>
-    ''' Clicks OK on the dialogs the program shows until disposed. It watches from its own thread,
-    ''' as a modal dialog opened while a form loads holds the UI thread's timers.
+    ''' Clicks OK on the dialogs the program shows until disposed, after handing each to first when
+    ''' given. It watches from its own thread, as a modal dialog opened while a form loads holds the
+    ''' UI thread's timers.
     ''' </summary>
-    Public Shared Function AnswerDialogs() As IDisposable
+    Public Shared Function AnswerDialogs(Optional ByVal first As Action(Of Form) = Nothing) As IDisposable
         Dim cts As New Threading.CancellationTokenSource
+        Dim answering As New ComponentModel.Component ' disposing the source would not cancel it
+        AddHandler answering.Disposed, Sub() cts.Cancel()
         Dim watcher As New Threading.Thread(
             Sub()
                 While Not cts.IsCancellationRequested
                     Threading.Thread.Sleep(200)
                     For Each dlg In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible AndAlso Not TypeOf f Is frmMain).ToList
                         Dim ok = Buttons(dlg).FirstOrDefault(Function(b) b.Text.Replace("&", "").Trim.ToUpper = "OK")
-                        If ok IsNot Nothing Then dlg.BeginInvoke(New Action(AddressOf ok.PerformClick))
+                        If ok IsNot Nothing Then dlg.BeginInvoke(New Action(Sub()
+                                                                                 first?.Invoke(dlg)
+                                                                                 ok.PerformClick()
+                                                                             End Sub))
                     Next
                 End While
             End Sub) With {.IsBackground = True}
         watcher.Start()
-        Return cts
+        Return answering
     End Function
 
     Private Shared Function Buttons(ByVal parent As Control) As IEnumerable(Of Button)
