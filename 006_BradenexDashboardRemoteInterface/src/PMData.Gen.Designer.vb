@@ -14938,21 +14938,6 @@ Partial Public Class PMData
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Reviewed() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocItem.ReviewedColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Reviewed' in table 'DocItem' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocItem.ReviewedColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property Due() As Date
             Get
                 Try 
@@ -17222,21 +17207,6 @@ Partial Public Class PMData
             End Get
             Set
                 Me(Me.tableCORItem.DescriptionColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Reviewed() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableCORItem.ReviewedColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Reviewed' in table 'CORItem' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableCORItem.ReviewedColumn) = value
             End Set
         End Property
     End Class
