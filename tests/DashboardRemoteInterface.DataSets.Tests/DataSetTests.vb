@@ -6,26 +6,6 @@ Imports Xunit
 ' The typed DataSets exchanged with the web data portal survive the XML trip the SOAP proxy makes.
 Public Class DataSetTests
 
-    Private Shared Function NewFileImage(ds As PMData, key As Guid) As PMData.FileImageRow
-        Dim fi As PMData.FileImageRow = ds.FileImage.NewFileImageRow
-        fi.DocKey = key
-        fi.FileType = "pdf"
-        fi.FileName = "scan.pdf"
-        fi.binData = New Byte() {1, 2, 3, 250}
-        fi.sfGenerated = False
-        fi.RefreshBookmarks = False
-        fi.IsPendingRC = False
-        fi.RoutedContent = False
-        fi.RevID = 1
-        fi.ApprRevID = 0
-        fi.LastRevID = 1
-        fi.Cataloged = New Date(2024, 5, 6)
-        fi.FromUser = Guid.NewGuid
-        fi.HavePDF = True
-        ds.FileImage.AddFileImageRow(fi)
-        Return fi
-    End Function
-
     <Fact>
     Public Sub PMData_PassesThroughXmlSerializerAsTheSoapProxySendsIt()
         ' The proxy's serializers come from reflection mappings; exporting the mapping asks
@@ -37,11 +17,17 @@ Public Class DataSetTests
 
         Dim ds As New PMData
         Dim key As Guid = Guid.NewGuid
-        NewFileImage(ds, key)
+        Dim fi As PMData.FileImageRow = ds.FileImage.NewFileImageRow
+        UtilityToolkit.DataAccessLayerBase.DefaultColumnValues(fi, ds.FileImage)
+        fi.DocKey = key
+        fi.FileName = "scan.pdf"
+        fi.binData = New Byte() {1, 2, 3, 250}
+        ds.FileImage.AddFileImageRow(fi)
         Dim sw As New StringWriter
         ser.Serialize(sw, ds)
         Dim back As PMData = CType(ser.Deserialize(New StringReader(sw.ToString)), PMData)
         Assert.Equal("scan.pdf", back.FileImage.FindByDocKey(key).FileName)
+        Assert.Equal(New Byte() {1, 2, 3, 250}, back.FileImage.FindByDocKey(key).binData)
     End Sub
 
 End Class

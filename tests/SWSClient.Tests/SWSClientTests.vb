@@ -1,13 +1,22 @@
 Public Class SWSClientTests
 
-    'S1: pull a site's files into an empty folder; a second run fetches nothing
+    'S1: pull a site's files into an empty folder, through the Proxy when one is set (S4; the
+    'service's host name is known to the proxy alone); a second run fetches nothing
     <Fact>
     Public Sub ExecutePullsTheManifestThenFindsItCurrent()
         UseReplacement()
         NewManifest("PullAll", {"readme.txt", "release"}, {IO.Path.Combine("bin", "app.config"), "<configuration />"})
         Dim target = NewTarget()
-
-        Assert.Equal(2, Pull("PullAll", target))
+        Dim log As New List(Of String)
+        SWSClient.Proxy = StartLoggingProxy(log)
+        SWSClient.SetServiceURL(ServiceURL.Replace("127.0.0.1", "sws.test"))
+        Try
+            Assert.Equal(2, Pull("PullAll", target))
+            Assert.Equal(2, log.Where(Function(l) l = "SOAPAction: ""http://tempuri.org/sws/SiteUpdateService/GetData""").Count())
+        Finally
+            SWSClient.Proxy = Nothing
+            SWSClient.SetServiceURL(ServiceURL)
+        End Try
         Assert.Equal("release", IO.File.ReadAllText(target & "readme.txt"))
         Assert.Equal("<configuration />", IO.File.ReadAllText(IO.Path.Combine(target, "bin", "app.config")))
         Assert.Equal(0, Pull("PullAll", target))
@@ -121,25 +130,6 @@ Public Class SWSClientTests
             Assert.Empty(IO.Directory.GetFileSystemEntries(target))
         Finally
             RemoveHandler SWSClient.SetStatus, onStatus
-            SWSClient.SetServiceURL(ServiceURL)
-        End Try
-    End Sub
-
-    'S4: with Proxy set, the pull fetches each file through it (the service's host name is known to the proxy alone)
-    <Fact>
-    Public Sub PullFetchesEachFileThroughTheProxy()
-        UseReplacement()
-        NewManifest("ViaProxy", {"readme.txt", "release"}, {IO.Path.Combine("bin", "app.config"), "<configuration />"})
-        Dim log As New List(Of String)
-        SWSClient.Proxy = StartLoggingProxy(log)
-        SWSClient.SetServiceURL(ServiceURL.Replace("127.0.0.1", "sws.test"))
-        Try
-            Dim target = NewTarget()
-            Assert.Equal(2, Pull("ViaProxy", target))
-            Assert.Equal("release", IO.File.ReadAllText(target & "readme.txt"))
-            Assert.Equal(2, log.Where(Function(l) l = "SOAPAction: ""http://tempuri.org/sws/SiteUpdateService/GetData""").Count())
-        Finally
-            SWSClient.Proxy = Nothing
             SWSClient.SetServiceURL(ServiceURL)
         End Try
     End Sub
