@@ -66,11 +66,7 @@ Public Module Replacement
         Try
             Using server As New Net.Sockets.TcpClient(target.Host, target.Port), fromClient = client.GetStream()
                 Dim toServer = server.GetStream()
-                Dim head As New Text.StringBuilder
-                While Not head.ToString().EndsWith(vbCrLf & vbCrLf)
-                    head.Append(ChrW(fromClient.ReadByte()))
-                End While
-                Dim lines = head.ToString().Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries).ToList()
+                Dim lines = ReadHead(fromClient).Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries).ToList()
                 Dim request = lines(0).Split(" "c)
                 SyncLock log
                     log.Add(lines.FirstOrDefault(Function(l) l.StartsWith("SOAPAction:")))
@@ -81,11 +77,27 @@ Public Module Replacement
                 Dim newHead = Text.Encoding.ASCII.GetBytes(String.Join(vbCrLf, lines))
                 toServer.Write(newHead, 0, newHead.Length)
                 fromClient.CopyToAsync(toServer)
+                'Mono's client reads a proxy's Proxy-Connection, not the server's Connection: say this one closes
+                Dim reply As String
+                Do
+                    reply = ReadHead(toServer)
+                    If Not reply.StartsWith("HTTP/1.1 100") Then reply = reply.Insert(reply.Length - 2, "Proxy-Connection: close" & vbCrLf)
+                    Dim replyHead = Text.Encoding.ASCII.GetBytes(reply)
+                    fromClient.Write(replyHead, 0, replyHead.Length)
+                Loop While reply.StartsWith("HTTP/1.1 100")
                 toServer.CopyTo(fromClient)
             End Using
         Catch ex As Exception  'a client gone early ends its relay
         End Try
     End Sub
+
+    Private Function ReadHead(ByVal stream As IO.Stream) As String
+        Dim head As New Text.StringBuilder
+        While Not head.ToString().EndsWith(vbCrLf & vbCrLf)
+            head.Append(ChrW(stream.ReadByte()))
+        End While
+        Return head.ToString()
+    End Function
 
     Public Function NewTarget() As String
         Dim target = IO.Path.Combine(IO.Path.GetTempPath(), "swstest-" & Guid.NewGuid().ToString("N")) & IO.Path.DirectorySeparatorChar
