@@ -47,7 +47,7 @@ Public Module Replacement
         Return folder
     End Function
 
-    'A logging HTTP proxy on 127.0.0.1: each request (one a connection) goes to the replacement whatever its host; log gets its SOAPAction
+    'A logging HTTP proxy on 127.0.0.1: each request (one a connection) goes to the replacement whatever its host; log gets its head
     Public Function StartLoggingProxy(ByVal log As List(Of String)) As String
         Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         listener.Start()
@@ -66,38 +66,28 @@ Public Module Replacement
         Try
             Using server As New Net.Sockets.TcpClient(target.Host, target.Port), fromClient = client.GetStream()
                 Dim toServer = server.GetStream()
-                Dim lines = ReadHead(fromClient).Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries).ToList()
-                Dim request = lines(0).Split(" "c)
+                Dim head As New Text.StringBuilder
+                While Not head.ToString().EndsWith(vbCrLf & vbCrLf)
+                    head.Append(ChrW(fromClient.ReadByte()))
+                End While
                 SyncLock log
-                    log.Add(lines.FirstOrDefault(Function(l) l.StartsWith("SOAPAction:")))
+                    log.Add(head.ToString())
                 End SyncLock
+                Dim lines = head.ToString().Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries).ToList()
+                Dim request = lines(0).Split(" "c)
                 lines(0) = String.Join(" ", request(0), New Uri(request(1)).PathAndQuery, request(2))
                 lines.RemoveAll(Function(l) l.StartsWith("Host:") OrElse l.Contains("Connection:"))
                 lines.AddRange({"Host: " & target.Authority, "Connection: close", "", ""})
                 Dim newHead = Text.Encoding.ASCII.GetBytes(String.Join(vbCrLf, lines))
                 toServer.Write(newHead, 0, newHead.Length)
                 fromClient.CopyToAsync(toServer)
-                'Mono's client reads a proxy's Proxy-Connection, not the server's Connection: say this one closes
-                Dim reply As String
-                Do
-                    reply = ReadHead(toServer)
-                    If Not reply.StartsWith("HTTP/1.1 100") Then reply = reply.Insert(reply.Length - 2, "Proxy-Connection: close" & vbCrLf)
-                    Dim replyHead = Text.Encoding.ASCII.GetBytes(reply)
-                    fromClient.Write(replyHead, 0, replyHead.Length)
-                Loop While reply.StartsWith("HTTP/1.1 100")
-                toServer.CopyTo(fromClient)
+                'Mono's client reads Proxy-Connection here, not Connection
+                Dim latin1 = Text.Encoding.GetEncoding(28591), reply = latin1.GetBytes(New IO.StreamReader(toServer, latin1).ReadToEnd().Replace("Connection: close", "Proxy-Connection: close"))
+                fromClient.Write(reply, 0, reply.Length)
             End Using
         Catch ex As Exception  'a client gone early ends its relay
         End Try
     End Sub
-
-    Private Function ReadHead(ByVal stream As IO.Stream) As String
-        Dim head As New Text.StringBuilder
-        While Not head.ToString().EndsWith(vbCrLf & vbCrLf)
-            head.Append(ChrW(stream.ReadByte()))
-        End While
-        Return head.ToString()
-    End Function
 
     Public Function NewTarget() As String
         Dim target = IO.Path.Combine(IO.Path.GetTempPath(), "swstest-" & Guid.NewGuid().ToString("N")) & IO.Path.DirectorySeparatorChar

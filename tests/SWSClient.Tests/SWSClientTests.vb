@@ -12,7 +12,7 @@ Public Class SWSClientTests
         SWSClient.SetServiceURL(ServiceURL.Replace("127.0.0.1", "sws.test"))
         Try
             Assert.Equal(2, Pull("PullAll", target))
-            Assert.Equal(2, log.Where(Function(l) l = "SOAPAction: ""http://tempuri.org/sws/SiteUpdateService/GetData""").Count())
+            Assert.Equal(2, log.Where(Function(h) h.Contains("/GetData""")).Count())
         Finally
             SWSClient.Proxy = Nothing
             SWSClient.SetServiceURL(ServiceURL)
