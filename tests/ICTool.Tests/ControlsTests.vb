@@ -1,8 +1,8 @@
 Imports System.IO
 Imports netDumbster.smtp
 
-' #13: the controls that had no handler, the mail test (I10) and the install base clean (I12),
-' run from the started program.
+' #13: the controls that had no handler, the mail test (I10) and the install base clean (I12), and
+' the desktop shortcut (#23), run from the started program.
 Public Class ControlsTests
 
     <Fact>
@@ -30,6 +30,29 @@ Public Class ControlsTests
         Finally
             TestSite.Close(frm)
         End Try
+    End Sub
+
+    ' #23: File|Create Desktop Shortcut saves the shortcut through the WScript.Shell replacement. Under
+    ' Mono the all-users desktop is "", so it lands at TestSite.ShortcutFile; Close removes it.
+    <Fact>
+    Public Sub CreateDesktopShortcutWritesTheLinkToSfLogo()
+        Dim site As New TestSite()
+        site.NameInRegistry()
+        Dim frm = TestSite.Start()
+        Dim shown As New List(Of String)
+        Try
+            Using TestSite.AnswerDialogs(Sub(dlg) shown.Add(dlg.Text))
+                TestSite.MenuItem(frm, "File|Create Desktop Shortcut").PerformClick()
+            End Using
+            Dim lines = File.ReadAllLines(TestSite.ShortcutFile)
+            Assert.Contains("TargetPath=" & UtilityToolkit.Strings.AddBS(Application.StartupPath) & "sfLogo.exe", lines)
+            Assert.Contains("WorkingDirectory=" & Application.StartupPath, lines)
+            Assert.NotEmpty(shown)
+            Assert.All(shown, Sub(caption) Assert.Equal("Create Shortcut", caption)) ' no "Unable to create" message
+        Finally
+            TestSite.Close(frm)
+        End Try
+        Assert.False(File.Exists(TestSite.ShortcutFile))
     End Sub
 
     ' I10: the test mail reaches the SMTP server named in the MAIL settings; a server that does not

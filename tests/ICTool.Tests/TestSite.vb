@@ -8,6 +8,9 @@ Friend Class TestSite
     Public ReadOnly InstallPath As String = Path.Combine(Root, "cd") & "/"
     Public ReadOnly ConfigFile As String = Path.Combine(Root, "cfgFiles", "site.xml")
 
+    ''' <summary>The all-users desktop shortcut: the first run, a clean install base and File|Create Desktop Shortcut write it.</summary>
+    Public Const ShortcutFile As String = "\Bradenex Configuration Tool.lnk"
+
     Public Sub New(Optional ByVal values As String = "")
         Directory.CreateDirectory(Path.Combine(InstallPath, "cfgTool", "data"))
         Directory.CreateDirectory(Path.Combine(InstallPath, "PullUpdate"))
@@ -79,6 +82,7 @@ Friend Class TestSite
     ''' </summary>
     Public Shared Sub Close(ByVal frm As frmMain)
         frm.Close()
+        File.Delete(ShortcutFile)
         Dim owners As New List(Of Tuple(Of Type, Object)) From {Tuple.Create(GetType(cfgLogic), CObj(Nothing))}
         Dim t As Type = cfgLogic.oEngine.GetType
         While t IsNot Nothing
