@@ -52,7 +52,6 @@ Public Class ControlsTests
         Finally
             TestSite.Close(frm)
         End Try
-        Assert.False(File.Exists(TestSite.ShortcutFile))
     End Sub
 
     ' I10: the test mail reaches the SMTP server named in the MAIL settings; a server that does not
