@@ -131,12 +131,16 @@ Public Class frmLogoMain
             ProgressBar1.Value = 99
             Me.Visible = False
             Me.Opacity = 0.6
+            Timer1.Stop()
             AlertMsg("Application failed to load - please contact support")
+            Timer1.Start()
         ElseIf NextProcess.HasExited Then
             ProgressBar1.Value = 99
             Me.Visible = False
             Me.Opacity = 0.6
+            Timer1.Stop()
             AlertMsg("Application loaded, but terminated - please contact support")
+            Timer1.Start()
         ElseIf NextProcess.WaitForInputIdle(0) Then
             If ProgressBar1.Value < 50 Then
                 ProgressBar1.Value = 55
