@@ -121,8 +121,9 @@ Public MustInherit Class RenderXLWBBase
     End Property
     Public Property SheetHidden(ByVal xSheet As XmlElement) As Boolean
         Get
-            If xSheet.SelectSingleNode("ss:WorksheetOptions", nsMgr) Is Nothing Then Return False
-            Dim xCell As XmlElement = CType(xSheet.SelectSingleNode("Visible", nsMgr), XmlElement)
+            Dim options As XmlElement = FindChildNodeByName(xSheet, "WorksheetOptions")
+            If options Is Nothing Then Return False
+            Dim xCell As XmlElement = FindChildNodeByName(options, "Visible")
             If xCell Is Nothing Then Return False
             Return (String.Compare(xCell.InnerText, "SheetHidden", True) = 0)
         End Get
@@ -131,7 +132,7 @@ Public MustInherit Class RenderXLWBBase
             ' inserted first in it, in that element's namespace.
             Dim extTable As XmlElement = DirectCast(xSheet.LastChild, XmlElement)
             If extTable Is Nothing Then Exit Property
-            Dim xCell As XmlElement = CType(xSheet.SelectSingleNode("Visible", nsMgr), XmlElement)
+            Dim xCell As XmlElement = FindChildNodeByName(extTable, "Visible")
             If xCell Is Nothing Then
                 If Value Then
                     xCell = DirectCast(extTable.InsertBefore(docXML.CreateElement("", "Visible", extTable.NamespaceURI), extTable.FirstChild), XmlElement)
@@ -235,8 +236,8 @@ Public MustInherit Class RenderXLWBBase
         Dim keyCell As Integer = 0
         xCols = xTable.SelectNodes("ss:Column", nsMgr)
         For Each xCol In xCols
+            keyCell = AggressiveGetAttribute(xCol, "Index", "ss", keyCell + spanSize + 1) 'Because failing to find an Index node implies that this column was simply being appended to the table (hence all will fill to this one)
             spanSize = AggressiveGetAttribute(xCol, "Span", "ss", 0)
-            keyCell = AggressiveGetAttribute(xCol, "Index", "ss", keyCell + 1) 'Because failing to find an Index node implies that this column was simply being appended to the table (hence all will fill to this one)
             ' Span n covers the n columns after keyCell, so a span that reaches colID is split
             ' into single indexed columns. The recursion then finds the column through the exact
             ' Index match.
@@ -375,7 +376,7 @@ Public MustInherit Class RenderXLWBBase
         Return ResolveSheetCell(xRow, colID)
     End Function
     Public Function SetCell(ByVal xSheet As XmlElement, ByVal rowID As Integer, ByVal colID As Integer, ByVal cellValue As Decimal) As XmlElement
-        Return SetCell(xSheet, rowID, colID, cellValue.ToString, XLWBCellTypes.Number)
+        Return SetCell(xSheet, rowID, colID, cellValue.ToString(System.Globalization.CultureInfo.InvariantCulture), XLWBCellTypes.Number)
     End Function
     Public Function SetCell(ByVal xSheet As XmlElement, ByVal rowID As Integer, ByVal colID As Integer, ByVal cellValue As Date) As XmlElement
         Return SetCell(xSheet, rowID, colID, cellValue.ToString("yyyy-MM-ddTHH:mm:sss"), XLWBCellTypes.DateTime)
@@ -531,6 +532,7 @@ Public MustInherit Class RenderXLWBBase
                                 ' Decimal zero is handed over as the no-data value for numeric
                                 ' columns.
                                 sNoData = New Decimal(0)
+                                If TypeOf oValue Is Decimal Then oValue = CDec(oValue).ToString(System.Globalization.CultureInfo.InvariantCulture)
                             Case XLWBCellTypes.DateTime
                                 sCellType = XLWBCellTypes.String
                         End Select
@@ -596,7 +598,7 @@ Public MustInherit Class RenderXLWBBase
                 MapInto.Add(dCol, ssCol)
 
                 'Placed the global name assignment INSIDE of the found column requirement such that it does not error when no content is available
-                DefineNamedRange(String.Format("{2}_{0}_{1}", forTable.TableName, dCol.ColumnName, namePrefix), String.Format("={0}!C{1}", sheetName, ssCol))
+                DefineNamedRange(ColumnRangeName(namePrefix, forTable.TableName, dCol.ColumnName), String.Format("={0}!C{1}", sheetName, ssCol))
 
                 ' The _dv column gets a header and a named range but no MapInto entry, so no data
                 ' values are written to it.
@@ -604,7 +606,7 @@ Public MustInherit Class RenderXLWBBase
                     ssCol += 1
                     If ssCol > targetColumnOffset Then targetColumnOffset = ssCol
                     SetCell(targetSheet, curRowNumber, ssCol, dCol.Caption, XLWBCellTypes.String)
-                    DefineNamedRange(String.Format("{2}_{0}_{1}", forTable.TableName, dCol.ColumnName & "_dv", namePrefix), String.Format("={0}!C{1}", sheetName, ssCol))
+                    DefineNamedRange(ColumnRangeName(namePrefix, forTable.TableName, dCol.ColumnName & "_dv"), String.Format("={0}!C{1}", sheetName, ssCol))
                 End If
 
             End If
