@@ -323,10 +323,8 @@ Public Class cfgSupport
             TokenName = String.Format("$${0}$$", CurrRow.ItemName)
             CipherToken = String.Format("$@{0}@$", CurrRow.ItemName)
             If Not CurrRow.IsValueNull Then
-                ' A name inside either token form always follows its two-character prefix, so its
-                ' index is at least 2. This cheaply skips rows whose name does not appear in the
-                ' block.
-                If intoBlock.IndexOf(CurrRow.ItemName) <= 0 Then Continue For
+                ' This cheaply skips rows whose name does not appear in the block.
+                If intoBlock.IndexOf(CurrRow.ItemName) < 0 Then Continue For
                 Dim bEncrypt As Boolean = intoBlock.IndexOf(TokenName) >= 0
                 Dim bHaveCipherToken As Boolean = intoBlock.IndexOf(CipherToken) >= 0
                 If bEncrypt OrElse bHaveCipherToken Then
@@ -403,13 +401,17 @@ Public Class cfgSupport
 
     Public Shared Function NestedFileCopy(ByVal theSource As String, ByVal theTarget As String, ByVal CopyOptions As FileCopyOptions) As Integer
         ' Options are kept in shared fields, so only one tree copy can run at a time.
-        ' MissingFilesOnly stays set after return and makes later UpdateRequired calls return
-        ' False.
+        ' MissingFilesOnly is cleared on return, so later UpdateRequired calls are not
+        ' affected by it.
         AbortCopyIfFailed = (CopyOptions And FileCopyOptions.AbortOnFirstError) = FileCopyOptions.AbortOnFirstError
         MissingFilesOnly = (CopyOptions And FileCopyOptions.MissingFilesOnly) = FileCopyOptions.MissingFilesOnly
         DoNotCreateTargetFolders = (CopyOptions And FileCopyOptions.DoNotCreateTargetFolders) = FileCopyOptions.DoNotCreateTargetFolders
         FailedCopyCount = 0
-        ProcessCopyTree(theSource, theTarget)
+        Try
+            ProcessCopyTree(theSource, theTarget)
+        Finally
+            MissingFilesOnly = False
+        End Try
         Dim returnValue As Integer = FailedCopyCount
         FailedCopyCount = 0
         Return returnValue
@@ -540,8 +542,7 @@ Public Class cfgSupport
     Public Shared Function CopyIfNewer(ByVal fromFn As String, ByVal targetFn As String) As Boolean
         Dim returnValue As Boolean = False
         Dim fileExists As Boolean = File.Exists(targetFn)
-        ' This function reads MissingFilesOnly through UpdateRequired, so the last NestedFileCopy
-        ' options still apply here.
+        ' This function reads MissingFilesOnly through UpdateRequired.
         Dim savedMFO As Boolean = MissingFilesOnly
         If Not fileExists OrElse UpdateRequired(fromFn, targetFn) Then
             Try
@@ -629,8 +630,9 @@ Public Class cfgSupport
                 .RecentResource.DefaultView.Sort = "OpenedWhen desc"
                 ' The cap is checked only when a new entry is added, and one row is removed at a
                 ' time.
-                If .RecentResource.Select("ResourceID = '" & Microsoft.VisualBasic.Strings.Replace(ResourceID, "'", "''") & "'").Length > RecentListSizeCap Then
-                    .RecentResource.DefaultView.Item(RecentListSizeCap).Delete()
+                Dim rRows() As DataRow = .RecentResource.Select("ResourceID = '" & Microsoft.VisualBasic.Strings.Replace(ResourceID, "'", "''") & "'", "OpenedWhen desc")
+                If rRows.Length > RecentListSizeCap Then
+                    rRows(RecentListSizeCap).Delete()
                     ' This commits the whole DataSet, so every pending change in every table is
                     ' marked unchanged, not only this deletion.
                     .AcceptChanges()
