@@ -115,9 +115,11 @@ Public Class sfRepairDataLayer
 				End If
 			Next
 
-			' Commits only if every table saved.
+			' Commits only if every table saved, and otherwise rolls back.
 			If success Then
 				cmd.Transaction.Commit()
+			ElseIf cmd.Transaction IsNot Nothing Then
+				cmd.Transaction.Rollback()
 			End If
 
 		Catch ex As Exception
