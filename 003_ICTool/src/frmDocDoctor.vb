@@ -8,7 +8,7 @@ Public Class frmDocDoctor
     Private Sub cboTable_SelectedValueChanged(sender As Object, e As EventArgs) Handles cboTable.SelectedValueChanged
         ' Changing table also resets the autosize and new-row menu checks so they match the grid
         ' settings below.
-        txtMsgHistory.Text &= Now.ToLongTimeString & ": New Table - " & cboTable.Text
+        txtMsgHistory.Text &= Now.ToLongTimeString & ": New Table - " & cboTable.Text & vbNewLine
 
         gvData.AutoGenerateColumns = True
         gvData.DataSource = dsData
@@ -144,7 +144,7 @@ Public Class frmDocDoctor
                 MsgBox(DAL.LastSqlResult)
                 txtMsgHistory.Text &= Now.ToLongTimeString & ": Save FAILED - " & DAL.LastSqlResult & vbNewLine
             Else
-                txtMsgHistory.Text &= Now.ToLongTimeString & ": Saved "
+                txtMsgHistory.Text &= Now.ToLongTimeString & ": Saved " & vbNewLine
             End If
 
         Catch ex As Exception
