@@ -230,6 +230,7 @@ Partial Public Class frmMain
         End If
         ' Setting Value raises ValueChanged when the value differs, which rewrites the paired text
         ' box through the start and stop handlers.
+        If result < targetSpinner.Minimum OrElse result > targetSpinner.Maximum Then Exit Sub
         If targetSpinner.DecimalPlaces = 0 Then
             targetSpinner.Value = CInt(result)
         Else
@@ -334,6 +335,7 @@ Partial Public Class frmMain
         ' file. If no certificate appears, the generated batch stays on disk.
         If File.Exists("NewCert.PFX") Then
             File.Delete(strScript)
+            If File.Exists(strCertFileSpec) Then File.Delete(strCertFileSpec)
             File.Move("newcert.pfx", strCertFileSpec)
         Else
             MsgBox("Certificate Creation failed")
@@ -364,6 +366,7 @@ Partial Public Class frmMain
                 FileTypeFormatFixupCount = 1
             End If
         End If
+        OldLength = 0
     End Sub
 
     Private Sub grdSites_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles grdSites.DataError
@@ -409,7 +412,7 @@ Partial Public Class frmMain
             .ServerGroup = lastRow.ServerGroup
 
             ' A numeric ID steps by 10, so "20" becomes "30"; a non-numeric ID gives "99".
-            .ServerID = CStr(IIf(IsNumeric(lastRow.ServerID), CType(lastRow.ServerID, Integer) + 10, "99"))
+            .ServerID = If(IsNumeric(lastRow.ServerID), CStr(CType(lastRow.ServerID, Integer) + 10), "99")
             .ServerName = ""
             .AppName = lastRow.AppName
             .ClientHttp = ""
