@@ -293,7 +293,7 @@ Partial Public Class frmMain
                 End If
             End If
             lblAppPoolInfo.Text = openInfo
-            StatusMsg(String.Format("Resolved pool for web app //{3}/{0}/{1} to {2} - {4}", iisSiteName, AppName, poolName, srvName, info))
+            StatusMsg(String.Format("Resolved pool for web app //{3}/{0}/{1} to {2} - {4}", iisSiteName, AppName, poolName, srvName, cryptInfo))
         Else
             StatusMsg(String.Format("Could not resolve path for web site {2}/{1} on {0} ", srvName, AppName, iisSiteName))
         End If
@@ -656,9 +656,18 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub DefaultADName(sender As Object, e As EventArgs) Handles cmdDefaultAD.Click
-        Dim dm As DirectoryServices.ActiveDirectory.Domain = DirectoryServices.ActiveDirectory.Domain.GetCurrentDomain
+        Dim dm As DirectoryServices.ActiveDirectory.Domain = Nothing
+        Try
+            dm = DirectoryServices.ActiveDirectory.Domain.GetCurrentDomain
+        Catch ex As DirectoryServices.ActiveDirectory.ActiveDirectoryOperationException
+        Catch ex As DirectoryServices.ActiveDirectory.ActiveDirectoryObjectNotFoundException
+        End Try
         If dm Is Nothing Then
-            dm = DirectoryServices.ActiveDirectory.Domain.GetComputerDomain
+            Try
+                dm = DirectoryServices.ActiveDirectory.Domain.GetComputerDomain
+            Catch ex As DirectoryServices.ActiveDirectory.ActiveDirectoryOperationException
+            Catch ex As DirectoryServices.ActiveDirectory.ActiveDirectoryObjectNotFoundException
+            End Try
         End If
         If dm Is Nothing Then
             MsgBox("Not an Active Directory user or computer")
