@@ -246,7 +246,8 @@ Partial Public Class frmMain
             cfgLogic.SetCfgItemValue("SessionStateMode", "StateServer")
             ' "\Bradenex" is 9 characters, so +10 also keeps the next character.
             ' "C:\Bradenex\ICTool" gives "C:\Bradenex\sfATC\".
-            cfgLogic.SetCfgItemValue("ATCCONFIGPATH", AddBS(Application.StartupPath.Substring(0, Application.StartupPath.IndexOf("\Bradenex") + 10)) & "sfATC\")
+            Dim iVendorPos As Integer = Application.StartupPath.IndexOf("\Bradenex")
+            If iVendorPos >= 0 Then cfgLogic.SetCfgItemValue("ATCCONFIGPATH", AddBS(Application.StartupPath.Substring(0, iVendorPos + 10)) & "sfATC\")
             Try
                 RecreateDesktopShortcutIfNeeded()
                 ' Windows paths are case-insensitive, so the upper-case existence test matches the
