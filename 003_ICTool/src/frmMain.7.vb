@@ -85,6 +85,7 @@ Partial Public Class frmMain
 
 
         dbConnection = cfgLogic.ConnectToSql("SQLSERVER")
+        Try
         ' xsfArchiveDB is named without a database, so the connection must first switch to the
         ' application database.
         dbConnection.ChangeDatabase(cfgLogic.GetCfgItemValue("SQLDBN"))
@@ -110,7 +111,9 @@ Partial Public Class frmMain
         End With
 
 
-        dbConnection.Close()
+        Finally
+            If dbConnection IsNot Nothing Then dbConnection.Close()
+        End Try
 
         ' The label shows when msdb has no job named MoveBatchToArchive- followed by the
         ' substituted SQLDBN value.
@@ -152,9 +155,8 @@ Partial Public Class frmMain
         Dim cfgSuccess As Boolean = True
         CType(sender, System.Windows.Forms.Control).Enabled = False
         UpdateConfigFromUI(False)
-        txtSqlInfo.Text = sqlinfo
-
         cfgSuccess = cfgLogic.CfgSQL(sqlinfo)
+        txtSqlInfo.Text = sqlinfo
 
         CType(sender, System.Windows.Forms.Control).Enabled = True
         If cfgSuccess Then
@@ -205,6 +207,8 @@ Partial Public Class frmMain
                         If Not File.Exists(sCertFN) Then
                             Return
                         End If
+                    Else
+                        Return
                     End If
                 End If
             End If
@@ -607,9 +611,9 @@ Partial Public Class frmMain
                 File.Delete(fn)
                 LogMsg("Site back online - " + fn)
             End If
+            ' App pools are brought back online before the warmup requests are sent.
+            WebAppPoolsOnline(True)
             If chkWarmup.Checked Then
-                ' App pools are brought back online before the warmup requests are sent.
-                WebAppPoolsOnline(True)
                 cmdWarmup_Click(Me, New EventArgs)
             End If
         Catch ex As Exception
