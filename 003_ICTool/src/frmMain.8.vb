@@ -36,6 +36,7 @@ Partial Public Class frmMain
                 atcKey.Close()
                 Exit Sub
             End If
+            atcKey.Close()
         Else
             If MsgBox("Register the sfATC service now?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then
                 Exit Sub
@@ -74,6 +75,7 @@ Partial Public Class frmMain
         cfgLogic.RunTaskAndWait(tgt, opts, atcpath)
         atcKey = cfgLogic.GetServiceKey("sfATC")
         ATCService = atcKey IsNot Nothing
+        If atcKey IsNot Nothing Then atcKey.Close()
         chkATCAutoStart.Enabled = ATCService
         StatusMsg("Task has ended; Proceed...")
     End Sub
@@ -589,6 +591,7 @@ Partial Public Class frmMain
         chkUpdSolomon.ForeColor = IIf((configStatus And ConfigPublishSteps.RunUpdSolEng) = ConfigPublishSteps.RunUpdSolEng, highC, baseC)
         chkApplySFPackage.ForeColor = IIf((configStatus And ConfigPublishSteps.RunApplySFPackage) = ConfigPublishSteps.RunApplySFPackage, highC, baseC)
         chkApplySolomonPackage.ForeColor = IIf((configStatus And ConfigPublishSteps.RunApplySolPackage) = ConfigPublishSteps.RunApplySolPackage, highC, baseC)
+        chkApplyXTSPackage.ForeColor = IIf((configStatus And ConfigPublishSteps.RunApplyXTSPackage) = ConfigPublishSteps.RunApplyXTSPackage, highC, baseC)
         chkUpdsfATC.ForeColor = IIf((configStatus And ConfigPublishSteps.RunUpdATC) = ConfigPublishSteps.RunUpdATC, highC, baseC)
         chkConfigureWebApp.ForeColor = IIf((configStatus And ConfigPublishSteps.RunConfigureWebApp) = ConfigPublishSteps.RunConfigureWebApp, highC, baseC)
         chkWEBConfig.ForeColor = IIf((configStatus And ConfigPublishSteps.RunWEBConfig) = ConfigPublishSteps.RunWEBConfig, highC, baseC)
