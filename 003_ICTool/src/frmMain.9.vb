@@ -76,7 +76,7 @@ Partial Public Class frmMain
         If sUser.Length > 0 AndAlso sPWD.Length > 0 Then
             ' Text before the first backslash becomes the domain and the rest the user name, so
             ' "CORP\svc" gives domain CORP and user svc.
-            sDomain = sUser.Substring(0, sUser.IndexOf("\"))
+            sDomain = sUser.Substring(0, Math.Max(sUser.IndexOf("\"), 0))
             sUserName = sUser.Substring(sUser.IndexOf("\") + 1)
             npwd = New NetworkCredential(sUserName, sPWD, sDomain)
             Dim objs() As ICTool.WebRS.CatalogItem
@@ -104,6 +104,8 @@ Partial Public Class frmMain
             Catch ex As Exception
                 MsgBox("General Error testing credentials: " & ex.Message)
             End Try
+        Else
+            Cursor = Cursors.Default
         End If
     End Sub
 
@@ -629,7 +631,10 @@ Partial Public Class frmMain
         oconn = cfgLogic.ConnectToSql("SQLSERVER")
         If oconn Is Nothing Then
             sResult &= "Could not connect to server"
+            MsgBox(sResult)
+            Exit Sub
         End If
+        Try
 
         oCmd = New SqlClient.SqlCommand(sSQL, oconn)
 
@@ -732,7 +737,9 @@ Partial Public Class frmMain
         oCmd.CommandText = sArchiveSQL
         oCmd.CommandTimeout = 300
         bSuccess = cfgLogic.ExecuteSQLBatches(oCmd, sArchiveSQL)
-        oconn.Close()
+        Finally
+            oconn.Close()
+        End Try
         txtNewArchiveDBN.Text = ""
         cmdCreateArchiveDB.Enabled = False
         Call Fill_Grid()
