@@ -9,6 +9,7 @@ Public Class frmXtsActions
 
     Private sqlcon As SqlClient.SqlConnection
     Private oDAL As New SiteDAL
+    Private _gridLoaded As Boolean = False
 #End Region
 
     ''' <summary>
@@ -42,7 +43,7 @@ Public Class frmXtsActions
     End Sub
 
     Public Sub CreateDefaultActions()
-        If Initialize() Then
+        If Initialize() AndAlso _gridLoaded Then
             ' Initialize has already added any missing default rows, so this save writes them to
             ' the database. Nothing is saved if the connection fails.
             tsbSave_Click(Me, New EventArgs)
@@ -68,6 +69,7 @@ Public Class frmXtsActions
 
     Private Sub RefreshGrid()
         Dim cr As ConfigControl.xtsActionRow
+        _gridLoaded = False
         ShowStatus("Loading XTS Actions ...")
 
         Try
@@ -90,8 +92,11 @@ Public Class frmXtsActions
         Catch ex As Exception
 
             Dim msg = ex.Message
-            If msg Like "Invalid object*" Then msg = "XTS Actions table does not exist - publish the site with XTS enable and then try again!" Else
-            msg = msg & vbCrLf & oDAL.connectionString
+            If msg Like "Invalid object*" Then
+                msg = "XTS Actions table does not exist - publish the site with XTS enable and then try again!"
+            Else
+                msg = msg & vbCrLf & oDAL.connectionString
+            End If
             MsgBox(msg)
 
             Me.Close()
@@ -99,6 +104,7 @@ Public Class frmXtsActions
             Return
 
         End Try
+        _gridLoaded = True
         'load with initial valus for ui mainly
         ShowStatus("Updating grid...")
         Dim lastStarted = 0
