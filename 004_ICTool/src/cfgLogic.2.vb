@@ -26,6 +26,7 @@ Partial Public Class cfgLogic
     Public Shared Function DBExists(SQLCommand As SqlCommand, dbn As String) As Boolean
 
         ' Without a command, a new connection to SQLSERVER is opened for this check.
+        Dim ownsConnection As Boolean = SQLCommand Is Nothing
         If SQLCommand Is Nothing Then
             SQLCommand = New SqlCommand
             SQLCommand.Connection = ConnectToSql("SQLSERVER")
@@ -35,8 +36,12 @@ Partial Public Class cfgLogic
         ' keeps the name inside the literal.
         Dim sql As String = "SELECT ISNULL(DB_ID('$$DBN$$'),0) "
         SQLCommand.CommandText = sql.Replace("$$DBN$$", If(dbn, "").Replace("'", "''"))
-        If SQLCommand.ExecuteScalar = 0 Then Return False
-        Return True
+        Try
+            If SQLCommand.ExecuteScalar = 0 Then Return False
+            Return True
+        Finally
+            If ownsConnection Then SQLCommand.Connection.Close()
+        End Try
 
     End Function
 
@@ -60,6 +65,7 @@ Partial Public Class cfgLogic
 
     Public Shared Function DBRowValueExists(sqlcmd As SqlCommand, dbTableName As String, field As String, value As String) As Boolean
 
+        Dim ownsConnection As Boolean = sqlcmd Is Nothing
         If sqlcmd Is Nothing Then
             sqlcmd = New SqlCommand
             sqlcmd.Connection = ConnectToSql("SQLSERVER")
@@ -71,8 +77,12 @@ Partial Public Class cfgLogic
         ' so callers pass ready-formed identifiers.
         sqlcmd.CommandText = "SELECT COUNT(*) FROM " & dbTableName & " WHERE " & field & " = '" & If(value, "").Replace("'", "''") & "'"
 
-        If sqlcmd.ExecuteScalar = 0 Then Return False
-        Return True
+        Try
+            If sqlcmd.ExecuteScalar = 0 Then Return False
+            Return True
+        Finally
+            If ownsConnection Then sqlcmd.Connection.Close()
+        End Try
 
     End Function
 
@@ -82,8 +92,9 @@ Partial Public Class cfgLogic
         Dim sCertLoginName As String = String.Empty
         ' The files go through the server's C$ share so that the C:\ paths in CREATE CERTIFICATE
         ' resolve on the SQL Server machine.
-        Dim NewCertPath As String = String.Format("\\{0}\C$\BradenexSQLCertificate.cer", GetCfgItemValue("SQLSERVER"))
-        Dim NewPvkPath As String = String.Format("\\{0}\C$\BradenexSQLCertificate.pvk", GetCfgItemValue("SQLSERVER"))
+        Dim sqlHost As String = GetCfgItemValue("SQLSERVER").Split("\"c, ","c)(0).Trim
+        Dim NewCertPath As String = String.Format("\\{0}\C$\BradenexSQLCertificate.cer", sqlHost)
+        Dim NewPvkPath As String = String.Format("\\{0}\C$\BradenexSQLCertificate.pvk", sqlHost)
 
         '## insert certificate files on SQL box
         Try
@@ -306,8 +317,12 @@ Partial Public Class cfgLogic
                 If GetCfgItemValue("SQLRSSERVER").ToUpper.Trim <> GetCfgItemValue("SQLSERVER").ToUpper.Trim Then
                     '## install is on sep machines
                     Dim newSqlRS As SqlCommand = New SqlCommand("", ConnectToSql("SQLRSSERVER"))
-                    sqlRSDBState = IIf(DBExists(newSqlRS, GetCfgItemValue("SQLRSDBN")), DBState.Ready, DBState.DoesNotExist)
-                    newSqlRS.Connection.Close()
+                    If newSqlRS.Connection Is Nothing Then
+                        result &= vbCrLf & "WARNING: Could not connect to the RS server"
+                    Else
+                        sqlRSDBState = IIf(DBExists(newSqlRS, GetCfgItemValue("SQLRSDBN")), DBState.Ready, DBState.DoesNotExist)
+                        newSqlRS.Connection.Close()
+                    End If
                 Else
                     sqlRSDBState = IIf(DBExists(sqlCmd, GetCfgItemValue("SQLRSDBN")), DBState.Ready, DBState.DoesNotExist)
                 End If
@@ -316,13 +331,17 @@ Partial Public Class cfgLogic
             If GetCfgItemValue("SQLPDSERVER").ToUpper.Trim <> GetCfgItemValue("SQLSERVER").ToUpper.Trim Then
                 '## install is on sep machines
                 Dim newSqlPDS As SqlCommand = New SqlCommand("", ConnectToSql("SQLPDSERVER"))
-                sqlPDSDBState = IIf(DBExists(newSqlPDS, GetCfgItemValue("SQLPDSDBN")), DBState.Ready, DBState.DoesNotExist)
-                If sqlPDSDBState = DBState.Ready Then
-                    ' A PDS DB on its own server counts as Ready only with both persistence
-                    ' objects present.
-                    sqlPDSDBState = IIf(Not DBObjectExists(newSqlPDS, "xsfPersistedData") OrElse Not DBObjectExists(newSqlPDS, "dbo.p_PersistDataSet"), DBState.NotYetPrepared, DBState.Ready)
+                If newSqlPDS.Connection Is Nothing Then
+                    result &= vbCrLf & "WARNING: Could not connect to the PDS server"
+                Else
+                    sqlPDSDBState = IIf(DBExists(newSqlPDS, GetCfgItemValue("SQLPDSDBN")), DBState.Ready, DBState.DoesNotExist)
+                    If sqlPDSDBState = DBState.Ready Then
+                        ' A PDS DB on its own server counts as Ready only with both persistence
+                        ' objects present.
+                        sqlPDSDBState = IIf(Not DBObjectExists(newSqlPDS, "xsfPersistedData") OrElse Not DBObjectExists(newSqlPDS, "dbo.p_PersistDataSet"), DBState.NotYetPrepared, DBState.Ready)
+                    End If
+                    newSqlPDS.Connection.Close()
                 End If
-                newSqlPDS.Connection.Close()
             Else
                 sqlPDSDBState = IIf(DBExists(sqlCmd, GetCfgItemValue("SQLPDSDBN")), DBState.Ready, DBState.DoesNotExist)
 
@@ -438,6 +457,7 @@ Partial Public Class cfgLogic
         Dim counter As Integer = 0
         Dim satisfied As Boolean = True
 
+        Dim ownsConnection As Boolean = sqlCmd Is Nothing
         If sqlCmd Is Nothing Then
             sqlCmd = New SqlCommand
             sqlCmd.Connection = ConnectToSql("SQLSERVER")
@@ -471,7 +491,10 @@ Partial Public Class cfgLogic
                         tSql = ConfigSupport.SubstituteCfgVals(tSql)
                         ' The recursive call shares sqlCmd, so a $TIMEOUT or USE inside the
                         ' included script stays in effect for the later batches here.
-                        ExecuteSQLBatches(sqlCmd, tSql)
+                        If Not ExecuteSQLBatches(sqlCmd, tSql) Then
+                            satisfied = False
+                            Exit For
+                        End If
                         tSql = "-- ^^ --< End of Include - " & path
                         Exit For
 
@@ -511,6 +534,7 @@ Partial Public Class cfgLogic
                     End Try
                 End If
             Next
+            If Not satisfied Then Exit For
 
             sqlCmd.CommandText = tSql
 
@@ -536,6 +560,7 @@ Partial Public Class cfgLogic
 
         ' Progress is reported as complete even when a batch failed.
         RaiseEvent InnerThermometerPct(1)
+        If ownsConnection Then sqlCmd.Connection.Close()
         Return satisfied
 
     End Function
