@@ -143,7 +143,8 @@ Partial Public Class cfgLogic
         RaiseEvent Status(sOpt)
 
         RaiseEvent Status("Running task...waiting for completion")
-        Dim vbOut As New Process
+        Dim readStarted As Boolean = False
+        Using vbOut As New Process
         With vbOut
             .StartInfo.RedirectStandardOutput = True
             .StartInfo.UseShellExecute = False
@@ -159,17 +160,20 @@ Partial Public Class cfgLogic
             If Not .HasExited Then
                 AddHandler .OutputDataReceived, AddressOf ProcOutputReader
                 .BeginOutputReadLine()
+                readStarted = True
             End If
             Do Until .HasExited
                 .WaitForExit(1000)
             Loop
-            .CancelOutputRead()
+            .WaitForExit()
+            If readStarted Then .CancelOutputRead()
             RemoveHandler .OutputDataReceived, AddressOf ProcOutputReader
 
             RaiseEvent LogMsg(ProcOutputBuffer)
 
             RaiseEvent Status(sCmd & " Task Ended, " & .ExitCode.ToString)
         End With
+        End Using
         If sDir <> "" Then Environment.CurrentDirectory = oldDir
 
     End Sub
@@ -207,7 +211,9 @@ Partial Public Class cfgLogic
 
         Try
             ' Also yields Nothing when the service has no key.
-            reg = reg.OpenSubKey(serviceName, True)
+            Using parentKey As Microsoft.Win32.RegistryKey = reg
+                reg = parentKey.OpenSubKey(serviceName, True)
+            End Using
         Catch ex As Exception
             Return Nothing
         End Try
@@ -225,7 +231,7 @@ Partial Public Class cfgLogic
         ' The reporting password gets a random value on the first call of any type, even when
         ' randomOk is False.
         If _BradenexROPwd = "" Then _BradenexROPwd = GenerateRandomPW()
-        If _BradenexPwd.Length = 0 AndAlso randomOk Then _BradenexPwd = GenerateRandomPW()
+        If String.IsNullOrEmpty(_BradenexPwd) AndAlso randomOk Then _BradenexPwd = GenerateRandomPW()
 
         Dim tmpPW As String
 
@@ -303,11 +309,14 @@ Partial Public Class cfgLogic
     End Function
 
     Public Shared Sub PushReportPW(ByVal sqlCmd As System.Data.SqlClient.SqlCommand)
+        Dim ownsConnection As Boolean = False
         If sqlCmd Is Nothing Then
             sqlCmd = New SqlCommand
             sqlCmd.Connection = ConnectToSql("SQLSERVER")
+            ownsConnection = True
         End If
 
+        Try
         Dim savedDB As String = sqlCmd.Connection.Database
         Dim batchText As String = FileToStr(GetInstallCDResourcePath() & "SetupBradenexLogin.sql")
         batchText = batchText.Replace("$OBJNAME$", "BradenexRO").Replace("$SID$", "0x5D558C27B26A1341B27481668C36777C")
@@ -322,15 +331,24 @@ Partial Public Class cfgLogic
         ' Puts the connection back on its original database so the caller's later commands are
         ' unaffected.
         sqlCmd.Connection.ChangeDatabase(savedDB)
+        Finally
+            If ownsConnection Then
+                sqlCmd.Connection.Dispose()
+                sqlCmd.Dispose()
+            End If
+        End Try
 
     End Sub
 
     Public Shared Sub SetupICToolCredentials(ByVal sqlCmd As System.Data.SqlClient.SqlCommand)
+        Dim ownsConnection As Boolean = False
         If sqlCmd Is Nothing Then
             sqlCmd = New SqlCommand
             sqlCmd.Connection = ConnectToSql("SQLSERVER")
+            ownsConnection = True
         End If
 
+        Try
         Dim savedDB As String = sqlCmd.Connection.Database
         Dim batchText As String = FileToStr(GetInstallCDResourcePath() & "SetupBradenexLogin.sql")
         batchText = batchText.Replace("$OBJNAME$", "BradenexICTool").Replace("$SID$", "0x78D58697435C574FA636FC6A951AF7F7")
@@ -339,6 +357,12 @@ Partial Public Class cfgLogic
         sqlCmd.Parameters.Add("@PW", SqlDbType.VarChar).Value = GetBradenexPWD(BradenexPwdType.ICTOOL, True)
         sqlCmd.ExecuteNonQuery()
         sqlCmd.Connection.ChangeDatabase(savedDB)
+        Finally
+            If ownsConnection Then
+                sqlCmd.Connection.Dispose()
+                sqlCmd.Dispose()
+            End If
+        End Try
 
     End Sub
 
