@@ -382,6 +382,7 @@ Partial Public Class cfgLogic
 
             If o.ShowDialog() = DialogResult.Cancel Then
                 smsg &= "Create canceled"
+                Conn.Close()
                 Return False
             End If
             RaiseEvent Status("Creating DB")
@@ -397,6 +398,7 @@ Partial Public Class cfgLogic
             UpdateSQL = ExecuteSQLBatches(cmd, sqlx)
 
         End If
+        Conn.Close()
 
         ' XTS is switched off for creation, CfgSQL and the first PDM package, then restored and
         ' followed by CfgSQL, the XTS package and the PDM package again. An empty or unreadable
