@@ -356,6 +356,10 @@ Partial Public Class dsBatchLoadConfig
             Return Me.IsNull("DocType")
         End Function
 
+        Public Function IsDocTypeKeyNull() As Boolean
+            Return Me.IsNull("DocTypeKey")
+        End Function
+
         Public Function IsVendorNull() As Boolean
             Return Me.IsNull("Vendor")
         End Function

@@ -102,6 +102,7 @@ Public Class frmConfig
             Return False
         Else
             IsConnected = True
+            ConnectedDAL = odal
             Return True
         End If
 
@@ -147,12 +148,13 @@ Public Class frmConfig
         txtPath.Text = FolderBrowserDialog1.SelectedPath
     End Sub
 
-    Private Function CheckService() As Boolean
+    Private Function CheckService(Optional ByVal reportBadUrl As Boolean = False) As Boolean
         Dim oDal As WebDataPortal.sfData
         Dim sVersion As String
         Try
             oDal = NewDirectWebServiceProxy(dsConfig.Config(0).ServiceUrl)
         Catch ex As Exception
+            If reportBadUrl Then MsgBox(ex.Message & " attempting to connect to " & dsConfig.Config(0).ServiceUrl)
             Return False
         End Try
 
@@ -228,13 +230,13 @@ Public Class frmConfig
             End If
             dsConfig.Config(0).ServiceVersion = String.Empty
             ' When the service check fails, the dialog stays open and nothing is saved.
-            If Not CheckService() Then Return
+            If Not CheckService(True) Then Return
             For Each oDoc In dsConfig.Folder
                 ' Refreshes each folder's stored doc type name from the current list. Keys not in
                 ' the list keep their old name.
                 If Not dsPMData.DocTypeList.FindByDocTypeKey(oDoc.DocTypeKey) Is Nothing Then
                     With dsPMData.DocTypeList.FindByDocTypeKey(oDoc.DocTypeKey)
-                        If oDoc.DocType <> .DocType Then
+                        If oDoc.IsDocTypeNull OrElse oDoc.DocType <> .DocType Then
                             oDoc.DocType = .DocType
                         End If
                     End With
@@ -242,7 +244,7 @@ Public Class frmConfig
             Next
             Try
                 StatusMsg("Saving configuration ...")
-                SaveConfig(dsConfig)
+                If Not SaveConfig(dsConfig) Then Return
             Catch ex2 As FileNotFoundException
                 ' Didn't find it - that's OK
 
@@ -317,6 +319,7 @@ Public Class frmConfig
             ' The stored hash is salted with the user name, so it can no longer match once the
             ' name changes.
             txtPW.Text = ""
+            txtUID.Modified = False
         End If
     End Sub
 
@@ -376,7 +379,7 @@ Public Class frmConfig
             Dim sCmd As String = String.Empty
             If sDirs.Length > 0 Then
                 For k As Integer = 0 To sDirs.Length - 1
-                    sDirs(k) = IO.Path.GetFileNameWithoutExtension(sDirs(k))
+                    sDirs(k) = IO.Path.GetFileName(sDirs(k))
                 Next
                 ' DataTable.Select filter. Rows for subfolders that no longer exist are deleted.
                 sCmd = String.Format("name not in ( {0} )", FormatInList(sDirs))
@@ -390,12 +393,12 @@ Public Class frmConfig
                 Next
             End If
             For Each orw As dsBatchLoadConfig.FolderRow In dsConfig.Folder
-                If orw.IsDocTypeNull Then
+                If orw.IsDocTypeKeyNull Then
                     orw.DocTypeKey = New Guid(APSCAN_DOCTYPE)
                 End If
                 If Not dsPMData.DocTypeList.FindByDocTypeKey(orw.DocTypeKey) Is Nothing Then
                     With dsPMData.DocTypeList.FindByDocTypeKey(orw.DocTypeKey)
-                        If Not orw.IsDocTypeNull AndAlso orw.DocType <> .DocType Then
+                        If orw.IsDocTypeNull OrElse orw.DocType <> .DocType Then
                             orw.DocType = .DocType
                         End If
                     End With
