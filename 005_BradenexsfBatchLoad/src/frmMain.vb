@@ -553,12 +553,15 @@ Public Class frmMain
             ODILayout = ODIimg.Layout
 
             Dim ThumbImg As stdole.IPictureDisp = ODIimg.Thumbnail(MODI.MiTHUMBNAIL_SIZE.miTHUMB_SIZE_MEDIUM)
+            Dim OldThumb As Drawing.Image = Me.pbThumb.Image
             Me.pbThumb.Image = Drawing.Image.FromHbitmap(New IntPtr(ThumbImg.Handle))
+            If OldThumb IsNot Nothing Then OldThumb.Dispose()
             Me.pbThumb.Refresh()
             ThumbImg = Nothing
 
             Dim IsSeparatorSheet As Boolean = False
             If TextFoundOnPage(ODILayout, n + 1) Then
+                Dim PageStart As Integer = WorkStr.Length
                 WorkStr &= ODILayout.Text & vbCrLf & vbFormFeed
                 ' On a page that is not a separator, the word scan stops at the first word with
                 ' LineId above 10, so the separator phrase must appear near the top.
@@ -567,7 +570,7 @@ Public Class frmMain
                     Dim Theme As String
                     ' A separator sheet is recognized by three consecutive words, "bradenex scan
                     ' separator", compared without case.
-                    If (oWord.Text.ToLower = "bradenex") AndAlso (ODILayout.Words.Count >= (i + 2)) AndAlso (ODILayout.Words(i + 1).Text.ToLower = "scan") AndAlso (ODILayout.Words(i + 2).Text.ToLower = "separator") Then
+                    If (oWord.Text.ToLower = "bradenex") AndAlso (ODILayout.Words.Count > (i + 2)) AndAlso (ODILayout.Words(i + 1).Text.ToLower = "scan") AndAlso (ODILayout.Words(i + 2).Text.ToLower = "separator") Then
                         IsSeparatorSheet = True
                         NewFolder = Me.dsConfig.Folder.NewFolderRow()
                         If defaultFolder IsNot Nothing Then
@@ -579,9 +582,9 @@ Public Class frmMain
                         NewFolder.Vendor = "Varies"
                         NewFolder.DocType = "Scanned AP Doc"
                         NewFolder.DocTypeKey = New Guid("6B6B0D7B-99A2-462C-9F1F-7F25AE1B85B4")
-                        ' Clearing WorkStr keeps the separator sheet's own text out of the
-                        ' uploaded text.
-                        WorkStr = String.Empty
+                        ' Dropping this page's text from WorkStr keeps the separator sheet's own
+                        ' text out of the uploaded text.
+                        WorkStr = WorkStr.Substring(0, PageStart)
 
                     ElseIf (IsSeparatorSheet) AndAlso (oWord.Text.ToLower = "vendor:") Then
                         ' ---- following words give the vendor name
@@ -618,7 +621,7 @@ Public Class frmMain
                             Throw New System.ApplicationException("Unsupported content: " & Theme)
                         End If
 
-                    ElseIf (IsSeparatorSheet) AndAlso (oWord.Text.ToLower.StartsWith("page")) AndAlso (ODILayout.Words.Count >= i + 2) Then
+                    ElseIf (IsSeparatorSheet) AndAlso (oWord.Text.ToLower.StartsWith("page")) AndAlso (ODILayout.Words.Count > i + 2) Then
                         ' ---- following word describes pages per document
                         Theme = ODILayout.Words(i + 2).Text.ToLower()
                         ' The number word is taken two words after the one starting with "page".
@@ -674,6 +677,7 @@ Public Class frmMain
                 Else
                     LogMsg("A seperator sheet was expected, but not found - rejecting this file")
                     SetStatusCount("E", 1)
+                    Me.ODIDoc.Close(False)
                     Exit Sub
                 End If
             End If
@@ -696,6 +700,10 @@ Public Class frmMain
                 ' capture and strip export text
                 nPage = EndDoc(OCRDoc, DocCount, fn, ActiveDoc, oMaster, WorkStr)
                 WorkStr = String.Empty
+                If (nPage = 0) AndAlso (OCRDoc IsNot Nothing) Then
+                    OCRDoc.Close(False)
+                    OCRDoc = Nothing
+                End If
                 If nPage < 0 Then
                     SetStatusCount("P", 1)
                     StatusMsg("Skipping " & fn & " -- first image key alread in catalog ")
@@ -1440,6 +1448,7 @@ Public Class frmMain
 
             If Me.dsConfig.Config(0).IsUserNameNull OrElse Me.dsConfig.Config(0).UserName.Length = 0 Then
                 MsgBox("User name required")
+                Exit Sub
             End If
         End If
         Try
@@ -1486,6 +1495,7 @@ Public Class frmMain
         If (Me.dsPMData.CurrentUser.Count() = 0) Then
             MsgBox("Unable to obtain your user key - contact support")
             Application.Exit()
+            Exit Sub
         End If
 
         ' verify permissions
@@ -1498,10 +1508,12 @@ Public Class frmMain
                 If (FolderKey.Equals(Guid.Empty)) Then
                     MsgBox("Folder does not exist in catalog: " & CheckRow.CatalogPath)
                     Application.Exit()
+                    Exit Sub
                 End If
                 If (Me.DescribeValue("CanAddFileHere", FolderKey.ToString, New String() {Me.dsPMData.CurrentUser(0).UserKey.ToString, String.Empty}, String.Empty) <> "1") Then
                     MsgBox("You do not have permission to upload files into " & CheckRow.CatalogPath)
                     Application.Exit()
+                    Exit Sub
                 Else
                     RequestedFolders.Add(CheckRow.CatalogPath)
                 End If
