@@ -96,6 +96,7 @@ Public NotInheritable Class DirectFileLoader
             Return (IsStorer > 0)
         Catch ex As Exception
             _lastError = ex.Message
+            DBConnection.Close()
             Return False
         End Try
 
@@ -398,8 +399,8 @@ Public NotInheritable Class DirectFileLoader
         Dim sourceInfo As New System.IO.FileInfo(sourceFileName)
         bData = UtilityToolkit.IO.FileToByteArray(sourceFileName)
         fileHash = HashForFileData(bData)
-        ' With creation off, a missing folder gives Guid.Empty. The duplicate check then compares
-        ' against that key, and StoreIntoCatalog sends NULL as the container.
+        ' With creation off, a missing folder gives Guid.Empty. The duplicate check and
+        ' StoreIntoCatalog then both send NULL as the container.
         Dim targetFolderKey As Guid = FolderKey(targetFolderName, False)
 
         ' A match needs the same content hash, name, project and folder. The same bytes under
@@ -622,8 +623,8 @@ End Function
 
     Public Shared Function IsTargetAlreadyCataloged(ByVal fn As String, ByVal project As String, ByVal fileHash As String, ByVal folderKey As Guid) As Boolean
         cmdCheckTargetMatch.Parameters("@pFileName").Value = fn
-        cmdCheckTargetMatch.Parameters("@pProject").Value = project
-        cmdCheckTargetMatch.Parameters("@pFolderKey").Value = folderKey
+        cmdCheckTargetMatch.Parameters("@pProject").Value = IIf(project Is Nothing, String.Empty, project)
+        cmdCheckTargetMatch.Parameters("@pFolderKey").Value = IIf(folderKey.Equals(Guid.Empty) OrElse folderKey.Equals(NullGuid), Convert.DBNull, folderKey)
         cmdCheckTargetMatch.Parameters("@pDataHash").Value = fileHash
         Return CInt(cmdCheckTargetMatch.ExecuteScalar) > 0
     End Function
