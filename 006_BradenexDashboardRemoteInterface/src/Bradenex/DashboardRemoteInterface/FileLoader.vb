@@ -511,7 +511,11 @@ Public NotInheritable Class FileLoader
 			uptoSizeK = CType(FinalDataSize, Integer)
 		Else
 			Dim UpSession As UploadSessionControl = UploadControl.TargetWS.StartUpload(fidata.FileType, "C", 1)
-			UploadData(UpSession, useStream, FinalDataSize)
+			If Not UploadData(UpSession, useStream, FinalDataSize) Then
+				useStream.Close()
+				useStream.Dispose()
+				Return False
+			End If
 			UtilityToolkit.DataAccessLayerBase.SetROColumn(fidata, "BinDataKey", UpSession.SessionKey)
 			uptoSizeK = fidata.BinDataKey.Length * 2
 			uploaded = True
@@ -737,7 +741,13 @@ Public NotInheritable Class FileLoader
 			uptoSize = CType(FinalSize, Integer)
 		Else
 			Dim UpSession As UploadSessionControl = UploadControl.TargetWS.StartUpload(fidata.FileType, "C", 1)
-			UploadData(UpSession, finalData, FinalSize)
+			If Not UploadData(UpSession, finalData, FinalSize) Then
+				finalData.Close()
+				finalData.Dispose()
+				SetLastFailureMsg("File data upload failed")
+				TraceMsg("Check-in failed: " & LastFailureMsg())
+				Return False
+			End If
 			UtilityToolkit.DataAccessLayerBase.SetROColumn(fidata, "BinDataKey", UpSession.SessionKey)
 			uptoSize = fidata.BinDataKey.Length * 2
 		End If
