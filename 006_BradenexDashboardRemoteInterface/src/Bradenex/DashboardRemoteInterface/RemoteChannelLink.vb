@@ -226,7 +226,7 @@ Public Class RemoteChannelLink
     End Get
   End Property
   Private Shared dvCacheSet As New Dictionary(Of String, Dictionary(Of Integer, String))
-  Private Shared dvNoResultsQuickCache As New Dictionary(Of Integer, Date)
+  Private Shared dvNoResultsQuickCache As New Dictionary(Of String, Date)
   Private Shared RRCache As New Specialized.StringDictionary
   Private Shared dsDynamicColumnCrossChecker As New WebDataPortal.PMData
   Private Shared dsStaticTableCrossChecker As New WebDataPortal.LVData
@@ -246,9 +246,16 @@ Public Class RemoteChannelLink
   Public Shared Function DescribeValue(ByVal wsDAL As WebDataPortal.sfData, ByVal resultName As String, ByVal testValue As String, ByVal dependsOn() As String) As String
     Dim returnVal As String
     Dim hintList As String = String.Format("<{1}|{0}|>", testValue, resultName)
-    ' Dependencies are joined with no separator, so {"a","b"} and {"ab"} produce the same key. For
+    ' Dependencies are joined with no separator, so {"a","b"} and {"ab"} produce the same hint text. For
     ' example, resultName "Status", testValue "3" and dependsOn {"a","b"} give "<Status|3|>~<[ab".
     If Not dependsOn Is Nothing Then hintList &= "~<[" & String.Concat(dependsOn)
+    Dim cacheKey As String = ExactKeyPart(resultName) & ExactKeyPart(testValue)
+    If Not dependsOn Is Nothing Then
+      cacheKey &= "#"
+      For Each dependency As String In dependsOn
+        cacheKey &= ExactKeyPart(dependency)
+      Next
+    End If
     ' Entries are keyed by the hash code of the hint string rather than the string itself, and
     ' string hash codes are only stable within one process, so these keys must never be persisted
     ' or shared.
@@ -266,21 +273,24 @@ Public Class RemoteChannelLink
       ClearDVCache()
     End If
     'NO RESULT QUICK CACHE CHECK
-    If dvNoResultsQuickCache.ContainsKey(hintIndex) Then
-      SyncLock dvCacheSet '...don't ask for the same thing too often from the same DAL - another item in limbo
-        If dvNoResultsQuickCache.ContainsKey(hintIndex) Then
-          If Now.Subtract(dvNoResultsQuickCache(hintIndex)).TotalMinutes > 1 Then
-            ' just in case
-            dvNoResultsQuickCache.Remove(hintIndex)
-          End If
+    SyncLock dvCacheSet '...don't ask for the same thing too often from the same DAL - another item in limbo
+      If dvNoResultsQuickCache.ContainsKey(cacheKey) Then
+        If Now.Subtract(dvNoResultsQuickCache(cacheKey)).TotalMinutes > 1 Then
+          ' just in case
+          dvNoResultsQuickCache.Remove(cacheKey)
         End If
-        If dvNoResultsQuickCache.ContainsKey(hintIndex) Then
-          Return String.Empty
-        End If
-      End SyncLock
-    End If
+      End If
+      If dvNoResultsQuickCache.ContainsKey(cacheKey) Then
+        Return String.Empty
+      End If
+    End SyncLock
     '<End>
-    If Not (dvCacheSet.ContainsKey(resultName) AndAlso dvCacheSet(resultName).ContainsKey(hintIndex)) Then
+    Dim cachedVal As String = Nothing
+    Dim isCached As Boolean
+    SyncLock dvCacheSet
+      isCached = dvCacheSet.ContainsKey(cacheKey) AndAlso dvCacheSet(cacheKey).TryGetValue(hintIndex, cachedVal)
+    End SyncLock
+    If Not isCached Then
       ' The server call runs outside the lock, so concurrent misses on the same key may each call
       ' the service. The last writer's value is stored below.
       returnVal = wsDAL.DescribeValue(resultName, testValue, dependsOn)
@@ -290,26 +300,31 @@ Public Class RemoteChannelLink
       If returnVal.Length = 0 Then
         'NO RESULT QUICK CACHE PATCH
         SyncLock dvCacheSet
-          If Not dvNoResultsQuickCache.ContainsKey(hintIndex) Then _
-          dvNoResultsQuickCache.Add(hintIndex, Now)
+          If Not dvNoResultsQuickCache.ContainsKey(cacheKey) Then _
+          dvNoResultsQuickCache.Add(cacheKey, Now)
         End SyncLock
         '<End-Patch> - we prevent too many hits into the close system
         Return String.Empty
       End If
       SyncLock dvCacheSet
-        If Not dvCacheSet.ContainsKey(resultName) Then dvCacheSet.Add(resultName, New Dictionary(Of Integer, String))
-        If dvCacheSet(resultName).ContainsKey(hintIndex) Then
-          dvCacheSet(resultName)(hintIndex) = returnVal
+        If Not dvCacheSet.ContainsKey(cacheKey) Then dvCacheSet.Add(cacheKey, New Dictionary(Of Integer, String))
+        If dvCacheSet(cacheKey).ContainsKey(hintIndex) Then
+          dvCacheSet(cacheKey)(hintIndex) = returnVal
         Else
-          dvCacheSet(resultName).Add(hintIndex, returnVal)
+          dvCacheSet(cacheKey).Add(hintIndex, returnVal)
         End If
       End SyncLock
     Else
-      returnVal = dvCacheSet(resultName)(hintIndex)
+      returnVal = cachedVal
       fromLocalCache = True
     End If
     b_DVLastInfo = String.Format("DV({0},'{1}')={2}; FLC={3}", resultName, hintList, returnVal, fromLocalCache)
     Return returnVal
+  End Function
+
+  Private Shared Function ExactKeyPart(ByVal value As String) As String
+    If value Is Nothing Then Return "-;"
+    Return value.Length.ToString & ";" & value
   End Function
 
   Public Shared Function RuleResultLong(ByVal useDal As WebDataPortal.sfData, ByVal ruleName As String, ByVal testKey As String, ByVal filterValue As String) As String
@@ -329,15 +344,19 @@ Public Class RemoteChannelLink
   Private Shared Function ResolveRuleFromCacheOrWS(ByVal useDal As WebDataPortal.sfData, ByVal RuleMode As Integer, ByVal ruleName As String, ByVal testKey As String, ByVal filterValue As String) As String
     Dim returnVal As String
     ' The key includes the hash of the proxy URL, so rule results from different servers are kept
-    ' apart. RuleMode is not part of the key, so the short, long and boolean forms of the same
-    ' rule, key and filter share one entry.
-    Dim hintIndex As String = String.Format("RR({0}@{3}):{1}[{2}]", ruleName, testKey, filterValue, useDal.Url.GetHashCode)
+    ' apart. RuleMode is part of the key, so the short, long and boolean forms of the same
+    ' rule, key and filter are kept in separate entries.
+    Dim hintIndex As String = String.Format("RR({0}@{3}#{4}):{1}[{2}]", ruleName, testKey, filterValue, useDal.Url.GetHashCode, RuleMode)
     Dim fromLocalCache As Boolean = False
     ' Rule entries never expire on their own. Only ClearDVCache removes them, and unlike
     ' DescribeValue, empty results are cached here as well.
-    If RRCache.ContainsKey(hintIndex) Then
+    Dim isCached As Boolean
+    SyncLock dvCacheSet
+      isCached = RRCache.ContainsKey(hintIndex)
+      If isCached Then returnVal = RRCache(hintIndex)
+    End SyncLock
+    If isCached Then
       fromLocalCache = True
-      returnVal = RRCache(hintIndex)
     Else
       ' This serializes rule calls made through the same proxy instance across threads.
       SyncLock useDal
@@ -357,7 +376,7 @@ Public Class RemoteChannelLink
       End SyncLock
       'This stream is uninterrupted and follows FIFO , whichever thread wins to actually
       'dive into the web service and retrieve the fake atom belongs to the world
-      SyncLock RRCache
+      SyncLock dvCacheSet
         ' The first thread to store a value keeps it, and later results for the same key are
         ' discarded.
         If Not RRCache.ContainsKey(hintIndex) Then RRCache.Add(hintIndex, returnVal)
