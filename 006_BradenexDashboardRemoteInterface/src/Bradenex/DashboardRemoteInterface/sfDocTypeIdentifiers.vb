@@ -224,9 +224,9 @@ Public Class sfDocTypeIdentifiers
     End Sub
 
     Public Shared Sub AddSpecialUser(thisUserIsSpecial As Guid)
-        ' The outer check skips the lock once a key is already listed. The second check inside the
+        ' The outer check returns early once a key is already listed. The second check inside the
         ' lock stops two threads racing on the same new key from adding it twice.
-        If Not SpecialUserKeyList.Contains(thisUserIsSpecial) Then
+        If Not IsSpecialBradenexUser(thisUserIsSpecial) Then
             SyncLock SpecialUserKeyList
                 If Not SpecialUserKeyList.Contains(thisUserIsSpecial) Then
                     SpecialUserKeyList.Add(thisUserIsSpecial)
@@ -236,7 +236,9 @@ Public Class sfDocTypeIdentifiers
     End Sub
 
     Public Shared Function IsSpecialBradenexUser(whoNow As Guid) As Boolean
-        Return SpecialUserKeyList.Contains(whoNow)
+        SyncLock SpecialUserKeyList
+            Return SpecialUserKeyList.Contains(whoNow)
+        End SyncLock
     End Function
 
     Public Shared Function IsSpecialBradenexUser(whoNow As String) As Boolean
@@ -318,14 +320,14 @@ Public Class sfDocTypeIdentifiers
                 RecipientComp = DVFunction("ProjectCompany", prjrow.Project, Nothing, String.Empty)
                 CustomerKey = DVFunction("ProjectCustomer", prjrow.Project, Nothing, String.Empty)
             End If
-            If FilterString.Length > 0 Then FilterString.Append(" AND ")
             If RecipientComp.Length > 0 Then
+                If FilterString.Length > 0 Then FilterString.Append(" AND ")
                 FilterString.AppendFormat(" TRIM(ISNULL(DivisionID,'{0}')) IN ('','{0}')  ", RecipientComp.Trim.Replace("'", "''"))
             End If
             ' In the project branch, the project's own Subtype is tested against the template's
             ' ProjectSubtype column.
-            If DocSubtype.Length > 0 Then FilterString.AppendFormat(" AND ISNULL(ProjectSubtype,'{0}') = '{0}' ", DocSubtype.Replace("'", "''"))
-            If CustomerKey.Length > 0 Then FilterString.AppendFormat(" AND TRIM(ISNULL(CustomerID,'{0}')) = '{0}' ", CustomerKey.Trim.Replace("'", "''"))
+            If DocSubtype.Length > 0 Then FilterString.AppendFormat(If(FilterString.Length > 0, " AND ", " ") & "ISNULL(ProjectSubtype,'{0}') = '{0}' ", DocSubtype.Replace("'", "''"))
+            If CustomerKey.Length > 0 Then FilterString.AppendFormat(If(FilterString.Length > 0, " AND ", " ") & "TRIM(ISNULL(CustomerID,'{0}')) = '{0}' ", CustomerKey.Trim.Replace("'", "''"))
             prjrow = Nothing
         End If
         Return FilterString.ToString
@@ -358,9 +360,9 @@ Public Class sfDocTypeIdentifiers
         If keyList.Count = 0 Then
             FormatInList = newString.ToString & "FALSE "
         ElseIf keyList.Count = 1 Then
-            ' A single key is written as "field = literal". memberFormat is not applied on this
-            ' path.
-            newString.AppendFormat("{0} = {1} ", testField, DataAccessLayerBase.DBLiteral(keyList(0)))
+            ' A single key is written as "field = literal", with memberFormat applied to the
+            ' literal.
+            newString.AppendFormat("{0} = {1} ", testField, String.Format(memberFormat, String.Empty, DataAccessLayerBase.DBLiteral(keyList(0))).Trim)
             FormatInList = newString.ToString
         Else
             newString.AppendFormat("{0} in (", testField)
