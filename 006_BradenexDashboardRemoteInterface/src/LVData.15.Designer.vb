@@ -570,7 +570,7 @@ Partial Public Class LVData
             Me.columnWebsite.MaxLength = 196
             Me.columncsCheck.AllowDBNull = false
             Me.columncsFlag.AllowDBNull = false
-            Me.columncsCode.Caption = "csNote"
+            Me.columncsCode.Caption = "csCode"
             Me.columnIsPrimary.AllowDBNull = false
             Me.columnActive.AllowDBNull = false
             Me.columnUpdateTS.ReadOnly = true
