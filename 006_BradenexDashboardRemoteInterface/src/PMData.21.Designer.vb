@@ -171,7 +171,7 @@ Partial Public Class PMData
             Me.columnIsDone.AllowDBNull = false
             Me.columncsCheck.AllowDBNull = false
             Me.columncsFlag.AllowDBNull = false
-            Me.columncsCode.Caption = "csNote"
+            Me.columncsCode.Caption = "csCode"
             Me.columnUpdateTS.ReadOnly = true
         End Sub
         
