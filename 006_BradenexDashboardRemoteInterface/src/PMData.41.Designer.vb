@@ -258,7 +258,7 @@ Partial Public Class PMData
             Me.columnCreated.AllowDBNull = false
             Me.columncsCheck.AllowDBNull = false
             Me.columncsFlag.AllowDBNull = false
-            Me.columncsCode.Caption = "csNote"
+            Me.columncsCode.Caption = "csCode"
             Me.columnUpdateTS.ReadOnly = true
         End Sub
         
