@@ -184,7 +184,7 @@ Partial Public Class PMData
             Me.columnInclusionKey.Unique = true
             Me.columnDocRevKey.AllowDBNull = false
             Me.columnItemType.AllowDBNull = false
-            Me.columncsCode.Caption = "csNote"
+            Me.columncsCode.Caption = "csCode"
             Me.columncsCheck.AllowDBNull = false
             Me.columncsCheck.DefaultValue = false
             Me.columncsFlag.AllowDBNull = false
