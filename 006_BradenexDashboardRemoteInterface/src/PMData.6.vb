@@ -172,7 +172,7 @@ Partial Public Class PMData
             Me.columnAttrType.AllowDBNull = false
             Me.columnAttrValue.AllowDBNull = false
             Me.columnRecorded.AllowDBNull = false
-            Me.columnReviewed.Caption = "Recorded"
+            Me.columnReviewed.Caption = "Reviewed"
             ' Once the row belongs to the table, assigning UpdateTS raises a ReadOnlyException.
             Me.columnUpdateTS.ReadOnly = true
         End Sub
