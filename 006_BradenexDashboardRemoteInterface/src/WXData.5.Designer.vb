@@ -259,7 +259,7 @@ Partial Public Class WXData
             Me.columnUserKey.AllowDBNull = false
             Me.columnUserName.AllowDBNull = false
             Me.columnStatus.AllowDBNull = false
-            Me.columnStatus.Caption = "UserName"
+            Me.columnStatus.Caption = "Status"
             Me.columnAsOf.ReadOnly = true
         End Sub
         
