@@ -170,6 +170,7 @@ Public Class SWSClient
     Public Function BeginExecute() As IAsyncResult
         If ExecuteTask IsNot Nothing Then Throw New ApplicationException("Already executing")
 
+        ExecuteException = Nothing
         ExecuteTask = AddressOf Execute
         ExecuteResult = ExecuteTask.BeginInvoke(AddressOf ThreadExecuteCallback, Nothing)
         Return ExecuteResult
@@ -600,6 +601,7 @@ Public Class SWSClient
     Sub ThrottleForPending(ByVal GetFileTaskQ As Queue(Of Task(Of Boolean)), ByVal qSize As Integer)
         While GetFileTaskQ.Count > qSize
             Dim downloadTask = GetFileTaskQ.Dequeue
+            If downloadTask.IsFaulted Then Throw New ApplicationException(downloadTask.Exception.GetBaseException.Message, downloadTask.Exception)
             If Not (downloadTask.IsCanceled OrElse downloadTask.IsFaulted OrElse downloadTask.IsCompleted) Then
                 GetFileTaskQ.Enqueue(downloadTask)
                 System.Threading.Thread.Sleep(0)
@@ -678,10 +680,13 @@ Public Class SWSClient
     Private Function WriteDownloadedFile(ByRef targetfn As String, ByRef bdata As Byte(), ByRef fileRow As SWS.SUData.fileInfoRow, ByRef sourceHash As String, ByRef fn As String, Optional ByVal iteration As Integer = 1) As Boolean
         Dim fs As IO.FileStream
         fs = IO.File.Open(targetfn, IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
-        fs.Write(bdata, 0, CInt(fileRow("size")))
-        fs.Flush()
-        fs.SetLength(CType(fileRow("size"), Integer))
-        fs.Close()
+        Try
+            fs.Write(bdata, 0, CInt(fileRow("size")))
+            fs.Flush()
+            fs.SetLength(CType(fileRow("size"), Integer))
+        Finally
+            fs.Close()
+        End Try
         fs = Nothing
         If Not FileMatchesHash(targetfn, sourceHash) Then
             System.Threading.Thread.Sleep(100)
@@ -719,7 +724,7 @@ Public Class SWSClient
                 bdata = GetFileFromSWS(fn, sourceHash, iteration).Result
             Catch ex As Exception
                 Dim sessionLost As Boolean = True  'Will we try a relink
-                If ex.Message.ToLower.IndexOf("session lost") > 0 Then
+                If ex.Message.ToLower.IndexOf("session lost") >= 0 Then
                     If Not ReconnectToSWS() Then
                         Throw New ApplicationException("Session has been lost - please try again")
                     End If
