@@ -101,6 +101,7 @@ Public NotInheritable Class Sys
                                    ) As Microsoft.Win32.RegistryKey
 
         Dim oTryPath As Microsoft.Win32.RegistryKey, sPathPart As String
+        Dim ownsRegPart As Boolean = False
 
         'Does the ENTIRE request exist? 
         oTryPath = oRegPart.OpenSubKey(sKeyPath, lWritable)
@@ -117,7 +118,11 @@ Public NotInheritable Class Sys
                 oTryPath = oRegPart.CreateSubKey(sPathPart)
             End If
             If oTryPath IsNot Nothing Then
+                If ownsRegPart Then
+                    oRegPart.Close()
+                End If
                 oRegPart = oTryPath
+                ownsRegPart = True
             Else
                 Throw New ApplicationException(
                     "Unable to create registry path " & sPathPart & " in " & oRegPart.Name)
@@ -774,6 +779,13 @@ Public NotInheritable Class Sys
         Try
             items = GetProcessInfoByNameFromWMI(procName, mainModuleFn.Length > 0)
             For Each oneItem In items
+                ' LIKE "name%" also returns longer names, so only an exact name (and path) counts.
+                If String.Compare(Path.GetFileNameWithoutExtension(CStr(oneItem.properties_("name").value)), procName, True) <> 0 Then
+                    Continue For
+                End If
+                If mainModuleFn.Length > 0 AndAlso String.Compare(CStr(oneItem.properties_("executablepath").value), mainModuleFn, True) <> 0 Then
+                    Continue For
+                End If
                 result += 1
             Next
 
@@ -829,17 +841,17 @@ Public NotInheritable Class Sys
         ' StartHTML is the header length. With the default context, StartFragment is 105 + 33
         ' ("<HTML><BODY>" plus "<!--StartFragment -->") = 138.
         sFinalHTML = Replace(sFinalHTML, "aaaaaaaaaa",
-           Format(Len(m_sDescription), "0000000000"))
+           Format(Encoding.UTF8.GetByteCount(m_sDescription), "0000000000"))
         ' EndHTML is the full length of the document. This can be taken after the first
         ' replacement only because each replacement keeps the length the same.
         sFinalHTML = Replace(sFinalHTML, "bbbbbbbbbb",
-           Format(Len(sFinalHTML), "0000000000"))
+           Format(Encoding.UTF8.GetByteCount(sFinalHTML), "0000000000"))
         ' StartFragment points just past the start marker. EndFragment below points to the
-        ' start of the end marker. All offsets count characters.
+        ' start of the end marker. All offsets count UTF-8 bytes.
         sFinalHTML = Replace(sFinalHTML, "cccccccccc",
-           Format(Len(m_sDescription & contextStart), "0000000000"))
+           Format(Encoding.UTF8.GetByteCount(m_sDescription & contextStart), "0000000000"))
         sFinalHTML = Replace(sFinalHTML, "dddddddddd",
-           Format(Len(m_sDescription & contextStart & theHtmlFragment), "0000000000"))
+           Format(Encoding.UTF8.GetByteCount(m_sDescription & contextStart & theHtmlFragment), "0000000000"))
 
         winDO = New DataObject()
         winDO.SetData(DataFormats.Html, sFinalHTML)
@@ -1057,7 +1069,9 @@ Public NotInheritable Class Sys
             If smtpCfg.IsOAuth() Then
                 sent = NotifyUsingnSoftwareSMTP(smtpCfg, MessageObject)
             Else
-                smtpCfg.GetClient().Send(MessageObject)
+                Using client As SmtpClient = smtpCfg.GetClient()
+                    client.Send(MessageObject)
+                End Using
             End If
             ' Argument 0 is not used by the format. {4:F1} prints, for example, 1234.56 ms as
             ' "1234.6ms".
@@ -1200,6 +1214,10 @@ Public NotInheritable Class Sys
             sent = True
         Catch ex As Exception
             TraceWrite("nsSMTP " & ex.Message)
+            Try
+                mailer.Disconnect()
+            Catch disconnectEx As Exception
+            End Try
             ' Rethrown so that Notify counts the failure against this configuration.
             Throw
         End Try
@@ -1306,13 +1324,14 @@ Public NotInheritable Class Sys
     Public Shared Function ExtractResourceToArray(ByVal ResourceName As String) As Byte()
         ' Resource names are case-sensitive and include the default namespace. A missing one
         ' throws ArgumentException.
-        Dim resStream As Stream = Assembly.GetExecutingAssembly().GetManifestResourceStream(ResourceName)
-        If resStream Is Nothing Then
-            Throw New ArgumentException("Resource not in assembly manifest")
-        End If
-        Dim resData(CInt(resStream.Length)) As Byte
-        resStream.Read(resData, 0, CInt(resStream.Length))
-        Return resData
+        Using resStream As Stream = Assembly.GetExecutingAssembly().GetManifestResourceStream(ResourceName)
+            If resStream Is Nothing Then
+                Throw New ArgumentException("Resource not in assembly manifest")
+            End If
+            Dim resData(CInt(resStream.Length)) As Byte
+            resStream.Read(resData, 0, CInt(resStream.Length))
+            Return resData
+        End Using
     End Function
 
 #Region "Command statistics"
@@ -1374,14 +1393,17 @@ Public NotInheritable Class Sys
 
     Public Shared Function GETCommandStatisticSummary(ByVal cmdSet As Dictionary(Of Integer, AnyCommandStats)) As Dictionary(Of String, Object)
         Dim result As New Dictionary(Of String, Object)()
-        Dim cmdCount As Integer = cmdSet.Count
+        Dim cmdCount As Integer
         Dim totalTime As New TimeSpan()
         Dim execCount As Integer
 
-        For Each kvp As KeyValuePair(Of Integer, AnyCommandStats) In cmdSet
-            execCount += kvp.Value.UseCount
-            totalTime = totalTime.Add(kvp.Value.TotalTime)
-        Next
+        SyncLock cmdSet
+            cmdCount = cmdSet.Count
+            For Each kvp As KeyValuePair(Of Integer, AnyCommandStats) In cmdSet
+                execCount += kvp.Value.UseCount
+                totalTime = totalTime.Add(kvp.Value.TotalTime)
+            Next
+        End SyncLock
         ' A value of 1 keeps the averages below from dividing by zero when nothing has run
         ' yet. The reported ExecCount then shows 1.
         If execCount = 0 Then
@@ -1419,11 +1441,13 @@ Public NotInheritable Class Sys
         If Not commandLike.StartsWith("*") Then
             commandLike = "*" & commandLike
         End If
-        For Each kvp As KeyValuePair(Of Integer, AnyCommandStats) In cmdSet
-            If kvp.Value.Command.ToUpper() Like commandLike Then
-                matches.Add(DirectCast(kvp.Value, AnyCommandStatsInternal))
-            End If
-        Next
+        SyncLock cmdSet
+            For Each kvp As KeyValuePair(Of Integer, AnyCommandStats) In cmdSet
+                If kvp.Value.Command.ToUpper() Like commandLike Then
+                    matches.Add(DirectCast(kvp.Value, AnyCommandStatsInternal))
+                End If
+            Next
+        End SyncLock
         ' TotalTime carries ScriptIgnore, so the JSON holds Command, UseCount, Tot_Sec and
         ' AverageMs.
         Return js.Serialize(matches.ToArray())
@@ -1450,11 +1474,13 @@ Public NotInheritable Class Sys
         ' below.
         GETCommandStatisticSummary(cmdSet)
         Dim result As New List(Of AnyCommandStats)()
-        For Each kvp As KeyValuePair(Of Integer, AnyCommandStats) In cmdSet
-            If TypeOf kvp.Value Is AnyCommandStatsInternal AndAlso DirectCast(kvp.Value, AnyCommandStatsInternal).IsInteresting() Then
-                result.Add(kvp.Value)
-            End If
-        Next
+        SyncLock cmdSet
+            For Each kvp As KeyValuePair(Of Integer, AnyCommandStats) In cmdSet
+                If TypeOf kvp.Value Is AnyCommandStatsInternal AndAlso DirectCast(kvp.Value, AnyCommandStatsInternal).IsInteresting() Then
+                    result.Add(kvp.Value)
+                End If
+            Next
+        End SyncLock
         Return result
     End Function
 
@@ -1531,7 +1557,7 @@ Public NotInheritable Class Sys
             For Each asm As Assembly In AppDomain.CurrentDomain.GetAssemblies()
                 If asm IsNot fromAsm AndAlso asm IsNot thisAsm AndAlso asm.FullName.IndexOf("0.0.0") < 0 AndAlso
                    Not asm.FullName.StartsWith("System.") AndAlso Not asm.FullName.StartsWith("Microsoft.") AndAlso
-                   Not asm.FullName.StartsWith("Google.") AndAlso asm.FullName.IndexOf("1.0.5000") <> 0 Then
+                   Not asm.FullName.StartsWith("Google.") AndAlso asm.FullName.IndexOf("1.0.5000") < 0 Then
                     asmCount += 1
                     msgBody &= ("<br>&nbsp;&nbsp;&nbsp;(" & asmCount.ToString() & ") " & asm.FullName) + IIf(asm.GlobalAssemblyCache, "(GAC)", "")
                 End If
