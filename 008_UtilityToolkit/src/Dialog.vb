@@ -99,7 +99,8 @@ Public NotInheritable Class Dialog
       End If
       If tcTitle.Length > 0 Then lcTitle = tcTitle
 
-      With New OpenFileDialog
+      Using loDialog As New OpenFileDialog
+      With loDialog
          .Filter = lcFilter
          .FilterIndex = lnFilterIndex
          .Title = lcTitle
@@ -112,6 +113,7 @@ Public NotInheritable Class Dialog
          End If
 
       End With
+      End Using
 
       Return lcFileName
    End Function
