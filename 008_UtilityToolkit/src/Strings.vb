@@ -65,7 +65,7 @@ Public NotInheritable Class Strings
         If cExtension Is Nothing Then cExtension = ""
 
         Try
-            newPath = Path.ChangeExtension(cFileName, cExtension)
+            newPath = Path.ChangeExtension(cFileName, If(cExtension.Length = 0, Nothing, cExtension))
         Catch ex As Exception
             Trace.WriteLine(String.Format("{0}: ChangeExt([{2}],{3}) failed, using legacy algorithm - {1}", DateAndTime.Now.ToString(Sys.TraceTimeFormat), ex.ToString, cFileName, cExtension))
             newPath = LegacyChangeExt(cFileName, cExtension)
@@ -208,7 +208,7 @@ Public NotInheritable Class Strings
         Dim thePath As String = ""
 
         If (includesPath) Then
-            JustPath(fileName)
+            thePath = JustPath(fileName)
             fileName = JustFName(fileName)
         End If
 
@@ -358,7 +358,7 @@ Public NotInheritable Class Strings
 
     Public Shared Sub StrToFile(cExpression As String, cFileName As String, lAdditive As Boolean)
 
-        Dim oFileStream As New FileStream(cFileName, FileMode.OpenOrCreate, FileAccess.ReadWrite)
+        Dim oFileStream As New FileStream(cFileName, If(lAdditive, FileMode.OpenOrCreate, FileMode.Create), FileAccess.ReadWrite)
         Dim oStreamWriter As New StreamWriter(oFileStream)
 
         oStreamWriter.BaseStream.Seek(0, SeekOrigin.End)
@@ -376,6 +376,9 @@ Public NotInheritable Class Strings
         If Not sKey.EndsWith("=") Then sKey = sKey & "="
 
         Dim i As Integer = sSource.IndexOf(sKey, StringComparison.CurrentCultureIgnoreCase)
+        Do While (i > 0) AndAlso Not (Char.IsWhiteSpace(sSource(i - 1)) OrElse sSource(i - 1) = ";"c)
+            i = sSource.IndexOf(sKey, i + 1, StringComparison.CurrentCultureIgnoreCase)
+        Loop
 
         If (i > -1) Then
             Dim s As String = sSource.Substring(i + sKey.Length())
@@ -420,7 +423,9 @@ Public NotInheritable Class Strings
         Dim retValString As String = GetValueItem(sSource, sKey)
         Dim retVal As Boolean
 
-        If (retValString.Length = 0) OrElse (retValString = "0") OrElse retValString.StartsWith("F", StringComparison.CurrentCultureIgnoreCase) OrElse retValString.StartsWith("N", StringComparison.CurrentCultureIgnoreCase) Then
+        If (retValString.Length = 0) AndAlso (String.IsNullOrEmpty(sSource) OrElse sSource.IndexOf(sKey, StringComparison.CurrentCultureIgnoreCase) < 0) Then
+            retVal = defaultValue
+        ElseIf (retValString.Length = 0) OrElse (retValString = "0") OrElse retValString.StartsWith("F", StringComparison.CurrentCultureIgnoreCase) OrElse retValString.StartsWith("N", StringComparison.CurrentCultureIgnoreCase) Then
             retVal = False
         Else
             retVal = True
@@ -436,6 +441,9 @@ Public NotInheritable Class Strings
 
         If (Not sKey.EndsWith("=")) Then sKey = sKey & "="
         iPos = sSource.IndexOf(sKey)
+        Do While (iPos > 0) AndAlso Not (Char.IsWhiteSpace(sSource(iPos - 1)) OrElse sSource(iPos - 1) = ";"c)
+            iPos = sSource.IndexOf(sKey, iPos + 1)
+        Loop
 
         If (iPos > -1) Then
 
@@ -623,9 +631,7 @@ Public NotInheritable Class Strings
 
     Public Shared Function PlainTextToolTipBreaks(workText As String, assumeIsPlainText As Boolean) As String
         If (assumeIsPlainText OrElse (Not (ContainsHTML(workText)))) Then
-            For Each PlainTextBreak In PlainTextBreaks
-                If (workText.IndexOf(PlainTextBreak) > 0) Then workText = workText.Replace(PlainTextBreak, "<br />" & PlainTextBreak)
-            Next
+            workText = Regex.Replace(workText, "\r\n|\r|\n", "<br />$0")
         End If
         Return (workText)
     End Function
@@ -896,9 +902,10 @@ Public NotInheritable Class Strings
         If (Not String.IsNullOrEmpty(enclosedBy) AndAlso enclosedBy = "'") Then enclosures = {enclosedBy}
 
         Dim slash As String
+        messageText = messageText.Replace("\", "\\")
         For Each c As String In enclosures
             slash = "\" & c
-            If (messageText.IndexOf(c) >= 0) AndAlso (messageText.IndexOf(slash) < 0) Then
+            If (messageText.IndexOf(c) >= 0) Then
                 messageText = messageText.Replace(c, slash)
             End If
         Next
