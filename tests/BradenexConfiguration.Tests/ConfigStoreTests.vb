@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>C1: key/value store bound to form controls, kept as XML.</summary>
+''' <summary>Key/value store bound to form controls, kept as XML.</summary>
 Public Class ConfigStoreTests
 
     <Fact>

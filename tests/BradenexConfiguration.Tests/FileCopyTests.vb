@@ -1,6 +1,6 @@
 Imports System.IO
 
-''' <summary>C3: file-tree copy and scan.</summary>
+''' <summary>File-tree copy and scan.</summary>
 Public Class FileCopyTests
 
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>C4: recently used resources list.</summary>
+''' <summary>Recently used resources list.</summary>
 Public Class RecentResourceTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports S = UtilityToolkit.Strings
 
-''' <summary>C2: $$name$$ and $@name@$ substitution.</summary>
+''' <summary>$$name$$ and $@name@$ substitution.</summary>
 Public Class SubstitutionTests
 
     <Fact>

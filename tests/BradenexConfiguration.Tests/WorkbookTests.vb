@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Xml
 Imports Bradenex.Configuration.Example
 
-''' <summary>C5: SpreadsheetML workbook builder, through the library's example.</summary>
+''' <summary>SpreadsheetML workbook builder, through the library's example.</summary>
 Public Class WorkbookTests
     Private Const SS As String = "urn:schemas-microsoft-com:office:spreadsheet"
 

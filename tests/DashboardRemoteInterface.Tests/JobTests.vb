@@ -3,7 +3,7 @@ Imports Bradenex.DashboardRemoteInterface
 Imports Bradenex.DashboardRemoteInterface.WebDataPortal
 Imports Xunit
 
-''' <summary>One test per job, D1-D10, against the replacement site.</summary>
+''' <summary>One test per job, against the replacement site.</summary>
 Public Class JobTests
 
     Private Const InvoiceType As String = "9c0e5d7a-3b21-4d8f-a6e4-7f1b2c3d4e55"

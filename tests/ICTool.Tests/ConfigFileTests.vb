@@ -1,6 +1,6 @@
 Imports System.IO
 
-' I1: the configuration file: File|Save writes the screen's values and keeps the former file as
+' The configuration file: File|Save writes the screen's values and keeps the former file as
 ' .BAK, closing saves again, the next start reopens the same file; daily copies are pruned.
 Public Class ConfigFileTests
 

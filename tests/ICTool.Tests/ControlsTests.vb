@@ -1,8 +1,8 @@
 Imports System.IO
 Imports netDumbster.smtp
 
-' #13: the controls that had no handler, the mail test (I10) and the install base clean (I12), and
-' the desktop shortcut (#23), run from the started program.
+' The controls that had no handler, the mail test, the install base clean and the desktop
+' shortcut, run from the started program.
 Public Class ControlsTests
 
     <Fact>
@@ -32,7 +32,7 @@ Public Class ControlsTests
         End Try
     End Sub
 
-    ' #23: File|Create Desktop Shortcut saves the shortcut through the WScript.Shell replacement. Under
+    ' File|Create Desktop Shortcut saves the shortcut through the WScript.Shell replacement. Under
     ' Mono the all-users desktop is "", so it lands at TestSite.ShortcutFile; Close removes it.
     <Fact>
     Public Sub CreateDesktopShortcutWritesTheLinkToSfLogo()
@@ -54,7 +54,7 @@ Public Class ControlsTests
         End Try
     End Sub
 
-    ' I10: the test mail reaches the SMTP server named in the MAIL settings; a server that does not
+    ' The test mail reaches the SMTP server named in the MAIL settings; a server that does not
     ' answer is reported as a problem, not as sent.
     <Fact>
     Public Sub TestMailArrivesOrItsFailureIsReported()
@@ -80,7 +80,7 @@ Public Class ControlsTests
         Assert.Contains("Problem sending test email message", log)
     End Sub
 
-    ' I12: files the manifest does not list go (silently in a publish folder, through
+    ' Install base clean: files the manifest does not list go (silently in a publish folder, through
     ' frmRemoveFile otherwise); listed files (named with "\" or "/"), the manifest and
     ' site_wrapup.sql stay; a double-clicked line is kept; the summary counts only the files deleted.
     <Fact>

@@ -3,7 +3,7 @@ Imports System.Net
 Imports System.Reflection
 Imports System.Windows.Forms
 
-' I2, I4, I11, I12: the dialogs frmMain opens, run as it opens them.
+' The dialogs frmMain opens, run as it opens them.
 Public Class DialogsTests
 
     Private Shared Sub WaitFor(ByVal done As Func(Of Boolean), ByVal seconds As Integer)

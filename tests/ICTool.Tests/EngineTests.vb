@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.IO.Compression
 Imports Bradenex.ApplyPackageSupport
 
-' I13: the package engine (UpdateEngineBase, RawSchema, SolUpdateEngine) and cfgLogic.ApplySFPackage.
+' The package engine (UpdateEngineBase, RawSchema, SolUpdateEngine) and cfgLogic.ApplySFPackage.
 Public Class EngineTests
 
     Private Shared Function NewFolder() As String

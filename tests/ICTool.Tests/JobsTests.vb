@@ -1,9 +1,9 @@
 Imports System.IO
 
-' #13 Part 2: jobs of the running program that need no missing host.
+' Jobs of the running program that need no missing host.
 Public Class JobsTests
 
-    ' Welcome (I2): the manifest comes from the SiteUpdateService replacement named by SWSURL; the
+    ' Welcome: the manifest comes from the SiteUpdateService replacement named by SWSURL; the
     ' release picker stores the list it picks and the Welcome tab then shows that list's manifest.
     <Fact>
     Public Sub WelcomeShowsTheManifestOfThePickedReleaseList()

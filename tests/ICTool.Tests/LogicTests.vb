@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.ServiceProcess
 
-' I3-I8, I11: cfgLogic's SQL, RS, service and farm members, run up to the hosts this machine lacks.
+' cfgLogic's SQL, RS, service and farm members, run up to the hosts this machine lacks.
 Public Class LogicTests
 
     Private Shared Function Capture(ByVal action As Action) As List(Of String)

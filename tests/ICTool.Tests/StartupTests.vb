@@ -2,7 +2,7 @@ Imports Bradenex.Configuration
 Imports System.IO
 Imports System.Reflection
 
-' I0: start-up from the registry's file name: the configuration is loaded into the screen, the
+' Start-up from the registry's file name: the configuration is loaded into the screen, the
 ' farm members are seeded, the day's backup and the log are written, and cfgLogic's messages reach
 ' the form.
 Public Class StartupTests

@@ -1,6 +1,6 @@
 Public Class SWSClientTests
 
-    'S1: pull a site's files into an empty folder, through the Proxy when one is set (S4; the
+    'Pull a site's files into an empty folder, through the Proxy when one is set (the
     'service's host name is known to the proxy alone); a second run fetches nothing
     <Fact>
     Public Sub ExecutePullsTheManifestThenFindsItCurrent()
@@ -76,7 +76,7 @@ Public Class SWSClientTests
         Assert.Equal("old", IO.File.ReadAllText(IO.Path.Combine(target & left(2), "readme.txt")))
     End Sub
 
-    'S2: the manifest list and a manifest's info come from the service's folders
+    'The manifest list and a manifest's info come from the service's folders
     <Fact>
     Public Sub ManifestListAndInfoComeFromTheService()
         UseReplacement()
@@ -91,7 +91,7 @@ Public Class SWSClientTests
         Assert.Null(SWSClient.GetManifestInfo("NoSuchManifest"))
     End Sub
 
-    'S2 error path: with the service unreachable the list holds one general release row
+    'With the service unreachable the list holds one general release row
     <Fact>
     Public Sub ManifestListFallsBackWhenTheServiceFails()
         UseReplacement()
@@ -105,7 +105,7 @@ Public Class SWSClientTests
         End Try
     End Sub
 
-    'S3: a site deployment is recorded by the service
+    'A site deployment is recorded by the service
     <Fact>
     Public Sub SiteDeployedIsRecorded()
         UseReplacement()
@@ -115,7 +115,7 @@ Public Class SWSClientTests
         Assert.Contains(site & vbTab & "host/sfPMS" & vbTab & "4.5.6.7", IO.File.ReadAllText(IO.Path.Combine(DataRoot, "SiteDeployed.log")))
     End Sub
 
-    'S4: a configured URL that does not answer stops Execute with an alert, trying no other port
+    'A configured URL that does not answer stops Execute with an alert, trying no other port
     <Fact>
     Public Sub UnansweredConfiguredURLAlertsAndFetchesNothing()
         UseReplacement()
@@ -134,7 +134,7 @@ Public Class SWSClientTests
         End Try
     End Sub
 
-    'S5: a manifest.xml written by SUData reads back, and its files are found by name
+    'A manifest.xml written by SUData reads back, and its files are found by name
     <Fact>
     Public Sub ManifestXmlReadsBack()
         Dim ds As New SWS.SUData

@@ -1,6 +1,6 @@
 Imports System.Net
 
-''' <summary>U6 assertion reporting to the AssertionInfo service (answered here by an HttpListener).</summary>
+''' <summary>Assertion reporting to the AssertionInfo service (answered here by an HttpListener).</summary>
 Public Class AssertionTests
     <Fact>
     Public Sub AssertionIsReportedOnceToTheService()

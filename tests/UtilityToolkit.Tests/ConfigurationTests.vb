@@ -1,4 +1,4 @@
-''' <summary>U1 configuration values, U2 tracing.</summary>
+''' <summary>Configuration values, tracing.</summary>
 Public Class ConfigurationTests
     <Fact>
     Public Sub MachineEntryWinsOverPlainAndDefaultsFillGaps()

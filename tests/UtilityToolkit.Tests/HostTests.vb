@@ -1,6 +1,6 @@
 Imports Microsoft.Win32
 
-''' <summary>U7 process and session helpers, U8 registry.</summary>
+''' <summary>Process and session helpers, registry.</summary>
 Public Class HostTests
     <Fact>
     Public Sub SessionAndProcessLookup()

@@ -1,4 +1,4 @@
-''' <summary>U13 IO helpers.</summary>
+''' <summary>IO helpers.</summary>
 Public Class IOTests
     <Fact>
     Public Sub HashesAgreeAcrossFileBufferAndStream()

@@ -4,7 +4,7 @@ Imports System.Threading
 Imports netDumbster.smtp
 
 ''' <summary>
-''' U4 sending mail (netDumbster SMTP server, reached at 127.0.0.1). The fixture is made before any
+''' Sending mail (netDumbster SMTP server, reached at 127.0.0.1). The fixture is made before any
 ''' SMTP call, so the first lookup loads MAIL.* with the local token URL.
 ''' </summary>
 Public Class MailFixture

@@ -1,4 +1,4 @@
-''' <summary>U5 OAuth secret and refresh-token store.</summary>
+''' <summary>OAuth secret and refresh-token store.</summary>
 Public Class SecretStoreTests
     <Fact>
     Public Sub TokensRoundTripThroughTheLocalFile()

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-''' <summary>U11 string helpers, U12 data access predicates.</summary>
+''' <summary>String helpers, data access predicates.</summary>
 Public Class StringsTests
     <Fact>
     Public Sub EncryptRoundTripsAndDependsOnTheKey()

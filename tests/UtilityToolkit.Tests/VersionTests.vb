@@ -1,4 +1,4 @@
-''' <summary>U3 file and version comparison.</summary>
+''' <summary>File and version comparison.</summary>
 Public Class VersionTests
     Private ReadOnly toolkit As String = GetType(Sys).Assembly.Location           ' file version 1.0.0.0
     Private ReadOnly xunitCore As String = GetType(FactAttribute).Assembly.Location ' file version 2.x

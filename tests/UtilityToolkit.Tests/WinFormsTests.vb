@@ -1,4 +1,4 @@
-''' <summary>U9 WinForms helpers, U10 command statistics.</summary>
+''' <summary>WinForms helpers, command statistics.</summary>
 Public Class WinFormsTests
     <Fact>
     Public Sub ToolBar2MenuClicksTheItemOnThePath()

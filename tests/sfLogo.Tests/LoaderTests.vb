@@ -3,7 +3,7 @@ Imports Xunit
 
 Public Class LoaderTests
 
-    ' L1: started from a folder that holds another built program, the loader starts it behind
+    ' Started from a folder that holds another built program, the loader starts it behind
     ' its splash, then fades out and ends by itself.
     <Fact>
     Public Sub StartsTheSiblingProgramAndCloses()
