@@ -251,10 +251,12 @@ Public Class DataAccessLayerBase
         Dim count As Integer = CommandStats.Count
         Dim tot As TimeSpan = New TimeSpan(0)
         Dim n As Integer
-        For Each kvp As KeyValuePair(Of Integer, Sys.AnyCommandStats) In CommandStats
-            n += kvp.Value.UseCount
-            tot = tot.Add(kvp.Value.TotalTime)
-        Next
+        SyncLock CommandStats
+            For Each kvp As KeyValuePair(Of Integer, Sys.AnyCommandStats) In CommandStats
+                n += kvp.Value.UseCount
+                tot = tot.Add(kvp.Value.TotalTime)
+            Next
+        End SyncLock
         ' With no executions the summary reports 1 execution and 0 ms instead of dividing by
         ' zero.
         If n = 0 Then n = 1
@@ -267,10 +269,12 @@ Public Class DataAccessLayerBase
         Dim count As Integer = CommandStats.Count
         Dim tot As TimeSpan = New TimeSpan(0)
         Dim n As Integer
-        For Each kvp As KeyValuePair(Of Integer, Sys.AnyCommandStats) In CommandStats
-            n += kvp.Value.UseCount
-            tot = tot.Add(kvp.Value.TotalTime)
-        Next
+        SyncLock CommandStats
+            For Each kvp As KeyValuePair(Of Integer, Sys.AnyCommandStats) In CommandStats
+                n += kvp.Value.UseCount
+                tot = tot.Add(kvp.Value.TotalTime)
+            Next
+        End SyncLock
         If n = 0 Then n = 1
         If count > 0 Then Sys.AnyCommandStatsInternal.SetThresholds(Math.Ceiling(n / count), Math.Ceiling(tot.TotalMilliseconds / n))
         ' The first recorded command whose text contains GETUTCDATE(); serves as a round-trip
@@ -303,9 +307,11 @@ Public Class DataAccessLayerBase
         If commandLike.Length < 3 Then Return ""
         If commandLike.EndsWith("*") = False Then commandLike += "*"
         If commandLike.StartsWith("*") = False Then commandLike = "*" + commandLike
-        For Each kvp In CommandStats
-            If kvp.Value.Command.ToUpper Like commandLike Then list.Add(CType(kvp.Value, Sys.AnyCommandStatsInternal))
-        Next
+        SyncLock CommandStats
+            For Each kvp In CommandStats
+                If kvp.Value.Command.ToUpper Like commandLike Then list.Add(CType(kvp.Value, Sys.AnyCommandStatsInternal))
+            Next
+        End SyncLock
 
         Return js.Serialize(list.ToArray)
     End Function
@@ -317,9 +323,11 @@ Public Class DataAccessLayerBase
         If commandLike.Length < 3 Then Return Nothing
         If commandLike.EndsWith("*") = False Then commandLike += "*"
         If commandLike.StartsWith("*") = False Then commandLike = "*" + commandLike
-        For Each kvp In CommandStats
-            If kvp.Value.Command.ToUpper Like commandLike Then Return kvp.Value
-        Next
+        SyncLock CommandStats
+            For Each kvp In CommandStats
+                If kvp.Value.Command.ToUpper Like commandLike Then Return kvp.Value
+            Next
+        End SyncLock
 
         Return Nothing
     End Function
@@ -336,16 +344,18 @@ Public Class DataAccessLayerBase
             result.AppendFormat("<h2>Execution Summary - {0} commands </h2> ", CommandStats.Count)
             Dim interestingCount As Integer = 0
             Dim interestingCmds As New SortedList(Of Double, Sys.AnyCommandStats)
-            For Each kvp In CommandStats
-                Dim item = TryCast(kvp.Value, Sys.AnyCommandStatsInternal)
-                If item IsNot Nothing AndAlso item.IsInteresting Then
-                    ' The key ranks by use count, then total seconds, so 3 uses over 12.5 s
-                    ' gives 30012.5. The list is ascending, so the most used commands come
-                    ' last.
-                    interestingCmds.Add(kvp.Value.UseCount * 10000 + kvp.Value.TotalTime.TotalSeconds, kvp.Value)
-                    interestingCount += 1
-                End If
-            Next
+            SyncLock CommandStats
+                For Each kvp In CommandStats
+                    Dim item = TryCast(kvp.Value, Sys.AnyCommandStatsInternal)
+                    If item IsNot Nothing AndAlso item.IsInteresting Then
+                        ' The key ranks by use count, then total seconds, so 3 uses over 12.5 s
+                        ' gives 30012.5. The list is ascending, so the most used commands come
+                        ' last.
+                        interestingCmds.Add(kvp.Value.UseCount * 10000 + kvp.Value.TotalTime.TotalSeconds, kvp.Value)
+                        interestingCount += 1
+                    End If
+                Next
+            End SyncLock
             If interestingCount > 0 Then
                 result.AppendFormat("<table style='text-align: right; font-size: 0.8em;width:95%;'><tr style='text-align: center; font-weight: bold; font-size: 0.9em'><td>Tot Sec</td><td>Use Cnt</td><td>Avg Ms</td> <td></td> <td style='text-align: left;width:55%;'>Action</td>    </tr>", 0)
                 For Each kvp In interestingCmds
