@@ -129,6 +129,7 @@ Public Class ClientUpdater
 
   Public Function BeginExecute() As IAsyncResult
     If Not (ExecuteTask Is Nothing) Then Throw New ApplicationException("Already executing")
+    ExecuteException = Nothing
     ExecuteTask = New AsychExecute(AddressOf Execute)
     ExecuteResult = ExecuteTask.BeginInvoke(AddressOf ThreadExecuteCallback, Nothing)
     Return ExecuteResult
@@ -522,10 +523,13 @@ Public Class ClientUpdater
             ByRef fileRow As UPData.fileInfoRow, ByRef sourceHash As String, ByRef fn As String,
             Optional ByVal iteration As Integer = 1) As Boolean
     Dim fs As FileStream = File.Open(targetfn, FileMode.OpenOrCreate, FileAccess.Write)
-    fs.Write(bdata, 0, CInt(fileRow("size")))
-    fs.Flush()
-    fs.SetLength(CInt(fileRow("size")))
-    fs.Close()
+    Try
+      fs.Write(bdata, 0, CInt(fileRow("size")))
+      fs.Flush()
+      fs.SetLength(CInt(fileRow("size")))
+    Finally
+      fs.Close()
+    End Try
     If FileMatchesHash(targetfn, sourceHash) = False Then
       System.Threading.Thread.Sleep(100)
       If iteration <= 3 Then
