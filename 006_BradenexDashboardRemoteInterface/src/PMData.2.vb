@@ -522,7 +522,7 @@ Partial Public Class PMData
             Me.columnUserNotActive.ReadOnly = true
             Me.columncsCheck.AllowDBNull = false
             Me.columncsFlag.AllowDBNull = false
-            Me.columncsCode.Caption = "csNote"
+            Me.columncsCode.Caption = "csCode"
             Me.columnPictureURL.ReadOnly = true
             Me.columnUpdateTS.ReadOnly = true
         End Sub

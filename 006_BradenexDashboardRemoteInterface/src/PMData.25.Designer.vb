@@ -220,7 +220,7 @@ Partial Public Class PMData
             Me.columnAttendeeKey.Unique = true
             Me.columnDocMasterKey.AllowDBNull = false
             Me.columnLinkedItemKey.Caption = "UserKey"
-            Me.columncsCode.Caption = "csNote"
+            Me.columncsCode.Caption = "csCode"
             Me.columnPresent.AllowDBNull = false
             Me.columnIsRegular.AllowDBNull = false
             Me.columnIsRegular.Caption = "Present"

@@ -489,7 +489,7 @@ Partial Public Class PMData
             Me.columnRevNo.AllowDBNull = false
             Me.columnDescription.AllowDBNull = false
             Me.columnInPeriod.MaxLength = 6
-            Me.columncsCode.Caption = "csNote"
+            Me.columncsCode.Caption = "csCode"
             Me.columncsCheck.AllowDBNull = false
             Me.columncsCheck.DefaultValue = false
             Me.columncsFlag.AllowDBNull = false
