@@ -137,6 +137,14 @@ Public Class JobTests
         updater.ManifestID = "sfClient"
         updater.Execute()
         Assert.Equal("Release notes 6.0.1" & vbLf, File.ReadAllText(Path.Combine(target, "doc", "notes.txt")))
+        ' A background run that cannot write a file fails from EndExecute; the next good run ends clean
+        Dim notes As String = Path.Combine(target, "doc", "notes.txt")
+        File.Delete(notes)
+        Directory.CreateDirectory(notes)
+        Assert.Throws(Of ApplicationException)(Sub() updater.EndExecute(updater.BeginExecute()))
+        Directory.Delete(notes)
+        updater.EndExecute(updater.BeginExecute())
+        Assert.True(File.Exists(notes))
     End Sub
 
     <Fact>

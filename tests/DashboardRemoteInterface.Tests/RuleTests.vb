@@ -117,4 +117,23 @@ Public Class RuleTests
         Assert.Equal(" AND T in (  'a', 'b')", sfDocTypeIdentifiers.FormatInList(New String() {"a", "b"}, True, "T"))
     End Sub
 
+    <Fact>
+    Public Sub ProjectTemplateFilterWithoutCompanyStillApplies()
+        ' A project with a subtype and no company or customer: the filter, with or without a
+        ' template type, selects only the templates for that subtype.
+        Dim ds As New PMData
+        Dim prj = CType(ds.ProjectDetail.NewRow, PMData.ProjectDetailRow)
+        UtilityToolkit.DataAccessLayerBase.DefaultColumnValues(prj, ds.ProjectDetail)
+        prj.Project = "P1"
+        prj.Subtype = "S"
+        ds.ProjectDetail.Rows.Add(prj)
+        Dim templates As New DataTable
+        templates.Columns.Add("TemplateType")
+        templates.Columns.Add("ProjectSubtype")
+        templates.Rows.Add("LTR", "S")
+        templates.Rows.Add("LTR", "X")
+        Assert.Single(templates.Select(sfDocTypeIdentifiers.TemplateSelectionFilter(ds, "LTR")))
+        Assert.Single(templates.Select(sfDocTypeIdentifiers.TemplateSelectionFilter(ds)))
+    End Sub
+
 End Class

@@ -134,6 +134,20 @@ Public Class SWSClientTests
         End Try
     End Sub
 
+    'A file that cannot be written fails the background run; the next good run of the same client ends clean
+    <Fact>
+    Public Sub FailedWriteFailsTheRunAndTheNextRunEndsClean()
+        UseReplacement()
+        NewManifest("Blocked", {"readme.txt", "text"})
+        Dim target = NewTarget()
+        IO.Directory.CreateDirectory(target & "readme.txt")
+        Dim client As New SWSClient("TestSite", "tester") With {.TargetPath = target, .ManifestID = "Blocked"}
+        Assert.Throws(Of ApplicationException)(Sub() client.EndExecute(client.BeginExecute()))
+        IO.Directory.Delete(target & "readme.txt")
+        client.EndExecute(client.BeginExecute())
+        Assert.Equal("text", IO.File.ReadAllText(target & "readme.txt"))
+    End Sub
+
     'A manifest.xml written by SUData reads back, and its files are found by name
     <Fact>
     Public Sub ManifestXmlReadsBack()
