@@ -9,7 +9,7 @@ Public Class JobTests
     Private Const InvoiceType As String = "9c0e5d7a-3b21-4d8f-a6e4-7f1b2c3d4e55"
 
     <Fact>
-    Public Sub D1_ConnectsAndVerifiesTheWebService()
+    Public Sub ConnectsAndVerifiesTheWebService()
         Dim ws As sfData = Site.Connect()
         Assert.Equal("http://" & Site.BasePath & "/sfData.asmx", ws.Url)
         Assert.Equal(RemoteChannelLink.RemoteState.OK, RemoteChannelLink.VerifyDirectWebService(ws))
@@ -18,7 +18,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub D2_NoDashboardIsReportedAsNotAvailable()
+    Public Sub NoDashboardIsReportedAsNotAvailable()
         RemoteChannelLink.Quiet = True
         Dim dashboard As IDashboardRemoteInterface = Nothing
         Dim channel As System.Runtime.Remoting.Channels.Ipc.IpcChannel = Nothing
@@ -28,7 +28,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub D3_CachedLookupsAndRules()
+    Public Sub CachedLookupsAndRules()
         Dim ws As sfData = Site.Connect()
         Assert.Equal("99-999", RemoteChannelLink.DescribeValue(ws, "FlexKeyMask", "PROJECT", Nothing))
         Dim pm As New PMData
@@ -43,7 +43,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub D4_StoresSmallCompressibleAndChunkedFilesAndChecksIn()
+    Public Sub StoresSmallCompressibleAndChunkedFilesAndChecksIn()
         Dim ws As sfData = Site.Connect()
         Dim prose() As Byte = Text.Encoding.ASCII.GetBytes(String.Concat(Enumerable.Repeat("line of text ", 20000)))
         For Each data() As Byte In {Site.RandomBytes(3000), prose, Site.RandomBytes(250000)}
@@ -71,7 +71,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub D5_DirectSqlFallsBackToTheWebService()
+    Public Sub DirectSqlFallsBackToTheWebService()
         Assert.False(DirectFileLoader.TestConnect("Server=127.0.0.1,1;Database=sfPMS;Application Name=test"))
         Assert.NotEqual(String.Empty, DirectFileLoader.LastError)
         Dim ws As sfData = Site.Connect()
@@ -81,7 +81,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub D6_AttachesUpdatesAndDownloadsTemplates()
+    Public Sub AttachesUpdatesAndDownloadsTemplates()
         Dim ws As sfData = Site.Connect()
         Dim ds As New PMData
         Assert.True(ws.NewDocMasterForProject(ds, InvoiceType, "10-100"))
@@ -111,7 +111,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub D7_TraceLogIsWrittenPausedAndBackedUp()
+    Public Sub TraceLogIsWrittenPausedAndBackedUp()
         Dim log As String = RemoteFiles.StartClientTraceLog(Path.Combine("{1}", "{2}@{0}.log"), "TraceTest")
         Trace.WriteLine("trace line for the test")
         Assert.Contains("trace line for the test", RemoteFiles.GetTraceLogContents(False))
@@ -125,7 +125,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub D8_ChecksForAndDownloadsAnUpdate()
+    Public Sub ChecksForAndDownloadsAnUpdate()
         Dim target As String = Path.Combine(Path.GetTempPath, "sfupdate-" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(target)
         Dim host As String = "http://" & Site.BasePath & "/sfData.asmx"
@@ -148,7 +148,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub D9_DocTypeKeysAndFilters()
+    Public Sub DocTypeKeysAndFilters()
         Dim key As Guid = sfDocTypeIdentifiers.DocTypeKey(sfDocTypeIdentifiers.DocTypeName.Bid)
         Assert.Equal(sfDocTypeIdentifiers.DocTypeName.Bid, sfDocTypeIdentifiers.DocTypeFromKey(key))
         Assert.Equal(sfDocTypeIdentifiers.DocTypeName._None, sfDocTypeIdentifiers.DocTypeFromKey(Guid.NewGuid))
@@ -157,7 +157,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub D10_CloudPathFromARow()
+    Public Sub CloudPathFromARow()
         Dim t As New DataTable
         t.Columns.Add("CloudPath")
         t.Columns.Add("DocNo")
