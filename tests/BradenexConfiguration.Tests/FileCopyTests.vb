@@ -52,6 +52,8 @@ Public Class FileCopyTests
         Assert.Equal({"gone.dll", "old.aspx"}, reported.OrderBy(Function(x) x).ToArray())
         Assert.False(Directory.Exists(Path.Combine(source, "bin")))
         Assert.Equal("v2", File.ReadAllText(Path.Combine(source, "kept.aspx")))
+        ' The missing-files-only option of that copy no longer applies afterwards.
+        Assert.True(cfgSupport.UpdateRequired(Path.Combine(installed, "kept.aspx"), Path.Combine(source, "kept.aspx")))
     End Sub
 
     <Fact>

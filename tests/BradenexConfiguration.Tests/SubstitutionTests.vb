@@ -19,6 +19,8 @@ Public Class SubstitutionTests
         Assert.Equal("s3cret", S.Decrypt(cipher, "a-long-master-key-value"))
         ' With a key, the $$ form is encrypted too.
         Assert.Equal("s3cret", S.Decrypt(cfg.SubstituteCfgVals(" $$Pwd$$").Trim(), "a-long-master-key-value"))
+        ' A block that starts with the item's name still has its token replaced.
+        Assert.Equal("Host=db01", cfg.SubstituteCfgVals("Host=$$Host$$"))
     End Sub
 
     <Fact>

@@ -31,6 +31,43 @@ Public Class WorkbookTests
         Assert.Equal("Number", DirectCast(rows(1).SelectSingleNode("ss:Cell[@ss:Index='3']/ss:Data", ns), XmlElement).GetAttribute("Type", SS))
     End Sub
 
+    <Fact>
+    Public Sub HidingASheetTwiceKeepsOneMarkerAndUnhidingRemovesIt()
+        Dim t As New DataTable("T")
+        t.Columns.Add("Item")
+        Dim book As New TableWorkbook(t)
+        Dim sheet As XmlElement = book.GetWorksheet("T")
+        book.SheetHidden(sheet) = True
+        book.SheetHidden(sheet) = True
+        Assert.True(book.SheetHidden(sheet))
+        Assert.Equal(1, sheet.GetElementsByTagName("Visible", "urn:schemas-microsoft-com:office:excel").Count)
+        book.SheetHidden(sheet) = False
+        Assert.False(book.SheetHidden(sheet))
+    End Sub
+
+    <Fact>
+    Public Sub DecimalsUseAPointUnderACommaCultureAndSpacedPrefixesResolve()
+        Dim saved As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            Dim t As New DataTable("Open Orders")
+            t.Columns.Add("Item", GetType(String))
+            t.Columns.Add("Price", GetType(Decimal))
+            t.Rows.Add("Paper", 4.5D)
+            Dim book As New TableWorkbook(t)
+            book.SetCell(book.GetWorksheet("Open Orders"), 3, 3, 1.25D)
+            ' Column ranges placed under a prefix with a space are found again.
+            Assert.Equal("=Open Orders!RC3", book.DataColumnAbsoluteSheetFormula(t, "Open Orders", "Price"))
+            Dim doc As XmlDocument = Parse(book.RenderToArray())
+            Dim ns As New XmlNamespaceManager(doc.NameTable)
+            ns.AddNamespace("ss", SS)
+            Dim values = doc.SelectNodes("//ss:Data[@ss:Type='Number']", ns).Cast(Of XmlNode)().Select(Function(n) n.InnerText)
+            Assert.Equal({"4.5", "1.25"}, values.ToArray())
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = saved
+        End Try
+    End Sub
+
     Private Class BareWorkbook
         Inherits RenderXLWBBase
         Public Sub New(ByVal xml As String)

@@ -25,6 +25,27 @@ Public Class StringsTests
     End Sub
 
     <Fact>
+    Public Sub ValueItemsMatchWholeKeys()
+        ' A longer key ending in the requested name is not taken for it.
+        Assert.Equal("2", Strings.GetValueItem("xy=1; y=2;", "y"))
+        Assert.Equal("xy=1; y=3;", Strings.SetValueItem("xy=1; y=2;", "y", "3"))
+        ' An absent key gives the supplied boolean default.
+        Assert.True(Strings.GetValueItem("x=1;", "z", True))
+    End Sub
+
+    <Fact>
+    Public Sub TextAndFileHelpers()
+        Assert.Equal("a", Strings.ChangeExt("a.txt", ""))
+        Assert.Equal("a<br />" & vbCrLf & "b", Strings.PlainTextToolTipBreaks("a" & vbCrLf & "b", True))
+        ' Backslashes and every quote, even one already preceded by a backslash, are escaped.
+        Assert.Equal("\\\""c\""", Strings.ToSafeJavaScriptLiteral("\""c"""))
+        Dim fn As String = System.IO.Path.Combine(TempFolder(), "out.txt")
+        System.IO.File.WriteAllText(fn, "old text")
+        Strings.StrToFile("new", fn, False)
+        Assert.Equal("new", System.IO.File.ReadAllText(fn))
+    End Sub
+
+    <Fact>
     Public Sub DateRangePredicates()
         Dim cmd As New SqlCommand("SELECT * FROM Jobs")
         Dim isFirst As Boolean = True
