@@ -32,6 +32,28 @@ Public Class ControlsTests
         End Try
     End Sub
 
+    ' SQL RS tab: testing credentials puts the cursor back after a missing password, and a user
+    ' given without a domain is tried on the report server as is.
+    <Fact>
+    Public Sub TestRSCredentialsTakesAUserWithoutDomain()
+        Dim site As New TestSite("SQLRSSERVER=127.0.0.1:1")
+        site.NameInRegistry()
+        Dim frm = TestSite.Start()
+        Try
+            TestSite.Click(frm, "cmdTestRSCredentials")
+            Assert.Equal(Cursors.Default, frm.Cursor)
+            TestSite.Ctl(Of CfgTextItem)(frm, "ctiRSUser").Value = "svc"
+            TestSite.Ctl(Of TextBox)(frm, "txtRSPW").Text = "pw"
+            Using TestSite.AnswerDialogs()
+                TestSite.Click(frm, "cmdTestRSCredentials")
+            End Using
+            Assert.Equal(Cursors.Default, frm.Cursor)
+        Finally
+            TestSite.Close(frm)
+        End Try
+        Assert.Contains("Testing RS Authentication using /svc to http://127.0.0.1:1/", File.ReadAllText(Path.ChangeExtension(site.ConfigFile, "log")))
+    End Sub
+
     ' File|Create Desktop Shortcut saves the shortcut through the WScript.Shell replacement. Under
     ' Mono the all-users desktop is "", so it lands at TestSite.ShortcutFile; Close removes it.
     <Fact>

@@ -102,6 +102,8 @@ Public Class JobsTests
             Assert.Equal("1200", TestSite.Ctl(Of TextBox)(frm, "txtATCWorkStopAt").Text)
             TestSite.Ctl(Of TextBox)(frm, "txtWeatherStartAt").Text = "150"
             Assert.Equal(2.5D, TestSite.Ctl(Of NumericUpDown)(frm, "spnWeatherStartAt").Value)
+            TestSite.Ctl(Of TextBox)(frm, "txtWeatherStartAt").Text = "1500" ' 25 hours: past the spinner's maximum
+            Assert.Equal(2.5D, TestSite.Ctl(Of NumericUpDown)(frm, "spnWeatherStartAt").Value)
         Finally
             TestSite.Close(frm)
         End Try

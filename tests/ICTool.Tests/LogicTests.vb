@@ -74,6 +74,15 @@ Public Class LogicTests
         Assert.True(cfgLogic.StopProcess("no-such-program-" & Guid.NewGuid().ToString("N"), Environment.MachineName, "/"))
     End Sub
 
+    ' Running a task logs all its output, up to the last line, once it has ended (more output
+    ' than a pipe holds, so the task is still running when the reading starts).
+    <Fact>
+    Public Sub RunTaskAndWaitLogsAllTheOutput()
+        Dim msgs = Capture(Sub() cfgLogic.RunTaskAndWait("/bin/sh", "-c ""head -c 1200000 /dev/zero | tr '\0' x | fold -w 10000; echo done""", ""))
+        Assert.Contains(msgs, Function(m) m.Length = 1200004 AndAlso m.EndsWith("done"))
+        Assert.Contains("/bin/sh Task Ended, 0", msgs)
+    End Sub
+
     ' Farm members: the first active member becomes the current site, and its host name picks the
     ' per-machine resource file.
     <Fact>

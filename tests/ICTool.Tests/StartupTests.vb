@@ -33,7 +33,8 @@ Public Class StartupTests
     End Sub
 
     ' A missing file starts the first run: it is written with generated SQL passwords and this
-    ' machine as the hosts, and its first-run flag cleared.
+    ' machine as the hosts, and its first-run flag cleared; outside a \Bradenex folder no sfATC
+    ' path is made up from the program's folder.
     <Fact>
     Public Sub MissingConfigurationStartsTheFirstRun()
         Dim site As New TestSite()
@@ -49,6 +50,7 @@ Public Class StartupTests
         Assert.StartsWith("sF^", saved.cfgValue.FindByItemName("BradenexSQLPW").Value)
         Assert.Equal(Environment.MachineName, saved.cfgValue.FindByItemName("ATCHOST").Value)
         Assert.Equal("false", saved.cfgValue.FindByItemName("ICFirstTimeInitNeeded").Value)
+        Assert.DoesNotContain("sfATC", If(saved.cfgValue.FindByItemName("ATCCONFIGPATH")?.Value, ""))
     End Sub
 
     ' -SILENT -Publish: the publish stops at the missing SQL Server; the message is logged and the
