@@ -488,7 +488,7 @@ Public NotInheritable Class FileLoader
 
 		FinalSizeK = CInt(FinalDataSize \ 1024)
 
-		Dim uptoSizeK As Integer
+		Dim xmlBufferSize As Integer
 		Dim useDirect As Boolean = False
 		Dim uploaded As Boolean = False
 		Dim fidata As PMData.FileImageRow
@@ -506,9 +506,9 @@ Public NotInheritable Class FileLoader
 		If FinalSizeK < 40 Then
 			useStream.Position = 0
 			fidata.binData = UtilityToolkit.IO.StreamToByteArray(useStream)
-			' Despite the name, this is a byte count used only as the initial capacity of the
+			' This is a byte count used only as the initial capacity of the
 			' serialisation buffer.
-			uptoSizeK = CType(FinalDataSize, Integer)
+			xmlBufferSize = CType(FinalDataSize, Integer)
 		Else
 			Dim UpSession As UploadSessionControl = UploadControl.TargetWS.StartUpload(fidata.FileType, "C", 1)
 			If Not UploadData(UpSession, useStream, FinalDataSize) Then
@@ -517,7 +517,7 @@ Public NotInheritable Class FileLoader
 				Return False
 			End If
 			UtilityToolkit.DataAccessLayerBase.SetROColumn(fidata, "BinDataKey", UpSession.SessionKey)
-			uptoSizeK = fidata.BinDataKey.Length * 2
+			xmlBufferSize = fidata.BinDataKey.Length * 2
 			uploaded = True
 		End If
 
@@ -529,10 +529,10 @@ Public NotInheritable Class FileLoader
 		' client is not a terminal server session.
 		Dim useZip As Boolean = If(UploadControl.IsTerminalServerSession(), False, uploaded)
 
-		uptoSizeK += CType(IIf(useZip, 700, 1500), Integer)
+		xmlBufferSize += CType(IIf(useZip, 700, 1500), Integer)
 
 		' Serialize the entries as binary to a MemoryStream object
-		Dim compDataStream As MemoryStream = New MemoryStream(uptoSizeK)
+		Dim compDataStream As MemoryStream = New MemoryStream(xmlBufferSize)
 		If Not useZip Then
 			dsFileData.WriteXml(compDataStream, XmlWriteMode.IgnoreSchema)
 		Else
@@ -707,7 +707,7 @@ Public NotInheritable Class FileLoader
 			Throw New ArgumentException(String.Format("File too large: the file being checked in is larger than the maximum size ({0:F0}MB) allowed by this site's configuration", UploadControl.TargetWS.MaxUploadableFileSizeKB / 1024))
 		End If
 
-		Dim uptoSize As Integer
+		Dim xmlBufferSize As Integer
 
 		' Finalize checks on the dataset
 		With fidata
@@ -738,7 +738,7 @@ Public NotInheritable Class FileLoader
 		If dataSize < 40 Then
 			finalData.Position = 0
 			fidata.binData = UtilityToolkit.IO.StreamToByteArray(finalData)
-			uptoSize = CType(FinalSize, Integer)
+			xmlBufferSize = CType(FinalSize, Integer)
 		Else
 			Dim UpSession As UploadSessionControl = UploadControl.TargetWS.StartUpload(fidata.FileType, "C", 1)
 			If Not UploadData(UpSession, finalData, FinalSize) Then
@@ -749,15 +749,15 @@ Public NotInheritable Class FileLoader
 				Return False
 			End If
 			UtilityToolkit.DataAccessLayerBase.SetROColumn(fidata, "BinDataKey", UpSession.SessionKey)
-			uptoSize = fidata.BinDataKey.Length * 2
+			xmlBufferSize = fidata.BinDataKey.Length * 2
 		End If
 
 		finalData.Close()
 		finalData.Dispose()
 
 		'' Serialize the entries as binary to a MemoryStream object
-		uptoSize += 2000
-		Dim memDataStream As MemoryStream = New MemoryStream(uptoSize)
+		xmlBufferSize += 2000
+		Dim memDataStream As MemoryStream = New MemoryStream(xmlBufferSize)
 
 		'' Compress stream using the gZip format
 		Dim gZDataStream As System.IO.Compression.GZipStream = New System.IO.Compression.GZipStream(memDataStream, System.IO.Compression.CompressionMode.Compress)
