@@ -839,7 +839,7 @@ Public NotInheritable Class FileLoader
 		' Data of 256 bytes or less keeps DataMethod unchanged and is returned uncompressed.
 		If useCompressed AndAlso rawSize > 256 Then
 			Dim newSize As Long
-			Dim gZipDataStream As FileStream
+			Dim tempFileStream As FileStream
 			Dim tfn As String
 
 			' For eml data held in a MemoryStream, the message text replaces txtData. In
@@ -855,17 +855,17 @@ Public NotInheritable Class FileLoader
 			End If
 
 			tfn = System.IO.Path.GetTempFileName
-			gZipDataStream = Nothing
+			tempFileStream = Nothing
 			Try
-				gZipDataStream = New FileStream(tfn, FileMode.Create, FileAccess.ReadWrite)
+				tempFileStream = New FileStream(tfn, FileMode.Create, FileAccess.ReadWrite)
 				dataStream.Position = 0
-				Dim gZDataStream As System.IO.Compression.GZipStream = New System.IO.Compression.GZipStream(gZipDataStream, System.IO.Compression.CompressionMode.Compress)
+				Dim gZDataStream As System.IO.Compression.GZipStream = New System.IO.Compression.GZipStream(tempFileStream, System.IO.Compression.CompressionMode.Compress)
 				UtilityToolkit.IO.StreamCopyWithProgress(dataStream, gZDataStream, rawSize)
 				' Closing the GZipStream also closes the temp FileStream under it, so the file is
 				' reopened for reading with DeleteOnClose.
 				gZDataStream.Close()
-				gZipDataStream = New FileStream(tfn, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 32768, FileOptions.DeleteOnClose)
-				newSize = gZipDataStream.Length
+				tempFileStream = New FileStream(tfn, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 32768, FileOptions.DeleteOnClose)
+				newSize = tempFileStream.Length
 				gZDataStream.Dispose()
 				' Gzip is kept only when the result is under 256 bytes or saves more than 8000
 				' bytes. For example, a 100,000-byte file that compresses to 91,000 bytes saves
@@ -877,7 +877,7 @@ Public NotInheritable Class FileLoader
 					dataStream.Close()
 					dataStream.Dispose()
 
-					Dim finalData() As Byte = UtilityToolkit.IO.StreamToByteArray(gZipDataStream)
+					Dim finalData() As Byte = UtilityToolkit.IO.StreamToByteArray(tempFileStream)
 					DataMethod = "GZ"
 					finalSize = newSize
 					Return New MemoryStream(finalData)
@@ -887,10 +887,10 @@ Public NotInheritable Class FileLoader
 					Return dataStream
 				End If
 			Finally
-				If Not gZipDataStream Is Nothing Then
-					gZipDataStream.Close()
-					gZipDataStream.Dispose()
-					gZipDataStream = Nothing
+				If Not tempFileStream Is Nothing Then
+					tempFileStream.Close()
+					tempFileStream.Dispose()
+					tempFileStream = Nothing
 				End If
 				GC.Collect()
 				' The temp file may still be locked at this point, so its deletion is queued
