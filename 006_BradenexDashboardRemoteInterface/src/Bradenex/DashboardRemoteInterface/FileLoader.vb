@@ -246,7 +246,7 @@ Public NotInheritable Class FileLoader
 	 ByVal sourceDocNo As String, ByVal sourceRevNo As String, ByVal sourceBatchNo As String) As Boolean
 
 		Dim fileType As String
-		Dim useDirect As Boolean = False
+		Dim stored As Boolean = False
 		Dim dataLength As Long
 		Dim dataSizeK As Integer
 		Dim FinalSize As Long
@@ -375,12 +375,12 @@ Public NotInheritable Class FileLoader
 		If dataSizeK > UploadControl.TargetWS.DirectSQLUploadOverKB AndAlso _
 		  UploadControl.CanStoreDirect Then
 			If DirectFileLoader.ConnectTo() Then
-				useDirect = DirectFileLoader.StoreIntoCatalog(sourceFileName, fileType, _
+				stored = DirectFileLoader.StoreIntoCatalog(sourceFileName, fileType, _
 				  UtilityToolkit.IO.StreamToByteArray(finalData, CType(FinalSize, Integer)), finalDataMethod, CType(dataLength, Integer), fileHash, _
 				  fromUser, catType, docRef, folderContainer, sourceContact, altContact, _
 				  attDocMasterKey, attDocItemKey, mailIncludeFlag, referenceDate, _
 				  fileProject, fileKeywords, otherKeywords, sourceDocNo, sourceRevNo, sourceBatchNo)
-				If useDirect Then
+				If stored Then
 					FileKey = DirectFileLoader.LastStoredCatalogKey
 					TraceMsg("Catalog of " & sourceFileName & " succeeded; Mode=Direct; Key=" & FileKey.ToString)
 				Else
@@ -391,7 +391,7 @@ Public NotInheritable Class FileLoader
 					Throw New ApplicationException(errMsg)
 				End If
 			Else
-				useDirect = False
+				stored = False
 				' A failed connect disables direct storage for the rest of this settings block,
 				' and the file falls through to the web service below.
 				UploadControl.CanStoreDirect = False
@@ -400,12 +400,12 @@ Public NotInheritable Class FileLoader
 			End If
 		End If
 
-		If Not useDirect Then
+		If Not stored Then
 			' The row is added to the dataset only on the web service path; the direct path passes
 			' the values as arguments.
 			dsFileData.FileImage.AddFileImageRow(fidata)
-			useDirect = StoreFileImage(dsFileData, finalData, FinalSize)
-			If useDirect Then
+			stored = StoreFileImage(dsFileData, finalData, FinalSize)
+			If stored Then
 				TraceMsg("Catalog of " & sourceFileName & " succeeded; Mode=WS; Key=" & FileKey.ToString)
 			Else
 				SetLastFailureMsg(UploadControl.TargetWS.LastSqlResult())
@@ -415,7 +415,7 @@ Public NotInheritable Class FileLoader
 			End If
 		End If
 
-		If useDirect Then
+		If stored Then
 			If OCRText.Length > 0 Then
 				Dim fileOCRText As String
 				Dim textData() As Byte = UtilityToolkit.Strings.StringToByteArray(OCRText)
@@ -470,7 +470,7 @@ Public NotInheritable Class FileLoader
 			End If
 		End If
 
-		Return useDirect
+		Return stored
 
 	End Function
 
@@ -489,7 +489,7 @@ Public NotInheritable Class FileLoader
 		FinalSizeK = CInt(FinalDataSize \ 1024)
 
 		Dim xmlBufferSize As Integer
-		Dim useDirect As Boolean = False
+		Dim stored As Boolean = False
 		Dim uploaded As Boolean = False
 		Dim fidata As PMData.FileImageRow
 
@@ -556,15 +556,15 @@ Public NotInheritable Class FileLoader
 		UploadControl.TargetWS.Timeout = DirectCast(110000 + (xmlCompressed.Length \ 155), Integer)
 
 		If useZip Then
-			useDirect = UploadControl.TargetWS.StoreFileImageData(xmlCompressed, "gz")
+			stored = UploadControl.TargetWS.StoreFileImageData(xmlCompressed, "gz")
 		Else
-			useDirect = UploadControl.TargetWS.StoreFileImageData(xmlCompressed, "bin")
+			stored = UploadControl.TargetWS.StoreFileImageData(xmlCompressed, "bin")
 		End If
 
 		' Restores the timeout captured when the settings block was created or cloned.
 		UploadControl.ResetWSTimeout()
 
-		Return useDirect
+		Return stored
 
 	End Function
 
