@@ -309,7 +309,7 @@ Public NotInheritable Class FileLoader
 
 		'' Fill in a data definition for the file and store the file
 		fidata = dsFileData.FileImage.NewFileImageRow
-		UtilityToolkit.DataAccessLayerBase.DefaultColumnValues(fidata, CType(dsFileData.FileImage, DataTable))
+		UtilityToolkit.DataAccessLayerBase.DefaultColumnValues(fidata, dsFileData.FileImage)
 		With fidata
 			.DocKey = FileKey
 			.RevID = 0
@@ -553,7 +553,7 @@ Public NotInheritable Class FileLoader
 
 		' Timeout grows by 1 ms per 155 bytes over a 110 second base. For example, 1,550,000 bytes
 		' gives 110000 + 10000 = 120000 ms.
-		UploadControl.TargetWS.Timeout = DirectCast(110000 + (xmlCompressed.Length \ 155), Integer)
+		UploadControl.TargetWS.Timeout = 110000 + (xmlCompressed.Length \ 155)
 
 		If useZip Then
 			stored = UploadControl.TargetWS.StoreFileImageData(xmlCompressed, "gz")
