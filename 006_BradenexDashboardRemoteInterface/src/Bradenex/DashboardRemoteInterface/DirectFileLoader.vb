@@ -250,7 +250,7 @@ Public NotInheritable Class DirectFileLoader
     Public Shared Function FolderKey(ByVal folderName As String, ByVal createNewFolder As Boolean) As Guid
 
         If FolderKeyStore Is Nothing Then FolderKeyStore = New Dictionary(Of String, Guid)(11)
-        If FolderKeyStore.ContainsKey(folderName) Then Return DirectCast(FolderKeyStore.Item(folderName), Guid)
+        If FolderKeyStore.ContainsKey(folderName) Then Return FolderKeyStore.Item(folderName)
 
         Dim tFolder As Object
         Dim newFolderKey As Guid = Nothing
