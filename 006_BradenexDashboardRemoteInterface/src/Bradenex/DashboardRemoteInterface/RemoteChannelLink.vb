@@ -455,14 +455,11 @@ Public Class RemoteChannelLink
   End Class
   Public Shared Function RemoteLookup(ByVal theDashboard As IDashboardRemoteInterface, ByVal lookupName As String, ByVal resultName As String, ByVal seedValue As String, ByVal dependsOn As String()) As String
     Dim state As New RemoteLookupState(theDashboard, lookupName, resultName, seedValue, dependsOn)
-    Dim startTime As Date = Now
-    Dim retry As Integer = 0
     Threading.ThreadPool.QueueUserWorkItem(New WaitCallback(AddressOf RemoteLookupWithSignal), state)
     ' There is no timeout. The loop ends only when the worker signals, which its Finally block
     ' always does; on failure Result stays empty.
     While Not state.HasReturned
       System.Windows.Forms.Application.DoEvents()
-      retry += 1
     End While
     Return state.Result
   End Function
