@@ -509,8 +509,8 @@ Public Class SWSClient
         'use arraylist to sort in ascending alpha order
         diArr = di.GetDirectories("RB*")
         If diArr.Length > RBFolders AndAlso RBFolders >= 3 Then
-            Dim theList As New ArrayList(CInt(diArr.Length - RBFolders + 1))
-            Dim limit As Integer = CInt(diArr.Length - RBFolders + 1)
+            Dim theList As New ArrayList(diArr.Length - RBFolders + 1)
+            Dim limit As Integer = diArr.Length - RBFolders + 1
             For Each dri As IO.DirectoryInfo In diArr
                 theList.Add(dri.FullName)
             Next
@@ -567,7 +567,7 @@ Public Class SWSClient
             If String.Compare(pullRow.fn, strPullUpdate, True) = 0 Then
                 Dim pullIndex As Integer = Array.IndexOf(RowList, pullRow)
                 Dim lastRow As SWS.SUData.fileInfoRow = CType(RowList(RowList.Length - 1), SWS.SUData.fileInfoRow)
-                RowList(pullIndex) = CType(lastRow, DataRow)
+                RowList(pullIndex) = lastRow
                 RowList(RowList.Length - 1) = pullRow
                 Exit For
             End If
@@ -591,7 +591,7 @@ Public Class SWSClient
         'This has to be in main thread since raises Status events
         Dim GetFileTaskQ As New Queue(Of Task(Of Boolean))
         For Each dr As SWS.SUData.fileInfoRow In RowList
-            GetFileTaskQ.Enqueue(GetFileSomehow(CType(dr, SWS.SUData.fileInfoRow), dtFileInfo))
+            GetFileTaskQ.Enqueue(GetFileSomehow(dr, dtFileInfo))
             'this launches the function asynchronously with the updates being brought back within the current thread
             If GetFileTaskQ.Count > 24 Then ThrottleForPending(GetFileTaskQ, 8)
         Next
