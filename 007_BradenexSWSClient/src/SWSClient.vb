@@ -769,9 +769,7 @@ Public Class SWSClient
             Dim targetfn As String = TargetPath & fn
 
             'Create the file directory/ies in case it is the first time for this file
-            Dim tempfn As String = targetfn
-            tempfn = IO.Path.GetDirectoryName(tempfn)
-            CheckAndCreateFolderTree(tempfn)
+            CheckAndCreateFolderTree(IO.Path.GetDirectoryName(targetfn))
 
             'Check file exists, already set to read only (still worthwhile to delete for repair cases) and remove RO if so 
             If IO.File.Exists(targetfn) AndAlso BitsSet(IO.File.GetAttributes(targetfn), IO.FileAttributes.ReadOnly) Then IO.File.SetAttributes(targetfn, IO.FileAttributes.Normal)
