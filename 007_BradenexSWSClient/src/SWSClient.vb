@@ -494,8 +494,8 @@ Public Class SWSClient
                     Dim dirTimeStr As String = dri.Name.Substring(dri.Name.IndexOf("RB") + 2)
                     'Get day difference and compare to rbDays
                     Dim dirTime As Date = Date.ParseExact(dirTimeStr, "yyyyMMdd_HHmm", Nothing)
-                    Dim deltaMinutes = DateDiff(DateInterval.Day, dirTime, Date.Now)
-                    If deltaMinutes > RBDays Then
+                    Dim deltaDays = DateDiff(DateInterval.Day, dirTime, Date.Now)
+                    If deltaDays > RBDays Then
                         RaiseEvent SetStatus(Me, StatusEventType.Status, "Rollback Pruned due to age: " & dri.FullName)
                         dri.Delete(True)
                     End If
