@@ -401,7 +401,6 @@ Public Class ClientUpdater
     Dim GetNumber, totalBytes As Integer
 
     GetNumber = 0
-    Dim sws4DLL As Boolean
     Dim fil() As System.Data.DataRow
     totalBytes = 1
     Dim dllFile As String
@@ -464,7 +463,6 @@ Public Class ClientUpdater
         If FileMatchesHash(sourceName, sourceHash) Then
           Dim sourceFile As FileInfo = New FileInfo(sourceName)
           Dim copyTo As String = TargetFilePath(fn)
-          Dim fName As String = copyTo.Substring(0, copyTo.LastIndexOf(Path.DirectorySeparatorChar))
           CheckAndCreateFolderTree(copyTo.Substring(0, copyTo.LastIndexOf(Path.DirectorySeparatorChar)))
           If File.Exists(copyTo) Then
             If Sys.BitsSet(CInt(File.GetAttributes(copyTo)), CInt(FileAttributes.ReadOnly)) Then
