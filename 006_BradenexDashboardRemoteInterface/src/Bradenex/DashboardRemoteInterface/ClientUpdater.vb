@@ -324,15 +324,15 @@ Public Class ClientUpdater
     PruneRollbackFolders()
     RaiseEvent SetStatus(Me, StatusEventType.Status, "Creating Rollback folder... ")
     Dim strCopyTo As String = ""
-    Dim strRollbackFolder As New DirectoryInfo(TargetPath & "RB" & Date.Now.ToString("yyyyMMdd_HHmm"))
-    If Not strRollbackFolder.Exists Then strRollbackFolder.Create()
-    strRollbackFolder.Attributes = FileAttributes.Normal
+    Dim rollbackFolder As New DirectoryInfo(TargetPath & "RB" & Date.Now.ToString("yyyyMMdd_HHmm"))
+    If Not rollbackFolder.Exists Then rollbackFolder.Create()
+    rollbackFolder.Attributes = FileAttributes.Normal
     Dim theFile As FileInfo
     For Each drow As UPData.fileInfoRow In theTable.Rows
       If drow.getFile Then
         theFile = New FileInfo(TargetFilePath(drow.fn))
         If theFile.Exists Then
-          Dim rbFile As String = Path.Combine(strRollbackFolder.ToString, drow.fn.Replace("\"c, Path.DirectorySeparatorChar))
+          Dim rbFile As String = Path.Combine(rollbackFolder.ToString, drow.fn.Replace("\"c, Path.DirectorySeparatorChar))
           strCopyTo = rbFile.Substring(0, rbFile.LastIndexOf(Path.DirectorySeparatorChar))
           CheckAndCreateFolderTree(strCopyTo)
           theFile.CopyTo(rbFile, True)
@@ -413,8 +413,8 @@ Public Class ClientUpdater
     For Each drow In fil
       If String.Compare(drow.fn, dllFile, True) = 0 Then
         Dim i As Integer = Array.IndexOf(fil, drow)
-        Dim sws4D As UPData.fileInfoRow = fil(fil.Length - 1)
-        fil(i) = sws4D : fil(fil.Length - 1) = drow
+        Dim lastRow As UPData.fileInfoRow = fil(fil.Length - 1)
+        fil(i) = lastRow : fil(fil.Length - 1) = drow
         Exit For
       End If
     Next
