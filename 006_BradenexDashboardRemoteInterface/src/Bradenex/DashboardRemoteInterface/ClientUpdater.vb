@@ -447,7 +447,7 @@ Public Class ClientUpdater
         Dim beSuccessful As Boolean = WriteDownloadedFile(FullFileName, bRet, drow, hash, fn)
         If beSuccessful = False Then Throw New ApplicationException("Yikes! Hash mismatch after write: " & fn)
       End If
-      RaiseEvent SetProgress(Me, ProgressEventType.Increment, CInt(drow.size))
+      RaiseEvent SetProgress(Me, ProgressEventType.Increment, drow.size)
       GetNumber += 1
       RaiseEvent SetInfo(Me, "Updated", GetNumber.ToString)
     Next
