@@ -143,7 +143,6 @@ Namespace Global.Bradenex.DashboardRemoteInterface
 
             'Roll old logs to unique timestamped name
             Dim priorLogFI As New FileInfo(fullFileSpec)
-            Dim lastTS As Date = priorLogFI.LastWriteTime
             ' The old log is renamed by inserting "-yyyyMMdd@HHmm#<process id>" before ".log",
             ' taken from its last write time. The process id keeps names apart when two instances
             ' roll the same log in the same minute.
