@@ -46,7 +46,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub Configure_AsksThePasswordSyncsFoldersReadsDocTypesAndSaves()
-        Dim dir As String = NewFolder("inv", "timecards")
+        Dim dir As String = NewFolder("inv.2024", "timecards") ' a dot in a folder name is part of it
         SaveConfig(dir, 0, False)
         Using main As frmMain = StartMain()
             Dim dialogs As List(Of String) = WithDialogs(Sub() main.mnuConfig.PerformClick(),
@@ -67,7 +67,7 @@ Public Class JobTests
                     Return TypeOf f Is frmPW OrElse TypeOf f Is frmConfig
                 End Function)
             Assert.Equal({"Password", "Configuration"}, dialogs)
-            Assert.Equal({"inv", "timecards"}, main.dsConfig.Folder.Select(Function(r) r.Name).OrderBy(Function(n) n))
+            Assert.Equal({"inv.2024", "timecards"}, main.dsConfig.Folder.Select(Function(r) r.Name).OrderBy(Function(n) n))
             Assert.Equal({"-1 True", "2 True"}, main.dsConfig.Folder.Select(Function(r) r.PagesPer & " " & r.Active).OrderBy(Function(n) n))
             Dim saved As String = IO.File.ReadAllText(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), frmConfig.sConfigFn))
             Assert.Contains("9c0e5d7a-3b21-4d8f-a6e4-7f1b2c3d4e55", saved) ' a doc type the service offers
@@ -99,6 +99,22 @@ Public Class JobTests
         Using main As frmMain = StartMain()
             Assert.Empty(WithDialogs(Sub() main.mnuProcess.PerformClick()))
             Assert.Equal("Bad credentials ...", main.StatusBar1.Text)
+            Assert.True(IO.File.Exists(IO.Path.Combine(dir, "batch.tif")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Process_StopsOnAFolderMissingFromTheCatalogAndKeepsTheScans()
+        Dim dir As String = NewFolder("inv")
+        MakeTiff(IO.Path.Combine(dir, "batch.tif"), Separator, Page(1))
+        Dim cfg As dsBatchLoadConfig = SaveConfig(dir, 0, True, ("inv", 1))
+        cfg.Folder(0).CatalogPath = "\NoSuchFolder"
+        frmConfig.SaveConfig(cfg)
+        Using main As frmMain = StartMain()
+            ' The window stays open until the menu's handler returns, as with a message loop.
+            AddHandler main.FormClosing, Sub(s, e) e.Cancel = (e.CloseReason = CloseReason.ApplicationExitCall)
+            Assert.EndsWith(": Folder does not exist in catalog: \NoSuchFolder", WithDialogs(Sub() main.mnuProcess.PerformClick()).Single())
+            Assert.Equal(0, StatusCount(main, "D"))
             Assert.True(IO.File.Exists(IO.Path.Combine(dir, "batch.tif")))
         End Using
     End Sub

@@ -52,6 +52,37 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub SeparatorSheet_ClosesTheOpenDocumentWithItsPagesText()
+        Dim b = Batch(5, 0, Page(1), Page(2), Separator, Page(3))
+        Using b.Main
+            CallPrivate(b.Main, "ProcessBatch", b.Fn, b.Folder)
+            Assert.Equal({"pages=2", ""}, Notes(b.Main))
+            Dim text = CType(GetType(frmMain).GetField("FileContentTextData", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(b.Main), Dictionary(Of Guid, String))
+            Assert.Contains("1002", text(Rows(b.Main)(0).DocKey))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SeparatorPhraseOrPagesLineCutShort_DoesNotAbortTheBatch()
+        ' "Pages" with one word after it, and "Bradenex scan" ending a page, are read as plain text.
+        Dim b = Batch(-9, 0, {"BRADENEX SCAN SEPARATOR", "Pages two"}, Page(1), {"INVOICE 1002", "Bradenex scan"})
+        Using b.Main
+            CallPrivate(b.Main, "ProcessBatch", b.Fn, b.Folder)
+            Assert.Equal({"pages=2"}, Notes(b.Main))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DocumentOfAnotherType_IsSkippedAndNotMergedIntoTheNext()
+        Dim b = Batch(1, 0, Page(1), {"BRADENEX SCAN SEPARATOR", "Content: timecard"}, Page(2), Separator, Page(3))
+        Using b.Main
+            CallPrivate(b.Main, "ProcessBatch", b.Fn, b.Folder)
+            Assert.Equal({"", ""}, Notes(b.Main))
+            Assert.Equal(1, StatusCount(b.Main, "T"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub WithoutSeparator_SplitsByTheFoldersPagesPerDocument()
         Dim b = Batch(2, 0, Page(1), Page(2), Page(3), Page(4), Page(5))
         Using b.Main
