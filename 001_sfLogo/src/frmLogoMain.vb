@@ -90,7 +90,7 @@ Public Class frmLogoMain
     End Function
 
 
-    Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmLogoMain_Load(sender As Object, e As EventArgs) Handles Me.Load
         TraceMsg("Logo displayed, " & Environment.Version.ToString)
 
         Threading.Thread.CurrentThread.Name = "UIThread"
