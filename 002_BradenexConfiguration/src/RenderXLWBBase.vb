@@ -130,16 +130,16 @@ Public MustInherit Class RenderXLWBBase
         Set(ByVal Value As Boolean)
             ' Assumes the sheet's last child is its options element. A new Visible element is
             ' inserted first in it, in that element's namespace.
-            Dim extTable As XmlElement = DirectCast(xSheet.LastChild, XmlElement)
-            If extTable Is Nothing Then Exit Property
-            Dim xCell As XmlElement = FindChildNodeByName(extTable, "Visible")
+            Dim options As XmlElement = DirectCast(xSheet.LastChild, XmlElement)
+            If options Is Nothing Then Exit Property
+            Dim xCell As XmlElement = FindChildNodeByName(options, "Visible")
             If xCell Is Nothing Then
                 If Value Then
-                    xCell = DirectCast(extTable.InsertBefore(docXML.CreateElement("", "Visible", extTable.NamespaceURI), extTable.FirstChild), XmlElement)
+                    xCell = DirectCast(options.InsertBefore(docXML.CreateElement("", "Visible", options.NamespaceURI), options.FirstChild), XmlElement)
                     xCell.InnerText = "SheetHidden"
                 End If
             ElseIf Value = False Then
-                extTable.RemoveChild(xCell)
+                options.RemoveChild(xCell)
             End If
         End Set
     End Property
@@ -300,11 +300,11 @@ Public MustInherit Class RenderXLWBBase
 
         'Now we need to ensure that all columns from refIndex to refIndex + columnsToAdd exist in either the prior form or as new columns
         Dim tmpCol As XmlElement
-        For jjj As Integer = refIndex + 1 To refIndex + columnsToAdd
+        For newIndex As Integer = refIndex + 1 To refIndex + columnsToAdd
             tmpCol = DirectCast(refColumn.CloneNode(False), XmlElement)
-            tmpCol.SetAttribute("Index", nsMgr.LookupNamespace("ss"), jjj.ToString)
+            tmpCol.SetAttribute("Index", nsMgr.LookupNamespace("ss"), newIndex.ToString)
             refColumn = DirectCast(xTable.InsertAfter(tmpCol, refColumn), XmlElement)
-        Next jjj
+        Next newIndex
         Return refColumn
     End Function
 
@@ -847,13 +847,13 @@ Public MustInherit Class RenderXLWBBase
         xColumn.SetAttribute("Width", nsMgr.LookupNamespace("ss"), CStr(width))
     End Sub
     ''' <summary>
-    ''' width is written as the row height. AutoFitHeight 0 keeps that height fixed.
+    ''' height is written as the row's Height. AutoFitHeight 0 keeps that height fixed.
     ''' </summary>
-    Public Sub SetRowHeight(ByVal xSheet As XmlElement, ByVal rowID As Integer, ByVal width As Integer)
+    Public Sub SetRowHeight(ByVal xSheet As XmlElement, ByVal rowID As Integer, ByVal height As Integer)
         Dim table As XmlElement = ResolveSheetTable(xSheet)
-        Dim targVar As XmlElement = ResolveSheetRow(table, rowID)
-        targVar.SetAttribute("AutoFitHeight", nsMgr.LookupNamespace("ss"), "0")
-        targVar.SetAttribute("Height", nsMgr.LookupNamespace("ss"), width.ToString)
+        Dim xRow As XmlElement = ResolveSheetRow(table, rowID)
+        xRow.SetAttribute("AutoFitHeight", nsMgr.LookupNamespace("ss"), "0")
+        xRow.SetAttribute("Height", nsMgr.LookupNamespace("ss"), height.ToString)
     End Sub
     ''' <summary>
     ''' -1 when Width is missing or not numeric.
