@@ -111,12 +111,12 @@ Public MustInherit Class RenderXLWBBase
     Default Public Property ColumnHidden(ByVal xsheet As XmlElement, ByVal colID As Integer) As Boolean
         Get
             Dim xCol As XmlElement = ResolveSheetColumn(ResolveSheetTable(xsheet), colID)
-            Return CType(IIf(AggressiveGetAttribute(xCol, "Hidden", "ss", 0) = 1, True, False), Boolean)
+            Return AggressiveGetAttribute(xCol, "Hidden", "ss", 0) = 1
         End Get
         Set(ByVal value As Boolean)
             Dim xCol As XmlElement = ResolveSheetColumn(ResolveSheetTable(xsheet), colID)
             If GetColumnWidth(xCol) < 20.0 Then SetColumnWidth(xCol, 49)
-            xCol.SetAttribute("Hidden", nsMgr.LookupNamespace("ss"), CType(IIf(value, "1", "0"), String))
+            xCol.SetAttribute("Hidden", nsMgr.LookupNamespace("ss"), If(value, "1", "0"))
         End Set
     End Property
     Public Property SheetHidden(ByVal xSheet As XmlElement) As Boolean
@@ -207,7 +207,7 @@ Public MustInherit Class RenderXLWBBase
             If keyCell > colID Then
                 Dim ncell As XmlElement = docXML.CreateElement("", "Cell", nsMgr.LookupNamespace("ss"))
                 ncell.SetAttribute("Index", nsMgr.LookupNamespace("ss"), colID.ToString)
-                xCell = DirectCast(xRow.InsertBefore(ncell, xCell), XmlElement)
+                xRow.InsertBefore(ncell, xCell)
                 Return ncell
             End If
         Next
@@ -253,7 +253,7 @@ Public MustInherit Class RenderXLWBBase
                     If ncol.HasAttribute("Span", nsMgr.LookupNamespace("ss")) Then ncol.RemoveAttribute("Span", nsMgr.LookupNamespace("ss"))
                     ncol.SetAttribute("Index", nsMgr.LookupNamespace("ss"), colID.ToString)
                     ncol.RemoveAttribute("Hidden", nsMgr.LookupNamespace("ss"))
-                    xCol = DirectCast(xTable.InsertBefore(ncol, xCol), XmlElement)
+                    xTable.InsertBefore(ncol, xCol)
                     Return ncol
                 Else
                     xCol = priorCell
