@@ -48,7 +48,7 @@ Public NotInheritable Class Sys
     ''' -1 means the session has not been read yet.
     ''' </summary>
     Private Shared b_TerminalServerSessionID As Integer = -1
-    Private Shared NoWIMExecutablePath As Boolean = False
+    Private Shared NoWMIExecutablePath As Boolean = False
     ''' <summary>
     ''' Counts down on each WMI failure. Below 0, WMI queries stop asking for the executable
     ''' path.
@@ -658,8 +658,8 @@ Public NotInheritable Class Sys
 
             ' The tenth failure takes the counter below 0, and from then on queries leave out
             ' the executable path.
-            If WMIErrorLimit < 0 AndAlso NoWIMExecutablePath = False Then
-                NoWIMExecutablePath = True
+            If WMIErrorLimit < 0 AndAlso NoWMIExecutablePath = False Then
+                NoWMIExecutablePath = True
             End If
 
             Return Nothing
@@ -690,7 +690,7 @@ Public NotInheritable Class Sys
 
         ' When no file name is given, or WMI has failed before, the executable path is neither
         ' queried nor read.
-        excludeFilename = Not mainModuleFn.Length > 0 OrElse NoWIMExecutablePath
+        excludeFilename = Not mainModuleFn.Length > 0 OrElse NoWMIExecutablePath
         Try
             If excludeFilename Then
                 ' ReDim Preserve to upper bound 1 keeps "processid" and "name" and drops
@@ -756,7 +756,7 @@ Public NotInheritable Class Sys
 
             ' After any failure the path column is left out of later queries for the life of
             ' the process.
-            NoWIMExecutablePath = True
+            NoWMIExecutablePath = True
 
             Return Nothing
         End Try
