@@ -2187,7 +2187,7 @@ Public NotInheritable Class Sys
         End Function
 
         Public Function GetClient() As SmtpClient
-            Dim client As Object = New SmtpClient(b_mailServer, b_MailServerPort)
+            Dim client As New SmtpClient(b_mailServer, b_MailServerPort)
             If b_mailSMTPSSL Then
                 client.EnableSsl = Not (b_MailServerPort = 25)
             End If
