@@ -86,9 +86,9 @@ Public NotInheritable Class Strings
         iBackSlash = (cFileName.LastIndexOf("\"c) + 1)
 
         If (iDot < 1 OrElse iBackSlash > iDot) Then
-            Return (cFileName + CType(IIf(cExtension <> "", "." & cExtension, ""), String))
+            Return (cFileName + If(cExtension <> "", "." & cExtension, ""))
         End If
-        Return (Left(cFileName, iDot - CType(IIf(cExtension <> "", 0, 1), Integer)) & cExtension)
+        Return (Left(cFileName, iDot - If(cExtension <> "", 0, 1)) & cExtension)
 
     End Function
 
@@ -817,12 +817,12 @@ Public NotInheritable Class Strings
         If size < 1024 Then Return "< 1KB"
 
         If size < (1024 * 1024) Then
-            Return (String.Format("{0:F0}KB", (CType(size, Double) / 1024)))
+            Return (String.Format("{0:F0}KB", (size / 1024)))
         End If
         If size < (1024 * 1024 * 1024) Then
-            Return (String.Format("{0:F1}MB", (CType(size, Double) / (1024 * 1024))))
+            Return (String.Format("{0:F1}MB", (size / (1024 * 1024))))
         End If
-        Return (String.Format("{0:N1}GB", (CType(size, Double) / (1024 * 1024 * 1024))))
+        Return (String.Format("{0:N1}GB", (size / (1024 * 1024 * 1024))))
     End Function
 
     Public Shared Function TimeSpanToString(tSpan As TimeSpan) As String
