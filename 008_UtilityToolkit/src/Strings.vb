@@ -97,7 +97,7 @@ Public NotInheritable Class Strings
         Dim oFileStream As StreamReader = Nothing
         Dim retVal As String = String.Empty
 
-        If (cFileName Is Nothing OrElse cFileName = CType(Nothing, String)) Then Return String.Empty
+        If (cFileName Is Nothing OrElse cFileName = "") Then Return String.Empty
 
         Try
             oFileStream = File.OpenText(cFileName)
@@ -118,7 +118,7 @@ Public NotInheritable Class Strings
 
     Public Shared Function ForcePath(cFileName As String, cPath As String) As String
 
-        If (cFileName Is Nothing OrElse cFileName = CType(Nothing, String)) Then Return ""
+        If (cFileName Is Nothing OrElse cFileName = "") Then Return ""
         If (cPath Is Nothing) Then cPath = ""
 
         cPath = cPath.Trim()
@@ -137,8 +137,8 @@ Public NotInheritable Class Strings
         Dim Hold As String
         Dim nSrc As Integer
 
-        If (Source Is Nothing OrElse Source = CType(Nothing, String)) Then Return ""
-        If (Delim Is Nothing OrElse Delim = CType(Nothing, String)) Then Delim = ";"
+        If (Source Is Nothing OrElse Source = "") Then Return ""
+        If (Delim Is Nothing OrElse Delim = "") Then Delim = ";"
 
         Source = Source.Trim()
         nSrc = Source.IndexOf(Delim)
@@ -158,13 +158,13 @@ Public NotInheritable Class Strings
     End Function
 
     Public Shared Function JustDrive(cPath As String) As String
-        If cPath Is Nothing OrElse cPath = CType(Nothing, String) Then Return ""
+        If cPath Is Nothing OrElse cPath = "" Then Return ""
         Return Directory.GetDirectoryRoot(cPath).Replace("\", "")
     End Function
 
     Public Shared Function JustExt(cFileName As String) As String
 
-        If cFileName Is Nothing OrElse cFileName = CType(Nothing, String) Then Return String.Empty
+        If cFileName Is Nothing OrElse cFileName = "" Then Return String.Empty
         cFileName = SafeFName(cFileName, "-", False)
         Return Path.GetExtension(cFileName)
 
@@ -293,7 +293,7 @@ Public NotInheritable Class Strings
     Public Shared Function JustStem(cPath As String) As String
         Dim newPath As String
 
-        If cPath Is Nothing OrElse cPath = CType(Nothing, String) Then Return ""
+        If cPath Is Nothing OrElse cPath = "" Then Return ""
 
         newPath = JustFName(cPath.Trim())
         If newPath.IndexOf(".") = -1 Then Return newPath
@@ -303,14 +303,14 @@ Public NotInheritable Class Strings
 
     Public Shared Function Left(cExpression As String, nDigits As Integer) As String
         If (nDigits < 0) Then Return ""
-        If (cExpression Is Nothing OrElse cExpression = CType(Nothing, String)) Then Return ""
+        If (cExpression Is Nothing OrElse cExpression = "") Then Return ""
         If (nDigits >= cExpression.Length) Then Return cExpression
         Return cExpression.Substring(0, nDigits)
     End Function
 
     Public Shared Function Right(cExpression As String, nDigits As Integer) As String
         If (nDigits <= 0) Then Return ""
-        If (cExpression Is Nothing OrElse cExpression = CType(Nothing, String)) Then Return ""
+        If (cExpression Is Nothing OrElse cExpression = "") Then Return ""
         If (nDigits >= cExpression.Length) Then Return cExpression
         Return cExpression.Substring((cExpression.Length - nDigits))
     End Function
