@@ -94,7 +94,7 @@ Public NotInheritable Class Dialog
       Dim lcTitle As String = "Open"
 
       If tcFilter.Length > 0 Then
-         lcFilter += __GetExtenstion(tcFilter)
+         lcFilter += __GetExtension(tcFilter)
          lnFilterIndex = tnFilterIndex
       End If
       If tcTitle.Length > 0 Then lcTitle = tcTitle
@@ -118,7 +118,7 @@ Public NotInheritable Class Dialog
       Return lcFileName
    End Function
 
-   Private Shared Function __GetExtenstion(ByVal lcExtension As String) As String
+   Private Shared Function __GetExtension(ByVal lcExtension As String) As String
 
       Dim lcExtSplit() As String
       Dim lcToken As String
@@ -127,8 +127,8 @@ Public NotInheritable Class Dialog
       Dim loBuilder As New Text.StringBuilder
       Dim lnValue As Integer
       ' Splitting on '|' as well as ';' lets callers pass ready "description|pattern" pairs.
-      Dim lnder As Char() = {";"c, "|"c}
-      lcExtSplit = lcExtension.Split(lnder)
+      Dim lcDelimiters As Char() = {";"c, "|"c}
+      lcExtSplit = lcExtension.Split(lcDelimiters)
 
       lcCurrentTitle = ""
       For lnValue = 0 To lcExtSplit.Length - 1
