@@ -108,7 +108,7 @@ Public Class frmConfig
 
     End Function
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmConfig_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         StatusMsg("Loading configuration editor...")
 
         ' Every method reads Config(0), so an empty config gets one stub row with defaults.
@@ -305,7 +305,7 @@ Public Class frmConfig
         Return SaveConfig(ds)
     End Function
 
-    Private Sub txtPW_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPW.Leave
+    Private Sub txtPW_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPW.Leave
         If txtPW.Modified Then
             ' The bound value holds a hash of the trimmed password salted with the lower-cased
             ' user name plus "@". For example, user " JSmith" gives salt "jsmith@". Modified
@@ -323,11 +323,11 @@ Public Class frmConfig
         End If
     End Sub
 
-    Private Sub txtDataUrl_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDataUrl.Leave
+    Private Sub txtDataUrl_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDataUrl.Leave
         CheckService()
     End Sub
 
-    Private Sub grdFolders_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles grdFolders.CellValidating
+    Private Sub grdFolders_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles grdFolders.CellValidating
         If grdFolders.Columns(e.ColumnIndex).Name = "gdcCatalogPath" Then
             ' Values of 0 or 1 characters are accepted. For example, "Inv" is rejected and "\Inv"
             ' is accepted.
@@ -348,7 +348,7 @@ Public Class frmConfig
 
     End Sub
 
-    Private Sub grdFolder_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles grdFolders.DefaultValuesNeeded
+    Private Sub grdFolders_DefaultValuesNeeded(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles grdFolders.DefaultValuesNeeded
         If e.Row.IsNewRow Then
             With CType(e.Row.DataBoundItem, dsBatchLoadConfig.FolderRow)
 
