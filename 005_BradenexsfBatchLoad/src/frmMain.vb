@@ -119,7 +119,7 @@ Public Class frmMain
 
 #Region "Init Form"
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Me.ODIDoc = New MODI.DocumentClass()
         Catch ex As Exception
@@ -286,7 +286,7 @@ Public Class frmMain
     End Sub
 
 
-    Private Sub MenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
+    Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
         Me.Close()
         Application.Exit()
     End Sub
