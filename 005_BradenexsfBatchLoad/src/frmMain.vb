@@ -581,7 +581,7 @@ Public Class frmMain
                         NewFolder.PagesPer = 999
                         NewFolder.Vendor = "Varies"
                         NewFolder.DocType = "Scanned AP Doc"
-                        NewFolder.DocTypeKey = New Guid("6B6B0D7B-99A2-462C-9F1F-7F25AE1B85B4")
+                        NewFolder.DocTypeKey = New Guid(frmConfig.APSCAN_DOCTYPE)
                         ' Dropping this page's text from WorkStr keeps the separator sheet's own
                         ' text out of the uploaded text.
                         WorkStr = WorkStr.Substring(0, PageStart)
@@ -608,11 +608,11 @@ Public Class frmMain
                         ' A timecard keeps that DocType text and changes only the key.
                         If (defaultFolder Is Nothing) Then
                             NewFolder.DocType = "Scanned Doc"
-                            NewFolder.DocTypeKey = New Guid("6B6B0D7B-99A2-462C-9F1F-7F25AE1B85B4")
+                            NewFolder.DocTypeKey = New Guid(frmConfig.APSCAN_DOCTYPE)
                         End If
                         If (Theme = "invoice") Then
                             NewFolder.DocType = "Scanned AP Doc"
-                            NewFolder.DocTypeKey = New Guid("6B6B0D7B-99A2-462C-9F1F-7F25AE1B85B4")
+                            NewFolder.DocTypeKey = New Guid(frmConfig.APSCAN_DOCTYPE)
                         ElseIf (Theme = "timecard") Then
                             NewFolder.DocTypeKey = New Guid("AC1D9DC8-E726-48B7-815C-5321DED2A7C3")
                         Else
@@ -664,7 +664,7 @@ Public Class frmMain
                     Else
                         NewFolder.PagesPer = -1
                         NewFolder.DocType = "Scanned Invoices"
-                        NewFolder.DocTypeKey = New Guid("6B6B0D7B-99A2-462C-9F1F-7F25AE1B85B4")
+                        NewFolder.DocTypeKey = New Guid(frmConfig.APSCAN_DOCTYPE)
                     End If
                     ' A negative PagesPer, including the -1 fallback above, takes WithoutSep from
                     ' the config.
