@@ -1556,12 +1556,12 @@ Public Class frmMain
                 ' empty, which skips the folder.
                 If (oFolder.IsRouteNameNull OrElse oFolder.RouteName.Length = 0) Then oFolder.RouteName = "AUTO"
                 If (oFolder.RouteName.ToUpper = "PROMPT") Then
-                    Dim PromptUserName As New frmPromptFor
-                    PromptUserName.Prompt = oFolder.Name & " route name:"
-                    If PromptUserName.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+                    Dim PromptRouteName As New frmPromptFor
+                    PromptRouteName.Prompt = oFolder.Name & " route name:"
+                    If PromptRouteName.ShowDialog = Windows.Forms.DialogResult.Cancel Then
                         oFolder.RouteName = String.Empty ' no value, so reset and go on
                     Else
-                        oFolder.RouteName = PromptUserName.Value
+                        oFolder.RouteName = PromptRouteName.Value
                     End If
                 End If
 
