@@ -841,7 +841,7 @@ Public Class frmMain
             Me.dsPMData.DocRoute(0).Status = "A"
             rowCount = 0
         End If
-        oMaster = CType(Me.dsPMData.DocMasterDetail.Rows(rowCount), Bradenex.DashboardRemoteInterface.WebDataPortal.PMData.DocMasterDetailRow)
+        oMaster = Me.dsPMData.DocMasterDetail(rowCount)
         Dim biImage As Byte() = FileToByteArray(TIFFn)
 
         Dim oFileVerRow As Bradenex.DashboardRemoteInterface.WebDataPortal.PMData.FileImageRow = Me.dsPMData.FileImage.NewFileImageRow
@@ -1465,8 +1465,7 @@ Public Class frmMain
             StatusMsg(CurHello & ", Loading data ...")
 
             ' get datas we absolutely need for cataloging
-            Dim NewData As New Data.DataSet
-            NewData = Me.oDAL.GetDataSet("%%", "catinfo")
+            Dim NewData As Data.DataSet = Me.oDAL.GetDataSet("%%", "catinfo")
             If Not Me.dsPMData Is Nothing Then
                 Me.dsPMData.Merge(NewData)
             End If
