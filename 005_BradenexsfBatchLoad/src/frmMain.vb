@@ -423,7 +423,7 @@ Public Class frmMain
     ''' then starts from the pages already done.
     ''' </summary>
     Private Sub OCRFile(ByVal OCRDoc As MODI.Document, ByVal fn As String, ByVal attempt As Integer, ByVal pagesDone As Integer, ByVal pagesPer As Integer)
-        Dim isLastPageWText As Integer = 0
+        Dim lastTextPage As Integer = 0
 
         Me.ODIDoc.Create(fn)
         OcrDone = False
@@ -432,10 +432,10 @@ Public Class frmMain
             If Me.ODIDoc.Images.Count > 0 Then
 
                 ' preflight the file
-                isLastPageWText = LastPageWithText(OCRDoc)
+                lastTextPage = LastPageWithText(OCRDoc)
                 ' If the last page already has text, the whole file is treated as recognized and
                 ' OCR is skipped, including on retries that reach the end.
-                If (isLastPageWText >= Me.ODIDoc.Images.Count) Then
+                If (lastTextPage >= Me.ODIDoc.Images.Count) Then
                     ' This document already had OCR done on it
                     Exit Sub
                 ElseIf (attempt = 1) Then
@@ -462,12 +462,12 @@ Public Class frmMain
                 If (attempt > 1) Then
                     ' The user is asked to continue on every third attempt, or when the last page
                     ' with text is lower than on the previous attempt. Other retries run silently.
-                    If ((attempt Mod 3) = 0) OrElse (isLastPageWText < pagesDone) Then
-                        If (MsgBox(String.Format("Microsoft has encountered errors performing OCR around page {1} or {2} of this batch.  A retry is recommended if progress is being made through the pages.", fn, pagesDone, isLastPageWText), MsgBoxStyle.RetryCancel, "OCR Problems") = MsgBoxResult.Cancel) Then
-                            Throw New System.ApplicationException(String.Format("OCR Failed/canceled after {0} pages and {1} attempts", isLastPageWText, attempt))
+                    If ((attempt Mod 3) = 0) OrElse (lastTextPage < pagesDone) Then
+                        If (MsgBox(String.Format("Microsoft has encountered errors performing OCR around page {1} or {2} of this batch.  A retry is recommended if progress is being made through the pages.", fn, pagesDone, lastTextPage), MsgBoxStyle.RetryCancel, "OCR Problems") = MsgBoxResult.Cancel) Then
+                            Throw New System.ApplicationException(String.Format("OCR Failed/canceled after {0} pages and {1} attempts", lastTextPage, attempt))
                         End If
                     End If
-                    StatusMsg(String.Format("Recognizing text data, attempt {0}; completed {1} pages", attempt, isLastPageWText))
+                    StatusMsg(String.Format("Recognizing text data, attempt {0}; completed {1} pages", attempt, lastTextPage))
                 Else
                     StatusMsg("Recognizing text data")
                 End If
@@ -505,7 +505,7 @@ Public Class frmMain
             System.GC.Collect()
             ' Recursion carries the last page with text forward as pagesDone, so the next attempt
             ' can tell whether it moved past the previous one.
-            OCRFile(OCRDoc, fn, attempt + 1, isLastPageWText, pagesPer)
+            OCRFile(OCRDoc, fn, attempt + 1, lastTextPage, pagesPer)
         End Try
     End Sub
 
