@@ -567,7 +567,7 @@ Public Class DataAccessLayerBase
                 Try
                     ' True leaves auditing Unknown so the first audited save detects the mode;
                     ' False disables auditing for this instance.
-                    AuditLog = CType(IIf(CType(configItem, Boolean), AuditLogState.Unknown, AuditLogState.Disabled), AuditLogState)
+                    AuditLog = If(CType(configItem, Boolean), AuditLogState.Unknown, AuditLogState.Disabled)
                 Catch ex As Exception
                     Throw New ApplicationException("Invalid value in configuration for 'AuditUpdates'")
                 End Try
@@ -1244,7 +1244,7 @@ Public Class DataAccessLayerBase
     Protected Shared Function AddWherePredicateBumper(ByRef isFirst As Boolean) As String
         Dim wasFirst As Boolean = isFirst
         isFirst = False
-        Return CType(IIf(wasFirst, " WHERE ", " AND "), String)
+        Return If(wasFirst, " WHERE ", " AND ")
     End Function
     Protected Shared Function FormatFieldName(ByVal sAlias As String, ByVal sField As String) As String
         Dim hasBraces As Boolean = Not sField.IndexOf("[") = -1
@@ -2111,7 +2111,7 @@ Public Class DataAccessLayerBase
             ' become 1 or 0 and GUIDs upper case.
             sOutValue = (CDate(oData)).ToString("yyyy-MM-ddTHH:mm:sszzz")
         ElseIf TypeOf oData Is Boolean Then
-            sOutValue = CType(IIf(CBool(oData), "1", "0"), String)
+            sOutValue = If(CBool(oData), "1", "0")
         ElseIf TypeOf oData Is Guid Then
             sOutValue = (CType(oData, Guid)).ToString.ToUpper
         ElseIf IsNumeric(CStr(oData)) Then
@@ -2583,7 +2583,7 @@ Public Class DataAccessLayerBase
                 If ex.InnerException IsNot Nothing Then b_LastSQLResult &= ": " + ex.InnerException.Message
             End If
         End Try
-        Return CType(IIf(Not success, SaveResult.Failed, SaveResult.Updated), SaveResult)
+        Return If(Not success, SaveResult.Failed, SaveResult.Updated)
     End Function
     '   *** SharedSQLClasses.(oCmd, fromTable, ByRef SaveMessages, uDefinedTableName, ByRef LastTableError)
     '   <<<< THIS METHOD SHOULD REPLACE UPDATES IN PLACE ON TABLES!>>>>>
@@ -2913,7 +2913,7 @@ Public Class DataAccessLayerBase
                 Dim OriginalSingleCommand As SqlCommand = oCmd.Clone             ' to make batches from
                 'Now take our master insert command and build another batch containing
                 '   up to 9 new rows.
-                Dim batchSize As Integer = CType(IIf(doPrepare, 9, 1), Integer)
+                Dim batchSize As Integer = If(doPrepare, 9, 1)
                 c = changeTable.Rows.Count
                 ' Batches hold 9 rows, or fewer when the table has fewer. 23 rows run as 9, 9
                 ' and then a rebuilt batch of 5.
@@ -3239,8 +3239,8 @@ Public Class DataAccessLayerBase
         Dim lIsNew As Boolean
         ' Deleted rows have no Current version, so their values are read from Original.
         Dim rowVersion As DataRowVersion =
-            CType(IIf(oRow.RowState = DataRowState.Deleted, DataRowVersion.Original,
-                DataRowVersion.Current), DataRowVersion)
+            If(oRow.RowState = DataRowState.Deleted, DataRowVersion.Original,
+                DataRowVersion.Current)
         For Each oParm In oCmd.Parameters
             ' For that parameter, get the proper column value from the row and
             ' put that value into the proper input parameter
