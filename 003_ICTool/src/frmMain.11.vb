@@ -23,7 +23,7 @@ Partial Public Class frmMain
     Private Sub tpAgents_GotFocus(sender As Object, e As System.EventArgs) Handles tpAgents.Enter
         If Not FormReady Then Exit Sub
         ' Refreshes the finish-deploy button state each time the agents tab is entered.
-        CfgTextItem12_Load(ctisfDashTarget, New System.EventArgs)
+        ctisfDashTarget_TextChanged(ctisfDashTarget, New System.EventArgs)
         lbAgent.Items.Clear()
         ' The "true" filter takes every row, sorted by ddtext.
         For Each agnRow As ConfigControl.AgentInfoRow In cfgLogic.controlData.AgentInfo.Select("true", "ddtext")
@@ -70,7 +70,7 @@ Partial Public Class frmMain
         lbAgent.SelectionMode = SelectionMode.MultiExtended
     End Sub
 
-    Private Sub tcSQL_TabIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tcSQL.Selected
+    Private Sub tcSQL_Selected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tcSQL.Selected
         ' Selecting the archive tab loads the archive list straight away.
         If tcSQL.SelectedTab Is tpArchive Then cmdGetArchive_Click(sender, e)
     End Sub
@@ -83,7 +83,7 @@ Partial Public Class frmMain
     <SecurityPermission(SecurityAction.Demand, Flags:=SecurityPermissionFlag.ControlAppDomain)> _
     Shared Sub Main()
         ' Add the event handler for handling UI thread exceptions to the event.
-        AddHandler Application.ThreadException, AddressOf Form1_UIThreadException
+        AddHandler Application.ThreadException, AddressOf frmMain_UIThreadException
 
         ' Set the unhandled exception mode to force all Windows Forms errors to go through
         ' our handler.
@@ -96,7 +96,7 @@ Partial Public Class frmMain
         Application.Run(New frmMain)
     End Sub
 
-    Private Shared Sub Form1_UIThreadException(ByVal sender As Object, ByVal t As ThreadExceptionEventArgs)
+    Private Shared Sub frmMain_UIThreadException(ByVal sender As Object, ByVal t As ThreadExceptionEventArgs)
         ' Stays Cancel if the dialog fails, so only a real Abort click reaches the Exit below;
         ' Retry and Ignore keep the application running.
         Dim result As DialogResult = DialogResult.Cancel
@@ -179,10 +179,10 @@ Partial Public Class frmMain
 
     Private Sub tpSFPMS_Enter(sender As Object, e As System.EventArgs) Handles tpSFPMS.Enter
         ' Reruns the IIS refresh when the outer page is entered with the IIS tab already showing.
-        If tcsfPMS.SelectedTab Is tpIIS Then tpLegacy_Click(sender, e)
+        If tcsfPMS.SelectedTab Is tpIIS Then tpIIS_Enter(sender, e)
     End Sub
 
-    Private Sub tpLegacy_Click(sender As Object, e As System.EventArgs) Handles tpIIS.Enter
+    Private Sub tpIIS_Enter(sender As Object, e As System.EventArgs) Handles tpIIS.Enter
         cfgLogic.ResolveGlobalSiteResources(Me.ConfigControl.FarmPoint)
         ctiMainIIS.Text = cfgLogic.GetCfgItemValue("HostServerName")
         ctiAppRoot.Value = cfgLogic.GetCfgItemValue("sfPMSAppRoot")
@@ -392,11 +392,11 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub MenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuINETMGR.Click
+    Private Sub mnuINETMGR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuINETMGR.Click
         Process.Start("INETMGR")
     End Sub
 
-    Private Sub Label97_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblReleasePick.DoubleClick
+    Private Sub lblReleasePick_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblReleasePick.DoubleClick
         Dim lastPick As String
         lastPick = Bradenex.SWSClient.SWSClient.ManifestListID
         ' The filter is cleared first so the saved release list can be selected even if the
@@ -467,7 +467,7 @@ Partial Public Class frmMain
     ''' Also called directly from the agents tab with the text item as sender, so sender must always
     ''' be a CfgTextItem.
     ''' </summary>
-    Private Sub CfgTextItem12_Load(sender As Object, e As EventArgs) Handles ctisfDashTarget.TextChanged
+    Private Sub ctisfDashTarget_TextChanged(sender As Object, e As EventArgs) Handles ctisfDashTarget.TextChanged
         If Not FormReady Then Exit Sub
         Dim item As CfgTextItem
         item = CType(sender, CfgTextItem)
@@ -519,7 +519,7 @@ Partial Public Class frmMain
         xtsFrm.ShowDialog()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdXtsActionQEditor.Click
+    Private Sub cmdXtsActionQEditor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdXtsActionQEditor.Click
         Dim MRUFrm As New frmXtsActions
         MRUFrm.ShowDialog()
     End Sub

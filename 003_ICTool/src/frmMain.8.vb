@@ -302,7 +302,7 @@ Partial Public Class frmMain
         cfgLogic.UploadRSFiles()
     End Sub
 
-    Private Sub MenuItem4_Click(sender As Object, e As EventArgs) Handles mnuExit.Click
+    Private Sub mnuExit_Click(sender As Object, e As EventArgs) Handles mnuExit.Click
         Application.Exit()
     End Sub
 

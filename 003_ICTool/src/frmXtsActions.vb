@@ -31,7 +31,7 @@ Public Class frmXtsActions
         StatusStrip1.Refresh()
     End Sub
 
-    Private Sub frmXTSConfig_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmXtsActions_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Visible = True
         If Not Initialize() Then
             MsgBox("Could not connect", MsgBoxStyle.OkOnly, "XTS Actions Tool")
