@@ -212,33 +212,33 @@ Partial Public Class frmMain
             StatusMsg(String.Format("Web App {1} not found on server {0}", srvName, AppName))
             Exit Sub
         End If
-        Dim patHPath As String = IISAdmin.GetPhysicalPath(srvName, iisSiteName, AppName)
+        Dim physicalPath As String = IISAdmin.GetPhysicalPath(srvName, iisSiteName, AppName)
         Dim drv As String
-        If patHPath.Length > 0 Then
+        If physicalPath.Length > 0 Then
             ' A local drive path is rewritten to the host's admin share with a placeholder server
             ' name, e.g. "D:\web\app" becomes "\\$$HostServerName$$\D$\web\app".
-            If patHPath.Substring(1, 2) = ":\" Then
+            If physicalPath.Substring(1, 2) = ":\" Then
                 'file system working path reconstitution
-                drv = Microsoft.VisualBasic.Left(patHPath, 1).ToUpper
-                patHPath = "\\$$HostServerName$$\" & drv & "$\" & patHPath.Substring(3)
+                drv = Microsoft.VisualBasic.Left(physicalPath, 1).ToUpper
+                physicalPath = "\\$$HostServerName$$\" & drv & "$\" & physicalPath.Substring(3)
             End If
-            patHPath = UtilityToolkit.Strings.AddBS(patHPath)
-            If String.Compare(ctiWebConfigPath.Value, patHPath, True) <> 0 Then
+            physicalPath = UtilityToolkit.Strings.AddBS(physicalPath)
+            If String.Compare(ctiWebConfigPath.Value, physicalPath, True) <> 0 Then
                 'new web pointer path
-                Dim PatZone As String = patHPath.Replace("$$HostServerName$$", "$$")
+                Dim memberAppRoot As String = physicalPath.Replace("$$HostServerName$$", "$$")
                 ' An empty Then branch means a grid row that already holds this path is left alone
                 ' with no prompt.
-                If String.Compare(PatZone, cfgLogic.GetDefaultSiteMemberRow(Me.ConfigControl.FarmPoint).AppRoot, True) = 0 Then
+                If String.Compare(memberAppRoot, cfgLogic.GetDefaultSiteMemberRow(Me.ConfigControl.FarmPoint).AppRoot, True) = 0 Then
                 Else
                     ' In quiet mode the grid row is never overwritten; only the path control below
                     ' is updated.
                     If Not lQuiet AndAlso MsgBox("Copy new web application path to default row of member grid?", MsgBoxStyle.YesNo, "Confirmation") = MsgBoxResult.Yes Then
-                        cfgLogic.GetDefaultSiteMemberRow(Me.ConfigControl.FarmPoint).AppRoot = PatZone
+                        cfgLogic.GetDefaultSiteMemberRow(Me.ConfigControl.FarmPoint).AppRoot = memberAppRoot
                     End If
                 End If
-                ctiWebConfigPath.Value = patHPath
+                ctiWebConfigPath.Value = physicalPath
             End If
-            StatusMsg(String.Format("Resolved path for web app //{3}/{0}/{1} to {2}", iisSiteName, AppName, patHPath, srvName))
+            StatusMsg(String.Format("Resolved path for web app //{3}/{0}/{1} to {2}", iisSiteName, AppName, physicalPath, srvName))
 
             Dim adsiPath As String = IISAdmin.GetADSIPath(srvName, iisSiteName, AppName)
             poolName = IISAdmin.GetAppPoolName(adsiPath)
@@ -520,8 +520,8 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub cmdXtsActionQEditor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdXtsActionQEditor.Click
-        Dim MRUFrm As New frmXtsActions
-        MRUFrm.ShowDialog()
+        Dim xtsActionsFrm As New frmXtsActions
+        xtsActionsFrm.ShowDialog()
     End Sub
 
     Private Sub btnCloudFrm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCloudFrm.Click
@@ -576,8 +576,8 @@ Partial Public Class frmMain
                 ' An empty action table is seeded with the default actions before the CloudSync
                 ' action is looked for.
                 If c.ExecuteScalar = 0 Then
-                    Dim MRUFrm As New frmXtsActions
-                    MRUFrm.CreateDefaultActions()
+                    Dim xtsActionsFrm As New frmXtsActions
+                    xtsActionsFrm.CreateDefaultActions()
                 End If
             End If
             ' Each later check runs only while no message is set, so the first failure found is

@@ -435,7 +435,7 @@ Partial Public Class frmMain
 
     ' Verify we have a valid package available
     Private Sub CheckManifest(manifestID As String)
-        Dim bfo As Bradenex.SWSClient.SWS.SUData.ManifestInfoRow = Nothing
+        Dim manifestInfo As Bradenex.SWSClient.SWS.SUData.ManifestInfoRow = Nothing
         Dim manName As String = "TBD(Release Type)"
         Dim manEntry As String = "sfPMS.DLL"
         ' These defaults stay in use when the manifest cannot be retrieved.
@@ -443,19 +443,19 @@ Partial Public Class frmMain
 
         lbxVersions.Items.Clear()
         Try
-            bfo = Bradenex.SWSClient.SWSClient.GetManifestInfo(manifestID)
-            If bfo Is Nothing Then
+            manifestInfo = Bradenex.SWSClient.SWSClient.GetManifestInfo(manifestID)
+            If manifestInfo Is Nothing Then
                 lblManifestName.Text = ">> " & manifestID.ToString
                 LatestBuild = "information not available"
                 lbxVersions.Items.Add("Latest Version: " & vbTab & LatestBuild)
             Else
-                With bfo
-                    manName = bfo.Item("ManifestName").ToString
+                With manifestInfo
+                    manName = manifestInfo.Item("ManifestName").ToString
                     lblManifestName.Text = ">> " & manName
-                    LatestBuild = bfo.Item("PrimaryVersion").ToString
+                    LatestBuild = manifestInfo.Item("PrimaryVersion").ToString
                     lbxVersions.Items.Add("Latest Version: " & vbTab & LatestBuild)
-                    manEntry = bfo.Item("BaseFn").ToString.Trim
-                    primaryVersion = bfo.PrimaryVersion.Trim
+                    manEntry = manifestInfo.Item("BaseFn").ToString.Trim
+                    primaryVersion = manifestInfo.PrimaryVersion.Trim
                 End With
             End If
         Catch exVer As Exception

@@ -52,13 +52,13 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub ctiRSUser_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctiRSUser.TextChanged
-        Dim vipol As CfgTextItem
-        vipol = sender
+        Dim ctiItem As CfgTextItem
+        ctiItem = sender
         Dim sPath As String, sUserName As String
-        If vipol.Text.Length > 0 AndAlso (Not (vipol.Text.IndexOf("\") >= 0 AndAlso vipol.Text.IndexOf("\") <> 0) OrElse vipol.Text.IndexOf("\") = vipol.Text.Length - 1) Then
-            vipol.StateMsg = "Please use the format 'domain\user'"
+        If ctiItem.Text.Length > 0 AndAlso (Not (ctiItem.Text.IndexOf("\") >= 0 AndAlso ctiItem.Text.IndexOf("\") <> 0) OrElse ctiItem.Text.IndexOf("\") = ctiItem.Text.Length - 1) Then
+            ctiItem.StateMsg = "Please use the format 'domain\user'"
         Else
-            vipol.StateMsg = ""
+            ctiItem.StateMsg = ""
         End If
     End Sub
 
@@ -457,20 +457,20 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub vsPath_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim vipol As CfgTextItem
-        vipol = sender
+        Dim ctiItem As CfgTextItem
+        ctiItem = sender
         Dim sPath As String, sUserName As String
-        sPath = vipol.Value
+        sPath = ctiItem.Value
         Dim sPathOnly As String = Strings.JustPath(sPath)
         ' The folder part of the value must exist, and the value itself must end with a backslash.
         If Directory.Exists(sPathOnly) Then
             If sPath.EndsWith("\") Then
-                vipol.StateMsg = ""
+                ctiItem.StateMsg = ""
             Else
-                vipol.StateMsg = "Must end with a backslash"
+                ctiItem.StateMsg = "Must end with a backslash"
             End If
         Else
-            vipol.StateMsg = "Path does not exist!"
+            ctiItem.StateMsg = "Path does not exist!"
         End If
     End Sub
 

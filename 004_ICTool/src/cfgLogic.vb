@@ -249,9 +249,9 @@ Partial Public Class cfgLogic
         Dim itemNamePathPlusOverride As String
         For i As Integer = 1 To 2
             If i = 1 Then
-                Dim lVhn As String = b_PrimarySiteHostNameForFileSpecs
-                If lVhn.Length = 0 Then lVhn = ATCConfigFileHostName("^"c)
-                itemNamePathPlusOverride = String.Format("{0}{1}\{2}-{3}", oReply, Environment.MachineName, lVhn, itemName)
+                Dim hostNameForFileSpecs As String = b_PrimarySiteHostNameForFileSpecs
+                If hostNameForFileSpecs.Length = 0 Then hostNameForFileSpecs = ATCConfigFileHostName("^"c)
+                itemNamePathPlusOverride = String.Format("{0}{1}\{2}-{3}", oReply, Environment.MachineName, hostNameForFileSpecs, itemName)
             Else
                 itemNamePathPlusOverride = oReply & Environment.MachineName & "\" & itemName
             End If
