@@ -404,7 +404,7 @@ Partial Public Class cfgLogic
         ' followed by CfgSQL, the XTS package and the PDM package again. An empty or unreadable
         ' EnableXTS counts as off.
         Dim lxts As Boolean = ConfigSupport.GetCfgItemValue("EnableXTS", False)
-        If lxts Then ' as per case 14108
+        If lxts Then
             SetCfgItemValue("EnableXTS", CStr(False))
         End If
 
