@@ -161,7 +161,7 @@ Partial Public Class frmMain
     End Function
 
     Private Sub btnSelectIISApplication_Click(sender As Object, e As System.EventArgs) Handles btnSelectIISApplication.Click
-        If ctiMainIIS.Value.ToString.Length > 0 Then
+        If ctiMainIIS.Value.Length > 0 Then
             Dim AppPick As New frmIISAppDetails
             AppPick.ServerName = ctiMainIIS.Value
             AppPick.WebAppName = ctiAppRoot.Value

@@ -67,7 +67,7 @@ Partial Public Class frmMain
         '' Populate upgrade jobs list as well
         lbSqlJob.Items.Clear()
         ' The filter "true" selects every row; "ddtext" sorts the list alphabetically.
-        For Each row As DataRow In CType(CfgLogic.controlData.SQLJob, DataTable).Select("true", "ddtext")
+        For Each row As DataRow In CfgLogic.controlData.SQLJob.Select("true", "ddtext")
             Dim s As ConfigControl.SQLJobRow = CType(row, ConfigControl.SQLJobRow)
             lbSqlJob.Items.Add(s.ddText)
         Next

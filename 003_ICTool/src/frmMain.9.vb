@@ -612,7 +612,7 @@ Partial Public Class frmMain
         Dim sSQL As String = String.Empty
         Dim sfn As String
         Dim sResult As String = String.Empty
-        Dim DBN As String = txtNewArchiveDBN.Text.ToString.Trim()
+        Dim DBN As String = txtNewArchiveDBN.Text.Trim()
         Dim oconn As SqlConnection
         Dim oCmd As SqlCommand
         Dim bSuccess As Boolean
@@ -642,7 +642,7 @@ Partial Public Class frmMain
         ' DB_ID returns NULL for an unknown database. ISNULL turns that into 0, so "> 0" means the
         ' database exists.
         sSQL = "SELECT ISNULL(DB_ID('$$DBN$$'),0) "
-        Dim sExistsSQL As String = sSQL.Replace("$$DBN$$", txtNewArchiveDBN.Text.ToString())
+        Dim sExistsSQL As String = sSQL.Replace("$$DBN$$", txtNewArchiveDBN.Text)
         oCmd.CommandText = sExistsSQL
         If oCmd.ExecuteScalar > 0 Then
             MsgBox("DB Already exists")
@@ -657,14 +657,14 @@ Partial Public Class frmMain
 
         Dim oFilepaths As New frmDBPaths
         sSQL = Strings.FileToStr(sfn)
-        oFilepaths.DBN = txtNewArchiveDBN.Text.ToString()
+        oFilepaths.DBN = txtNewArchiveDBN.Text
         If oFilepaths.ShowDialog() = DialogResult.Cancel Then
             sResult &= "Create canceled"
             Exit Sub
         End If
 
         StatusMsg("Creating DB")
-        sSQL = sSQL.Replace("$$SQLDBN$$", txtNewArchiveDBN.Text.ToString())
+        sSQL = sSQL.Replace("$$SQLDBN$$", txtNewArchiveDBN.Text)
         sSQL = cfgLogic.ConfigSupport.SubstituteCfgVals(sSQL)
         ' The three dialog paths map in order: FN(0) to MDF, FN(1) to NDF, FN(2) to LDF.
         sSQL = sSQL.Replace("$$MDF$$", oFilepaths.FN(0))
@@ -705,9 +705,9 @@ Partial Public Class frmMain
 
         'Adding date and DBN parameters to create table
         oCmd.Parameters.Add("@Date", SqlDbType.DateTime)
-        oFilepaths1.DBN = txtNewArchiveDBN.Text.ToString()
-        oCmd.CommandText = sSQL.Replace("$$DBN$$", txtNewArchiveDBN.Text.ToString())
-        sArchiveSQL = sArchiveSQL.Replace("$$NEWDBN$$", txtNewArchiveDBN.Text.ToString())
+        oFilepaths1.DBN = txtNewArchiveDBN.Text
+        oCmd.CommandText = sSQL.Replace("$$DBN$$", txtNewArchiveDBN.Text)
+        sArchiveSQL = sArchiveSQL.Replace("$$NEWDBN$$", txtNewArchiveDBN.Text)
         sArchiveSQL = cfgLogic.ConfigSupport.SubstituteCfgVals(sArchiveSQL)
         ' DateValue strips the time, so @Date carries today's date at midnight.
         oCmd.Parameters("@Date").Value = DateValue(Date.Now)
@@ -720,7 +720,7 @@ Partial Public Class frmMain
                 " LEFT OUTER JOIN master.sys.databases db ON db.name = adb.ArchiveDBN " &
                 " WHERE(db.is_read_only = 0 And state = 0) " &
                 " and adb.ArchiveDBN <> '$$NEWDBN$$' " & "ORDER BY Created Desc "
-        OtherDBsql = OtherDBsql.Replace("$$NEWDBN$$", txtNewArchiveDBN.Text.ToString())
+        OtherDBsql = OtherDBsql.Replace("$$NEWDBN$$", txtNewArchiveDBN.Text)
         OtherDBsql = cfgLogic.ConfigSupport.SubstituteCfgVals(OtherDBsql)
         oCmd.CommandText = OtherDBsql
         other_DB = oCmd.ExecuteScalar()
