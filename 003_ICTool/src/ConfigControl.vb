@@ -20,7 +20,6 @@ Public Class sfRepairDataLayer
 	Public Sub GetDoc(ByVal ds As DataSet, ByVal docKey As Guid, ByVal docRev As Guid)
 		Dim adp As SqlClient.SqlDataAdapter = NewAdapter()
 
-		adp = Me.NewAdapter()
 		With adp
 			.SelectCommand.CommandText = "[dbo].[p_getDocMaster]"
 			.SelectCommand.Parameters.Add( _
