@@ -313,7 +313,6 @@ Public Class SiteDAL
 
         Dim cmd As SqlClient.SqlCommand = Me.NewCommand(False)
         Dim success As Boolean = True
-        Dim tableName As String = "xsfDocTemplate"
         Dim DBReturnInfo() As Byte = Nothing ' Not used for this operation
 
         Try

@@ -111,8 +111,6 @@ Partial Public Class frmMain
         Randomize()
 
         If Not CheckDotNetVersions.HasDotNetVersion(CheckDotNetVersions.NETFW.v4_7_2) Then
-            Dim ReqVer = "4.72"
-            ReqVer = "4.5"
             MsgBox("This version of sfPMS requires Microsoft .NET 4.7 (4.7.2 recommended) -- please install and then restart ICTool")
             Me.Close()
             Return

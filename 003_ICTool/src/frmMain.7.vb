@@ -385,8 +385,6 @@ Partial Public Class frmMain
     ''' </summary>
     Public Shared Function SendRequest(ByVal sUrl As String, tlSec As Integer) As String
 
-        Dim sRoute As String = sUrl
-        Dim tsStart As DateTime = DateAndTime.Now
         Dim httpReq As HttpWebRequest
         Dim rsp As String = ""
 

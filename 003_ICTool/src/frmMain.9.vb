@@ -54,7 +54,6 @@ Partial Public Class frmMain
     Private Sub ctiRSUser_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ctiRSUser.TextChanged
         Dim ctiItem As CfgTextItem
         ctiItem = sender
-        Dim sPath As String, sUserName As String
         If ctiItem.Text.Length > 0 AndAlso (Not (ctiItem.Text.IndexOf("\") >= 0 AndAlso ctiItem.Text.IndexOf("\") <> 0) OrElse ctiItem.Text.IndexOf("\") = ctiItem.Text.Length - 1) Then
             ctiItem.StateMsg = "Please use the format 'domain\user'"
         Else
@@ -459,7 +458,7 @@ Partial Public Class frmMain
     Private Sub vsPath_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim ctiItem As CfgTextItem
         ctiItem = sender
-        Dim sPath As String, sUserName As String
+        Dim sPath As String
         sPath = ctiItem.Value
         Dim sPathOnly As String = Strings.JustPath(sPath)
         ' The folder part of the value must exist, and the value itself must end with a backslash.
@@ -522,7 +521,6 @@ Partial Public Class frmMain
         If Not FormReady Then Exit Sub
 
         Dim ictiPWTest As CfgTextItem
-        Dim rxTest As System.Text.RegularExpressions.Regex
         Dim sMsg As String
 
         ictiPWTest = sender
@@ -692,7 +690,6 @@ Partial Public Class frmMain
         Dim sArchiveTbl As String
         Dim sArchiveSQL As String = String.Empty
         Dim other_DB As String
-        Dim ArcLastDB As String
         StatusMsg("Configuring DB")
         ' AndAlso skips CfgSQL when the create batches already reported failure.
         bSuccess = bSuccess AndAlso cfgLogic.CfgSQL(sResult)

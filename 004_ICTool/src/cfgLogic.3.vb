@@ -133,7 +133,6 @@ Partial Public Class cfgLogic
     ' Read before the copy so it can be compared with the version read afterwards.
     targetVersion = GetDeployedSFPMSVersion()
 
-    Dim reveal As Boolean = True
     DeployFileCleanupList = New System.Collections.Specialized.StringCollection()
     ' BeforeCopyFile and BeforeDirProcess are shared events. These handlers must be attached only
     ' for this scan and removed before the real copy, or DeployedFileOrphaned would cancel every
