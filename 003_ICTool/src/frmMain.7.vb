@@ -447,13 +447,13 @@ Partial Public Class frmMain
     Private Function LatestUsageInfo() As String
         Dim fn As String
         Dim lastDetected As DateTime
-        Dim state As Integer
+        Dim wssFileCount As Integer
         Dim processedPaths As StringCollection
-        Dim lastHistory As FarmPointRow
+        Dim defaultSiteRow As FarmPointRow
 
-        lastHistory = cfgLogic.GetDefaultSiteMemberRow(ConfigControl.FarmPoint)
+        defaultSiteRow = cfgLogic.GetDefaultSiteMemberRow(ConfigControl.FarmPoint)
         ' Without a default site row nothing can be scanned.
-        If lastHistory Is Nothing Then
+        If defaultSiteRow Is Nothing Then
             Return "Unknown Site Info"
         End If
 
@@ -465,7 +465,7 @@ Partial Public Class frmMain
 
                 ' Rows with NodeState "XX" are skipped.
                 If row.NodeState <> "XX" Then
-                    cfgLogic.SetCurrentSiteCFG(lastHistory, row)
+                    cfgLogic.SetCurrentSiteCFG(defaultSiteRow, row)
                     webPath = cfgLogic.GetDefaultSiteMemberRow(ConfigControl.FarmPoint).PDSPath.Trim
                     Dim fallbackDataPath As String = cfgLogic.GetDefaultSiteMemberRow(ConfigControl.FarmPoint).FDSPath.Trim
                     ' A non-empty FDSPath takes the place of PDSPath.
@@ -479,7 +479,7 @@ Partial Public Class frmMain
 
                             For Each fn In Directory.GetFiles(webPath, "Wss*.bz")
 
-                                state += 1
+                                wssFileCount += 1
                                 Dim fi As New FileInfo(fn)
                                 If fi.Exists Then
                                     If fi.LastWriteTime > lastDetected Then
@@ -492,10 +492,10 @@ Partial Public Class frmMain
                     End If
                 End If
             Next
-            If state = 0 Then
+            If wssFileCount = 0 Then
                 LatestUsageInfo = String.Format("{0}: No WSS* detected", DateAndTime.Now.ToLongTimeString)
             Else
-                LatestUsageInfo = String.Format("{0}: {3} WSS* files: last on {2} at {1}", DateAndTime.Now.ToLongTimeString, lastDetected.ToLongTimeString, lastDetected.ToLongDateString, state)
+                LatestUsageInfo = String.Format("{0}: {3} WSS* files: last on {2} at {1}", DateAndTime.Now.ToLongTimeString, lastDetected.ToLongTimeString, lastDetected.ToLongDateString, wssFileCount)
             End If
             ' Appends the JSON usage reply with its quotes removed, using an 11 second timeout.
             ' Request errors come back as text, not exceptions.
@@ -547,7 +547,7 @@ Partial Public Class frmMain
     End Sub
     Private Sub RemoveStateFilesFrom(ByVal fn As String)
         Dim cnt As Integer
-        Dim s As Boolean = True
+        Dim keepTrying As Boolean = True
         Dim tstart As DateTime = DateAndTime.Now
         ' App pools are taken offline before the empty-path check, so this happens even when no
         ' folder is given.
@@ -558,7 +558,7 @@ Partial Public Class frmMain
         End If
 
         cnt = UtilityToolkit.IO.CleanupOldFiles(fn, "*.*", -1)
-        While s AndAlso Directory.GetFiles(fn, "*.*").Count > 0
+        While keepTrying AndAlso Directory.GetFiles(fn, "*.*").Count > 0
             '' Write dummy configuration line to web.config
             Dim webfn As String = cfgLogic.GetCfgItemStaticData("WEBCONFIGPATH", "FN")   ' 2023/01/22 no support for moving webconfig out of same tree as state files (and iis logs)
             If File.Exists(webfn) Then
@@ -578,14 +578,14 @@ Partial Public Class frmMain
             ' PDS* files are left out of the count, so the loop can end while they are still
             ' present.
             Dim remaining = Directory.GetFiles(fn, "*.*").Count - Directory.GetFiles(fn, "PDS*.*").Count '' Leaving PDS files in place does not disturb the upgrade process
-            s = remaining > 0
+            keepTrying = remaining > 0
             ' Once more than 5 seconds pass with files remaining, the user chooses whether to go
             ' on. Resetting tstart means the question comes back about every 5 seconds.
             If DateAndTime.Now.Subtract(tstart).TotalSeconds > 5 AndAlso remaining > 0 Then
-                s = MsgBox(String.Format("{0} application state files remain: Do you want to continue trying to remove these files?", remaining), MsgBoxStyle.YesNo, "Discarding Application State") = MsgBoxResult.Yes
+                keepTrying = MsgBox(String.Format("{0} application state files remain: Do you want to continue trying to remove these files?", remaining), MsgBoxStyle.YesNo, "Discarding Application State") = MsgBoxResult.Yes
                 tstart = DateAndTime.Now
             Else
-                If DateAndTime.Now.Subtract(tstart).TotalSeconds > 19 Then s = False
+                If DateAndTime.Now.Subtract(tstart).TotalSeconds > 19 Then keepTrying = False
             End If
         End While
         StatusMsg("Discarded files from state " + cnt.ToString)

@@ -386,21 +386,20 @@ Partial Public Class frmMain
     ''' <returns>Returns true if a new shorcut was created</returns>
     ''' <remarks></remarks>
     Private Function RecreateDesktopShortcutIfNeeded() As Boolean
-        ' sfnUser gets the common (all-users) desktop path and sfnAllUsers gets the current
-        ' user's, because DefaultShortcutFN(False) selects CommonDesktopDirectory.
-        Dim sfnUser As String = DefaultShortcutFN(False)
-        Dim sfnAllUsers As String = DefaultShortcutFN(True)
+        ' DefaultShortcutFN(False) selects the common (all-users) desktop, True the current user's.
+        Dim sfnCommonDesktop As String = DefaultShortcutFN(False)
+        Dim sfnUserDesktop As String = DefaultShortcutFN(True)
         Dim bRecreateLink As Boolean = False
         Dim fileInfoDestop As FileInfo
         'Determine if the shortcut exists
-        bRecreateLink = Not File.Exists(sfnUser) AndAlso Not File.Exists(sfnAllUsers)
+        bRecreateLink = Not File.Exists(sfnCommonDesktop) AndAlso Not File.Exists(sfnUserDesktop)
         If Not bRecreateLink Then
             'Compare the filesize to the currect shortcut filesize
             ' if the filesize is more than the default plus the extra text, recreate the shortcut
-            If (System.IO.File.Exists(sfnUser)) Then
-                fileInfoDestop = New System.IO.FileInfo(sfnUser)
+            If (System.IO.File.Exists(sfnCommonDesktop)) Then
+                fileInfoDestop = New System.IO.FileInfo(sfnCommonDesktop)
             Else
-                fileInfoDestop = New System.IO.FileInfo(sfnAllUsers)
+                fileInfoDestop = New System.IO.FileInfo(sfnUserDesktop)
             End If
             ' A shortcut larger than 2050 bytes is treated as outdated and rewritten. Smaller
             ' existing shortcuts are left alone.
@@ -410,8 +409,8 @@ Partial Public Class frmMain
         If bRecreateLink Then
             ' The common desktop is tried first. The current user's desktop is used only when
             ' CreateShortcut returns False.
-            If Not CreateShortcut(sfnUser) Then
-                CreateShortcut(sfnAllUsers)
+            If Not CreateShortcut(sfnCommonDesktop) Then
+                CreateShortcut(sfnUserDesktop)
             End If
         End If
 
