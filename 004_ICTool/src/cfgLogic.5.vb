@@ -171,9 +171,9 @@ Partial Public Class cfgLogic
         ' Every node not in state "XX" is taken offline before the packages are applied.
         ' SetCurrentSiteCFG must come first so the delegate acts on that node's settings. The
         ' matching loop near the end brings the same nodes back online.
-        For Each sqnXmlSiteData As ConfigControl.FarmPointRow In controlData.FarmPoint
-            If sqnXmlSiteData.NodeState <> "XX" Then
-                SetCurrentSiteCFG(SharedSiteSettings, sqnXmlSiteData)
+        For Each siteRow As ConfigControl.FarmPointRow In controlData.FarmPoint
+            If siteRow.NodeState <> "XX" Then
+                SetCurrentSiteCFG(SharedSiteSettings, siteRow)
                 BringOffline("SQL Package to be applied")
             End If
         Next
@@ -260,9 +260,9 @@ Partial Public Class cfgLogic
                 End If
             End If
 
-            Dim ihsoimpv4aFolderName As String = String.Empty
+            Dim solomonRoot As String = String.Empty
 
-            AssureSFTargetFolder(ihsoimpv4aFolderName)
+            AssureSFTargetFolder(solomonRoot)
 
             If Not ApplySFPackage(GetInstallCDPath() & "PackageData\sf4c_package_2.xml", GetCfgItemValue("SQLSOLSYSDBN"), ConfigSupport.GetCfgItemValue("ApplyCST", False)) Then
                 RaiseEvent Status("Failed to apply external database package")
@@ -394,9 +394,9 @@ Partial Public Class cfgLogic
         ' The member list is built across all active nodes before any web.config is written, so
         ' each site's web.config gets the full list at the $$MemberServerInfoList$$ replacement,
         ' not just the nodes handled so far.
-        For Each sqnXmlSiteData As ConfigControl.FarmPointRow In controlData.FarmPoint
-            If sqnXmlSiteData.NodeState <> "XX" Then
-                SetCurrentSiteCFG(SharedSiteSettings, sqnXmlSiteData)
+        For Each siteRow As ConfigControl.FarmPointRow In controlData.FarmPoint
+            If siteRow.NodeState <> "XX" Then
+                SetCurrentSiteCFG(SharedSiteSettings, siteRow)
                 MemberServerInfo = AddMemberSiteInfo(MemberServerInfo)
             End If
         Next
@@ -409,11 +409,11 @@ Partial Public Class cfgLogic
         ' running additional app pool configuration and other tasks...
         SignedDeploymentApplicationCacheFlush()
 
-        For Each sqnXmlSiteData As ConfigControl.FarmPointRow In controlData.FarmPoint
+        For Each siteRow As ConfigControl.FarmPointRow In controlData.FarmPoint
 
-            If sqnXmlSiteData.NodeState <> "XX" Then
+            If siteRow.NodeState <> "XX" Then
 
-                SetCurrentSiteCFG(SharedSiteSettings, sqnXmlSiteData)
+                SetCurrentSiteCFG(SharedSiteSettings, siteRow)
 
                 RaiseEvent Status("@: Updating sfPMS Application Files")
                 RaiseEvent SwitchConfigActive(ConfigPublishSteps.sfPMSAppFiles)
@@ -611,9 +611,9 @@ Partial Public Class cfgLogic
 
         End If
 
-        For Each sqnXmlSiteData As ConfigControl.FarmPointRow In controlData.FarmPoint
-            If sqnXmlSiteData.NodeState <> "XX" Then
-                SetCurrentSiteCFG(SharedSiteSettings, sqnXmlSiteData)
+        For Each siteRow As ConfigControl.FarmPointRow In controlData.FarmPoint
+            If siteRow.NodeState <> "XX" Then
+                SetCurrentSiteCFG(SharedSiteSettings, siteRow)
                 BringOnline("Complete")
             End If
         Next
