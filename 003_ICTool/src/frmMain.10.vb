@@ -432,7 +432,7 @@ Partial Public Class frmMain
         grdSites.Rows(e.RowIndex).ErrorText = String.Empty
     End Sub
 
-    Private Sub grdSites_RowValidating1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles grdSites.RowValidating
+    Private Sub grdSites_RowValidating(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles grdSites.RowValidating
         ' default: allow validation code to run.
         If Not FormReady Then Exit Sub
         ' RowValidating fires when the grid is hidden between tab pages; those calls are ignored.
