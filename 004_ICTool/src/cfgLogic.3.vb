@@ -476,11 +476,7 @@ Partial Public Class cfgLogic
   End Function
 
   Public Shared Function GetSolomonRoot() As String
-    Dim targetPath As String
-
-    targetPath = Strings.AddBS(ConfigSupport.GetCfgItemValue("SOLBASEPATH"))
-
-    Return targetPath
+    Return Strings.AddBS(ConfigSupport.GetCfgItemValue("SOLBASEPATH"))
   End Function
 
 
@@ -675,9 +671,7 @@ Partial Public Class cfgLogic
     End Function
 
     Public Shared Function LaunchURL() As String
-    Dim result As String
-    result = String.Format("http{0}://{1}/{2}", IIf(ConfigSupport.GetCfgItemValue("sfPMSUsesSSL", False), "s", String.Empty), GetCfgItemValue("HOSTNAME"), GetCfgItemValue("sfPMSAppRoot"))
-    Return result
+    Return String.Format("http{0}://{1}/{2}", IIf(ConfigSupport.GetCfgItemValue("sfPMSUsesSSL", False), "s", String.Empty), GetCfgItemValue("HOSTNAME"), GetCfgItemValue("sfPMSAppRoot"))
   End Function
 
   Public Shared Function WarmupURL() As String

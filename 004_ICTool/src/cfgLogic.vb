@@ -221,19 +221,14 @@ Partial Public Class cfgLogic
     End Function
 
     Public Shared Function GetAppRoot() As String
-        Dim oReply As String = UtilityToolkit.Strings.AddBS(ConfigSupport.SubstituteCfgVals(GetCfgItemValue("WEBCONFIGPATH")))
-
-        Return oReply
+        Return UtilityToolkit.Strings.AddBS(ConfigSupport.SubstituteCfgVals(GetCfgItemValue("WEBCONFIGPATH")))
     End Function
 
     Public Shared Sub SetCfgItemValue(ByVal itemName As String, ByVal itemValue As String)
         ConfigSupport.SetCfgItemValue(itemName, itemValue)
     End Sub
     Public Shared Function GetInstallCDPath() As String
-        Dim sCDPath As String
-
-        sCDPath = UtilityToolkit.Strings.AddBS(GetCfgItemValue("INSTALLCDPATH"))
-        Return sCDPath
+        Return UtilityToolkit.Strings.AddBS(GetCfgItemValue("INSTALLCDPATH"))
     End Function
     Public Shared Function GetInstallCDResourcePath() As String
         Return GetInstallCDPath() & "cfgTool\" & "data\"
