@@ -67,10 +67,6 @@ Public Class frmCloudStorage
 
         ShowStatus("Updating grid...")
 
-        Dim rowIdx As Integer = 0
-
-        Dim lastCheck As DateTime = #12/31/2001#
-
         ShowStatus("Ready...")
         dgConfig.Refresh()
 

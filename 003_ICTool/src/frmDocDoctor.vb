@@ -24,7 +24,6 @@ Public Class frmDocDoctor
     Private Sub cmdLoadDoc_Click(sender As Object, e As EventArgs) Handles cmdLoadDoc.Click
         Dim strDoc As String = txtDocKey.Text
         Dim DocKey As Guid
-        Dim dt As Guid = Guid.Empty
         Try
             ' Any malformed or empty key throws here and ends the load before the data layer is
             ' called.
@@ -35,7 +34,7 @@ Public Class frmDocDoctor
             Return
         End Try
 
-        DAL.GetDoc(dsData, DocKey, dt)
+        DAL.GetDoc(dsData, DocKey, Guid.Empty)
 
         If dsData.Tables.Contains("DocMasterDetail") Then
             ' Only exactly one master row counts as loaded; zero or several rows report nothing
