@@ -1,5 +1,0 @@
-Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
-    Implements IMainCFGForm
-
-End Class
