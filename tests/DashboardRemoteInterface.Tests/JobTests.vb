@@ -51,6 +51,12 @@ Public Class JobTests
             Dim back As PMData.FileImageRow = RemoteFiles.GetFileData(ws, key)
             Assert.Equal(data, back.binData)
             Assert.Equal("f.txt", back.FileName)
+            ' Saved over a longer file, the target holds the file's bytes alone
+            Dim saved As String = Path.Combine(Path.GetTempPath, "saved-" & key.ToString & ".txt")
+            File.WriteAllBytes(saved, Site.RandomBytes(300000))
+            RemoteFiles.SaveFileToDisk(ws, key, saved)
+            Assert.Equal(data, File.ReadAllBytes(saved))
+            File.Delete(saved)
         Next
         Dim fileKey As Guid = Site.Store(ws, "v.txt", Site.RandomBytes(500))
         Dim ds As New PMData

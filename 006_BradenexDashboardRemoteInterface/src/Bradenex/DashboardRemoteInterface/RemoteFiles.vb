@@ -645,7 +645,7 @@ Namespace Global.Bradenex.DashboardRemoteInterface
       ' 2 ^ 26 bytes (64 MiB) is the copy limit used when the source stream cannot report its
       ' length.
       Dim streamLen As Long = 2 ^ 26
-      Dim targetStream As FileStream = IO.File.OpenWrite(targetFN)
+      Dim targetStream As FileStream = IO.File.Create(targetFN)
       If sourceStream.CanSeek Then
         streamLen = sourceStream.Length
       End If
