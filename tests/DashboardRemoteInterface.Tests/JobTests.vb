@@ -46,7 +46,10 @@ Public Class JobTests
     Public Sub StoresSmallCompressibleAndChunkedFilesAndChecksIn()
         Dim ws As sfData = Site.Connect()
         Dim prose() As Byte = Text.Encoding.ASCII.GetBytes(String.Concat(Enumerable.Repeat("line of text ", 20000)))
-        For Each data() As Byte In {Site.RandomBytes(3000), prose, Site.RandomBytes(250000)}
+        ' Stored as GZ, yet too large to come back inline: the image handler sends the compressed blob
+        Dim partlyRandom() As Byte = Site.RandomBytes(90000)
+        Array.Clear(partlyRandom, 70000, 20000)
+        For Each data() As Byte In {Site.RandomBytes(3000), prose, partlyRandom, Site.RandomBytes(250000)}
             Dim key As Guid = Site.Store(ws, "C:\scans\f.txt", data)
             Dim back As PMData.FileImageRow = RemoteFiles.GetFileData(ws, key)
             Assert.Equal(data, back.binData)

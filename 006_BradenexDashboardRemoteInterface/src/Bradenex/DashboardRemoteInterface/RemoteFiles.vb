@@ -458,6 +458,7 @@ Namespace Global.Bradenex.DashboardRemoteInterface
             End If
             StreamCopyWithProgress(responseStream, s2, limit)
             Dim firstBytes(1) As Byte
+            s2.Position = 0
             Dim check As Integer = s2.Read(firstBytes, 0, 2)
             s2.Position = 0
             ' 31 and 139 are the two gzip magic bytes (0x1F 0x8B). A response shorter than two
