@@ -154,6 +154,16 @@ Public Class JobTests
         Directory.Delete(notes)
         updater.EndExecute(updater.BeginExecute())
         Assert.True(File.Exists(notes))
+        ' A changed local file whose manifest row has no update time is listed to be fetched
+        File.WriteAllText(notes, "changed here")
+        Dim manifest As New UpdateServiceClient.UPData
+        Dim row As UpdateServiceClient.UPData.fileInfoRow = manifest.fileInfo.NewfileInfoRow
+        row.fn = "doc\notes.txt"
+        row.hash = UtilityToolkit.IO.HashForString("Release notes 6.0.1" & vbLf)
+        row.masterFile = False
+        manifest.fileInfo.AddfileInfoRow(row)
+        GetType(ClientUpdater).GetMethod("BuildGetList", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(updater, New Object() {manifest})
+        Assert.True(row.getFile)
     End Sub
 
     <Fact>

@@ -275,7 +275,7 @@ Public Class ClientUpdater
           End Try
 
           theFileInfo = New FileInfo(FullFileName)
-          If HashOnly OrElse theFileInfo.LastWriteTime <> drow.updated OrElse _
+          If HashOnly OrElse drow.IsupdatedNull OrElse theFileInfo.LastWriteTime <> drow.updated OrElse _
                 (LocalVerInfo Is Nothing Or drow.IsversionNull = True) OrElse LocalVerInfo.FileVersion <> drow.version Then
             getIt = True
           End If
