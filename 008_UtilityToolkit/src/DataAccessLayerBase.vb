@@ -227,7 +227,7 @@ Public Class DataAccessLayerBase
         If (sValue Is Nothing) Then Return "''"
         If sValue.IndexOf("%") = -1 Then sValue &= "%"
         sValue = sValue.Replace("*", "%")
-        If sValue.Length > 2 AndAlso sValue.Substring(1, sValue.Length - 2).IndexOf("%"c) > 0 Then
+        If sValue.Length > 2 AndAlso sValue.Substring(1, sValue.Length - 2).IndexOf("%"c) >= 0 Then
             sValue = sValue.Substring(0, sValue.IndexOf("%"))
         End If
         Return "'" & sValue.Replace("'", "''").TrimEnd & "'"

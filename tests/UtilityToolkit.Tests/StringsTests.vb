@@ -58,4 +58,14 @@ Public Class StringsTests
         Assert.True(DataAccessLayerBase.AddPredicateToCommandText(cmd, isFirst, "j", "DoneDate", New DateRange(day, day)))
         Assert.Contains("AND  DATEDIFF(d,", cmd.CommandText)
     End Sub
+
+    <Fact>
+    Public Sub LikeFilterLiteralCutsAtAnInnerWildcard()
+        Assert.Equal("'ab'", DataAccessLayerBase.LikeFilterLiteral("ab*cd"))
+        Assert.Equal("'a'", DataAccessLayerBase.LikeFilterLiteral("a*cd"))
+        Dim t As New DataTable
+        t.Columns.Add("Name", GetType(String))
+        t.Rows.Add("a")
+        Assert.Single(t.Select("Name LIKE " & DataAccessLayerBase.LikeFilterLiteral("a*cd")))
+    End Sub
 End Class
