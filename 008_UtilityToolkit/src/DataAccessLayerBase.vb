@@ -336,7 +336,7 @@ Public Class DataAccessLayerBase
         If CommandTimeoutHits.Count > 0 Then
             result.AppendFormat("<h2>Command Timeout Summary</h2><ul>", 0)
             For Each kvp In CommandTimeoutHits
-                result.AppendFormat("<li>{1} = {2} </li> ", 0, kvp.Key, kvp.Value)
+                result.AppendFormat("<li>{1} = {2} </li> ", 0, System.Net.WebUtility.HtmlEncode(kvp.Key), kvp.Value)
             Next
             result.AppendFormat("</ul>", 0)
         End If
@@ -359,7 +359,7 @@ Public Class DataAccessLayerBase
             If interestingCount > 0 Then
                 result.AppendFormat("<table style='text-align: right; font-size: 0.8em;width:95%;'><tr style='text-align: center; font-weight: bold; font-size: 0.9em'><td>Tot Sec</td><td>Use Cnt</td><td>Avg Ms</td> <td></td> <td style='text-align: left;width:55%;'>Action</td>    </tr>", 0)
                 For Each kvp In interestingCmds
-                    Dim lineText As String = kvp.Value.Command.Replace("[dbo].", String.Empty)
+                    Dim lineText As String = System.Net.WebUtility.HtmlEncode(kvp.Value.Command.Replace("[dbo].", String.Empty))
                     lineText = lineText.Replace(ChrW(13), "<br />")
                     Dim fontSize As String = "1em"
                     ' Long command texts get smaller type: over 1000 characters xx-small, over

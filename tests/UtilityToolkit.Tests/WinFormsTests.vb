@@ -30,5 +30,18 @@ Public Class WinFormsTests
         Assert.Equal(5, Sys.GETCommandStatisticSummary(stats)("ExecCount"))
         Assert.Contains("UPDATE Jobs", Sys.GetCommandDataMatching(stats, "*upd*"))
         Assert.Equal("", Sys.GetCommandDataMatching(stats, "up"))
+        ' The execution report shows the command text as text, one line per line.
+        DataAccessLayerBase.UpdateSQLCommandStatistics(New SqlClient.SqlCommand("SELECT * FROM Jobs WHERE Dept = 'R&D'" & vbCr & "AND Qty < 5"), TimeSpan.FromSeconds(61.25))
+        Dim report As String = DataAccessLayerBase.SQLExecutionDetails()
+        Assert.Contains("Dept = &#39;R&amp;D&#39;<br />AND Qty &lt; 5", report)
+        TimeoutRecorder.Record("SELECT * FROM Jobs WHERE Qty < 5")
+        Assert.Contains("<li>SELECT * FROM Jobs WHERE Qty &lt; 5 = 1 </li>", DataAccessLayerBase.SQLExecutionDetails())
     End Sub
+
+    Private Class TimeoutRecorder
+        Inherits DataAccessLayerBase
+        Friend Shared Sub Record(cmdText As String)
+            CommandTimeoutHits(cmdText) = 1
+        End Sub
+    End Class
 End Class
