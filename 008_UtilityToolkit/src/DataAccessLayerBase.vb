@@ -2065,7 +2065,7 @@ Public Class DataAccessLayerBase
                     If Not onlyIfNull OrElse targetRow.IsNull(col) Then
                         If Not sourceRow.IsNull(col.ColumnName) Then
                             ' one can't set both IMAGE ID to a Guid and a String UID
-                            If Not targetRow.IsNull(col) AndAlso Not ColumnValueIsDifferent(targetRow, col.ColumnName, sourceRow(col.ColumnName), "unused") Then Continue For
+                            If Not targetRow.IsNull(col) AndAlso Not ColumnValueIsDifferent(targetRow, col.ColumnName, (sourceRow(col.ColumnName)), "unused") Then Continue For
                             ' Values that ColumnValueIsDifferent treats as equal are skipped,
                             ' so copying an unchanged value does not mark the row Modified.
                             targetRow(col) = sourceRow(col.ColumnName)

@@ -68,4 +68,19 @@ Public Class StringsTests
         t.Rows.Add("a")
         Assert.Single(t.Select("Name LIKE " & DataAccessLayerBase.LikeFilterLiteral("a*cd")))
     End Sub
+
+    <Fact>
+    Public Sub CopyMatchingColumnsLeavesTheSourceRowAlone()
+        Dim source As New DataTable
+        source.Columns.Add("Name", GetType(String))
+        Dim sourceRow As DataRow = source.Rows.Add("Smith  ")
+        source.AcceptChanges()
+        Dim target As New DataTable
+        target.Columns.Add("Name", GetType(String))
+        Dim targetRow As DataRow = target.Rows.Add("Jones")
+        DataAccessLayerBase.CopyMatchingColumns(sourceRow, targetRow)
+        Assert.Equal("Smith  ", sourceRow("Name"))
+        Assert.Equal(DataRowState.Unchanged, sourceRow.RowState)
+        Assert.Equal("Smith  ", targetRow("Name"))
+    End Sub
 End Class
