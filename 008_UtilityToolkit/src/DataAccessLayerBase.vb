@@ -1336,7 +1336,7 @@ Public Class DataAccessLayerBase
         If success Then
             ' A valid GUID string is accepted too; any other type throws.
             If (returnValue Is Nothing OrElse TypeOf returnValue Is DBNull OrElse TypeOf returnValue Is Guid) Then
-                ResultValue = CType(returnValue, Guid)
+                ResultValue = If(TypeOf returnValue Is Guid, CType(returnValue, Guid), Guid.Empty)
             ElseIf TypeOf returnValue Is String AndAlso General.IsGuid(CStr(returnValue)) Then
                 ResultValue = New Guid(CStr(returnValue))
             Else
