@@ -1528,6 +1528,9 @@ Public Class DataAccessLayerBase
             ResultValue = oCmd.ExecuteReader()
         ElseIf (xFlags And ExecuteCommandFlags.Scalar) <> 0 Then
             ResultValue = oCmd.ExecuteScalar()
+            If ResultValue Is Nothing AndAlso (xFlags And ExecuteCommandFlags.CheckForUpdateConflict) = ExecuteCommandFlags.CheckForUpdateConflict Then
+                Throw New DBConcurrencyException("Update Conflict")
+            End If
         Else
             Dim n As Integer
             If iAR IsNot Nothing Then
@@ -2767,9 +2770,10 @@ Public Class DataAccessLayerBase
                         oCmd.CommandText = builder.ToString
                         If refreshTS AndAlso tsCol IsNot Nothing Then
                             Dim refreshedTS As Object = Nothing
-                            oCmd.CommandText &= sReRead
+                            oCmd.CommandText &= vbCrLf & "IF @@ROWCOUNT > 0" & sReRead
                             ' With refreshTS the update runs synchronously as a scalar, so the
-                            ' new timestamp comes back in the same round trip.
+                            ' new timestamp comes back in the same round trip. An update that
+                            ' matched no row selects nothing and so raises a conflict.
                             lSuccess = lSuccess AndAlso ExecuteSQLCommand(oCmd, ExecuteCommandFlags.Scalar Or ExecuteCommandFlags.CheckForUpdateConflict, refreshedTS)
                             If lSuccess Then
                                 SetROColumn(oRow, tsCol.ColumnName, refreshedTS)
