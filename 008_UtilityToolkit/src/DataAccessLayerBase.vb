@@ -3133,7 +3133,7 @@ Public Class DataAccessLayerBase
             End If
             For Each oRow In ForTable.Rows
                 CopyValuesToCommandParams(oCmd, oRow, lAuditCollection, FromDS, auditCollection, uPKValue, uAuditUserKey)
-                xFlagsUsed = xFlags
+                xFlagsUsed = xFlags And Not ExecuteCommandFlags.UseAsynch
                 ' only set the usefull/warmed Asynch flag if we don't want the result AND
                 '  the connection is enabled
                 If b_AsyncEnabledConnection AndAlso
@@ -3141,7 +3141,7 @@ Public Class DataAccessLayerBase
                         oRow.RowState <> DataRowState.Deleted Then
                     xFlagsUsed = xFlagsUsed Or ExecuteCommandFlags.UseAsynch
                 End If
-                lSuccess = lSuccess AndAlso ExecuteSQLCommand(oCmd, xFlags, uResultValue)
+                lSuccess = lSuccess AndAlso ExecuteSQLCommand(oCmd, xFlagsUsed, uResultValue)
                 If lSuccess = False Then Exit For
                 If lAuditCollection Then
                     ' With lIdentValue the command's result replaces KeyValue in the collected
