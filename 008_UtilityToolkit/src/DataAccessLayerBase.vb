@@ -3162,7 +3162,7 @@ Public Class DataAccessLayerBase
             ' flag the final row's asynchronous connection
             If (xFlagsUsed And ExecuteCommandFlags.UseAsynch) <> 0 Then
                 ' Completes asynchronous calls still pending before the commit.
-                lSuccess = ExecuteSQLCommand(oCmd, ExecuteCommandFlags.FinalAsynch, uResultValue)
+                lSuccess = ExecuteSQLCommand(oCmd, ExecuteCommandFlags.FinalAsynch, uResultValue) And lSuccess
             End If
         Catch ex As Exception
             '   Command failed if we get here.
