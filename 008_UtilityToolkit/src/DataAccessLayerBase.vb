@@ -192,7 +192,8 @@ Public Class DataAccessLayerBase
         UseAsynch = 256      'if connection in config allows async, this flag lets command choose it
         ''' <summary>
         ''' A call with this flag executes nothing. It ends every pending asynchronous command
-        ''' in the Shared holder, from any instance, and returns True.
+        ''' in the Shared holder, from any instance, and returns True unless one fails; with
+        ''' CheckForUpdateConflict also set, one that changed no row fails as a conflict.
         ''' </summary>
         FinalAsynch = 512      'if connection in config allows async, this flag forces completion of
         '   all outstanding asynchronous commands
@@ -2797,7 +2798,7 @@ Public Class DataAccessLayerBase
                 Next oRow
                 ' Completes pending updates so their conflicts surface before the insert phase
                 ' starts.
-                lSuccess = ExecuteSQLCommand(oCmd, ExecuteCommandFlags.FinalAsynch) And lSuccess
+                lSuccess = ExecuteSQLCommand(oCmd, ExecuteCommandFlags.FinalAsynch Or ExecuteCommandFlags.CheckForUpdateConflict) And lSuccess
             End If
             changeTable = forTable.GetChanges(DataRowState.Added)
             If changeTable IsNot Nothing Then
@@ -3162,7 +3163,7 @@ Public Class DataAccessLayerBase
             ' flag the final row's asynchronous connection
             If (xFlagsUsed And ExecuteCommandFlags.UseAsynch) <> 0 Then
                 ' Completes asynchronous calls still pending before the commit.
-                lSuccess = ExecuteSQLCommand(oCmd, ExecuteCommandFlags.FinalAsynch, uResultValue) And lSuccess
+                lSuccess = ExecuteSQLCommand(oCmd, ExecuteCommandFlags.FinalAsynch Or (xFlags And ExecuteCommandFlags.CheckForUpdateConflict), uResultValue) And lSuccess
             End If
         Catch ex As Exception
             '   Command failed if we get here.
