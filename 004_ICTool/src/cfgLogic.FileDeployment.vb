@@ -461,7 +461,7 @@ Partial Public Class cfgLogic
 
     RaiseEvent SetRangeMeter(fileCnt)
 
-    AssureSFTargetFolder(targetPath)
+    If Not AssureSFTargetFolder(targetPath) Then Return False
 
     copyErrorCount = cfgSupport.NestedFileCopy(SolomonPath, targetPath)
 

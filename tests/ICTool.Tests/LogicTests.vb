@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.ServiceProcess
 
-' cfgLogic's SQL, RS, service and farm members, run up to the hosts this machine lacks.
+' cfgLogic's SQL, RS, service, farm and file members, run up to the hosts this machine lacks.
 Public Class LogicTests
 
     Private Shared Function Capture(ByVal action As Action) As List(Of String)
@@ -103,6 +103,29 @@ Public Class LogicTests
         Assert.Equal("web1.example.com^8443", cfgLogic.ATCConfigFileHostName("^"c))
         Assert.EndsWith("web1.example.com^8443-wrapup.sql", cfgLogic.GetInstallCDResource("wrapup.sql"))
         Assert.Equal(3, cfgLogic.controlData.FarmPoint.Count)
+    End Sub
+
+    ' Dynamics SL application files: copied from the install path's Solomon folder into the
+    ' Solomon root only while the Dynamics SL integration is enabled.
+    <Fact>
+    Public Sub SolomonFilesAreCopiedOnlyWithDynamicsSLEnabled()
+        Dim root As String = Path.Combine(Path.GetTempPath(), "ictool-sol-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(root, "cd", "Solomon"))
+        File.WriteAllText(Path.Combine(root, "cd", "Solomon", "sfsl.dll"), "dll")
+        Directory.CreateDirectory(Path.Combine(root, "sol"))
+        cfgLogic.SetCfgItemValue("INSTALLCDPATH", Path.Combine(root, "cd"))
+        cfgLogic.SetCfgItemValue("SOLBASEPATH", Path.Combine(root, "sol"))
+        Try
+            cfgLogic.SetCfgItemValue("EnableDynamicsSL", "False")
+            Assert.False(cfgLogic.UpdateSolomonFiles())
+            Assert.False(File.Exists(Path.Combine(root, "sol", "sfsl.dll")))
+            cfgLogic.SetCfgItemValue("EnableDynamicsSL", "True")
+            Assert.True(cfgLogic.UpdateSolomonFiles())
+            Assert.Equal("dll", File.ReadAllText(Path.Combine(root, "sol", "sfsl.dll")))
+            Assert.True(Directory.Exists(Path.Combine(root, "sol", "SF")))
+        Finally
+            cfgLogic.SetCfgItemValue("EnableDynamicsSL", "")
+        End Try
     End Sub
 
 End Class
