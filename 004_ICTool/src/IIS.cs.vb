@@ -567,9 +567,9 @@ Public Class IISAdmin
             Dim iisVal As DictionaryEntry
             For Each iisVal In iisSupportedMappings
                 Dim iisItem As String = CType(iisVal.Key, String).Trim.ToLower
-                If (token = iisItem AndAlso Not aspx.Contains(iisVal.Key)) Then
+                If (token = iisItem AndAlso CType(iisVal.Value, MappingStatus).CurrentMapIdx < 0) Then
                     Dim ms As MappingStatus = CType(iisVal.Value, MappingStatus)
-                    aspx.Add(iisVal.Key, map)
+                    aspx(iisVal.Key) = map
                     ms.CurrentMapIdx = mapIdx
                 End If
             Next
