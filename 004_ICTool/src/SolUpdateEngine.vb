@@ -86,7 +86,8 @@ Public Class SolUpdateEngine
         Dim sLastScrn As String = ""
         Dim bOK As Boolean = True
         ' Both passes report progress against twice the row count. For example, 5 rows give 10.
-        ' The delete pass counts only screen changes, so progress can end below 1.
+        ' The delete pass counts only changes of screen, entity or sequence, so progress can end
+        ' below 1.
         Dim iMaxRows As Integer = startRow.Table.Rows.Count * 2
         Dim iRows As Integer = 0
 
@@ -106,11 +107,10 @@ Public Class SolUpdateEngine
             SqlSysCmd.Parameters.Add("@AltSeq", SqlDbType.SmallInt).Value = AltCSTSequence
             SqlSysCmd.Parameters("@Sequence").Value = AltCSTSequence
             For Each oRow In startRow.Table.Rows
-                ' The delete runs only when ScreenID differs from the previous row, so each
-                ' screen's rows must be contiguous. Rows with a null ScreenID are skipped in both
-                ' passes.
-                If Not oRow.IsNull("screenId") AndAlso sLastScrn <> oRow("ScreenID") Then
-                    sLastScrn = oRow("ScreenID")
+                ' The delete runs only when ScreenID, EntityID or sequence differs from the
+                ' previous row. Rows with a null ScreenID are skipped in both passes.
+                If Not oRow.IsNull("screenId") AndAlso sLastScrn <> oRow("ScreenID") & "|" & oRow("EntityID") & "|" & oRow("sequence") Then
+                    sLastScrn = oRow("ScreenID") & "|" & oRow("EntityID") & "|" & oRow("sequence")
                     SqlSysCmd.Parameters("@EntityID").Value = oRow("EntityID")
                     SqlSysCmd.Parameters("@ScreenID").Value = oRow("ScreenID")
                     SqlSysCmd.Parameters("@Sequence").Value = oRow("sequence")
